@@ -1,0 +1,4 @@
+Partial Class AIS_ClassA_Vessel
+    Inherits TD.SandDock.UserTabbedDocument
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class AIS_ClassB_frmUpdate
+    Inherits TD.SandDock.UserTabbedDocument
+
+End Class

@@ -1,0 +1,158 @@
+Imports AISTargetsCreator
+Namespace Global.AisInstrumentData
+Partial Module BridgeUtilities
+
+    Public IsRunning As Boolean
+    Public PendingLines As Object = New System.Collections.ArrayList
+    Public LastSeenTicks As Long
+    Friend WithEvents Worker As System.ComponentModel.BackgroundWorker
+    Public PortOpenFlag As Object = False
+    Friend PortCollection As Object = New System.Collections.ArrayList
+    Friend DataSource As Object = New System.Collections.Hashtable
+    Friend WithEvents CurrentPort As System.IO.Ports.SerialPort
+    Friend GeneralCounter As Integer
+    Friend LastCommand As Object
+    Friend ReceiveBuffer As Object
+    Friend ParityMode As Object
+    Friend Items As Object = New String() {ResourceStrings.StringTable.GetString(13440), ResourceStrings.StringTable.GetString(13452), ResourceStrings.StringTable.GetString(13462), ResourceStrings.StringTable.GetString(13474), ResourceStrings.StringTable.GetString(13486)}
+    Friend AlternateItems As Object = New String() {ResourceStrings.StringTable.GetString(13440), ResourceStrings.StringTable.GetString(13520), ResourceStrings.StringTable.GetString(13558), ResourceStrings.StringTable.GetString(13530)}
+    Friend SchemaTarget As Object = New AISTargetsCreator.dsSettings
+    Friend SettingsPath As Object = SchemaTarget.Tables(ResourceStrings.StringTable.GetString(25932))
+    Friend CommSource As Object = SchemaTarget.Tables(ResourceStrings.StringTable.GetString(25966))
+    Friend SettingsBackupPath As Object = SchemaTarget.Tables(ResourceStrings.StringTable.GetString(25998))
+    Friend GeneralSource As Object = SchemaTarget.Tables(ResourceStrings.StringTable.GetString(26028))
+    Friend GenericCommSource As Object = SchemaTarget.Tables(ResourceStrings.StringTable.GetString(26066))
+    Friend SettingsOwner As Object = SchemaTarget.Tables(ResourceStrings.StringTable.GetString(26112))
+    Private _lastError As Object = ResourceStrings.StringTable.GetString(26150)
+    Friend BackupDataSet As Object = New AISTargetsCreator.dsInstruments
+    Friend GpsTable As Object = BackupDataSet.Tables(ResourceStrings.StringTable.GetString(26538))
+    Friend InstrumentsFile As Object = BackupDataSet.Tables(ResourceStrings.StringTable.GetString(26552))
+    Friend HeadingTable As Object = BackupDataSet.Tables(ResourceStrings.StringTable.GetString(26574))
+    Friend InstrumentsDirectory As Object = BackupDataSet.Tables(ResourceStrings.StringTable.GetString(26596))
+    Friend InstrumentsTimestamp As Object = BackupDataSet.Tables(ResourceStrings.StringTable.GetString(26614))
+    Friend InstrumentsOwner As Object = BackupDataSet.Tables(ResourceStrings.StringTable.GetString(26636))
+    Friend CustomTable As Object = BackupDataSet.Tables(ResourceStrings.StringTable.GetString(26660))
+    Friend TargetTable As Object = BackupDataSet.Tables(ResourceStrings.StringTable.GetString(23366))
+    Friend OsdTable As Object = BackupDataSet.Tables(ResourceStrings.StringTable.GetString(26680))
+    Friend MainDataSet As Object = New AISTargetsCreator.dsTargets
+    Friend TargetsBackup As Object = MainDataSet.Tables(ResourceStrings.StringTable.GetString(23366))
+    Friend SecondaryTargetTable As Object = MainDataSet.Tables(ResourceStrings.StringTable.GetString(26694))
+    Friend TargetsTimestamp As Object = MainDataSet.Tables(ResourceStrings.StringTable.GetString(26712))
+    Private PortIndex As Integer = 0
+    Private StopRequested As Boolean = False
+    Friend DisplayFont As Object = New System.Drawing.Font(ResourceStrings.StringTable.GetString(26736), 9.0!, System.Drawing.FontStyle.Regular)
+    Friend IsLoggingEnabled As Boolean
+    Friend AppDataDirectory As Object = New System.IO.DirectoryInfo(System.Environment.GetFolderPath(System.Environment.SpecialFolder.LocalApplicationData))
+    Friend RecordQueue As Object = New System.Collections.ArrayList
+    Friend IsDirty As Boolean = False
+    Friend TotalDistance As Decimal = 0D
+    Friend LastLatitude As Decimal = 0D
+    Friend LastLongitude As Decimal = 0D
+    Friend MaxSpeed As Decimal = 0D
+    Friend Sequence As Integer = 0
+    Friend FlowControlEnabled As Boolean = False
+    Friend LogFilePath As Object = ResourceStrings.StringTable.GetString(26752)
+    Friend DataDirectory As Object = ResourceStrings.StringTable.GetString(26808)
+    Private _lastMessage As Object
+    Private TimerInterval As Integer = 1002
+    Private IsBusy As Boolean
+    Friend IsListening As Boolean
+
+    ''' <summary>
+    ''' Ports are created but not opened. Both collections are rebuilt from scratch, so with no
+    ''' ports found they end up empty.
+    ''' </summary>
+    Public Sub OpenPorts()
+
+        Dim sPorts() As String
+        Dim i As Integer
+        Dim PortSettings As System.Collections.ArrayList
+
+        Application.DoEvents()
+        PortCollection.Clear()
+        DataSource.Clear()
+        sPorts = System.IO.Ports.SerialPort.GetPortNames()
+
+        For i = 0 To sPorts.Length - 1
+            ' Assigning to the WithEvents field moves the ErrorReceived and DataReceived handlers
+            ' to this new port, so after the loop only the last listed port raises them.
+            CurrentPort = New System.IO.Ports.SerialPort(sPorts(i))
+            ' -1 is SerialPort.InfiniteTimeout, so a read waits until data arrives.
+            CurrentPort.ReadTimeout = -1
+            PortCollection.Add(CurrentPort)
+            PortSettings = New System.Collections.ArrayList
+            ' Hashtable.Add throws on a key it already holds, so a repeated port name would end
+            ' the loop with an exception.
+            DataSource.Add(CurrentPort.PortName, PortSettings)
+        Next
+
+    End Sub
+
+    Public Sub OnSerialError(ByVal sender As Object, ByVal e As Object) Handles CurrentPort.ErrorReceived
+
+        ' e is late-bound, so an argument without EventType fails only at run time.
+        Dim SerialError As System.IO.Ports.SerialError = e.EventType
+        Select Case SerialError
+            Case System.IO.Ports.SerialError.RXOver, System.IO.Ports.SerialError.Overrun, CType(3, System.IO.Ports.SerialError), System.IO.Ports.SerialError.RXParity
+                Exit Sub
+        End Select
+
+        If SerialError = System.IO.Ports.SerialError.Frame Then Exit Sub
+
+    End Sub
+
+    Public Sub OnDataReceived(ByVal sender As Object, ByVal e As Object) Handles CurrentPort.DataReceived
+
+    End Sub
+
+    ''' <summary>
+    ''' Only lists port settings, one row per port in PortCollection. Rows are cleared first, so
+    ''' repeated calls do not add duplicates.
+    ''' </summary>
+    Public Sub ClosePorts()
+
+        CommSource.Rows.Clear()
+
+        For Each Port As System.IO.Ports.SerialPort In PortCollection
+            ' Rows.Add fills columns by position, so this order must match CommSource's column
+            ' order.
+            CommSource.Rows.Add(New Object() {Port.PortName, Port.BaudRate, Port.DataBits, Port.Parity, Port.StopBits, ResourceStrings.StringTable.GetString(14924)})
+        Next
+
+    End Sub
+
+    Private Sub ConfigureAllPorts()
+
+        If StopRequested Then Exit Sub
+        ' Set before the shutdown work, so a second call returns at once unless StopRequested is
+        ' cleared.
+        StopRequested = True
+
+        ShowMessage(_lastError)
+        PortOpenFlag = True
+        RunSecondaryAction()
+        Application.DoEvents()
+
+        ' Any exception ends the loop with no report, and ports after the failing one are not
+        ' visited.
+        Try
+            For Each Port As System.IO.Ports.SerialPort In PortCollection
+                If Port.IsOpen Then
+                    ' Zero timeouts make any later read or write on this port fail at once instead
+                    ' of waiting.
+                    Port.ReadTimeout = 0
+                    Port.WriteTimeout = 0
+                    ' Pending input and output are dropped rather than sent before the port
+                    ' closes.
+                    Port.DiscardInBuffer()
+                    Port.DiscardOutBuffer()
+                    Port.Close()
+                End If
+            Next
+        Catch ex As Exception
+        End Try
+
+    End Sub
+
+End Module
+End Namespace

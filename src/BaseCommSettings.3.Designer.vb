@@ -1,0 +1,4 @@
+Partial Class BaseCommSettings
+    Inherits TD.SandDock.UserTabbedDocument
+
+End Class

@@ -1,0 +1,195 @@
+Imports AisInstrumentData
+
+Partial Public Class BaseCommSettings
+    Inherits TD.SandDock.UserTabbedDocument
+
+    Private Sub OnLoadSettings(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        BridgeUtilities.RefreshPortList()
+
+        Try
+            Me.dgrdComPorts.Rows.Clear()
+            Me.dgrdComPorts.DataSource = BridgeUtilities.CommSource
+        Catch ex As Exception
+        End Try
+
+        ' This must run after the grid is bound, because it locks and fills cells in the bound
+        ' rows.
+        ApplyCommSettings()
+        RefreshTitle()
+
+        If BridgeUtilities.GenericCommSource.Rows.Count() > 0 Then
+            genericSettingsRow = CType(BridgeUtilities.GenericCommSource.Rows(0), dsSettings.dtGenericCommSettingsRow)
+
+            If genericSettingsRow.FlowControl Is Nothing Then
+                Me.chkFlowControl.Checked = False
+                BridgeUtilities.FlowControlEnabled = False
+            Else
+                Me.chkFlowControl.Checked = CBool(genericSettingsRow.FlowControl)
+                BridgeUtilities.FlowControlEnabled = CBool(BridgeUtilities.GenericCommSource.Rows(0)(Localization.ColumnNames.GetString(11558)))
+            End If
+        End If
+
+    End Sub
+
+    Private Sub OnResetRequested(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        BridgeUtilities.RefreshPortList()
+    End Sub
+
+    Friend Sub ApplyCommSettings()
+
+        If BridgeUtilities.CommSource.Rows.Count() = 0 Then
+            BridgeUtilities.SaveCommSettings()
+        End If
+
+        For Each commRow As DataRow In BridgeUtilities.CommSource.Rows
+
+            'get the port that matches the settings row
+            For Each currPort As IO.Ports.SerialPort In BridgeUtilities.PortCollection
+
+                If currPort.PortName = commRow(Localization.ColumnNames.GetString(13130)) Then
+                    currPort.BaudRate = CInt(commRow(Localization.ColumnNames.GetString(13150)))
+                    currPort.DataBits = CInt(commRow(Localization.ColumnNames.GetString(13386)))
+                    ' CType from String to an enum parses the text as a number, so the saved
+                    ' column must hold the numeric enum value. A name such as Even would throw
+                    ' InvalidCastException.
+                    currPort.Parity = CType(CStr(commRow(Localization.ColumnNames.GetString(13424))), IO.Ports.Parity)
+                    currPort.StopBits = CType(CStr(commRow(Localization.ColumnNames.GetString(13500))), IO.Ports.StopBits)
+                End If
+
+            Next
+
+        Next
+
+        Try
+            'for each row in the grid
+            For Each rowComm As System.Windows.Forms.DataGridViewRow In Me.dgrdComPorts.Rows
+
+                ' The grid row index is used to pick from PortCollection, so the grid rows must be
+                ' in the same order as the port list.
+                If CBool(CallByName(BridgeUtilities.PortCollection(rowComm.Index), Localization.ColumnNames.GetString(13640), CallType.Get)) Then
+
+                    Dim backColumnToSearch As New ArrayList
+
+                    backColumnToSearch = CType(BridgeUtilities.DataSource(CStr(CallByName(BridgeUtilities.PortCollection(rowComm.Index), Localization.ColumnNames.GetString(13130), CallType.Get))), ArrayList)
+
+                    Dim finalStr As String = ""
+
+                    For Each backColumn As String In backColumnToSearch
+                        finalStr = finalStr & Localization.ColumnNames.GetString(8240) & backColumn
+                    Next
+
+                    ' Substring(2) drops the separator placed before the first entry. An empty
+                    ' list throws here, and the catch below reports it.
+                    rowComm.Cells(Localization.ColumnNames.GetString(13568)).Value = finalStr.Substring(2)
+
+                    For Each CellMod As DataGridViewCell In rowComm.Cells
+
+                        CellMod.ReadOnly = True
+                        CellMod.Style.BackColor = Constants.Constants.READONLYCELLSCOLOR
+
+                    Next
+
+                End If
+
+            Next
+        Catch innerE As Exception
+            MessageBox.Show(Localization.ColumnNames.GetString(13656) & innerE.Message)
+        End Try
+
+    End Sub
+
+    Private Sub ValidateUdpRows(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        ' The serial settings are applied and saved before the network rows are checked, so they
+        ' are kept even if a check below fails.
+        UpdateComPortSettings()
+        BridgeUtilities.RefreshPortList()
+        Me.dgrdComPorts.DataSource = BridgeUtilities.CommSource
+        ApplyCommSettings()
+
+        ' The table is cleared so it holds a single row, which OnLoadSettings reads as Rows(0).
+        BridgeUtilities.GenericCommSource.Clear()
+
+        Dim nwRow As dsSettings.dtGenericCommSettingsRow
+        nwRow = CType(BridgeUtilities.GenericCommSource.NewRow(), dsSettings.dtGenericCommSettingsRow)
+        ' Flow control is stored as text, and the load step reads it back with CBool.
+        nwRow.FlowControl = CStr(Me.chkFlowControl.Checked)
+        BridgeUtilities.GenericCommSource.Rows.Add(nwRow)
+
+        BridgeUtilities.FlowControlEnabled = Me.chkFlowControl.Checked
+
+        For Each udpRow As dsSettings.dtUDPsettingsRow In BridgeUtilities.SettingsBackupPath.Rows
+
+            If IsNothing(udpRow.IpAddress) Or udpRow.IpAddress = String.Empty Then
+                Continue For
+            End If
+
+            If Not BridgeUtilities.IsValidIpAddress(udpRow.IpAddress) Then
+                MessageBox.Show(Localization.ColumnNames.GetString(13770) & udpRow.Name & Localization.ColumnNames.GetString(13820), Localization.ColumnNames.GetString(13856))
+                ' Exit Sub skips Me.Close, so the page stays open for correction.
+                Exit Sub
+            End If
+
+            If Not IsNumeric(udpRow.Port) Then
+                MessageBox.Show(Localization.ColumnNames.GetString(13896) & udpRow.Name & Localization.ColumnNames.GetString(13820), Localization.ColumnNames.GetString(13856))
+                Exit Sub
+            End If
+
+            ' A blank TTL only skips the TTL checks; the address and port were already checked.
+            If IsNothing(udpRow.Ttl) Or udpRow.Ttl = String.Empty Then
+                Continue For
+            End If
+
+            If Not IsNumeric(udpRow.Ttl) Then
+                MessageBox.Show(Localization.ColumnNames.GetString(14026) & udpRow.Name & Localization.ColumnNames.GetString(13820), Localization.ColumnNames.GetString(13856))
+                Exit Sub
+            End If
+
+            If CDbl(udpRow.Ttl) > 255 Then
+                MessageBox.Show(Localization.ColumnNames.GetString(14026) & udpRow.Name & Localization.ColumnNames.GetString(13820), Localization.ColumnNames.GetString(13856))
+                Exit Sub
+            End If
+
+        Next
+
+        Me.Close()
+
+    End Sub
+
+    Public Sub UpdateComPortSettings()
+
+        Dim parityValues As String() = New String() {Localization.ColumnNames.GetString(13440), Localization.ColumnNames.GetString(13452), Localization.ColumnNames.GetString(13462), Localization.ColumnNames.GetString(13474), Localization.ColumnNames.GetString(13486)}
+
+        Dim stopBitsValues As String() = New String() {Localization.ColumnNames.GetString(13440), Localization.ColumnNames.GetString(13520), Localization.ColumnNames.GetString(13558), Localization.ColumnNames.GetString(13530)}
+
+        'for each row in the grid
+        Dim rowComm As System.Windows.Forms.DataGridViewRow
+
+        For Each rowComm In Me.dgrdComPorts.Rows
+
+            'get the info of the port
+            Dim currPort As IO.Ports.SerialPort
+
+            For Each currPort In BridgeUtilities.PortCollection
+
+                If currPort.PortName = rowComm.Cells(Localization.ColumnNames.GetString(13130)).Value Then
+                    currPort.BaudRate = CInt(rowComm.Cells(Localization.ColumnNames.GetString(13150)).Value)
+                    currPort.DataBits = CInt(rowComm.Cells(Localization.ColumnNames.GetString(13386)).Value)
+                    ' Array.IndexOf turns the grid text into an enum value by position, so
+                    ' parityValues must stay in Parity enum order. Text not in the list gives -1,
+                    ' which the Parity setter rejects with ArgumentOutOfRangeException.
+                    currPort.Parity = CType(Array.IndexOf(parityValues, CStr(rowComm.Cells(Localization.ColumnNames.GetString(13424)).Value)), IO.Ports.Parity)
+                    ' The same positional mapping applies here, so stopBitsValues must follow
+                    ' StopBits enum order.
+                    currPort.StopBits = CType(Array.IndexOf(stopBitsValues, CStr(rowComm.Cells(Localization.ColumnNames.GetString(13500)).Value)), IO.Ports.StopBits)
+                End If
+
+            Next
+
+        Next
+
+        BridgeUtilities.SaveCommSettings()
+
+    End Sub
+
+End Class

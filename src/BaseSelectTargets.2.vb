@@ -1,0 +1,56 @@
+Partial Class BaseSelectTargets
+    Inherits TD.SandDock.UserTabbedDocument
+
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents dgvTargets As System.Windows.Forms.DataGridView
+    Friend WithEvents btnAddClassA As System.Windows.Forms.Button
+    Friend WithEvents btnDelete As System.Windows.Forms.Button
+    Friend WithEvents btnEdit As System.Windows.Forms.Button
+    Friend WithEvents btnAddClassB As System.Windows.Forms.Button
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnCreateTargets As System.Windows.Forms.Button
+    Friend WithEvents cmbSelectedPort As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lblPortParameters As System.Windows.Forms.Label
+    Friend WithEvents btnUnselectAll As System.Windows.Forms.Button
+    Friend WithEvents btnSelectAll As System.Windows.Forms.Button
+    Friend WithEvents ChkSelectDataGridViewCheckBoxColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents TbIMONoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TypeDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TbNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ShipTypeDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents mnuTargetsGrid As System.Windows.Forms.ContextMenuStrip
+
+    Friend Overridable Function GetTargetsDataSet() As dsTargets
+        Return _targetsDataSet
+    End Function
+
+    ''' <summary>
+    ''' Only replaces the stored reference. The binding source keeps its own DataSource until that
+    ''' is changed separately.
+    ''' </summary>
+    Friend Overridable Sub SetTargetsDataSet(ByVal value As dsTargets)
+        _targetsDataSet = value
+    End Sub
+
+    Friend Overridable Function GetTargetBindingSource() As System.Windows.Forms.BindingSource
+        Return _targetBindingSource
+    End Function
+
+    ''' <summary>
+    ''' Only replaces the field. A grid already bound to the previous binding source stays bound to
+    ''' it.
+    ''' </summary>
+    Friend Overridable Sub SetTargetBindingSource(ByVal value As System.Windows.Forms.BindingSource)
+        _targetBindingSource = value
+    End Sub
+
+    Friend Overridable Function GetHelpToolTip() As System.Windows.Forms.ToolTip
+        Return _helpToolTip
+    End Function
+
+    Friend Overridable Sub SetHelpToolTip(ByVal value As System.Windows.Forms.ToolTip)
+        _helpToolTip = value
+    End Sub
+End Class

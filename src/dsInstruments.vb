@@ -1,0 +1,5 @@
+Partial Class dsInstruments
+    Partial Public Class dtWeatherDataTable
+
+    End Class
+End Class

@@ -1,0 +1,6 @@
+Partial Class dsTargets
+    Partial Class dtTargetDataTable
+
+    End Class
+
+End Class

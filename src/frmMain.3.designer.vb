@@ -1,0 +1,51 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnSounder As System.Windows.Forms.Button
+    Friend WithEvents btnWeather As System.Windows.Forms.Button
+    Friend WithEvents btnCustom1 As System.Windows.Forms.Button
+    Friend WithEvents btnCustom2 As System.Windows.Forms.Button
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents FlowLayoutPanel2 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents pnlGauges As System.Windows.Forms.Panel
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents lblPosition As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents lblSOG As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents lblCOG As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents lblHDGGyro As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lblUTCTime As System.Windows.Forms.Label
+    Friend WithEvents lblUTCDate As System.Windows.Forms.Label
+    Friend WithEvents mbtnAISClassA As System.Windows.Forms.ToolStripButton
+    Friend WithEvents mbtnAISClassB As System.Windows.Forms.ToolStripButton
+    Friend WithEvents mbtnAISSAR As System.Windows.Forms.ToolStripButton
+    Friend WithEvents mbtnAISBaseStation As System.Windows.Forms.ToolStripButton
+    Friend WithEvents mbtnAISAtoN As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CreateTargetsToolStripButton As System.Windows.Forms.ToolStripButton
+    Public WithEvents wndTraceIO As TD.SandDock.DockableWindow
+    Public WithEvents rtbTrace As System.Windows.Forms.RichTextBox
+    Friend WithEvents DockContainer1 As TD.SandDock.DockContainer
+    Friend WithEvents wndTarget As TD.SandDock.DockableWindow
+    Friend WithEvents pnlTarget As System.Windows.Forms.Panel
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+End Class

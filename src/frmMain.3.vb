@@ -1,0 +1,167 @@
+Imports System.IO.Ports
+Imports TD.SandDock
+Imports System.Media
+Imports System.Reflection
+Imports System.Text
+Imports System.Xml.Serialization
+
+Partial Public Class frmMain
+    Inherits System.Windows.Forms.Form
+
+#Region "Form Controls"
+
+#End Region
+
+#Region "Methods"
+
+    Private Sub InitializeFromSettings(ByVal sender As Object, ByVal e As EventArgs)
+        Dim version As String = Assembly.GetExecutingAssembly().GetName().Version.ToString()
+        Me.Text = Localization.ColumnNames.GetString(40484) & version
+        If IsStateValid() Then
+            Dim registryValue As String = CStr(My.Computer.Registry.GetValue(Localization.ColumnNames.GetString(25704), Localization.ColumnNames.GetString(25814), Nothing))
+            Me.Text = Me.Text & AisInstrumentData.BridgeUtilities.LogFilePath & registryValue
+        Else
+            Me.Text = Me.Text & AisInstrumentData.BridgeUtilities.DataDirectory
+        End If
+
+        tslStatus.Text = Localization.ColumnNames.GetString(40416)
+        StartTracking()
+        StopTracking()
+        SaveState()
+        LoadState()
+        tslStatus.Text = ""
+
+        ' Requires the general settings table to hold at least one row; only row 0 is read.
+        Dim generalRow As dsSettings.dtGeneralSettingsRow = CType(AisInstrumentData.BridgeUtilities.GeneralSource.Rows(0), dsSettings.dtGeneralSettingsRow)
+
+        ' A null limit falls back to 10000 for altitude and 30 for velocity and rudder.
+        If generalRow.IsMaxAltitudeNull() Then
+            udAltitude.Maximum = 10000
+        Else
+            udAltitude.Maximum = CDec(generalRow.MaxAltitude)
+        End If
+        ' Value is reset to 0 before Minimum becomes -Maximum, so the range is symmetric around
+        ' zero, e.g. a limit of 10000 gives -10000..10000.
+        udAltitude.Value = 0
+        udAltitude.Minimum = udAltitude.Maximum * -1
+        ' The slider gets the same symmetric range as the numeric box, truncated to whole numbers.
+        tbAltitude.Maximum = CInt(udAltitude.Maximum)
+        tbAltitude.Minimum = CInt(udAltitude.Minimum)
+        ' CInt rounds the quotient: 10000 gives SmallChange 100 and LargeChange 1000, while a
+        ' limit of 30 gives SmallChange 0 and LargeChange 3.
+        tbAltitude.SmallChange = CInt(tbAltitude.Maximum / 100)
+        tbAltitude.LargeChange = CInt(tbAltitude.Maximum / 10)
+
+        If generalRow.IsMaxVelocityNull() Then
+            udVelocity.Maximum = 30
+        Else
+            udVelocity.Maximum = CDec(generalRow.MaxVelocity)
+        End If
+        udVelocity.Value = 0
+        udVelocity.Minimum = udVelocity.Maximum * -1
+        tbVelocity.Maximum = CInt(udVelocity.Maximum)
+        tbVelocity.Minimum = CInt(udVelocity.Minimum)
+        tbVelocity.SmallChange = CInt(tbVelocity.Maximum / 100)
+        tbVelocity.LargeChange = CInt(tbVelocity.Maximum / 10)
+
+        If generalRow.IsMaxRudderNull() Then
+            udRudder.Maximum = 30
+        Else
+            udRudder.Maximum = CDec(generalRow.MaxRudder)
+        End If
+        udRudder.Value = 0
+        udRudder.Minimum = udRudder.Maximum * -1
+        tbRudder.Maximum = CInt(udRudder.Maximum)
+        tbRudder.Minimum = CInt(udRudder.Minimum)
+        tbRudder.SmallChange = CInt(tbRudder.Maximum / 100)
+        tbRudder.LargeChange = CInt(tbRudder.Maximum / 10)
+
+        If CBool(generalRow.NauticalMiles) Then
+            lblSpeedUnits.Text = Localization.ColumnNames.GetString(37742)
+        Else
+            lblSpeedUnits.Text = Localization.ColumnNames.GetString(40540)
+        End If
+
+        ' A null NewVersionCheck leaves the update check disabled.
+        If generalRow.IsNewVersionCheckNull() Then
+            _isEnabled = False
+        Else
+            _isEnabled = CBool(generalRow.NewVersionCheck)
+        End If
+
+        For Each gpsRow As dsInstruments.GpsRow In AisInstrumentData.BridgeUtilities.BackupDataSet.dtGPS.Rows
+        Next
+        For Each weatherRow As dsInstruments.dtWeatherRow In AisInstrumentData.BridgeUtilities.BackupDataSet.dtWeather.Rows
+        Next
+        For Each headingRow As dsInstruments.dtHeadingRow In AisInstrumentData.BridgeUtilities.BackupDataSet.dtHeading.Rows
+        Next
+        For Each sounderRow As dsInstruments.dtSounderRow In AisInstrumentData.BridgeUtilities.BackupDataSet.dtSounder.Rows
+        Next
+        For Each velocityRow As dsInstruments.dtVelocityRow In AisInstrumentData.BridgeUtilities.BackupDataSet.dtVelocity.Rows
+        Next
+        For Each customRow As dsInstruments.dtCustomRow In AisInstrumentData.BridgeUtilities.BackupDataSet.dtCustom.Rows
+        Next
+        For Each osdRow As dsInstruments.dtOSDRow In AisInstrumentData.BridgeUtilities.BackupDataSet.dtOSD.Rows
+        Next
+
+        ' Any exception while reading AppsToRestore is caught here, so startup continues.
+        Try
+            If AisInstrumentData.BridgeUtilities.SettingsPath.Rows.Count > 0 Then
+                Dim apps As String() = CType(AisInstrumentData.BridgeUtilities.SettingsPath.Rows(0), dsSettings.dtStateSettingsRow).AppsToRestore.Split(New Char() {";"c})
+                For Each app As String In apps
+                Next
+            End If
+        Catch ex As Exception
+        End Try
+
+        AisInstrumentData.BridgeUtilities.IsDirty = True
+        ApplyLocalChanges()
+        CheckForUpdates(False)
+
+        ' Status bar date and time are UTC, formatted with the current culture.
+        tslDate.Text = DateTime.UtcNow.ToShortDateString()
+        tslTime.Text = DateTime.UtcNow.ToShortTimeString()
+        tslStatus.Text = Localization.ColumnNames.GetString(40574)
+
+        Dim targets As New BaseSelectTargets()
+        ' The manager is assigned before Open so the document opens inside this window's SandDock
+        ' layout.
+        targets.Manager = sandDockManager
+        targets.TabText = Localization.ColumnNames.GetString(23446)
+        targets.Text = targets.TabText
+        targets.Open()
+
+        tslStatus.Text = ""
+        Me.Width = 1100
+        Me.Height = 800
+    End Sub
+
+    ''' <summary>
+    ''' Remembers the last docked control this event reported.
+    ''' </summary>
+    Private Sub HandleDockStateChanged(ByVal sender As Object, ByVal e As DockControlEventArgs)
+        _activeDockControl = e.DockControl
+
+        ' These two menu items are only disabled here, never re-enabled.
+        If e.DockControl.Name = Localization.ColumnNames.GetString(13584) Then
+            tsmiDockOption1.Enabled = False
+        End If
+
+        If e.DockControl.Name = Localization.ColumnNames.GetString(15746) Then
+            tsmiDockOption2.Enabled = False
+        End If
+
+        ' The editor toolbar and its separator are shown only while this panel is the one
+        ' reported.
+        If e.DockControl.Name = Localization.ColumnNames.GetString(39730) Then
+            Me.tlbEditorControls.Visible = True
+            Me.tlbSeparatorAux1.Visible = True
+        Else
+            Me.tlbEditorControls.Visible = False
+            Me.tlbSeparatorAux1.Visible = False
+        End If
+    End Sub
+
+#End Region
+
+End Class
