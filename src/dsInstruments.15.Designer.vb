@@ -4,12 +4,6 @@ Option Explicit On
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
-<Global.System.Serializable(),  _
- Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
- Global.System.ComponentModel.ToolboxItem(true),  _
- Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
- Global.System.Xml.Serialization.XmlRootAttribute("dsInstruments"),  _
- Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
 Partial Public Class dsInstruments
     Inherits Global.System.Data.DataSet
     
@@ -59,7 +53,7 @@ Partial Public Class dsInstruments
             MyBase.Columns.Add(Me.column18)
             Me.column19 = New Global.System.Data.DataColumn(Localization.ColumnNames.GetString(18558), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column19)
-            Me.column20 = New Global.System.Data.DataColumn(Localization.ColumnNames.GetString(21924), GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.column20 = New Global.System.Data.DataColumn(Localization.ColumnNames.GetString(21924), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column20)
             Me.column21 = New Global.System.Data.DataColumn(Localization.ColumnNames.GetString(43194), GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column21)

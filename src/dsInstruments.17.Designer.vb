@@ -1,20 +1,12 @@
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
-<Global.System.Serializable(),  _
- Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
- Global.System.ComponentModel.ToolboxItem(true),  _
- Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
- Global.System.Xml.Serialization.XmlRootAttribute("dsInstruments"),  _
- Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
 Partial Public Class dsInstruments
     Inherits Global.System.Data.DataSet
     
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    <Global.System.Serializable(),  _
-     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class dtVelocityDataTable
         Inherits Global.System.Data.TypedTableBase(Of dtVelocityRow)
         
@@ -35,6 +27,7 @@ Partial Public Class dsInstruments
             Me.TableName = "dtRadar"
             Me.BeginInit
             Me.InitClass
+            Me.InitVars
             Me.EndInit
         End Sub
         

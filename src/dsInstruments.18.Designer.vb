@@ -1,17 +1,9 @@
 Option Strict Off
 Option Explicit On
 
-<Global.System.Serializable(),  _
- Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
- Global.System.ComponentModel.ToolboxItem(True),  _
- Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
- Global.System.Xml.Serialization.XmlRootAttribute("dsInstruments"),  _
- Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
 Partial Public Class dsInstruments
     Inherits Global.System.Data.DataSet
     
-    <Global.System.Serializable(),  _
-     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class dtRadarDataTable
         Inherits Global.System.Data.TypedTableBase(Of dtRadarRow)
         
@@ -90,42 +82,42 @@ Partial Public Class dsInstruments
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
-            Me.RadarColumn19 = MyBase.Columns("ID")
-            Me.RadarColumn28 = MyBase.Columns("tbTag")
-            Me.RadarColumn31 = MyBase.Columns("udTargetNumber")
-            Me.RadarColumn35 = MyBase.Columns("tbName")
-            Me.RadarColumn14 = MyBase.Columns("chkReferenceTarget")
-            Me.RadarColumn04 = MyBase.Columns("DegreesInputBox1")
-            Me.RadarColumn08 = MyBase.Columns("DegreesInputBox2")
-            Me.RadarColumn29 = MyBase.Columns("cmbStatus")
-            Me.columncmbType = MyBase.Columns("cmbType")
-            Me.RadarColumn34 = MyBase.Columns("dtpUTC")
-            Me.RadarColumn26 = MyBase.Columns("udUTCOffset")
-            Me.columnudCPADistance = MyBase.Columns("udCPADistance")
-            Me.RadarColumn21 = MyBase.Columns("udCPATime")
-            Me.RadarColumn03 = MyBase.Columns("udBearing")
-            Me.RadarColumn23 = MyBase.Columns("cmbBearing")
-            Me.RadarColumn25 = MyBase.Columns("udCourse")
-            Me.RadarColumn01 = MyBase.Columns("cmbCourse")
-            Me.RadarColumn10 = MyBase.Columns("udDistance")
-            Me.RadarColumn18 = MyBase.Columns("udSpeed")
-            Me.RadarColumn12 = MyBase.Columns("optRA")
-            Me.RadarColumn30 = MyBase.Columns("optII")
-            Me.RadarColumn09 = MyBase.Columns("optP")
-            Me.columnstrP = MyBase.Columns("strP")
-            Me.columnchkTLL = MyBase.Columns("chkTLL")
-            Me.RadarColumn02 = MyBase.Columns("chkTTM")
-            Me.RadarColumn05 = MyBase.Columns("tbInterval")
-            Me.RadarColumn33 = MyBase.Columns("cmbSelectedPort")
-            Me.RadarColumn27 = MyBase.Columns("chkCheckSum")
-            Me.RadarColumn17 = MyBase.Columns("chkLinkGPS")
-            Me.RadarColumn06 = MyBase.Columns("cmbGPS")
-            Me.RadarColumn36 = MyBase.Columns("OwnVesselDegreesInputBox1")
-            Me.RadarColumn16 = MyBase.Columns("OwnVesselDegreesInputBox2")
-            Me.RadarColumn11 = MyBase.Columns("udOwnCourse")
-            Me.RadarColumn07 = MyBase.Columns("udOwnSpeed")
-            Me.RadarColumn32 = MyBase.Columns("chkOwnVesselLinkGPS")
-            Me.RadarColumn22 = MyBase.Columns("cmbOwnVesselGPS")
+            Me.RadarColumn19 = MyBase.Columns(Localization.ColumnNames.GetString(43084))
+            Me.RadarColumn28 = MyBase.Columns(Localization.ColumnNames.GetString(44810))
+            Me.RadarColumn31 = MyBase.Columns(Localization.ColumnNames.GetString(46444))
+            Me.RadarColumn35 = MyBase.Columns(Localization.ColumnNames.GetString(4234))
+            Me.RadarColumn14 = MyBase.Columns(Localization.ColumnNames.GetString(46476))
+            Me.RadarColumn04 = MyBase.Columns(Localization.ColumnNames.GetString(6458))
+            Me.RadarColumn08 = MyBase.Columns(Localization.ColumnNames.GetString(6386))
+            Me.RadarColumn29 = MyBase.Columns(Localization.ColumnNames.GetString(17992))
+            Me.columncmbType = MyBase.Columns(Localization.ColumnNames.GetString(46516))
+            Me.RadarColumn34 = MyBase.Columns(Localization.ColumnNames.GetString(46534))
+            Me.RadarColumn26 = MyBase.Columns(Localization.ColumnNames.GetString(17542))
+            Me.columnudCPADistance = MyBase.Columns(Localization.ColumnNames.GetString(46550))
+            Me.RadarColumn21 = MyBase.Columns(Localization.ColumnNames.GetString(46580))
+            Me.RadarColumn03 = MyBase.Columns(Localization.ColumnNames.GetString(46602))
+            Me.RadarColumn23 = MyBase.Columns(Localization.ColumnNames.GetString(46624))
+            Me.RadarColumn25 = MyBase.Columns(Localization.ColumnNames.GetString(40648))
+            Me.RadarColumn01 = MyBase.Columns(Localization.ColumnNames.GetString(46648))
+            Me.RadarColumn10 = MyBase.Columns(Localization.ColumnNames.GetString(46670))
+            Me.RadarColumn18 = MyBase.Columns(Localization.ColumnNames.GetString(46694))
+            Me.RadarColumn12 = MyBase.Columns(Localization.ColumnNames.GetString(46712))
+            Me.RadarColumn30 = MyBase.Columns(Localization.ColumnNames.GetString(45130))
+            Me.RadarColumn09 = MyBase.Columns(Localization.ColumnNames.GetString(45144))
+            Me.columnstrP = MyBase.Columns(Localization.ColumnNames.GetString(45156))
+            Me.columnchkTLL = MyBase.Columns(Localization.ColumnNames.GetString(446))
+            Me.RadarColumn02 = MyBase.Columns(Localization.ColumnNames.GetString(420))
+            Me.RadarColumn05 = MyBase.Columns(Localization.ColumnNames.GetString(18558))
+            Me.RadarColumn33 = MyBase.Columns(Localization.ColumnNames.GetString(21924))
+            Me.RadarColumn27 = MyBase.Columns(Localization.ColumnNames.GetString(43194))
+            Me.RadarColumn17 = MyBase.Columns(Localization.ColumnNames.GetString(7088))
+            Me.RadarColumn06 = MyBase.Columns(Localization.ColumnNames.GetString(7072))
+            Me.RadarColumn36 = MyBase.Columns(Localization.ColumnNames.GetString(46726))
+            Me.RadarColumn16 = MyBase.Columns(Localization.ColumnNames.GetString(46780))
+            Me.RadarColumn11 = MyBase.Columns(Localization.ColumnNames.GetString(46834))
+            Me.RadarColumn07 = MyBase.Columns(Localization.ColumnNames.GetString(46860))
+            Me.RadarColumn32 = MyBase.Columns(Localization.ColumnNames.GetString(46884))
+            Me.RadarColumn22 = MyBase.Columns(Localization.ColumnNames.GetString(46926))
         End Sub
         
     End Class

@@ -2,17 +2,9 @@ Imports System.Drawing.Printing
 Imports System.IO.Ports
 Imports BitStream
 
-<Global.System.Serializable(),  _
- Global.System.Xml.Serialization.XmlRoot("dsInstruments"),  _
- Global.System.ComponentModel.DesignerCategory("code"),  _
- Global.System.ComponentModel.ToolboxItem(True),  _
- Global.System.Xml.Serialization.XmlSchemaProvider("GetTypedDataSetSchema"),  _
- Global.System.ComponentModel.Design.HelpKeyword("vs.data.DataSet")>  _
 Partial Public Class dsInstruments
     Inherits System.Data.DataSet
     
-    <Global.System.Serializable(),  _
-     Global.System.Xml.Serialization.XmlSchemaProvider("GetTypedTableSchema")>  _
     Partial Public Class dtHeadingDataTable
         Inherits System.Data.TypedTableBase(Of dtHeadingRow)
         
@@ -97,30 +89,30 @@ Partial Public Class dsInstruments
         Friend Sub InitVars()
             ' Columns are looked up by name, and a missing name yields Nothing rather than an
             ' error, so this must run after the columns exist.
-            Me.columntbID = MyBase.Columns("tbID")
-            Me.columntbTab = MyBase.Columns("tbTab")
-            Me.columnudHeading = MyBase.Columns("udHeading")
-            Me.columnudHeadingM = MyBase.Columns("udHeadingM")
-            Me.columnudMagDev = MyBase.Columns("udMagDev")
-            Me.columnudMagVar = MyBase.Columns("udMagVar")
-            Me.columnudROT = MyBase.Columns("udROT")
-            Me.columnoptEastVar = MyBase.Columns("optEastVar")
-            Me.columnoptWestVar = MyBase.Columns("optWestVar")
-            Me.columnoptEastDev = MyBase.Columns("optEastDev")
-            Me.columnoptWestDev = MyBase.Columns("optWestDev")
-            Me.columnchkCopyFromSU = MyBase.Columns("chkCopyFromSU")
-            Me.columnoptII = MyBase.Columns("optII")
-            Me.columnoptNative = MyBase.Columns("optNative")
-            Me.columnoptP = MyBase.Columns("optP")
-            Me.columnstrP = MyBase.Columns("strP")
-            Me.columnchkHDG = MyBase.Columns("chkHDG")
-            Me.columnchkHDT = MyBase.Columns("chkHDT")
-            Me.columnchkHDM = MyBase.Columns("chkHDM")
-            Me.columntbInterval = MyBase.Columns("tbInterval")
-            Me.columncmbSelectedPort = MyBase.Columns("cmbSelectedPort")
-            Me.columnchkCheckSum = MyBase.Columns("chkCheckSum")
-            Me.columnchkDynamic = MyBase.Columns("chkDynamic")
-            Me.columnchkROT = MyBase.Columns("chkROT")
+            Me.columnID = MyBase.Columns(ResourceStrings.StringTable.GetString(43084))
+            Me.columntbTag = MyBase.Columns(ResourceStrings.StringTable.GetString(44810))
+            Me.columnudHeading = MyBase.Columns(ResourceStrings.StringTable.GetString(45572))
+            Me.columnudHeadingM = MyBase.Columns(ResourceStrings.StringTable.GetString(45828))
+            Me.columnudMagDev = MyBase.Columns(ResourceStrings.StringTable.GetString(45594))
+            Me.columnudMagVar = MyBase.Columns(ResourceStrings.StringTable.GetString(15788))
+            Me.columnudROT = MyBase.Columns(ResourceStrings.StringTable.GetString(40872))
+            Me.columnoptEastVar = MyBase.Columns(ResourceStrings.StringTable.GetString(45614))
+            Me.columnoptWestVar = MyBase.Columns(ResourceStrings.StringTable.GetString(45638))
+            Me.columnoptEastDev = MyBase.Columns(ResourceStrings.StringTable.GetString(45662))
+            Me.columnoptWestDev = MyBase.Columns(ResourceStrings.StringTable.GetString(45686))
+            Me.columnchkCopyFromSU = MyBase.Columns(ResourceStrings.StringTable.GetString(45710))
+            Me.columnoptII = MyBase.Columns(ResourceStrings.StringTable.GetString(45130))
+            Me.columnoptNative = MyBase.Columns(ResourceStrings.StringTable.GetString(45422))
+            Me.columnoptP = MyBase.Columns(ResourceStrings.StringTable.GetString(45144))
+            Me.columnstrP = MyBase.Columns(ResourceStrings.StringTable.GetString(45156))
+            Me.columnchkHDG = MyBase.Columns(ResourceStrings.StringTable.GetString(45740))
+            Me.columnchkHDT = MyBase.Columns(ResourceStrings.StringTable.GetString(45756))
+            Me.columnchkHDM = MyBase.Columns(ResourceStrings.StringTable.GetString(45772))
+            Me.columntbInterval = MyBase.Columns(ResourceStrings.StringTable.GetString(18558))
+            Me.columncmbSelectedPort = MyBase.Columns(ResourceStrings.StringTable.GetString(21924))
+            Me.columnchkCheckSum = MyBase.Columns(ResourceStrings.StringTable.GetString(43194))
+            Me.columnchkDynamic = MyBase.Columns(ResourceStrings.StringTable.GetString(45788))
+            Me.columnchkROT = MyBase.Columns(ResourceStrings.StringTable.GetString(45812))
         End Sub
         
     End Class

@@ -2,12 +2,6 @@ Imports System
 Imports System.Data
 Imports System.Xml
 
-<System.Serializable(),  _
- System.Xml.Serialization.XmlRoot("dsInstruments"),  _
- System.ComponentModel.DesignerCategory("code"),  _
- System.ComponentModel.ToolboxItem(True),  _
- System.Xml.Serialization.XmlSchemaProvider("GetTypedDataSetSchema"),  _
- System.ComponentModel.Design.HelpKeyword("vs.data.DataSet")>  _
 Partial Public Class dsInstruments
     Inherits DataSet
     

@@ -1,11 +1,5 @@
 Imports System.Xml
 
-<Serializable(),  _
- System.Xml.Serialization.XmlRoot("dsInstruments"),  _
- System.ComponentModel.DesignerCategory("code"),  _
- System.ComponentModel.ToolboxItem(True),  _
- System.Xml.Serialization.XmlSchemaProvider("GetTypedDataSetSchema"),  _
- System.ComponentModel.Design.HelpKeyword("vs.data.DataSet")>  _
 Partial Public Class dsInstruments
     Inherits DataSet
     

@@ -4,17 +4,9 @@ Option Explicit On
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
-<Global.System.Serializable(),  _
- Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
- Global.System.ComponentModel.ToolboxItem(true),  _
- Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
- Global.System.Xml.Serialization.XmlRootAttribute("dsInstruments"),  _
- Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
 Partial Public Class dsInstruments
     Inherits Global.System.Data.DataSet
     
-    <Global.System.Serializable(),  _
-     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class dtWeatherDataTable
         Inherits Global.System.Data.TypedTableBase(Of dtWeatherRow)
         
@@ -84,30 +76,30 @@ Partial Public Class dsInstruments
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitColumns2()
-            Me.columnid = MyBase.Columns("id")
-            Me.columntbTag = MyBase.Columns("tbTag")
-            Me.columnudWindSpeed = MyBase.Columns("udWindSpeed")
-            Me.columnoptKnots = MyBase.Columns("optKnots")
-            Me.columnoptMeters = MyBase.Columns("optMeters")
-            Me.columnoptKM = MyBase.Columns("optKM")
-            Me.columnudRandomVar = MyBase.Columns("udRandomVar")
-            Me.columnudWindAngle = MyBase.Columns("udWindAngle")
-            Me.columnoptWindAngleTrue = MyBase.Columns("optWindAngleTrue")
-            Me.columnoptWindAngleRelative = MyBase.Columns("optWindAngleRelative")
-            Me.columnudRandomWindShift = MyBase.Columns("udRandomWindShift")
-            Me.columnudWaterTemperature = MyBase.Columns("udWaterTemperature")
-            Me.columnoptWI = MyBase.Columns("optWI")
-            Me.columnoptII = MyBase.Columns("optII")
-            Me.columnoptP = MyBase.Columns("optP")
-            Me.columnstrP = MyBase.Columns("strP")
-            Me.columnchkMWD = MyBase.Columns("chkMWD")
-            Me.columnchkMWV = MyBase.Columns("chkMWV")
-            Me.columnchkVWR = MyBase.Columns("chkVWR")
-            Me.columnchkVWT = MyBase.Columns("chkVWT")
-            Me.columnchkMTW = MyBase.Columns("chkMTW")
-            Me.columntbInterval = MyBase.Columns("tbInterval")
-            Me.columncmbSelectedPort = MyBase.Columns("cmbSelectedPort")
-            Me.columnchkCheckSum = MyBase.Columns("chkCheckSum")
+            Me.columnid = MyBase.Columns(Localization.ColumnNames.C9sNMtkrno(43084))
+            Me.columntbTag = MyBase.Columns(Localization.ColumnNames.C9sNMtkrno(44810))
+            Me.columnudWindSpeed = MyBase.Columns(Localization.ColumnNames.C9sNMtkrno(44824))
+            Me.columnoptKnots = MyBase.Columns(Localization.ColumnNames.C9sNMtkrno(44850))
+            Me.columnoptMeters = MyBase.Columns(Localization.ColumnNames.C9sNMtkrno(44870))
+            Me.columnoptKM = MyBase.Columns(Localization.ColumnNames.C9sNMtkrno(44892))
+            Me.columnudRandomVar = MyBase.Columns(Localization.ColumnNames.C9sNMtkrno(44906))
+            Me.columnudWindAngle = MyBase.Columns(Localization.ColumnNames.C9sNMtkrno(44932))
+            Me.columnoptWindAngleTrue = MyBase.Columns(Localization.ColumnNames.C9sNMtkrno(44958))
+            Me.columnoptWindAngleRelative = MyBase.Columns(Localization.ColumnNames.C9sNMtkrno(44994))
+            Me.columnudRandomWindShift = MyBase.Columns(Localization.ColumnNames.C9sNMtkrno(45038))
+            Me.columnudWaterTemperature = MyBase.Columns(Localization.ColumnNames.C9sNMtkrno(45076))
+            Me.columnoptWI = MyBase.Columns(Localization.ColumnNames.C9sNMtkrno(45116))
+            Me.columnoptII = MyBase.Columns(Localization.ColumnNames.C9sNMtkrno(45130))
+            Me.columnoptP = MyBase.Columns(Localization.ColumnNames.C9sNMtkrno(45144))
+            Me.columnstrP = MyBase.Columns(Localization.ColumnNames.C9sNMtkrno(45156))
+            Me.columnchkMWD = MyBase.Columns(Localization.ColumnNames.C9sNMtkrno(45168))
+            Me.columnchkMWV = MyBase.Columns(Localization.ColumnNames.C9sNMtkrno(45184))
+            Me.columnchkVWR = MyBase.Columns(Localization.ColumnNames.C9sNMtkrno(45200))
+            Me.columnchkVWT = MyBase.Columns(Localization.ColumnNames.C9sNMtkrno(45216))
+            Me.columnchkMTW = MyBase.Columns(Localization.ColumnNames.C9sNMtkrno(45232))
+            Me.columntbInterval = MyBase.Columns(Localization.ColumnNames.C9sNMtkrno(18558))
+            Me.columncmbSelectedPort = MyBase.Columns(Localization.ColumnNames.C9sNMtkrno(21924))
+            Me.columnchkCheckSum = MyBase.Columns(Localization.ColumnNames.C9sNMtkrno(43194))
         End Sub
         
     End Class

@@ -309,7 +309,7 @@ Partial Public Class dsInstruments
         Me.tabledtGPS = CType(MyBase.Tables("dtGPS"),dtGPSDataTable)
         If (initTable = true) Then
             If (Not (Me.tabledtGPS) Is Nothing) Then
-                Me.tabledtGPS.InitClass
+                Me.tabledtGPS.InitVars
             End If
         End If
         Me.tabledtTarget = CType(MyBase.Tables("dtTarget"),dtTargetDataTable)
@@ -357,7 +357,7 @@ Partial Public Class dsInstruments
         Me.tabledtOSD = CType(MyBase.Tables("dtOSD"),dtOSDDataTable)
         If (initTable = true) Then
             If (Not (Me.tabledtOSD) Is Nothing) Then
-                Me.tabledtOSD.InitColumns
+                Me.tabledtOSD.InitVars
             End If
         End If
     End Sub
