@@ -1,17 +1,9 @@
 Option Strict Off
 Option Explicit On
 
-<Global.System.Serializable(),  _
- Global.System.ComponentModel.ToolboxItem(True),  _
- Global.System.ComponentModel.DesignerCategory("code"),  _
- Global.System.Xml.Serialization.XmlSchemaProvider("GetTypedDataSetSchema"),  _
- Global.System.ComponentModel.Design.HelpKeyword("vs.data.DataSet"),  _
- Global.System.Xml.Serialization.XmlRoot("dsTargets")>  _
 Partial Public Class dsTargets
     Inherits Global.System.Data.DataSet
     
-    <Global.System.Serializable(),  _
-     Global.System.Xml.Serialization.XmlSchemaProvider("GetTypedTableSchema")>  _
     Partial Public Class dtTargetDataTable
         Inherits Global.System.Data.TypedTableBase(Of dtTargetRow)
         

@@ -6,12 +6,6 @@ Imports System.Data
 Imports System.Xml
 
 
-<Serializable(),  _
- System.Xml.Serialization.XmlSchemaProvider("GetTypedDataSetSchema"),  _
- System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet"),  _
- System.ComponentModel.ToolboxItem(true),  _
- System.Xml.Serialization.XmlRootAttribute("dsSettings"),  _
- System.ComponentModel.DesignerCategoryAttribute("code")>  _
 Partial Public Class dsSettings
     Inherits DataSet
     

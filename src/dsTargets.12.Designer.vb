@@ -1,9 +1,3 @@
-<Global.System.Serializable(),  _
- Global.System.ComponentModel.ToolboxItem(true),  _
- Global.System.ComponentModel.DesignerCategory("code"),  _
- Global.System.Xml.Serialization.XmlSchemaProvider("GetTypedDataSetSchema"),  _
- Global.System.ComponentModel.Design.HelpKeyword("vs.data.DataSet"),  _
- Global.System.Xml.Serialization.XmlRoot("dsTargets")>  _
 Partial Public Class dsTargets
     Inherits Global.System.Data.DataSet
     

@@ -1,12 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-<Global.System.Serializable(),  _
- Global.System.ComponentModel.ToolboxItem(True),  _
- Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
- Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
- Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet"),  _
- Global.System.Xml.Serialization.XmlRootAttribute("dsTargets")>  _
 Partial Public Class dsTargets
     Inherits Global.System.Data.DataSet
     

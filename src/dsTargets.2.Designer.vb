@@ -1,12 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-<Global.System.Serializable(), _
- Global.System.ComponentModel.DesignerCategory("code"), _
- Global.System.ComponentModel.ToolboxItem(True), _
- Global.System.Xml.Serialization.XmlSchemaProvider("GetTypedDataSetSchema"), _
- Global.System.Xml.Serialization.XmlRoot("dsTargets"), _
- Global.System.ComponentModel.Design.HelpKeyword("vs.data.DataSet")> _
 Partial Public Class dsTargets
     Inherits Global.System.Data.DataSet
     
