@@ -24,7 +24,7 @@ Partial Public Class dsSettings
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As dtGeneralSettingsDataTable = CType(MyBase.Clone,dtGeneralSettingsDataTable)
-            cln.InitVars
+            cln.InitClass
             Return cln
         End Function
         

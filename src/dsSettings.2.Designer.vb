@@ -169,12 +169,12 @@ Partial Public Class dsSettings
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitColumns()
-            Me._portNameColumn = MyBase.Columns("PortName")
-            Me._baudRateColumn = MyBase.Columns("BaudRate")
-            Me._dataBitsColumn = MyBase.Columns("DataBits")
-            Me._parityColumn = MyBase.Columns("Parity")
-            Me._stopBitsColumn = MyBase.Columns("StopBits")
-            Me._statusColumn = MyBase.Columns("Status")
+            Me._portNameColumn = MyBase.Columns(Localization.ColumnNames.GetString(13130))
+            Me._baudRateColumn = MyBase.Columns(Localization.ColumnNames.GetString(13150))
+            Me._dataBitsColumn = MyBase.Columns(Localization.ColumnNames.GetString(13386))
+            Me._parityColumn = MyBase.Columns(Localization.ColumnNames.GetString(13424))
+            Me._stopBitsColumn = MyBase.Columns(Localization.ColumnNames.GetString(13500))
+            Me._statusColumn = MyBase.Columns(Localization.ColumnNames.GetString(13568))
         End Sub
         
     End Class

@@ -13,17 +13,17 @@ Partial Public Class dsSettings
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitializeColumns()
-            Me.portNameColumn = New Global.System.Data.DataColumn(Localization.ColumnNames.GetString(13130), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._portNameColumn = New Global.System.Data.DataColumn(Localization.ColumnNames.GetString(13130), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.portNameColumn)
-            Me.baudRateColumn = New Global.System.Data.DataColumn(Localization.ColumnNames.GetString(13150), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._baudRateColumn = New Global.System.Data.DataColumn(Localization.ColumnNames.GetString(13150), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.baudRateColumn)
-            Me.dataBitsColumn = New Global.System.Data.DataColumn(Localization.ColumnNames.GetString(13386), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._dataBitsColumn = New Global.System.Data.DataColumn(Localization.ColumnNames.GetString(13386), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dataBitsColumn)
-            Me.parityColumn = New Global.System.Data.DataColumn(Localization.ColumnNames.GetString(13424), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._parityColumn = New Global.System.Data.DataColumn(Localization.ColumnNames.GetString(13424), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.parityColumn)
-            Me.stopBitsColumn = New Global.System.Data.DataColumn(Localization.ColumnNames.GetString(13500), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._stopBitsColumn = New Global.System.Data.DataColumn(Localization.ColumnNames.GetString(13500), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.stopBitsColumn)
-            Me.statusColumn = New Global.System.Data.DataColumn(Localization.ColumnNames.GetString(13568), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._statusColumn = New Global.System.Data.DataColumn(Localization.ColumnNames.GetString(13568), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.statusColumn)
         End Sub
         

@@ -63,8 +63,8 @@ Partial Public Class dsSettings
             If (Not (ds.Tables("dtUDPsettings")) Is Nothing) Then
                 Me.Tables.Add(New dtUDPsettingsDataTable(ds.Tables("dtUDPsettings")))
             End If
-            If (Not (ds.Tables("dtStateSettings")) Is Nothing) Then
-                Me.Tables.Add(New dtStateSettingsDataTable(ds.Tables("dtStateSettings")))
+            If (Not (ds.Tables(Localization.ColumnNames.GetString(25932))) Is Nothing) Then
+                Me.Tables.Add(New dtStateSettingsDataTable(ds.Tables(Localization.ColumnNames.GetString(25932))))
             End If
             If (Not (ds.Tables("dtGenericCommSettings")) Is Nothing) Then
                 Me.Tables.Add(New dtGenericCommSettingsDataTable(ds.Tables("dtGenericCommSettings")))
@@ -225,8 +225,8 @@ Partial Public Class dsSettings
             If (Not (ds.Tables("dtUDPsettings")) Is Nothing) Then
                 Me.Tables.Add(New dtUDPsettingsDataTable(ds.Tables("dtUDPsettings")))
             End If
-            If (Not (ds.Tables("dtStateSettings")) Is Nothing) Then
-                Me.Tables.Add(New dtStateSettingsDataTable(ds.Tables("dtStateSettings")))
+            If (Not (ds.Tables(Localization.ColumnNames.GetString(25932))) Is Nothing) Then
+                Me.Tables.Add(New dtStateSettingsDataTable(ds.Tables(Localization.ColumnNames.GetString(25932))))
             End If
             If (Not (ds.Tables("dtGenericCommSettings")) Is Nothing) Then
                 Me.Tables.Add(New dtGenericCommSettingsDataTable(ds.Tables("dtGenericCommSettings")))
@@ -284,7 +284,7 @@ Partial Public Class dsSettings
                 Me.udpSettingsTable.InitVars
             End If
         End If
-        Me.tableDtStateSettings = CType(MyBase.Tables("dtStateSettings"),dtStateSettingsDataTable)
+        Me.tableDtStateSettings = CType(MyBase.Tables(Localization.ColumnNames.GetString(25932)),dtStateSettingsDataTable)
         If (initTable = true) Then
             If (Not (Me.tableDtStateSettings) Is Nothing) Then
                 Me.tableDtStateSettings.InitVars

@@ -170,7 +170,7 @@ Partial Public Class dsTargets
             MyBase.Columns.Add(Me.column78)
             Me.column79 = New Global.System.Data.DataColumn(Localization.ColumnNames.C9sNMtkrno(44670), GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column79)
-            Me.column80 = New Global.System.Data.DataColumn(Localization.ColumnNames.C9sNMtkrno(44708), GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.column80 = New Global.System.Data.DataColumn(Localization.ColumnNames.C9sNMtkrno(44708), GetType(Byte), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column80)
             Me.column81 = New Global.System.Data.DataColumn(Localization.ColumnNames.C9sNMtkrno(44732), GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column81)

@@ -13,6 +13,8 @@ Partial Public Class dsTargets
     Partial Public Class dtScenarioDataTable
         Inherits Global.System.Data.TypedTableBase(Of dtScenarioRow)
         
+        ' InitColumns and BuildColumns below build another table's columns; dtScenario's are in dsTargets.Members.vb.
+#If False Then
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitColumns()
@@ -43,6 +45,7 @@ Partial Public Class dsTargets
             Me.columnColumn7 = New Global.System.Data.DataColumn("Column7", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnColumn7)
         End Sub
+#End If
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

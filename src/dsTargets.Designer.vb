@@ -51,8 +51,8 @@ Partial Public Class dsTargets
             If (Not (ds.Tables("dtTarget")) Is Nothing) Then
                 MyBase.Tables.Add(New dtTargetDataTable(ds.Tables("dtTarget")))
             End If
-            If (Not (ds.Tables("dtRoute")) Is Nothing) Then
-                MyBase.Tables.Add(New dtRouteDataTable(ds.Tables("dtRoute")))
+            If (Not (ds.Tables(Localization.ColumnNames.GetString(26694))) Is Nothing) Then
+                MyBase.Tables.Add(New dtRouteDataTable(ds.Tables(Localization.ColumnNames.GetString(26694))))
             End If
             If (Not (ds.Tables("dtScenario")) Is Nothing) Then
                 MyBase.Tables.Add(New dtScenarioDataTable(ds.Tables("dtScenario")))
@@ -174,8 +174,8 @@ Partial Public Class dsTargets
             If (Not (ds.Tables("dtTarget")) Is Nothing) Then
                 MyBase.Tables.Add(New dtTargetDataTable(ds.Tables("dtTarget")))
             End If
-            If (Not (ds.Tables("dtRoute")) Is Nothing) Then
-                MyBase.Tables.Add(New dtRouteDataTable(ds.Tables("dtRoute")))
+            If (Not (ds.Tables(Localization.ColumnNames.GetString(26694))) Is Nothing) Then
+                MyBase.Tables.Add(New dtRouteDataTable(ds.Tables(Localization.ColumnNames.GetString(26694))))
             End If
             If (Not (ds.Tables("dtScenario")) Is Nothing) Then
                 MyBase.Tables.Add(New dtScenarioDataTable(ds.Tables("dtScenario")))
@@ -218,7 +218,7 @@ Partial Public Class dsTargets
                 Me.tableDtTarget.InitializeColumns
             End If
         End If
-        Me.tableDtRoute = CType(MyBase.Tables("dtRoute"),dtRouteDataTable)
+        Me.tableDtRoute = CType(MyBase.Tables(Localization.ColumnNames.GetString(26694)),dtRouteDataTable)
         If (initTable = true) Then
             If (Not (Me.tableDtRoute) Is Nothing) Then
                 Me.tableDtRoute.InitColumns
@@ -235,7 +235,7 @@ Partial Public Class dsTargets
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Private Sub CreateTables()
-        Me.DataSetName = ""
+        Me.DataSetName = "dsTargets"
         Me.Prefix = ""
         Me.Namespace = ""
         Me.EnforceConstraints = true
