@@ -32,20 +32,19 @@ Public Class frmAbout
             lVersionInfo.Append(vbCrLf)
             lVersionInfo.Append("Stored settings:")
             If lKeyExists Then
-                Dim majV As Integer = 0
                 ' GetValue returns Nothing when a value is absent, and appending Nothing adds no
                 ' text, so a missing value shows as blank.
-                Dim minV As String = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\AISTargetsCreator", "VersionMajor", Nothing))
-                Dim buildV As String = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\AISTargetsCreator", "VersionMinor", Nothing))
-                Dim revV As String = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\AISTargetsCreator", "VersionBuild", Nothing))
+                Dim majV As String = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\AISTargetsCreator", "VersionMajor", Nothing))
+                Dim minV As String = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\AISTargetsCreator", "VersionMinor", Nothing))
+                Dim buildV As String = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\AISTargetsCreator", "VersionBuild", Nothing))
 
-                lVersionInfo.Append(minV)
+                lVersionInfo.Append(majV)
                 lVersionInfo.Append(vbCrLf)
                 lVersionInfo.Append("Minor: ")
-                lVersionInfo.Append(buildV & "." & majV.ToString & "")
+                lVersionInfo.Append(minV)
                 lVersionInfo.Append(vbCrLf)
                 lVersionInfo.Append("Build: ")
-                lVersionInfo.Append(revV)
+                lVersionInfo.Append(buildV)
                 lVersionInfo.Append(vbCrLf)
             Else
                 lVersionInfo.Append("No settings stored")
@@ -63,7 +62,7 @@ Public Class frmAbout
         lblSettingsLocation.Text = lblSettingsLocation.Text & AisInstrumentData.BridgeUtilities.AppDataDirectory.FullName.ToString & "\AISTargetsCreator"
     End Sub
 
-    Private Sub btnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
 
