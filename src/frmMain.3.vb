@@ -14,7 +14,7 @@ Partial Public Class frmMain
 
 #Region "Methods"
 
-    Private Sub InitializeFromSettings(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub InitializeFromSettings(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Dim version As String = Assembly.GetExecutingAssembly().GetName().Version.ToString()
         Me.Text = Localization.ColumnNames.GetString(40484) & version
         If IsStateValid() Then
@@ -24,57 +24,57 @@ Partial Public Class frmMain
             Me.Text = Me.Text & AisInstrumentData.BridgeUtilities.DataDirectory
         End If
 
-        tslStatus.Text = Localization.ColumnNames.GetString(40416)
+        ssStatus.Text = Localization.ColumnNames.GetString(40416)
         StartTracking()
         StopTracking()
         SaveState()
         LoadState()
-        tslStatus.Text = ""
+        ssStatus.Text = ""
 
         ' Requires the general settings table to hold at least one row; only row 0 is read.
         Dim generalRow As dsSettings.dtGeneralSettingsRow = CType(AisInstrumentData.BridgeUtilities.GeneralSource.Rows(0), dsSettings.dtGeneralSettingsRow)
 
         ' A null limit falls back to 10000 for altitude and 30 for velocity and rudder.
         If generalRow.IsMaxAltitudeNull() Then
-            udAltitude.Maximum = 10000
+            udAltitudeControl.Maximum = 10000
         Else
-            udAltitude.Maximum = CDec(generalRow.MaxAltitude)
+            udAltitudeControl.Maximum = CDec(generalRow.MaxAltitude)
         End If
         ' Value is reset to 0 before Minimum becomes -Maximum, so the range is symmetric around
         ' zero, e.g. a limit of 10000 gives -10000..10000.
-        udAltitude.Value = 0
-        udAltitude.Minimum = udAltitude.Maximum * -1
+        udAltitudeControl.Value = 0
+        udAltitudeControl.Minimum = udAltitudeControl.Maximum * -1
         ' The slider gets the same symmetric range as the numeric box, truncated to whole numbers.
-        tbAltitude.Maximum = CInt(udAltitude.Maximum)
-        tbAltitude.Minimum = CInt(udAltitude.Minimum)
+        tbrAltitudeControl.Maximum = CInt(udAltitudeControl.Maximum)
+        tbrAltitudeControl.Minimum = CInt(udAltitudeControl.Minimum)
         ' CInt rounds the quotient: 10000 gives SmallChange 100 and LargeChange 1000, while a
         ' limit of 30 gives SmallChange 0 and LargeChange 3.
-        tbAltitude.SmallChange = CInt(tbAltitude.Maximum / 100)
-        tbAltitude.LargeChange = CInt(tbAltitude.Maximum / 10)
+        tbrAltitudeControl.SmallChange = CInt(tbrAltitudeControl.Maximum / 100)
+        tbrAltitudeControl.LargeChange = CInt(tbrAltitudeControl.Maximum / 10)
 
         If generalRow.IsMaxVelocityNull() Then
-            udVelocity.Maximum = 30
+            udVelocityControl.Maximum = 30
         Else
-            udVelocity.Maximum = CDec(generalRow.MaxVelocity)
+            udVelocityControl.Maximum = CDec(generalRow.MaxVelocity)
         End If
-        udVelocity.Value = 0
-        udVelocity.Minimum = udVelocity.Maximum * -1
-        tbVelocity.Maximum = CInt(udVelocity.Maximum)
-        tbVelocity.Minimum = CInt(udVelocity.Minimum)
-        tbVelocity.SmallChange = CInt(tbVelocity.Maximum / 100)
-        tbVelocity.LargeChange = CInt(tbVelocity.Maximum / 10)
+        udVelocityControl.Value = 0
+        udVelocityControl.Minimum = udVelocityControl.Maximum * -1
+        trbVelocityControl.Maximum = CInt(udVelocityControl.Maximum)
+        trbVelocityControl.Minimum = CInt(udVelocityControl.Minimum)
+        trbVelocityControl.SmallChange = CInt(trbVelocityControl.Maximum / 100)
+        trbVelocityControl.LargeChange = CInt(trbVelocityControl.Maximum / 10)
 
         If generalRow.IsMaxRudderNull() Then
-            udRudder.Maximum = 30
+            udRudderControl.Maximum = 30
         Else
-            udRudder.Maximum = CDec(generalRow.MaxRudder)
+            udRudderControl.Maximum = CDec(generalRow.MaxRudder)
         End If
-        udRudder.Value = 0
-        udRudder.Minimum = udRudder.Maximum * -1
-        tbRudder.Maximum = CInt(udRudder.Maximum)
-        tbRudder.Minimum = CInt(udRudder.Minimum)
-        tbRudder.SmallChange = CInt(tbRudder.Maximum / 100)
-        tbRudder.LargeChange = CInt(tbRudder.Maximum / 10)
+        udRudderControl.Value = 0
+        udRudderControl.Minimum = udRudderControl.Maximum * -1
+        trbRudder.Maximum = CInt(udRudderControl.Maximum)
+        trbRudder.Minimum = CInt(udRudderControl.Minimum)
+        trbRudder.SmallChange = CInt(trbRudder.Maximum / 100)
+        trbRudder.LargeChange = CInt(trbRudder.Maximum / 10)
 
         If CBool(generalRow.NauticalMiles) Then
             lblSpeedUnits.Text = Localization.ColumnNames.GetString(37742)
@@ -121,17 +121,11 @@ Partial Public Class frmMain
         ' Status bar date and time are UTC, formatted with the current culture.
         tslDate.Text = DateTime.UtcNow.ToShortDateString()
         tslTime.Text = DateTime.UtcNow.ToShortTimeString()
-        tslStatus.Text = Localization.ColumnNames.GetString(40574)
+        ssStatus.Text = Localization.ColumnNames.GetString(40574)
 
-        Dim targets As New BaseSelectTargets()
-        ' The manager is assigned before Open so the document opens inside this window's SandDock
-        ' layout.
-        targets.Manager = sandDockManager
-        targets.TabText = Localization.ColumnNames.GetString(23446)
-        targets.Text = targets.TabText
-        targets.Open()
+        OpenTargetsManager()
 
-        tslStatus.Text = ""
+        ssStatus.Text = ""
         Me.Width = 1100
         Me.Height = 800
     End Sub
@@ -139,7 +133,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Remembers the last docked control this event reported.
     ''' </summary>
-    Private Sub HandleDockStateChanged(ByVal sender As Object, ByVal e As DockControlEventArgs)
+    Private Sub HandleDockStateChanged(ByVal sender As Object, ByVal e As DockControlEventArgs) Handles SandDockManager1.DockControlActivated
         _activeDockControl = e.DockControl
 
         ' These two menu items are only disabled here, never re-enabled.

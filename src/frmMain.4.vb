@@ -5,38 +5,17 @@ Imports AISTargetsCreator.modDeclare
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Dim Comm As BaseCommSettings
-
-    ''' <summary>
-    ''' Re-enables the menu item of the panel being closed, so that view can be opened again.
-    ''' </summary>
-    Private Sub OnDockControlClosing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs)
-
-        If e.DockControl.Name = "dItemListW" Then
-            optstrp_ShowItemList.Enabled = True
-            GoTo setItemDockForm
-        End If
-        If e.DockControl.Name = "dPrevResult" Then
-            optstrp_PreviewResult.Enabled = True
-            GoTo setItemDockForm
-        End If
-
-setItemDockForm:
-        ' Reached on every close, whichever panel it is, so Comm is replaced each time.
-        Comm = New BaseCommSettings
-    End Sub
-
     ''' <summary>
     ''' The four groups are enabled first, and each tag branch below may then turn some off. With no
     ''' active document, the groups keep whatever state they already had.
     ''' </summary>
-    Private Sub UpdateControlStates2(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub UpdateControlStates2(ByVal sender As Object, ByVal e As System.EventArgs) Handles SandDockManager1.DockControlActivated
         Dim s As TD.SandDock.DockControl
 
         If SandDockManager1.ActiveTabbedDocument IsNot Nothing Then
-            grpRudder.Enabled = True
-            grpSpeed.Enabled = True
-            grpCourse.Enabled = True
+            grpRudderControl.Enabled = True
+            grpVelocityControl.Enabled = True
+            grpCourseControl.Enabled = True
             grpTurnRate.Enabled = True
             s = CType(SandDockManager1.ActiveTabbedDocument, TD.SandDock.DockControl)
 
@@ -44,10 +23,10 @@ setItemDockForm:
             ' assigned Value must lie within that control's Minimum..Maximum or the assignment
             ' throws, and this branch has no Try.
             If s.Tag = Localization.ColumnNames.GetString(9362) Then
-                udSpeed.Value = Val(Replace(s.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(17848)).Text, Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774)))
+                udVelocityControl.Value = Val(Replace(s.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(17848)).Text, Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774)))
                 udTurnRate.Value = Val(Replace(s.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(9392)).Text, Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774)))
-                udCourse.Value = Val(s.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(9372)).Text)
-                udRudder.Value = Val(s.Controls(Localization.ColumnNames.GetString(19838)).Text)
+                udCourseControl.Value = Val(s.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(9372)).Text)
+                udRudderControl.Value = Val(s.Controls(Localization.ColumnNames.GetString(19838)).Text)
             End If
 
             If s.Tag = Localization.ColumnNames.GetString(40618) Then
@@ -56,11 +35,11 @@ setItemDockForm:
                     ' failure stops the Try block at that line, and the controls after it keep
                     ' their old values.
                     trbRudder.Value = CInt(CDec(Val(s.Controls(Localization.ColumnNames.GetString(19838)).Text)))
-                    udRudder.Value = Val(s.Controls(Localization.ColumnNames.GetString(19838)).Text)
-                    grpRudder.Enabled = True
-                    trbCourse.Value = CInt(CDec(Val(s.Controls(Localization.ColumnNames.GetString(9372)).Text)))
-                    udCourse.Value = Val(s.Controls(Localization.ColumnNames.GetString(9372)).Text)
-                    grpCourse.Enabled = True
+                    udRudderControl.Value = Val(s.Controls(Localization.ColumnNames.GetString(19838)).Text)
+                    grpRudderControl.Enabled = True
+                    trbCourseControl.Value = CInt(CDec(Val(s.Controls(Localization.ColumnNames.GetString(9372)).Text)))
+                    udCourseControl.Value = Val(s.Controls(Localization.ColumnNames.GetString(9372)).Text)
+                    grpCourseControl.Enabled = True
                     trbTurnRate.Value = CInt(CDec(Val(s.Controls(Localization.ColumnNames.GetString(9392)).Text)))
                     grpTurnRate.Enabled = True
                 Catch ex As Exception
@@ -71,43 +50,43 @@ setItemDockForm:
             If s.Tag = Localization.ColumnNames.GetString(17812) Then
                 Try
                     grpTurnRate.Enabled = True
-                    grpRudder.Enabled = False
-                    grpSpeed.Enabled = False
-                    grpCourse.Enabled = False
+                    grpRudderControl.Enabled = False
+                    grpVelocityControl.Enabled = False
+                    grpCourseControl.Enabled = False
                 Catch ex As Exception
                 End Try
             End If
 
             If s.Tag = Localization.ColumnNames.GetString(40634) Then
                 Try
-                    udCourse.Value = Val(Replace(s.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(12078)).Controls(Localization.ColumnNames.GetString(40648)).Text, Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774)))
-                    grpRudder.Enabled = False
-                    grpSpeed.Enabled = False
-                    grpCourse.Enabled = True
+                    udCourseControl.Value = Val(Replace(s.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(12078)).Controls(Localization.ColumnNames.GetString(40648)).Text, Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774)))
+                    grpRudderControl.Enabled = False
+                    grpVelocityControl.Enabled = False
+                    grpCourseControl.Enabled = True
                     grpTurnRate.Enabled = True
                 Catch ex As Exception
                 End Try
             End If
 
             If s.Tag = Localization.ColumnNames.GetString(39196) Then
-                udRudder.Value = Val(s.Controls(Localization.ColumnNames.GetString(19838)).Text)
-                grpRudder.Enabled = True
-                grpSpeed.Enabled = False
-                grpCourse.Enabled = True
+                udRudderControl.Value = Val(s.Controls(Localization.ColumnNames.GetString(19838)).Text)
+                grpRudderControl.Enabled = True
+                grpVelocityControl.Enabled = False
+                grpCourseControl.Enabled = True
                 grpTurnRate.Enabled = False
             End If
 
             If s.Tag = Localization.ColumnNames.GetString(40668) Then
-                grpRudder.Enabled = False
-                grpSpeed.Enabled = False
-                grpCourse.Enabled = False
+                grpRudderControl.Enabled = False
+                grpVelocityControl.Enabled = False
+                grpCourseControl.Enabled = False
                 grpTurnRate.Enabled = False
             End If
 
             If s.Tag = Localization.ColumnNames.GetString(40686) Then
-                grpRudder.Enabled = False
-                grpSpeed.Enabled = False
-                grpCourse.Enabled = False
+                grpRudderControl.Enabled = False
+                grpVelocityControl.Enabled = False
+                grpCourseControl.Enabled = False
                 grpTurnRate.Enabled = False
             End If
 
@@ -118,10 +97,10 @@ setItemDockForm:
     Private Sub HandleIgnoredEvent(ByVal sender As Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub SyncNumericValueToControl(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SyncNumericValueToControl(ByVal sender As Object, ByVal e As System.EventArgs) Handles udVelocityControl.ValueChanged
         ' Both properties are looked up by name at run time, so sender must expose them. A missing
         ' member throws here, before any Try.
-        trbSpeed.Value = CInt(CallByName(sender, Localization.ColumnNames.GetString(40736), CallType.Get))
+        trbVelocityControl.Value = CInt(CallByName(sender, Localization.ColumnNames.GetString(40736), CallType.Get))
         Global.AisInstrumentData.BridgeUtilities.TotalDistance = CDec(CallByName(sender, Localization.ColumnNames.GetString(40750), CallType.Get))
 
         If SandDockManager1.ActiveTabbedDocument IsNot Nothing Then
@@ -146,12 +125,12 @@ setItemDockForm:
                         If z IsNot Nothing Then
                             ' Enabled decides the direction of the copy. An editable field takes
                             ' the spinner's value, while a disabled field is the source and its
-                            ' text is pushed into udCourse. CInt on text rounds, so "12.5" gives
+                            ' text is pushed into udCourseControl. CInt on text rounds, so "12.5" gives
                             ' 12, and non-numeric text throws into the Catch.
                             If z.Enabled Then
                                 z.Text = CStr(CType(sender, System.Windows.Forms.NumericUpDown).Value)
                             Else
-                                udCourse.Value = CInt(z.Text)
+                                udCourseControl.Value = CInt(z.Text)
                             End If
                         End If
                     End If
@@ -170,9 +149,9 @@ setItemDockForm:
         End If
     End Sub
 
-    Private Sub ApplyNumericDefault(ByVal sender As Object, ByVal e As System.EventArgs)
-        ' CDec keeps the fractional part. A value outside udSpeed's range throws.
-        udSpeed.Value = CDec(CallByName(sender, Localization.ColumnNames.GetString(40736), CallType.Get))
+    Private Sub ApplyNumericDefault(ByVal sender As Object, ByVal e As System.EventArgs) Handles trbVelocityControl.Scroll
+        ' CDec keeps the fractional part. A value outside udVelocityControl's range throws.
+        udVelocityControl.Value = CDec(CallByName(sender, Localization.ColumnNames.GetString(40736), CallType.Get))
     End Sub
 
 End Class

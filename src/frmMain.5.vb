@@ -7,10 +7,10 @@ Partial Public Class frmMain
 
 #Region " Event Handlers Methods "
 
-    Private Sub ProcessDockControls(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ProcessDockControls(ByVal sender As Object, ByVal e As EventArgs) Handles udCourseControl.ValueChanged
         ' TrackBar.Value throws ArgumentOutOfRangeException if the rounded value falls outside
         ' its Minimum to Maximum.
-        Me.trbCourse.Value = CInt(CallByName(sender, ResourceStrings.StringTable.GetString(40736), CallType.Get))
+        Me.trbCourseControl.Value = CInt(CallByName(sender, ResourceStrings.StringTable.GetString(40736), CallType.Get))
         AisInstrumentData.BridgeUtilities.LastLatitude = CDec(CallByName(sender, ResourceStrings.StringTable.GetString(40750), CallType.Get))
         Dim target As TD.SandDock.DockControl
         For Each dock As TD.SandDock.DockControl In Me.SandDockManager1.GetDockControls()
@@ -30,18 +30,18 @@ Partial Public Class frmMain
         Next
     End Sub
 
-    Private Sub OnSettingOneChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnSettingOneChanged(ByVal sender As Object, ByVal e As EventArgs) Handles trbCourseControl.Scroll
         ' NumericUpDown raises ValueChanged only when the value actually differs, so echoing
         ' back the same value ends here.
-        Me.udCourse.Value = CDec(CallByName(sender, ResourceStrings.StringTable.GetString(40736), CallType.Get))
+        Me.udCourseControl.Value = CDec(CallByName(sender, ResourceStrings.StringTable.GetString(40736), CallType.Get))
     End Sub
 
-    Private Sub OnSettingTwoChanged(ByVal sender As Object, ByVal e As EventArgs)
-        Me.udRudder.Value = CDec(CallByName(sender, ResourceStrings.StringTable.GetString(40736), CallType.Get))
+    Private Sub OnSettingTwoChanged(ByVal sender As Object, ByVal e As EventArgs) Handles trbRudder.Scroll
+        Me.udRudderControl.Value = CDec(CallByName(sender, ResourceStrings.StringTable.GetString(40736), CallType.Get))
     End Sub
 
-    Private Sub UpdateDockState(ByVal sender As Object, ByVal e As EventArgs)
-        Me.trbSpeed.Value = CInt(CallByName(sender, ResourceStrings.StringTable.GetString(40736), CallType.Get))
+    Private Sub UpdateDockState(ByVal sender As Object, ByVal e As EventArgs) Handles udTurnRate.ValueChanged
+        Me.trbVelocityControl.Value = CInt(CallByName(sender, ResourceStrings.StringTable.GetString(40736), CallType.Get))
         AisInstrumentData.BridgeUtilities.LastLongitude = CDec(CallByName(sender, ResourceStrings.StringTable.GetString(40750), CallType.Get))
         For Each dock As TD.SandDock.DockControl In Me.SandDockManager1.GetDockControls()
             If dock.DockSituation = TD.SandDock.DockSituation.Document AndAlso _
@@ -55,17 +55,17 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub OnValueChanged(ByVal sender As Object, ByVal e As EventArgs)
-        Me.udSpeed.Value = CDec(CallByName(sender, ResourceStrings.StringTable.GetString(40736), CallType.Get))
+        Me.udVelocityControl.Value = CDec(CallByName(sender, ResourceStrings.StringTable.GetString(40736), CallType.Get))
     End Sub
 
-    Private Sub ResetValues(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ResetValues(ByVal sender As Object, ByVal e As EventArgs) Handles rbRudderCenter.CheckedChanged
         If CBool(CallByName(sender, ResourceStrings.StringTable.GetString(40810), CallType.Get)) Then
             Me.trbRudder.Value = 0
-            Me.udRudder.Value = 0
+            Me.udRudderControl.Value = 0
         End If
     End Sub
 
-    Private Sub ApplyNumericValues(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ApplyNumericValues(ByVal sender As Object, ByVal e As EventArgs) Handles udRudderControl.ValueChanged
         Dim rudderInput As NumericUpDown
         Dim factor As Integer, angle As Integer
         Dim rudderInput2 As NumericUpDown
@@ -75,9 +75,9 @@ Partial Public Class frmMain
         ' Zero rudder marks midships and any other value clears the box. The checkbox is set
         ' before the trackbar moves.
         If CallByName(sender, ResourceStrings.StringTable.GetString(40736), CallType.Get) = 0 Then
-            Me.chkRudderMidships.Checked = True
+            Me.rbRudderCenter.Checked = True
         Else
-            Me.chkRudderMidships.Checked = False
+            Me.rbRudderCenter.Checked = False
         End If
         Me.trbRudder.Value = CInt(CallByName(sender, ResourceStrings.StringTable.GetString(40736), CallType.Get))
 
@@ -105,8 +105,8 @@ Partial Public Class frmMain
                             ' is 20 and value 35 gives 700. Maximum 0 makes the Decimal
                             ' division throw DivideByZeroException, which the empty Catch
                             ' absorbs, so the field keeps its value.
-                            factor = CInt(708 / Me.udRudder.Maximum)
-                            angle = CInt(Me.udRudder.Value * factor)
+                            factor = CInt(708 / Me.udRudderControl.Maximum)
+                            angle = CInt(Me.udRudderControl.Value * factor)
                             If angle > 708 Then
                                 angle = 709
                             End If
@@ -133,8 +133,8 @@ Partial Public Class frmMain
                     If panel2 IsNot Nothing Then
                         rudderInput2 = DirectCast(panel2.Controls(ResourceStrings.StringTable.GetString(5500)), NumericUpDown)
                         If rudderInput2 IsNot Nothing Then
-                            factor2 = CInt(708 / Me.udRudder.Maximum)
-                            angle2 = CInt(Me.udRudder.Value * factor2)
+                            factor2 = CInt(708 / Me.udRudderControl.Maximum)
+                            angle2 = CInt(Me.udRudderControl.Value * factor2)
                             If angle2 > 708 Then
                                 angle2 = 709
                             End If
@@ -147,34 +147,6 @@ Partial Public Class frmMain
                 Catch ex As Exception
                 End Try
             End If
-        End If
-    End Sub
-
-    Private Sub AddNewDoc_Click(ByVal sender As Object, ByVal e As EventArgs)
-        Dim newBaseTextEditor As New BaseTextEditor
-        newBaseTextEditor.Manager = Me.SandDockManager1
-        _clickCount += 1
-        newBaseTextEditor.TabText = ResourceStrings.StringTable.GetString(23772) & _clickCount
-        ' Save offers the tab text as the default file name.
-        newBaseTextEditor.SaveFileDialog1.FileName = newBaseTextEditor.TabText
-        newBaseTextEditor.Open()
-    End Sub
-
-    Private Sub OpenTextEditor(ByVal sender As Object, ByVal e As EventArgs)
-        Dim fileName As String
-        ' Cleared so the dialog does not preselect the previously chosen file.
-        OpenFileDialog1.FileName = String.Empty
-        If OpenFileDialog1.ShowDialog = DialogResult.OK Then
-            fileName = OpenFileDialog1.FileName
-            Dim newBaseTextEditor As New BaseTextEditor
-            newBaseTextEditor.Manager = Me.SandDockManager1
-            newBaseTextEditor.Controls(ResourceStrings.StringTable.GetString(7752)).Text = fileName
-            ' Incremented even though the tab name comes from the file. After new, open, new,
-            ' the second new document is numbered 3.
-            _clickCount += 1
-            newBaseTextEditor.TabText = GetFileNameOnly(fileName)
-            newBaseTextEditor.SaveFileDialog1.FileName = newBaseTextEditor.TabText
-            newBaseTextEditor.Open()
         End If
     End Sub
 

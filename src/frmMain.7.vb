@@ -77,7 +77,7 @@ Partial Public Class frmMain
         ResetHelper()
     End Sub
 
-    Private Sub CloseLogWriter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloseLogWriter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogFileToolStripButton.Click
         If CBool(CallByName(sender, "", CallType.Get)) Then
             CallByName(sender, "", CallType.Let, "")
         Else
@@ -146,22 +146,22 @@ Partial Public Class frmMain
         _frmAbout.ShowDialog()
     End Sub
 
-    Private Sub OnAboutMenuClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnAboutMenuClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         Dim _frmAbout As New frmAbout
         _frmAbout.ShowDialog()
     End Sub
 #End Region
 
 #Region "Help"
-    Private Sub OnOpenClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnOpenClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsToolStripMenuItem.Click, HelpToolStripButton.Click
         Help.ShowHelp(Me, helpProvider1.HelpNamespace)
     End Sub
 
-    Private Sub OnSaveClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnSaveClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IndexToolStripMenuItem.Click
         Help.ShowHelpIndex(Me, helpProvider1.HelpNamespace)
     End Sub
 
-    Private Sub OnHelpSearchClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnHelpSearchClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchToolStripMenuItem.Click
         ' HelpNavigator.Find with an empty parameter opens the help file's search page.
         Help.ShowHelp(Me, helpProvider1.HelpNamespace, HelpNavigator.Find, "")
     End Sub

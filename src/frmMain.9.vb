@@ -12,12 +12,12 @@ Partial Public Class frmMain
     Private Sub OnSandDockClosing1(ByVal e As Object, ByVal o As TD.SandDock.DockControlClosingEventArgs)
     End Sub
 
-    Private Sub HideFloatingDockControls(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HideFloatingDockControls(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseAllDocumentsToolStripMenuItem.Click
 
         Dim dcControl As TD.SandDock.DockControl
         Dim dcContentList As TD.SandDock.DockControl()
 
-        dcContentList = CType(sandDockManager.GetDockControls(), TD.SandDock.DockControl())
+        dcContentList = CType(SandDockManager1.GetDockControls(), TD.SandDock.DockControl())
 
         For Each dcControl In dcContentList
             ' Only document tabs close; docked tool windows stay open.
@@ -32,16 +32,6 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub OnSandDockClosing3(ByVal e As Object, ByVal o As TD.SandDock.DockControlClosingEventArgs)
-    End Sub
-
-    Private Sub ShowSelectTargetsDialog(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim dialVal As New BaseSelectTargets
-
-        dialVal.Manager = sandDockManager
-        dialVal.TabText = "BaseSelectTargets"
-        dialVal.Text = dialVal.TabText
-        dialVal.Open()
-        ssStatus.Text = ""
     End Sub
 
     Public Sub WriteToTrace(ByVal sentence As String, ByVal color As System.Drawing.Color)
@@ -84,49 +74,49 @@ Partial Public Class frmMain
 
         ' Logging runs before these exits, so the log file still gets lines while the trace is
         ' hidden or paused.
-        If dckTraceIO.DockSituation = DockSituation.None Then Exit Sub
+        If wndTraceIO.DockSituation = DockSituation.None Then Exit Sub
         If PauseTraceToolStripMenuItem.Checked Then Exit Sub
 
         ' The count is of appended sentences, not lines. Past 100, each call trims once before
         ' appending, so it holds at 101.
         If nWholeCount > 100 Then
-            position = InStr(txtWindow.Text, "", CompareMethod.Binary)
-            txtWindow.Select(0, position)
-            txtWindow.SelectedText = ""
+            position = InStr(rtbTrace.Text, "", CompareMethod.Binary)
+            rtbTrace.Select(0, position)
+            rtbTrace.SelectedText = ""
             nWholeCount -= 1
-            txtWindow.SelectionStart = txtWindow.TextLength
-            txtWindow.SelectionLength = 0
-            txtWindow.ScrollToCaret()
+            rtbTrace.SelectionStart = rtbTrace.TextLength
+            rtbTrace.SelectionLength = 0
+            rtbTrace.ScrollToCaret()
         End If
 
-        txtWindow.SelectionColor = color
-        txtWindow.SelectionFont = f
-        txtWindow.AppendText(sentence)
+        rtbTrace.SelectionColor = color
+        rtbTrace.SelectionFont = f
+        rtbTrace.AppendText(sentence)
         nWholeCount += 1
-        txtWindow.ScrollToCaret()
+        rtbTrace.ScrollToCaret()
 
     End Sub
 
-    Private Sub OnCommandClickA(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnCommandClickA(ByVal sender As Object, ByVal e As System.EventArgs) Handles contextTraceMenuItemCut.Click
         Clipboard.Clear()
-        txtWindow.Cut()
+        rtbTrace.Cut()
     End Sub
 
-    Private Sub OnCommandClickB(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnCommandClickB(ByVal sender As Object, ByVal e As System.EventArgs) Handles contextTraceMenuItemCopy.Click
         Clipboard.Clear()
-        txtWindow.Copy()
+        rtbTrace.Copy()
     End Sub
 
-    Private Sub OnCommandClickC(ByVal sender As Object, ByVal e As System.EventArgs)
-        txtWindow.Paste()
+    Private Sub OnCommandClickC(ByVal sender As Object, ByVal e As System.EventArgs) Handles contextTraceMenuItemPaste.Click
+        rtbTrace.Paste()
     End Sub
 
-    Private Sub OnCommandClickD(ByVal sender As Object, ByVal e As System.EventArgs)
-        txtWindow.SelectAll()
+    Private Sub OnCommandClickD(ByVal sender As Object, ByVal e As System.EventArgs) Handles contextTraceMenuItemSelectAll.Click
+        rtbTrace.SelectAll()
     End Sub
 
-    Private Sub ResetTraceDepth(ByVal sender As Object, ByVal e As System.EventArgs)
-        txtWindow.Clear()
+    Private Sub ResetTraceDepth(ByVal sender As Object, ByVal e As System.EventArgs) Handles contextTraceMenuItemClear.Click
+        rtbTrace.Clear()
         ' Reset with the clear so the trim count matches the empty window.
         nWholeCount = 0
     End Sub

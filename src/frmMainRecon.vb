@@ -14,21 +14,21 @@ Partial Public Class frmMain
 
         ' Only one of these checks can match, since these control types do not derive from one
         ' another; any other active control is left untouched.
-        If TypeOf Me.MainDocument.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
+        If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
             Dim rtb As New RichTextBox
-            rtb = CType(Me.MainDocument.ActiveTabbedDocument.ActiveControl, RichTextBox)
+            rtb = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, RichTextBox)
             rtb.Paste()
         End If
 
-        If TypeOf Me.MainDocument.ActiveTabbedDocument.ActiveControl Is TextBox Then
+        If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is TextBox Then
             Dim txt As New TextBox
-            txt = CType(Me.MainDocument.ActiveTabbedDocument.ActiveControl, TextBox)
+            txt = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, TextBox)
             txt.Paste()
         End If
 
-        If TypeOf Me.MainDocument.ActiveTabbedDocument.ActiveControl Is MaskedTextBox Then
+        If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is MaskedTextBox Then
             Dim mtb As New MaskedTextBox
-            mtb = CType(Me.MainDocument.ActiveTabbedDocument.ActiveControl, MaskedTextBox)
+            mtb = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, MaskedTextBox)
             mtb.Paste()
         End If
 
@@ -40,27 +40,27 @@ Partial Public Class frmMain
     ''' <remarks></remarks>
     Friend Sub ResetInputControls()
 
-        If TypeOf Me.MainDocument.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
+        If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
             Dim rtb As New RichTextBox
-            rtb = CType(Me.MainDocument.ActiveTabbedDocument.ActiveControl, RichTextBox)
+            rtb = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, RichTextBox)
             rtb.SelectAll()
         End If
 
-        If TypeOf Me.MainDocument.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
+        If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
             Dim rtb As New RichTextBox
-            rtb = CType(Me.MainDocument.ActiveTabbedDocument.ActiveControl, RichTextBox)
+            rtb = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, RichTextBox)
             rtb.SelectAll()
         End If
 
-        If TypeOf Me.MainDocument.ActiveTabbedDocument.ActiveControl Is TextBox Then
+        If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is TextBox Then
             Dim txt As New TextBox
-            txt = CType(Me.MainDocument.ActiveTabbedDocument.ActiveControl, TextBox)
+            txt = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, TextBox)
             txt.SelectAll()
         End If
 
-        If TypeOf Me.MainDocument.ActiveTabbedDocument.ActiveControl Is MaskedTextBox Then
+        If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is MaskedTextBox Then
             Dim mtb As New MaskedTextBox
-            mtb = CType(Me.MainDocument.ActiveTabbedDocument.ActiveControl, MaskedTextBox)
+            mtb = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, MaskedTextBox)
             mtb.SelectAll()
         End If
 
@@ -72,34 +72,34 @@ Partial Public Class frmMain
     ''' <remarks></remarks>
     Friend Sub ClearInputControls()
 
-        If TypeOf Me.MainDocument.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
+        If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
             Dim rtb As New RichTextBox
-            rtb = CType(Me.MainDocument.ActiveTabbedDocument.ActiveControl, RichTextBox)
+            rtb = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, RichTextBox)
             rtb.Cut()
         End If
 
-        If TypeOf Me.MainDocument.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
+        If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
             Dim rtb As New RichTextBox
-            rtb = CType(Me.MainDocument.ActiveTabbedDocument.ActiveControl, RichTextBox)
+            rtb = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, RichTextBox)
             rtb.Cut()
         End If
 
-        If TypeOf Me.MainDocument.ActiveTabbedDocument.ActiveControl Is TextBox Then
+        If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is TextBox Then
             Dim txt As New TextBox
-            txt = CType(Me.MainDocument.ActiveTabbedDocument.ActiveControl, TextBox)
+            txt = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, TextBox)
             txt.Cut()
         End If
 
-        If TypeOf Me.MainDocument.ActiveTabbedDocument.ActiveControl Is MaskedTextBox Then
+        If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is MaskedTextBox Then
             Dim mtb As New MaskedTextBox
-            mtb = CType(Me.MainDocument.ActiveTabbedDocument.ActiveControl, MaskedTextBox)
+            mtb = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, MaskedTextBox)
             mtb.Cut()
         End If
 
     End Sub
 
 
-    Private Sub OnShowContextMenu(ByVal sender As Object, ByVal e As TD.SandDock.ShowControlContextMenuEventArgs)
+    Private Sub OnShowContextMenu(ByVal sender As Object, ByVal e As TD.SandDock.ShowControlContextMenuEventArgs) Handles SandDockManager1.ShowControlContextMenu
 
         ' The menu appears at the position given by the event, relative to the dock control that
         ' raised it.
@@ -107,7 +107,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub OnDocumentActivated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnDocumentActivated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuFloat.Click
 
         _activeDockControl.OpenFloating()
 
@@ -119,7 +119,7 @@ Partial Public Class frmMain
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub OpenDocumentInWindow(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenDocumentInWindow(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuDock.Click
 
         ' Any failure is ignored so that a menu click never raises an error.
         Try
@@ -142,7 +142,7 @@ Partial Public Class frmMain
     End Sub
 
 
-    Private Sub ToggleDocumentFloating(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToggleDocumentFloating(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuAutoHide.Click
 
         Try
             '
@@ -163,11 +163,11 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub CloseDocument(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloseDocument(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuClose.Click
         _activeDockControl.Close()
     End Sub
 
-    Private Sub ApplyDockLayout(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ApplyDockLayout(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDockLayout.CheckedChanged
 
         ' The menu item and the toolbar button always get the same caption, chosen by the menu
         ' item's checked state.
@@ -181,7 +181,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub SaveStateOnClose(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub SaveStateOnClose(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Dim Computer() As String
         Dim i As Integer
         Dim sb As System.Text.StringBuilder
@@ -202,9 +202,7 @@ Partial Public Class frmMain
         ' Errors while listing or closing ports are swallowed so that closing the form carries on.
         Try
             '
-            For Each strPrint In SerialPort.GetPortNames()
-                spNORREVOSerialBuoy = New SerialPort
-                spNORREVOSerialBuoy.PortName = strPrint
+            For Each spNORREVOSerialBuoy In AisInstrumentData.BridgeUtilities.PortCollection
                 If spNORREVOSerialBuoy.IsOpen Then
                     spNORREVOSerialBuoy.WriteTimeout = 0
                     spNORREVOSerialBuoy.ReadTimeout = 0
@@ -216,9 +214,9 @@ Partial Public Class frmMain
         Catch ex As Exception
         End Try
 
-        ReDim Computer(100)
+        ReDim Computer(127)
         i = -1
-        DockControls = Me.MainDocument.GetDockControls(TD.SandDock.DockSituation.Document)
+        DockControls = Me.SandDockManager1.GetDockControls(TD.SandDock.DockSituation.Document)
         For Each tabDoc In DockControls
             i += 1
             If i < 128 Then
@@ -230,7 +228,7 @@ Partial Public Class frmMain
 
         ' Lets the document closes finish before the communication settings are reset.
         Application.DoEvents()
-        UpdateCommSettingsComPort(New BaseCommSettings())
+        UpdateCommSettingsOnClose()
 
         sb = New System.Text.StringBuilder
         ' After the loop i is the number of documents minus one, so with no documents open the

@@ -19,15 +19,17 @@ Partial Module BridgeUtilities
 
         If File.Exists(AppDataDirectory.FullName & ResourceStrings.StringTable.GetString(27524)) Then
             Try
+                ' The file replaces what the tables hold (ReadXml alone would add its rows to them).
+                SchemaTarget.Clear()
                 SchemaTarget.ReadXml(AppDataDirectory.FullName & ResourceStrings.StringTable.GetString(27524), XmlReadMode.ReadSchema)
                 PortCollection.Clear()
                 DataSource.Clear()
                 For Each commRow As AISTargetsCreator.dsSettings.dtCommSettingsRow In CommSource.Rows
                     ForwardToHelper(New SerialPort(commRow.DeviceName))
                     GetHelperValue().BaudRate = CInt(commRow.BaudRate)
-                    GetHelperValue().Parity = CType(commRow.ParityBit, Parity)
+                    GetHelperValue().Parity = [Enum].Parse(GetType(Parity), commRow.ParityBit)
                     GetHelperValue().DataBits = CInt(commRow.DataBits)
-                    GetHelperValue().StopBits = CType(commRow.StopBits, StopBits)
+                    GetHelperValue().StopBits = [Enum].Parse(GetType(StopBits), commRow.StopBits)
                     PortCollection.Add(GetHelperValue())
                     portEntries = New ArrayList()
                     DataSource.Add(GetHelperValue().PortName, portEntries)

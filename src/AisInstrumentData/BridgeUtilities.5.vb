@@ -187,8 +187,8 @@ Partial Module BridgeUtilities
         ' The value carries the count of queued lines, not a percentage.
         Dim cnt As Integer = e.ProgressPercentage
 
-        frmAISTargetsCreator.StatusSendBuffer.Text = CStr(cnt)
-        frmAISTargetsCreator.StatusBytes.Text = CStr(LastSeenTicks)
+        GetStatusSendBuffer(GetMainFormInstance()).Text = CStr(cnt)
+        GetStatusBytes(GetMainFormInstance()).Text = CStr(LastSeenTicks)
     End Sub
 
     <Runtime.CompilerServices.MethodImpl(Runtime.CompilerServices.MethodImplOptions.NoInlining)>

@@ -1,0 +1,185 @@
+Imports System.IO
+Imports TD.SandDock
+
+' frmMain's members that the other pieces call and no piece held: the start's settings steps, the
+' licence step, the exit steps and the small docking/control helpers of frmMain.6.
+Partial Public Class frmMain
+    Inherits System.Windows.Forms.Form
+
+#Region "Start"
+
+    ''' <summary>
+    ''' The registration check: a registered program shows the user's name in the title.
+    ''' </summary>
+    Private Function IsStateValid() As Boolean
+        Return AisInstrumentData.BridgeUtilities.CheckStartupRegistration()
+    End Function
+
+    ''' <summary>Lists this machine's serial ports (PortCollection).</summary>
+    Private Sub StartTracking()
+        AisInstrumentData.BridgeUtilities.OpenPorts()
+    End Sub
+
+    ''' <summary>Puts the listed ports into the communication settings rows.</summary>
+    Private Sub StopTracking()
+        AisInstrumentData.BridgeUtilities.ClosePorts()
+    End Sub
+
+    ''' <summary>
+    ''' Reads the settings file; its port rows replace the listed ones. Without a file the defaults
+    ''' are made.
+    ''' </summary>
+    Private Sub SaveState()
+        AisInstrumentData.BridgeUtilities.LoadCommSettings()
+    End Sub
+
+    ''' <summary>Reads the instruments file.</summary>
+    Private Sub LoadState()
+        AisInstrumentData.BridgeUtilities.LoadInstrumentTables()
+    End Sub
+
+    ''' <summary>Creates the worker that writes the serial send queue.</summary>
+    Private Sub ApplyLocalChanges()
+        AisInstrumentData.BridgeUtilities.RunPortWorker()
+    End Sub
+
+    ''' <summary>
+    ''' The update check's licence answer.
+    ''' </summary>
+    Private Function IsUserLicensed(ByVal versionUpdate As clsVersionUpdate) As Boolean
+        Return versionUpdate.UserIsLicenced
+    End Function
+
+    ''' <summary>
+    ''' The licence step of the start: the registration dialog checks the registration when it loads;
+    ''' unregistered, it stays up with its licence panel, else it closes at once.
+    ''' </summary>
+    Private Sub ShowLicenceStep(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Shown
+        _splashForm = New frmSplash()
+        _splashForm.Show(Me)
+        If _splashForm.showLicForm Then
+            _splashForm.lblWait.Visible = False
+            _splashForm.pnlLicense.Visible = True
+        Else
+            _splashForm.Close()
+        End If
+    End Sub
+
+#End Region
+
+#Region "Exit"
+
+    Private Sub CloseForm(ByVal form As Form)
+        form.Close()
+    End Sub
+
+    ''' <summary>Stops the serial send queue's worker.</summary>
+    Private Sub InitializeExternalHelper()
+        AisInstrumentData.BridgeUtilities.RunSecondaryAction()
+    End Sub
+
+    ''' <summary>
+    ''' Writes the settings file and the instruments file (the one LoadInstrumentTables reads).
+    ''' </summary>
+    Private Sub RunExternalCleanup()
+        AisInstrumentData.BridgeUtilities.SaveInstrumentSchema()
+        AisInstrumentData.BridgeUtilities.WriteDataSetXml(AisInstrumentData.BridgeUtilities.BackupDataSet, AisInstrumentData.BridgeUtilities.ConcatStrings(AisInstrumentData.BridgeUtilities.GetFullName(AisInstrumentData.BridgeUtilities.AppDataDirectory), ResourceStrings.StringTable.GetString(27452)), XmlWriteMode.WriteSchema)
+    End Sub
+
+    ''' <summary>Marks the data as changed after a document's row was removed.</summary>
+    Private Sub ResetHelper()
+        AisInstrumentData.BridgeUtilities.IsDirty = True
+    End Sub
+
+    ''' <summary>Opens the maker's page, as the registration dialog does.</summary>
+    Private Sub OnWebClick(ByVal sender As Object, ByVal e As EventArgs)
+        System.Diagnostics.Process.Start("http://vendor.example/about/")
+    End Sub
+
+#End Region
+
+#Region "Docking and control helpers"
+
+    Private Function GetDockManager(ByVal form As frmMain) As SandDockManager
+        Return form.SandDockManager1
+    End Function
+
+    Private Function GetManagerActiveDocument(ByVal manager As SandDockManager) As TabbedDocument
+        Return manager.ActiveTabbedDocument
+    End Function
+
+    Private Function GetManagerDockControls(ByVal manager As SandDockManager, ByVal situation As DockSituation) As DockControl()
+        Return manager.GetDockControls(situation)
+    End Function
+
+    Private Function GetDockControlText(ByVal dockControl As DockControl) As String
+        Return dockControl.Text
+    End Function
+
+    Private Function GetDockControlTabText(ByVal dockControl As DockControl) As String
+        Return dockControl.TabText
+    End Function
+
+    Private Sub SetDockControlManager(ByVal dockControl As DockControl, ByVal manager As SandDockManager)
+        dockControl.Manager = manager
+    End Sub
+
+    Private Sub SetDockControlTabText(ByVal dockControl As DockControl, ByVal text As String)
+        dockControl.TabText = text
+    End Sub
+
+    Private Sub SetDockControlText(ByVal dockControl As DockControl, ByVal text As String)
+        dockControl.Text = text
+    End Sub
+
+    Private Sub OpenTabbedDocument(ByVal document As DockControl)
+        document.Open()
+    End Sub
+
+    ''' <summary>
+    ''' Takes the document away without its Closing events, so a document that saves itself on closing
+    ''' does not write back the row just removed.
+    ''' </summary>
+    Private Sub RemoveDockControl(ByVal dockControl As DockControl)
+        dockControl.Dispose()
+    End Sub
+
+    Private Function GetDockLayoutItem(ByVal form As frmMain) As ToolStripItem
+        Return form.mnuDockLayout
+    End Function
+
+    Private Sub SetToolStripItemEnabled(ByVal item As ToolStripItem, ByVal enabled As Boolean)
+        item.Enabled = enabled
+    End Sub
+
+    Private Function GetControlTag(ByVal control As Control) As String
+        Return CStr(control.Tag)
+    End Function
+
+    Private Function GetChildControls(ByVal control As Control) As Control.ControlCollection
+        Return control.Controls
+    End Function
+
+    Private Function GetControlByKey(ByVal controls As Control.ControlCollection, ByVal key As String) As Control
+        Return controls(key)
+    End Function
+
+    Private Function GetControlText(ByVal control As Control) As String
+        Return control.Text
+    End Function
+
+    Private Function MidText(ByVal text As String, ByVal start As Integer, ByVal length As Integer) As String
+        Return Mid(text, start, length)
+    End Function
+
+    Private Function GetFileNameOnly(ByVal path As String) As String
+        Return System.IO.Path.GetFileName(path)
+    End Function
+
+    Private Function ListContains(ByVal list As Object, ByVal item As Object) As Boolean
+        Return DirectCast(list, ArrayList).Contains(item)
+    End Function
+
+#End Region
+
+End Class
