@@ -1,0 +1,8 @@
+' The start: the application framework (MyType WindowsForms) opens frmMain as the main form.
+Namespace My
+    Partial Friend Class MyApplication
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.AISTargetsCreator.My.Forms.frmMain
+        End Sub
+    End Class
+End Namespace
