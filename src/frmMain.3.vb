@@ -35,10 +35,10 @@ Partial Public Class frmMain
         Dim generalRow As dsSettings.dtGeneralSettingsRow = CType(AisInstrumentData.BridgeUtilities.GeneralSource.Rows(0), dsSettings.dtGeneralSettingsRow)
 
         ' A null limit falls back to 10000 for altitude and 30 for velocity and rudder.
-        If generalRow.IsMaxAltitudeNull() Then
+        If generalRow.IsudCCMaxAltitudeNull() Then
             udAltitudeControl.Maximum = 10000
         Else
-            udAltitudeControl.Maximum = CDec(generalRow.MaxAltitude)
+            udAltitudeControl.Maximum = CDec(generalRow.udCCMaxAltitude)
         End If
         ' Value is reset to 0 before Minimum becomes -Maximum, so the range is symmetric around
         ' zero, e.g. a limit of 10000 gives -10000..10000.
@@ -52,10 +52,10 @@ Partial Public Class frmMain
         tbrAltitudeControl.SmallChange = CInt(tbrAltitudeControl.Maximum / 100)
         tbrAltitudeControl.LargeChange = CInt(tbrAltitudeControl.Maximum / 10)
 
-        If generalRow.IsMaxVelocityNull() Then
+        If generalRow.IsudCCMaxVelocityNull() Then
             udVelocityControl.Maximum = 30
         Else
-            udVelocityControl.Maximum = CDec(generalRow.MaxVelocity)
+            udVelocityControl.Maximum = CDec(generalRow.udCCMaxVelocity)
         End If
         udVelocityControl.Value = 0
         udVelocityControl.Minimum = udVelocityControl.Maximum * -1
@@ -64,10 +64,10 @@ Partial Public Class frmMain
         trbVelocityControl.SmallChange = CInt(trbVelocityControl.Maximum / 100)
         trbVelocityControl.LargeChange = CInt(trbVelocityControl.Maximum / 10)
 
-        If generalRow.IsMaxRudderNull() Then
+        If generalRow.IsudCCMaxRudderNull() Then
             udRudderControl.Maximum = 30
         Else
-            udRudderControl.Maximum = CDec(generalRow.MaxRudder)
+            udRudderControl.Maximum = CDec(generalRow.udCCMaxRudder)
         End If
         udRudderControl.Value = 0
         udRudderControl.Minimum = udRudderControl.Maximum * -1
@@ -76,17 +76,17 @@ Partial Public Class frmMain
         trbRudder.SmallChange = CInt(trbRudder.Maximum / 100)
         trbRudder.LargeChange = CInt(trbRudder.Maximum / 10)
 
-        If CBool(generalRow.NauticalMiles) Then
+        If CBool(generalRow.rbNauticalMiles) Then
             lblSpeedUnits.Text = Localization.ColumnNames.GetString(37742)
         Else
             lblSpeedUnits.Text = Localization.ColumnNames.GetString(40540)
         End If
 
         ' A null NewVersionCheck leaves the update check disabled.
-        If generalRow.IsNewVersionCheckNull() Then
+        If generalRow.IschkNewVersionNull() Then
             _isEnabled = False
         Else
-            _isEnabled = CBool(generalRow.NewVersionCheck)
+            _isEnabled = CBool(generalRow.chkNewVersion)
         End If
 
         For Each gpsRow As dsInstruments.GpsRow In AisInstrumentData.BridgeUtilities.BackupDataSet.dtGPS.Rows
@@ -107,7 +107,7 @@ Partial Public Class frmMain
         ' Any exception while reading AppsToRestore is caught here, so startup continues.
         Try
             If AisInstrumentData.BridgeUtilities.SettingsPath.Rows.Count > 0 Then
-                Dim apps As String() = CType(AisInstrumentData.BridgeUtilities.SettingsPath.Rows(0), dsSettings.dtStateSettingsRow).AppsToRestore.Split(New Char() {";"c})
+                Dim apps As String() = CType(AisInstrumentData.BridgeUtilities.SettingsPath.Rows(0), dsSettings.dtStateSettingsRow).strAppsToRestore.Split(New Char() {";"c})
                 For Each app As String In apps
                 Next
             End If

@@ -16,7 +16,7 @@ Partial Public Class frmMain
         Select Case _sIdent
             Case "$AR"
                 For Each dr As dsInstruments.dtWeatherRow In BridgeUtilities.InstrumentsFile.Rows
-                    If dr.Name = e Then
+                    If dr.ID = e Then
                         ' Exit For is required: removing a row changes the collection, so the loop
                         ' must not advance its enumerator afterwards.
                         BridgeUtilities.InstrumentsFile.Rows.Remove(dr)
@@ -25,49 +25,49 @@ Partial Public Class frmMain
                 Next
             Case "$GP"
                 For Each dr As dsInstruments.GpsRow In BridgeUtilities.GpsTable.Rows
-                    If dr.Name = e Then
+                    If dr.ID = e Then
                         BridgeUtilities.GpsTable.Rows.Remove(dr)
                         Exit For
                     End If
                 Next
             Case "$DB"
                 For Each dr As dsInstruments.dtSounderRow In BridgeUtilities.InstrumentsTimestamp.Rows
-                    If dr.Name = e Then
+                    If dr.ID = e Then
                         BridgeUtilities.InstrumentsTimestamp.Rows.Remove(dr)
                         Exit For
                     End If
                 Next
             Case "$HE"
                 For Each dr As dsInstruments.dtHeadingRow In BridgeUtilities.HeadingTable.Rows
-                    If dr.Name = e Then
+                    If dr.ID = e Then
                         BridgeUtilities.HeadingTable.Rows.Remove(dr)
                         Exit For
                     End If
                 Next
             Case "$VD"
                 For Each dr As dsInstruments.dtVelocityRow In BridgeUtilities.InstrumentsOwner.Rows
-                    If dr.Name = e Then
+                    If dr.ID = e Then
                         BridgeUtilities.InstrumentsOwner.Rows.Remove(dr)
                         Exit For
                     End If
                 Next
             Case "$RA"
                 For Each dr As dsInstruments.dtRadarRow In BridgeUtilities.InstrumentsDirectory.Rows
-                    If dr.Name = e Then
+                    If dr.ID = e Then
                         BridgeUtilities.InstrumentsDirectory.Rows.Remove(dr)
                         Exit For
                     End If
                 Next
             Case "OTH"
                 For Each dr As dsInstruments.dtCustomRow In BridgeUtilities.CustomTable.Rows
-                    If dr.Name = e Then
+                    If dr.ID = e Then
                         BridgeUtilities.CustomTable.Rows.Remove(dr)
                         Exit For
                     End If
                 Next
             Case "TGT"
                 For Each dr As dsInstruments.dtTargetRow In BridgeUtilities.TargetTable.Rows
-                    If dr.Name = e Then
+                    If dr.ID = e Then
                         BridgeUtilities.TargetTable.Rows.Remove(dr)
                         Exit For
                     End If

@@ -50,50 +50,50 @@ Partial Public Class frmMain
 
             ' An empty or missing path falls back to Command.txt in the app data folder, and the
             ' default is stored in the settings row for later calls.
-            If dtGeneralSettings.LogFilePath = "" Or dtGeneralSettings.LogFilePath Is Nothing Then
-                dtGeneralSettings.LogFilePath = AisInstrumentData.BridgeUtilities.AppDataDirectory.ToString() & "/Command.txt"
+            If dtGeneralSettings.tbLogFilePath = "" Or dtGeneralSettings.tbLogFilePath Is Nothing Then
+                dtGeneralSettings.tbLogFilePath = AisInstrumentData.BridgeUtilities.AppDataDirectory.ToString() & "/Command.txt"
             End If
 
             Try
-                If Not File.Exists(dtGeneralSettings.LogFilePath) Then
+                If Not File.Exists(dtGeneralSettings.tbLogFilePath) Then
                     ' The folder is created first because the writer cannot open a file in a
                     ' missing directory.
-                    Directory.CreateDirectory(Path.GetDirectoryName(dtGeneralSettings.LogFilePath))
-                    File.Create(dtGeneralSettings.LogFilePath).Close()
+                    Directory.CreateDirectory(Path.GetDirectoryName(dtGeneralSettings.tbLogFilePath))
+                    File.Create(dtGeneralSettings.tbLogFilePath).Close()
                 End If
 
                 ' The writer is opened once and kept, so a later change to LogFilePath has no
                 ' effect on it. AutoFlush sends each entry to disk at once, and ASCII writes
                 ' non-ASCII characters as '?'.
                 If Me._logWriter Is Nothing Then
-                    Me._logWriter = New StreamWriter(dtGeneralSettings.LogFilePath, True, Encoding.ASCII, 10000)
+                    Me._logWriter = New StreamWriter(dtGeneralSettings.tbLogFilePath, True, Encoding.ASCII, 10000)
                     Me._logWriter.AutoFlush = True
                 End If
 
                 ' Missing flags become the text "False", so CBool below reads them as off instead
                 ' of failing on a null field.
-                If dtGeneralSettings.IsLogDateTimeNull Then
-                    dtGeneralSettings.LogDateTime = CStr(False)
+                If dtGeneralSettings.IschkLogDateTimeNull Then
+                    dtGeneralSettings.chkLogDateTime = CStr(False)
                 End If
-                If dtGeneralSettings.IsLogObjectIdNull Then
-                    dtGeneralSettings.LogObjectId = CStr(False)
+                If dtGeneralSettings.IschkLogObjectIDNull Then
+                    dtGeneralSettings.chkLogObjectID = CStr(False)
                 End If
-                If dtGeneralSettings.IsLogPortNull Then
-                    dtGeneralSettings.LogPort = CStr(False)
+                If dtGeneralSettings.IschkLogPortNull Then
+                    dtGeneralSettings.chkLogPort = CStr(False)
                 End If
 
                 ' The field order is fixed: time, object id, port, then the message. Write adds no
                 ' line break.
                 strLineToWrite = New StringBuilder()
-                If CBool(dtGeneralSettings.LogDateTime) Then
+                If CBool(dtGeneralSettings.chkLogDateTime) Then
                     strLineToWrite.Append(Now.ToString())
                     strLineToWrite.Append("")
                 End If
-                If CBool(dtGeneralSettings.LogObjectId) Then
+                If CBool(dtGeneralSettings.chkLogObjectID) Then
                     strLineToWrite.Append(o)
                     strLineToWrite.Append("")
                 End If
-                If CBool(dtGeneralSettings.LogPort) Then
+                If CBool(dtGeneralSettings.chkLogPort) Then
                     strLineToWrite.Append(s)
                     strLineToWrite.Append("")
                 End If

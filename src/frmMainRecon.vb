@@ -247,7 +247,7 @@ Partial Public Class frmMain
         ' saved before.
         AisInstrumentData.BridgeUtilities.SettingsPath.Clear()
         OP = CType(AisInstrumentData.BridgeUtilities.SettingsPath.NewRow(), dsSettings.dtStateSettingsRow)
-        OP.AppsToRestore = sFile
+        OP.strAppsToRestore = sFile
         AisInstrumentData.BridgeUtilities.SettingsPath.Rows.Add(OP)
         RunExternalCleanup()
     End Sub

@@ -25,17 +25,17 @@ Partial Module BridgeUtilities
                 PortCollection.Clear()
                 DataSource.Clear()
                 For Each commRow As AISTargetsCreator.dsSettings.dtCommSettingsRow In CommSource.Rows
-                    ForwardToHelper(New SerialPort(commRow.DeviceName))
+                    ForwardToHelper(New SerialPort(commRow.PortName))
                     GetHelperValue().BaudRate = CInt(commRow.BaudRate)
-                    GetHelperValue().Parity = [Enum].Parse(GetType(Parity), commRow.ParityBit)
+                    GetHelperValue().Parity = [Enum].Parse(GetType(Parity), commRow.Parity)
                     GetHelperValue().DataBits = CInt(commRow.DataBits)
                     GetHelperValue().StopBits = [Enum].Parse(GetType(StopBits), commRow.StopBits)
                     PortCollection.Add(GetHelperValue())
                     portEntries = New ArrayList()
                     DataSource.Add(GetHelperValue().PortName, portEntries)
                 Next
-                FlowControlEnabled = CBool(GenericCommSource.Rows(0).Item(ResourceStrings.StringTable.GetString(11558)))
-                ListeningPort = CInt(GenericCommSource.Rows(0).Item(ResourceStrings.StringTable.GetString(23544)))
+                FlowControlEnabled = CBool(GenericCommSource.Rows(0).chkHandShakingRTS)
+                ListeningPort = CInt(GenericCommSource.Rows(0).CurrentPortIndex)
             Catch ex As Exception
                 GetExceptionMessage(ex)
                 setDefaultAISStates()
@@ -46,69 +46,51 @@ Partial Module BridgeUtilities
 
             GeneralSource.Rows.Clear()
             generalRow = GeneralSource.NewRow()
-            generalRow.Kilometers = CStr(False)
-            generalRow.MagVarEast = CStr(False)
-            generalRow.MagVarWest = CStr(True)
-            generalRow.NauticalMiles = CStr(True)
-            generalRow.Version220 = CStr(False)
-            generalRow.Version230 = CStr(True)
-            generalRow.DiffAge = ResourceStrings.StringTable.GetString(8184)
-            generalRow.DiffStation = ResourceStrings.StringTable.GetString(8184)
-            generalRow.MagVar = ResourceStrings.StringTable.GetString(8184)
-            generalRow.UtcOffset = ResourceStrings.StringTable.GetString(8184)
-            generalRow.LocalDatumCode = ResourceStrings.StringTable.GetString(27630)
-            generalRow.Subdivision = ""
-            generalRow.RefDatumCode = ResourceStrings.StringTable.GetString(27630)
-            generalRow.LatOffset = ResourceStrings.StringTable.GetString(8184)
-            generalRow.NorthSouth = ResourceStrings.StringTable.GetString(8924)
-            generalRow.LonOffset = ResourceStrings.StringTable.GetString(8184)
-            generalRow.EastWest = ResourceStrings.StringTable.GetString(18084)
-            generalRow.AltOffset = ResourceStrings.StringTable.GetString(8184)
-            generalRow.SaveAlways = CStr(True)
-            generalRow.SaveNever = CStr(False)
-            generalRow.SaveAsk = CStr(False)
-            generalRow.OutputFormat = ResourceStrings.StringTable.GetString(27640)
-            generalRow.ShowLabels = CStr(False)
-            generalRow.ShowTracks = CStr(False)
-            generalRow.ShowVectors = CStr(False)
-            generalRow.OwnShipName = ResourceStrings.StringTable.GetString(27752)
-            generalRow.UpdateInterval = ResourceStrings.StringTable.GetString(16658)
-            generalRow.TransmitInterval = ResourceStrings.StringTable.GetString(16658)
-            generalRow.DefaultTargetType = ResourceStrings.StringTable.GetString(8216)
-            generalRow.SimulationEnabled = CStr(False)
-            generalRow.LoggingEnabled = CStr(False)
-            generalRow.HeadingOffset = ResourceStrings.StringTable.GetString(8184)
-            generalRow.SpeedOffset = ResourceStrings.StringTable.GetString(8184)
-            generalRow.CourseOffset = ResourceStrings.StringTable.GetString(8184)
+            generalRow.rbKilometers = CStr(False)
+            generalRow.rbMagVarEast = CStr(False)
+            generalRow.rbMagVarWest = CStr(True)
+            generalRow.rbNauticalMiles = CStr(True)
+            generalRow.rbVersion220 = CStr(False)
+            generalRow.rbVersion230 = CStr(True)
+            generalRow.tbDiffAge = ResourceStrings.StringTable.GetString(8184)
+            generalRow.tbDiffStation = ResourceStrings.StringTable.GetString(8184)
+            generalRow.tbMagVar = ResourceStrings.StringTable.GetString(8184)
+            generalRow.tbUTCoffset = ResourceStrings.StringTable.GetString(8184)
+            generalRow.cmbLocalDatumCode = ResourceStrings.StringTable.GetString(27630)
+            generalRow.tbSubdivision = ""
+            generalRow.cmbRefDatumCode = ResourceStrings.StringTable.GetString(27630)
+            generalRow.tbLatOffset = ResourceStrings.StringTable.GetString(8184)
+            generalRow.cmbNS = ResourceStrings.StringTable.GetString(8924)
+            generalRow.tbLonOffset = ResourceStrings.StringTable.GetString(8184)
+            generalRow.cmbEW = ResourceStrings.StringTable.GetString(18084)
+            generalRow.tbAltOffset = ResourceStrings.StringTable.GetString(8184)
+            generalRow.rbSaveAlways = CStr(True)
+            generalRow.rbSaveNever = CStr(False)
+            generalRow.rbSaveAsk = CStr(False)
             GeneralSource.Rows.Add(generalRow)
 
             SettingsBackupPath.Rows.Clear()
             For i = 0 To 15
                 udpRow = SettingsBackupPath.NewRow()
-                udpRow.ConnectionName = ResourceStrings.StringTable.GetString(8230) & i.ToString()
+                udpRow.Tag = ResourceStrings.StringTable.GetString(8230) & i.ToString()
                 If i = 0 Then
-                    udpRow.Description = ResourceStrings.StringTable.GetString(27766) & i.ToString()
-                    udpRow.LanIP = ResourceStrings.StringTable.GetString(27786)
-                    udpRow.AISLanIP = ResourceStrings.StringTable.GetString(27786)
-                    udpRow.LanPort = ""
+                    udpRow.tbIPaddress = ResourceStrings.StringTable.GetString(27786)
+                    udpRow.tbLocalPort = ""
                 Else
-                    udpRow.Description = ""
-                    udpRow.LanIP = ""
-                    udpRow.AISLanIP = ""
-                    udpRow.LanPort = ""
+                    udpRow.tbIPaddress = ""
+                    udpRow.tbLocalPort = ""
                 End If
                 SettingsBackupPath.Rows.Add(udpRow)
             Next
 
             SettingsPath.Rows.Clear()
             stateRow = SettingsPath.NewRow()
-            stateRow.States = ""
+            stateRow.strAppsToRestore = ""
             SettingsPath.Rows.Add(stateRow)
 
             GenericCommSource.Rows.Clear()
             genericRow = GenericCommSource.NewRow()
-            genericRow.CommSettingsName = ResourceStrings.StringTable.GetString(27798)
-            genericRow.ListeningAISPort = CStr(0)
+            genericRow.CurrentPortIndex = CStr(0)
             GenericCommSource.Rows.Add(genericRow)
         End If
     End Sub

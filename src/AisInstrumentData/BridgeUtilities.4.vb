@@ -103,9 +103,9 @@ Namespace Global.AisInstrumentData
                         udpRow = CType(CType(SettingsBackupPath, DataTable).Rows(0), AISTargetsCreator.dsSettings.dtUDPsettingsRow)
 
                         Dim udpClient As New Socket(AddressFamily.InterNetwork, SocketType.Dgram, ProtocolType.Udp) '' Create new socket
-                        Dim udpIP As IPAddress = IPAddress.Parse(udpRow.UDPip) '' Destination IP
+                        Dim udpIP As IPAddress = IPAddress.Parse(udpRow.tbIPaddress) '' Destination IP
                         Dim packetData() As Byte = Encoding.ASCII.GetBytes(CStr(sentence)) '' Prepare data to send
-                        Dim destinationPoint As New IPEndPoint(udpIP, CInt(udpRow.UDPport)) '' Create new endpoint (destination)
+                        Dim destinationPoint As New IPEndPoint(udpIP, CInt(udpRow.tbRemotePort)) '' Create new endpoint (destination)
 
                         udpClient.SendTo(packetData, destinationPoint) '' Send data
                         udpClient.Close() '' Close the socket

@@ -142,10 +142,10 @@ Partial Module BridgeUtilities
         End Get
     End Property
 
-    ''' <summary>The routes table (dtRoute) of the targets data set.</summary>
+    ''' <summary>The routes table (dtRoute) of the targets data set: SecondaryTargetTable.</summary>
     Friend ReadOnly Property RouteTable As Object
         Get
-            Return MainDataSet.dtRoute
+            Return SecondaryTargetTable
         End Get
     End Property
 
@@ -167,7 +167,7 @@ Partial Module BridgeUtilities
         Dim stateRow As AISTargetsCreator.dsSettings.dtStateSettingsRow
         SettingsPath.Rows.Clear()
         stateRow = SettingsPath.NewRow()
-        stateRow.States = ""
+        stateRow.strAppsToRestore = ""
         SettingsPath.Rows.Add(stateRow)
     End Sub
 
