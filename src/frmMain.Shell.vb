@@ -67,6 +67,15 @@ Partial Public Class frmMain
 
 #End Region
 
+#Region "Import"
+
+    ''' <summary>File > Import targets: the targets text file into the targets table.</summary>
+    Private Sub ImportTargets(ByVal sender As Object, ByVal e As EventArgs) Handles ImportTargetsToolStripMenuItem.Click
+        AisInstrumentData.BridgeUtilities.RunTertiaryAction()
+    End Sub
+
+#End Region
+
 #Region "Exit"
 
     Private Sub CloseForm(ByVal form As Form)

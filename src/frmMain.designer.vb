@@ -295,7 +295,7 @@ Partial Class frmMain
         lblSpeedUnits.SetBounds(8, 46, 70, 18)
         grpVelocityControl.Controls.Add(lblSpeedUnits)
         rbRudderCenter.Text = "Rudder center"
-        rbRudderCenter.SetBounds(8, 46, 120, 20)
+        rbRudderCenter.SetBounds(8, 46, 190, 20)
         grpRudderControl.Controls.Add(rbRudderCenter)
 
         Dim buttons As Button() = {btnGPS1, btnGPS2, btnHeading, btnVelocity, btnOSD, btnSounder, btnWeather, btnCustom1, btnCustom2}

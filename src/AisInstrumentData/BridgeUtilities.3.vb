@@ -90,6 +90,7 @@ Partial Module BridgeUtilities
 
             GenericCommSource.Rows.Clear()
             genericRow = GenericCommSource.NewRow()
+            genericRow.chkHandShakingRTS = ResourceStrings.StringTable.GetString(27798)
             genericRow.CurrentPortIndex = CStr(0)
             GenericCommSource.Rows.Add(genericRow)
         End If

@@ -1,0 +1,87 @@
+Imports AISTargetsCreator
+Imports AisInstrumentData
+
+' The main window as the program builds it (under xvfb): start, trace and log, window management, exit.
+Public Class MainWindowTests
+    ''' <summary>A main window started (Load and Shown) with the settings in a fresh folder.</summary>
+    Friend Shared Function StartMainWindow() As frmMain
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "aistc-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(folder)
+        BridgeUtilities.AppDataDirectory = New IO.DirectoryInfo(folder)
+        Dim form As New frmMain()
+        form.Show()
+        Application.DoEvents()
+        ' The licence step leaves the registration dialog up on an unregistered machine.
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+            If TypeOf f Is frmSplash Then f.Close()
+        Next
+        Return form
+    End Function
+
+    <Fact>
+    Public Sub StartDocksTheTraceWindowAndLoadsTheSettings()
+        Dim form = StartMainWindow()
+        Try
+            Assert.Equal(TD.SandDock.DockSituation.Docked, form.wndTraceIO.DockSituation)
+            Assert.Same(form.wndTraceIO, form.rtbTrace.Parent)
+            Assert.Equal(1, CType(BridgeUtilities.GeneralSource, DataTable).Rows.Count)
+            Assert.Same(form, Application.OpenForms(ResourceStrings.StringTable.GetString(28142)))
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub WriteToTraceShowsTheLineAndLogsItWhenLoggingIsOn()
+        Dim form = StartMainWindow()
+        Dim logFile As String = IO.Path.Combine(BridgeUtilities.AppDataDirectory.FullName, "log.txt")
+        Try
+            Dim row = CType(CType(BridgeUtilities.GeneralSource, DataTable).Rows(0), dsSettings.dtGeneralSettingsRow)
+            row.tbLogFilePath = logFile
+            form.LogFileToolStripButton.Checked = True
+            form.WriteToTrace("GPS::Send::Tick| $GPGLL,1" & vbCrLf, Color.Blue)
+            Assert.Contains("$GPGLL,1", form.rtbTrace.Text)
+            Assert.Contains("$GPGLL,1", IO.File.ReadAllText(logFile))
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FloatAndDockMoveTheActiveDocument()
+        Dim form = StartMainWindow()
+        Try
+            Dim doc As New TD.SandDock.UserTabbedDocument()
+            doc.Manager = form.SandDockManager1
+            doc.TabText = "Doc1"
+            doc.Open()
+            Assert.Equal(TD.SandDock.DockSituation.Document, doc.DockSituation)
+            form.cmnuFloat.PerformClick()
+            Assert.Equal(TD.SandDock.DockSituation.Floating, doc.DockSituation)
+            form.cmnuDock.PerformClick()
+            Assert.Equal(TD.SandDock.DockSituation.Document, doc.DockSituation)
+            form.CloseAllDocumentsToolStripMenuItem.PerformClick()
+            Assert.Equal(TD.SandDock.DockSituation.None, doc.DockSituation)
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ClosingWritesTheSettingsWithTheOpenDocuments()
+        Dim form = StartMainWindow()
+        For Each name As String In New String() {"Doc1", "Doc2"}
+            Dim doc As New TD.SandDock.UserTabbedDocument()
+            doc.Manager = form.SandDockManager1
+            doc.TabText = name
+            doc.Open()
+        Next
+        form.ExitToolStripMenuItem.PerformClick()
+        Application.DoEvents()
+
+        Dim saved As New dsSettings()
+        saved.ReadXml(BridgeUtilities.AppDataDirectory.FullName & ResourceStrings.StringTable.GetString(27524), XmlReadMode.ReadSchema)
+        Assert.Equal("Doc1" & ResourceStrings.StringTable.GetString(40478) & "Doc2", saved.dtStateSettings(0).strAppsToRestore)
+        Assert.Equal(1, saved.dtGeneralSettings.Rows.Count)
+    End Sub
+End Class
