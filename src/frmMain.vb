@@ -137,7 +137,7 @@ Partial Public Class frmMain
     ''' This field is not declared WithEvents, so any handler for its events must be attached with
     ''' AddHandler.
     ''' </summary>
-    Private _printPreviewDialog As System.Windows.Forms.PrintPreviewDialog
+    Private _printPreviewDialog As New System.Windows.Forms.PrintPreviewDialog
     ''' <summary>
     ''' Declared WithEvents, so a handler with Handles printDocument1.PrintPage is bound to
     ''' whichever instance this field currently holds.
