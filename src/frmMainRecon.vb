@@ -78,12 +78,6 @@ Partial Public Class frmMain
             rtb.Cut()
         End If
 
-        If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
-            Dim rtb As New RichTextBox
-            rtb = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, RichTextBox)
-            rtb.Cut()
-        End If
-
         If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is TextBox Then
             Dim txt As New TextBox
             txt = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, TextBox)

@@ -3,15 +3,12 @@ Imports AisInstrumentData
 
 ' The registration dialog (frmSplash), the registration check and the About box (under xvfb).
 Public Class RegistrationTests
-    ''' <summary>Runs the action; a modal window it opens (a message box, a dialog) gets onModal once it is up.</summary>
+    ''' <summary>Runs the action; each modal window it opens (a message box, a dialog) is given to onModal.</summary>
     Friend Shared Sub WhileModal(ByVal action As Action, ByVal onModal As Action(Of Form))
         Dim timer As New Timer() With {.Interval = 300}
         AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                       If f.Modal Then
-                                           timer.Stop()
-                                           onModal(f)
-                                       End If
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToArray()
+                                       If f.Modal Then onModal(f)
                                    Next
                                End Sub
         timer.Start()
