@@ -181,7 +181,7 @@ Partial Class BaseCommSettings
         '
         'TagColumn
         '
-        Me.TagColumn.DataPropertyName = Localization.ColumnNames.GetString(12154)
+        Me.TagColumn.DataPropertyName = Me.SettingsDataSet.dtUDPsettings.TagColumn.ColumnName
         Me.TagColumn.FillWeight = 50.0!
         Me.TagColumn.HeaderText = Localization.ColumnNames.GetString(12154)
         Me.TagColumn.Name = Localization.ColumnNames.GetString(12164)
@@ -192,7 +192,7 @@ Partial Class BaseCommSettings
         'IpAddressColumn
         '
         Me.IpAddressColumn.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
-        Me.IpAddressColumn.DataPropertyName = Localization.ColumnNames.GetString(12224)
+        Me.IpAddressColumn.DataPropertyName = Me.SettingsDataSet.dtUDPsettings.tbIPaddressColumn.ColumnName
         Me.IpAddressColumn.FillWeight = 50.0!
         Me.IpAddressColumn.HeaderText = Localization.ColumnNames.GetString(12250)
         Me.IpAddressColumn.MinimumWidth = 50
@@ -201,7 +201,7 @@ Partial Class BaseCommSettings
         '
         'LocalPortColumn
         '
-        Me.LocalPortColumn.DataPropertyName = Localization.ColumnNames.GetString(12364)
+        Me.LocalPortColumn.DataPropertyName = Me.SettingsDataSet.dtUDPsettings.tbLocalPortColumn.ColumnName
         Me.LocalPortColumn.FillWeight = 50.0!
         Me.LocalPortColumn.HeaderText = Localization.ColumnNames.GetString(12390)
         Me.LocalPortColumn.Name = Localization.ColumnNames.GetString(12414)
@@ -210,7 +210,7 @@ Partial Class BaseCommSettings
         '
         'RemotePortColumn
         '
-        Me.RemotePortColumn.DataPropertyName = Localization.ColumnNames.GetString(12490)
+        Me.RemotePortColumn.DataPropertyName = Me.SettingsDataSet.dtUDPsettings.tbRemotePortColumn.ColumnName
         Me.RemotePortColumn.FillWeight = 50.0!
         Me.RemotePortColumn.HeaderText = Localization.ColumnNames.GetString(12518)
         Me.RemotePortColumn.Name = Localization.ColumnNames.GetString(12544)
@@ -219,7 +219,7 @@ Partial Class BaseCommSettings
         '
         'TtlColumn
         '
-        Me.TtlColumn.DataPropertyName = Localization.ColumnNames.GetString(12622)
+        Me.TtlColumn.DataPropertyName = Me.SettingsDataSet.dtUDPsettings.tbTTLColumn.ColumnName
         Me.TtlColumn.HeaderText = Localization.ColumnNames.GetString(12636)
         Me.TtlColumn.Name = Localization.ColumnNames.GetString(12622)
         Me.TtlColumn.ToolTipText = Localization.ColumnNames.GetString(12660)

@@ -5,7 +5,7 @@ Partial Public Class BaseCommSettings
 
 #Region "CommSettings"
 
-    Private Sub OnApplyClicked(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnApplyClicked(ByVal sender As Object, ByVal e As System.EventArgs) Handles InfoLabel.Click
         ' Only an explicit Yes goes on. No is the default button, so pressing Enter cancels the
         ' reset.
         If MessageBox.Show(ResourceStrings.StringTable.GetString(14088), ResourceStrings.StringTable.GetString(14268), MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2) <> DialogResult.Yes Then
@@ -20,8 +20,8 @@ Partial Public Class BaseCommSettings
         Try
             RestoreSettingsFile(AisInstrumentData.BridgeUtilities.CommSource)
             ReloadSettings()
-            ClearRows(dgvCommSettings.Rows)
-            LoadGridData(dgvCommSettings, AisInstrumentData.BridgeUtilities.CommSource)
+            ClearRows(CommSettingsGrid.Rows)
+            LoadGridData(CommSettingsGrid, AisInstrumentData.BridgeUtilities.CommSource)
         Catch ex As Exception
         End Try
 
@@ -42,40 +42,40 @@ Partial Public Class BaseCommSettings
         Next
     End Function
 
-    Private Sub OnDataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    Private Sub OnDataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles UdpGrid.DataError
         ReportDataError(e)
         SuppressDataError(e)
     End Sub
 
-    Private Sub ApplyPortSettings(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub ApplyPortSettings(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles CommSettingsGrid.CellValueChanged
         Dim baudRate As Object
         Try
             Dim rowIndex As Integer = e.RowIndex
 
             If rowIndex > -1 Then
-                If dgvCommSettings.CurrentCell.Value Is DBNull.Value Then
+                If CommSettingsGrid.CurrentCell.Value Is DBNull.Value Then
                     Exit Sub
                 End If
 
                 ' Choosing this protocol forces the baud rate to 115200. The value is written only
                 ' when it differs.
-                If dgvCommSettings.CurrentCell.Value = ResourceStrings.StringTable.GetString(14386) And Not dgvCommSettings.Rows(rowIndex).Cells(ResourceStrings.StringTable.GetString(13150)).Value = 115200 Then
-                    dgvCommSettings.Rows(rowIndex).Cells(ResourceStrings.StringTable.GetString(13150)).Value = 115200
+                If CommSettingsGrid.CurrentCell.Value = ResourceStrings.StringTable.GetString(14386) And Not CommSettingsGrid.Rows(rowIndex).Cells(ResourceStrings.StringTable.GetString(13150)).Value = 115200 Then
+                    CommSettingsGrid.Rows(rowIndex).Cells(ResourceStrings.StringTable.GetString(13150)).Value = 115200
                 End If
 
                 ' With no protocol chosen, the baud-rate check below is skipped.
-                If dgvCommSettings.Rows(rowIndex).Cells(ResourceStrings.StringTable.GetString(14400)).Value Is DBNull.Value Then
+                If CommSettingsGrid.Rows(rowIndex).Cells(ResourceStrings.StringTable.GetString(14400)).Value Is DBNull.Value Then
                     Exit Sub
                 End If
 
-                If dgvCommSettings.Rows(rowIndex).Cells(ResourceStrings.StringTable.GetString(14400)).Value = ResourceStrings.StringTable.GetString(14386) Then
-                    baudRate = dgvCommSettings.Rows(rowIndex).Cells(ResourceStrings.StringTable.GetString(13150)).Value
+                If CommSettingsGrid.Rows(rowIndex).Cells(ResourceStrings.StringTable.GetString(14400)).Value = ResourceStrings.StringTable.GetString(14386) Then
+                    baudRate = CommSettingsGrid.Rows(rowIndex).Cells(ResourceStrings.StringTable.GetString(13150)).Value
 
                     ' The allowed rates are 4800 through 230400. Any other value clears the
                     ' protocol cell, so the row keeps no invalid pair.
                     If Not (baudRate = 4800 OrElse baudRate = 9600 OrElse baudRate = 19200 OrElse baudRate = 38400 OrElse baudRate = 57600 OrElse baudRate = 115200 OrElse baudRate = 230400) Then
                         MessageBox.Show(ResourceStrings.StringTable.GetString(14432), ResourceStrings.StringTable.GetString(14852), MessageBoxButtons.OK)
-                        dgvCommSettings.Rows(rowIndex).Cells(ResourceStrings.StringTable.GetString(14400)).Value = ""
+                        CommSettingsGrid.Rows(rowIndex).Cells(ResourceStrings.StringTable.GetString(14400)).Value = ""
                     End If
                 End If
             End If
@@ -83,11 +83,11 @@ Partial Public Class BaseCommSettings
         End Try
     End Sub
 
-    Private Sub ToggleRowCells(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub ToggleRowCells(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles CommSettingsGrid.CellDoubleClick
         Dim row As DataGridViewRow
 
         If e.RowIndex >= 0 Then
-            row = dgvCommSettings.Rows(e.RowIndex)
+            row = CommSettingsGrid.Rows(e.RowIndex)
 
             ' The row unlocks only when the marker cell holds this value. The marker is then
             ' changed, so unlocking happens once per row.
@@ -106,13 +106,13 @@ Partial Public Class BaseCommSettings
 #Region "UDP"
 
     Private Sub RefreshTitle()
-        LoadGridData(dgvUDP, AisInstrumentData.BridgeUtilities.SettingsBackupPath)
+        LoadGridData(UdpGrid, AisInstrumentData.BridgeUtilities.SettingsBackupPath)
     End Sub
 
-    Private Sub OnCellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub OnCellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles CommSettingsGrid.CellFormatting
     End Sub
 
-    Private Sub ValidateCell(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs)
+    Private Sub ValidateCell(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles UdpGrid.CellValidating
         Try
             ' Column 1 holds the address and columns 2 and 3 hold port numbers. Other columns are
             ' not checked.
@@ -124,7 +124,7 @@ Partial Public Class BaseCommSettings
                     End If
                     If Not IsValidIpAddress(GetAddressText(e.FormattedValue)) Then
                         If MessageBox.Show(ResourceStrings.StringTable.GetString(14944), ResourceStrings.StringTable.GetString(14998), MessageBoxButtons.OK, MessageBoxIcon.Hand) = DialogResult.OK Then
-                            dgvUDP.CurrentCell.Value = ""
+                            UdpGrid.CurrentCell.Value = ""
                         End If
                         ' Cancelling keeps focus in the cell until it holds a valid value or is
                         ' blank.
@@ -136,7 +136,7 @@ Partial Public Class BaseCommSettings
                     End If
                     If Not IsValidPort(GetPortText(e.FormattedValue)) Then
                         If MessageBox.Show(ResourceStrings.StringTable.GetString(15024), ResourceStrings.StringTable.GetString(14998), MessageBoxButtons.OK, MessageBoxIcon.Hand) = DialogResult.OK Then
-                            dgvUDP.CurrentCell.Value = ""
+                            UdpGrid.CurrentCell.Value = ""
                         End If
                         e.Cancel = True
                     End If

@@ -3,12 +3,12 @@ Imports AisInstrumentData
 Partial Public Class BaseCommSettings
     Inherits TD.SandDock.UserTabbedDocument
 
-    Private Sub OnLoadSettings(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnLoadSettings(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         BridgeUtilities.RefreshPortList()
 
         Try
-            Me.dgrdComPorts.Rows.Clear()
-            Me.dgrdComPorts.DataSource = BridgeUtilities.CommSource
+            Me.CommSettingsGrid.Rows.Clear()
+            Me.CommSettingsGrid.DataSource = BridgeUtilities.CommSource
         Catch ex As Exception
         End Try
 
@@ -20,18 +20,18 @@ Partial Public Class BaseCommSettings
         If BridgeUtilities.GenericCommSource.Rows.Count() > 0 Then
             genericSettingsRow = CType(BridgeUtilities.GenericCommSource.Rows(0), dsSettings.dtGenericCommSettingsRow)
 
-            If genericSettingsRow.FlowControl Is Nothing Then
-                Me.chkFlowControl.Checked = False
+            If genericSettingsRow.chkHandShakingRTS Is Nothing Then
+                Me.HandShakingCheckBox.Checked = False
                 BridgeUtilities.FlowControlEnabled = False
             Else
-                Me.chkFlowControl.Checked = CBool(genericSettingsRow.FlowControl)
-                BridgeUtilities.FlowControlEnabled = CBool(BridgeUtilities.GenericCommSource.Rows(0)(Localization.ColumnNames.GetString(11558)))
+                Me.HandShakingCheckBox.Checked = CBool(genericSettingsRow.chkHandShakingRTS)
+                BridgeUtilities.FlowControlEnabled = CBool(genericSettingsRow.chkHandShakingRTS)
             End If
         End If
 
     End Sub
 
-    Private Sub OnResetRequested(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnResetRequested(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReloadButton.Click
         BridgeUtilities.RefreshPortList()
     End Sub
 
@@ -49,11 +49,11 @@ Partial Public Class BaseCommSettings
                 If currPort.PortName = commRow(Localization.ColumnNames.GetString(13130)) Then
                     currPort.BaudRate = CInt(commRow(Localization.ColumnNames.GetString(13150)))
                     currPort.DataBits = CInt(commRow(Localization.ColumnNames.GetString(13386)))
-                    ' CType from String to an enum parses the text as a number, so the saved
-                    ' column must hold the numeric enum value. A name such as Even would throw
-                    ' InvalidCastException.
-                    currPort.Parity = CType(CStr(commRow(Localization.ColumnNames.GetString(13424))), IO.Ports.Parity)
-                    currPort.StopBits = CType(CStr(commRow(Localization.ColumnNames.GetString(13500))), IO.Ports.StopBits)
+                    ' The columns hold the names the grid shows; their position in the name lists
+                    ' is the enum value, as in UpdateComPortSettings.
+                    currPort.Parity = CType(Array.IndexOf(CType(BridgeUtilities.Items, String()), CStr(commRow(Localization.ColumnNames.GetString(13424)))), IO.Ports.Parity)
+                    currPort.StopBits = CType(Array.IndexOf(CType(BridgeUtilities.AlternateItems, String()), CStr(commRow(Localization.ColumnNames.GetString(13500)))), IO.Ports.StopBits)
+                    currPort.Handshake = If(BridgeUtilities.FlowControlEnabled, IO.Ports.Handshake.RequestToSend, IO.Ports.Handshake.None)
                 End If
 
             Next
@@ -62,15 +62,15 @@ Partial Public Class BaseCommSettings
 
         Try
             'for each row in the grid
-            For Each rowComm As System.Windows.Forms.DataGridViewRow In Me.dgrdComPorts.Rows
+            For Each rowComm As System.Windows.Forms.DataGridViewRow In Me.CommSettingsGrid.Rows
 
                 ' The grid row index is used to pick from PortCollection, so the grid rows must be
                 ' in the same order as the port list.
-                If CBool(CallByName(BridgeUtilities.PortCollection(rowComm.Index), Localization.ColumnNames.GetString(13640), CallType.Get)) Then
+                If BridgeUtilities.IsPortOpen(BridgeUtilities.PortCollection(rowComm.Index)) Then
 
                     Dim backColumnToSearch As New ArrayList
 
-                    backColumnToSearch = CType(BridgeUtilities.DataSource(CStr(CallByName(BridgeUtilities.PortCollection(rowComm.Index), Localization.ColumnNames.GetString(13130), CallType.Get))), ArrayList)
+                    backColumnToSearch = CType(BridgeUtilities.DataSource(CStr(BridgeUtilities.GetPortName(BridgeUtilities.PortCollection(rowComm.Index)))), ArrayList)
 
                     Dim finalStr As String = ""
 
@@ -78,9 +78,9 @@ Partial Public Class BaseCommSettings
                         finalStr = finalStr & Localization.ColumnNames.GetString(8240) & backColumn
                     Next
 
-                    ' Substring(2) drops the separator placed before the first entry. An empty
+                    ' The Substring drops the separator placed before the first entry. An empty
                     ' list throws here, and the catch below reports it.
-                    rowComm.Cells(Localization.ColumnNames.GetString(13568)).Value = finalStr.Substring(2)
+                    rowComm.Cells(Localization.ColumnNames.GetString(13568)).Value = finalStr.Substring(Localization.ColumnNames.GetString(8240).Length)
 
                     For Each CellMod As DataGridViewCell In rowComm.Cells
 
@@ -98,13 +98,14 @@ Partial Public Class BaseCommSettings
 
     End Sub
 
-    Private Sub ValidateUdpRows(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ValidateUdpRows(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkButton.Click
 
         ' The serial settings are applied and saved before the network rows are checked, so they
         ' are kept even if a check below fails.
         UpdateComPortSettings()
         BridgeUtilities.RefreshPortList()
-        Me.dgrdComPorts.DataSource = BridgeUtilities.CommSource
+        Me.CommSettingsGrid.DataSource = BridgeUtilities.CommSource
+        BridgeUtilities.FlowControlEnabled = Me.HandShakingCheckBox.Checked
         ApplyCommSettings()
 
         ' The table is cleared so it holds a single row, which OnLoadSettings reads as Rows(0).
@@ -113,40 +114,38 @@ Partial Public Class BaseCommSettings
         Dim nwRow As dsSettings.dtGenericCommSettingsRow
         nwRow = CType(BridgeUtilities.GenericCommSource.NewRow(), dsSettings.dtGenericCommSettingsRow)
         ' Flow control is stored as text, and the load step reads it back with CBool.
-        nwRow.FlowControl = CStr(Me.chkFlowControl.Checked)
+        nwRow.chkHandShakingRTS = CStr(Me.HandShakingCheckBox.Checked)
         BridgeUtilities.GenericCommSource.Rows.Add(nwRow)
-
-        BridgeUtilities.FlowControlEnabled = Me.chkFlowControl.Checked
 
         For Each udpRow As dsSettings.dtUDPsettingsRow In BridgeUtilities.SettingsBackupPath.Rows
 
-            If IsNothing(udpRow.IpAddress) Or udpRow.IpAddress = String.Empty Then
+            If IsNothing(udpRow.tbIPaddress) Or udpRow.tbIPaddress = String.Empty Then
                 Continue For
             End If
 
-            If Not BridgeUtilities.IsValidIpAddress(udpRow.IpAddress) Then
-                MessageBox.Show(Localization.ColumnNames.GetString(13770) & udpRow.Name & Localization.ColumnNames.GetString(13820), Localization.ColumnNames.GetString(13856))
+            If Not BridgeUtilities.IsValidIpAddress(udpRow.tbIPaddress) Then
+                MessageBox.Show(Localization.ColumnNames.GetString(13770) & udpRow.Tag & Localization.ColumnNames.GetString(13820), Localization.ColumnNames.GetString(13856))
                 ' Exit Sub skips Me.Close, so the page stays open for correction.
                 Exit Sub
             End If
 
-            If Not IsNumeric(udpRow.Port) Then
-                MessageBox.Show(Localization.ColumnNames.GetString(13896) & udpRow.Name & Localization.ColumnNames.GetString(13820), Localization.ColumnNames.GetString(13856))
+            If Not IsNumeric(udpRow.tbRemotePort) Then
+                MessageBox.Show(Localization.ColumnNames.GetString(13896) & udpRow.Tag & Localization.ColumnNames.GetString(13820), Localization.ColumnNames.GetString(13856))
                 Exit Sub
             End If
 
             ' A blank TTL only skips the TTL checks; the address and port were already checked.
-            If IsNothing(udpRow.Ttl) Or udpRow.Ttl = String.Empty Then
+            If IsNothing(udpRow.tbTTL) Or udpRow.tbTTL = String.Empty Then
                 Continue For
             End If
 
-            If Not IsNumeric(udpRow.Ttl) Then
-                MessageBox.Show(Localization.ColumnNames.GetString(14026) & udpRow.Name & Localization.ColumnNames.GetString(13820), Localization.ColumnNames.GetString(13856))
+            If Not IsNumeric(udpRow.tbTTL) Then
+                MessageBox.Show(Localization.ColumnNames.GetString(14026) & udpRow.Tag & Localization.ColumnNames.GetString(13820), Localization.ColumnNames.GetString(13856))
                 Exit Sub
             End If
 
-            If CDbl(udpRow.Ttl) > 255 Then
-                MessageBox.Show(Localization.ColumnNames.GetString(14026) & udpRow.Name & Localization.ColumnNames.GetString(13820), Localization.ColumnNames.GetString(13856))
+            If CDbl(udpRow.tbTTL) > 255 Then
+                MessageBox.Show(Localization.ColumnNames.GetString(14026) & udpRow.Tag & Localization.ColumnNames.GetString(13820), Localization.ColumnNames.GetString(13856))
                 Exit Sub
             End If
 
@@ -165,7 +164,7 @@ Partial Public Class BaseCommSettings
         'for each row in the grid
         Dim rowComm As System.Windows.Forms.DataGridViewRow
 
-        For Each rowComm In Me.dgrdComPorts.Rows
+        For Each rowComm In Me.CommSettingsGrid.Rows
 
             'get the info of the port
             Dim currPort As IO.Ports.SerialPort
