@@ -151,6 +151,8 @@ Partial Public Class BaseCommSettings
 
         Next
 
+        ' Only settings that passed the checks reach the settings file.
+        BridgeUtilities.SaveInstrumentSchema()
         Me.Close()
 
     End Sub
