@@ -12,15 +12,11 @@ Partial Public Class BaseCommSettings
         grid.DataSource = table
     End Sub
 
-    ''' <summary>
-    ''' Closes the ports still open and lists the machine's ports again as new ports with their
-    ''' default settings.
-    ''' </summary>
+    ''' <summary>Closes the ports still open before the port list is made again.</summary>
     Private Shared Sub PrepareReset()
         For Each port As IO.Ports.SerialPort In BridgeUtilities.PortCollection
             If port.IsOpen Then port.Close()
         Next
-        BridgeUtilities.OpenPorts()
     End Sub
 
     ''' <summary>
