@@ -103,9 +103,9 @@ Namespace Global.AisInstrumentData
                         udpRow = CType(CType(SettingsBackupPath, DataTable).Rows(0), AISTargetsCreator.dsSettings.dtUDPsettingsRow)
 
                         Dim udpClient As New Socket(AddressFamily.InterNetwork, SocketType.Dgram, ProtocolType.Udp) '' Create new socket
-                        Dim udpIP As IPAddress = IPAddress.Parse(udpRow.UDPip) '' Destination IP
+                        Dim udpIP As IPAddress = IPAddress.Parse(udpRow.tbIPaddress) '' Destination IP
                         Dim packetData() As Byte = Encoding.ASCII.GetBytes(CStr(sentence)) '' Prepare data to send
-                        Dim destinationPoint As New IPEndPoint(udpIP, CInt(udpRow.UDPport)) '' Create new endpoint (destination)
+                        Dim destinationPoint As New IPEndPoint(udpIP, CInt(udpRow.tbRemotePort)) '' Create new endpoint (destination)
 
                         udpClient.SendTo(packetData, destinationPoint) '' Send data
                         udpClient.Close() '' Close the socket
@@ -117,7 +117,7 @@ Namespace Global.AisInstrumentData
                     sentence = socketException.Message & ResourceStrings.StringTable.GetString(20532)
                 End Try
             Else
-                If CBool(Not CallByName(GetListItem(PortCollection, portIndex), ResourceStrings.StringTable.GetString(13640), CallType.Get)) Then
+                If Not IsPortOpen(GetListItem(PortCollection, portIndex)) Then
                     ' If the port cannot be opened, the method returns before queuing or tracing,
                     ' so the sentence is dropped silently.
                     If OpenPort(portIndex, portSettings) = False Then
@@ -151,7 +151,7 @@ Namespace Global.AisInstrumentData
                     End Try
                 End If
 
-                Dim portValue As String = CStr(CallByName(GetListItem(PortCollection, portIndex), ResourceStrings.StringTable.GetString(13130), CallType.Get))
+                Dim portValue As String = CStr(GetPortName(GetListItem(PortCollection, portIndex)))
             End If
 
             traceText = CStr(sentence)
