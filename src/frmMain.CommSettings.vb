@@ -28,7 +28,8 @@ Partial Public Class frmMain
         ' settings tab.
         Dim gpsSetting As New BaseCommSettings
         gpsSetting.Manager = Me.SandDockManager1
-        gpsSetting.TabText = ""
+        ' The same title the document's reset keeps open (BaseCommSettings.CloseDockedControls).
+        gpsSetting.TabText = ResourceStrings.StringTable.GetString(14336)
         gpsSetting.Text = gpsSetting.TabText
         gpsSetting.Open()
         ssStatus.Text = ""

@@ -75,7 +75,7 @@ Public Class BridgeUtilitiesTests
 
         Dim comm = CType(BridgeUtilities.CommSource, DataTable)
         comm.Rows.Clear()
-        comm.Rows.Add(New Object() {"/dev/ttyS0", 4800, 7, IO.Ports.Parity.Even, IO.Ports.StopBits.Two, ""})
+        comm.Rows.Add(New Object() {"/dev/ttyS0", 4800, 7, BridgeUtilities.Items(IO.Ports.Parity.Even), BridgeUtilities.AlternateItems(IO.Ports.StopBits.Two), ""})
         BridgeUtilities.SaveInstrumentSchema()
         BridgeUtilities.LoadCommSettings()
 

@@ -27,9 +27,9 @@ Partial Module BridgeUtilities
                 For Each commRow As AISTargetsCreator.dsSettings.dtCommSettingsRow In CommSource.Rows
                     ForwardToHelper(New SerialPort(commRow.PortName))
                     GetHelperValue().BaudRate = CInt(commRow.BaudRate)
-                    GetHelperValue().Parity = [Enum].Parse(GetType(Parity), commRow.Parity)
+                    GetHelperValue().Parity = CType(Array.IndexOf(CType(Items, String()), commRow.Parity), Parity)
                     GetHelperValue().DataBits = CInt(commRow.DataBits)
-                    GetHelperValue().StopBits = [Enum].Parse(GetType(StopBits), commRow.StopBits)
+                    GetHelperValue().StopBits = CType(Array.IndexOf(CType(AlternateItems, String()), commRow.StopBits), StopBits)
                     PortCollection.Add(GetHelperValue())
                     portEntries = New ArrayList()
                     DataSource.Add(GetHelperValue().PortName, portEntries)

@@ -115,8 +115,8 @@ Partial Module BridgeUtilities
 
         For Each Port As System.IO.Ports.SerialPort In PortCollection
             ' Rows.Add fills columns by position, so this order must match CommSource's column
-            ' order.
-            CommSource.Rows.Add(New Object() {Port.PortName, Port.BaudRate, Port.DataBits, Port.Parity, Port.StopBits, ResourceStrings.StringTable.GetString(14924)})
+            ' order. Parity and StopBits go in as the names the grid shows (Items, AlternateItems).
+            CommSource.Rows.Add(New Object() {Port.PortName, Port.BaudRate, Port.DataBits, Items(CInt(Port.Parity)), AlternateItems(CInt(Port.StopBits)), ResourceStrings.StringTable.GetString(14924)})
         Next
 
     End Sub
