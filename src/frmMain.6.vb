@@ -51,7 +51,7 @@ Partial Public Class frmMain
 
         If GetManagerActiveDocument(GetDockManager(Me)) Is Nothing Then Return
 
-        Result = ShowMessage("" & GetDockControlTabText(GetManagerActiveDocument(GetDockManager(Me))) & "", "", System.Windows.Forms.MessageBoxButtons.YesNoCancel)
+        Result = BaseCommSettings.ShowMessage("" & GetDockControlTabText(GetManagerActiveDocument(GetDockManager(Me))) & "", "", System.Windows.Forms.MessageBoxButtons.YesNoCancel, MessageBoxIcon.None)
 
         ' Only Yes exports and closes the document. No and Cancel both leave it open.
         If Result = DialogResult.Cancel Then Return

@@ -216,9 +216,5 @@ Partial Module BridgeUtilities
 
 #End Region
 
-    Friend Function ShowMessage(ByVal text As Object, ByVal caption As Object, ByVal buttons As MessageBoxButtons) As DialogResult
-        Return MessageBox.Show(DirectCast(text, String), DirectCast(caption, String), buttons)
-    End Function
-
 End Module
 End Namespace
