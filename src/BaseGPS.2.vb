@@ -7,7 +7,7 @@ Partial Public Class BaseGPS
 
     Private Sub OnDockControlClosing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs)
 
-        If CBool(GetSaveAlwaysSetting(m_Settings)) Then
+        If CBool(m_GeneralSettingsRow.rbSaveAlways) Then
             Me._isStopped = True
             Me.timerGPS.Stop()
             SetSettingValue(Me._itemCount, Me.TabText)
@@ -16,7 +16,7 @@ Partial Public Class BaseGPS
 
         ' When asking is off, the tab closes with no prompt, whether or not the save-always branch
         ' ran.
-        If CBool(GetSaveAskSetting(m_Settings)) = False Then
+        If CBool(m_GeneralSettingsRow.rbSaveAsk) = False Then
             Exit Sub
         End If
 

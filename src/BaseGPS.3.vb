@@ -14,13 +14,13 @@ Partial Class BaseGPS
 
         ' A missing value is stored in the settings row as CStr(False), so CBool below reads it as
         ' off and later reads see the same default.
-        If m_GeneralSettingsRow.AltitudeSimulation Is Nothing Then
-            m_GeneralSettingsRow.AltitudeSimulation = CStr(False)
+        If m_GeneralSettingsRow.chkAltitudeSim Is Nothing Then
+            m_GeneralSettingsRow.chkAltitudeSim = CStr(False)
         End If
 
         ' The taller panel makes room for the altitude group shown only when altitude simulation
         ' is on.
-        If CBool(m_GeneralSettingsRow.AltitudeSimulation) Then
+        If CBool(m_GeneralSettingsRow.chkAltitudeSim) Then
             Me.Height = 500
             grpAltitudeSimulation.Visible = True
         Else
@@ -35,9 +35,9 @@ Partial Class BaseGPS
         DegreesInputBox1.Text = Localization.ColumnNames.GetString(8048)
         DegreesInputBox2.Text = Localization.ColumnNames.GetString(8082)
 
-        Dim initLatitude As Decimal = BridgeUtilities.LatitudeToDecimal(m_GeneralSettingsRow.InitLatPos)
-        Dim initLongitude As Decimal = BridgeUtilities.LongitudeToDecimal(m_GeneralSettingsRow.InitLonPos)
-        Dim initRange As Decimal = CDec(CDbl(m_GeneralSettingsRow.InitRange))
+        Dim initLatitude As Decimal = BridgeUtilities.LatitudeToDecimal(m_GeneralSettingsRow.tbInitLatPos)
+        Dim initLongitude As Decimal = BridgeUtilities.LongitudeToDecimal(m_GeneralSettingsRow.tbInitLonPos)
+        Dim initRange As Decimal = CDec(CDbl(m_GeneralSettingsRow.udInitRange))
         ' A stored range below 1, such as 0 or 0.5, is replaced with 10 before the random start
         ' position is built.
         If initRange < 1 Then
@@ -56,14 +56,14 @@ Partial Class BaseGPS
 
         LoadGpsRows()
 
-        udMagVar.Value = CDec(m_GeneralSettingsRow.MagVar)
-        If CBool(m_GeneralSettingsRow.MagVarEast) Then
+        udMagVar.Value = CDec(m_GeneralSettingsRow.tbMagVar)
+        If CBool(m_GeneralSettingsRow.rbMagVarEast) Then
             lblEastWest.Text = Localization.ColumnNames.GetString(18084)
         Else
             lblEastWest.Text = Localization.ColumnNames.GetString(17410)
         End If
 
-        udUtcOffset.Value = CDec(m_GeneralSettingsRow.UTCOffset)
+        udUtcOffset.Value = CDec(m_GeneralSettingsRow.tbUTCoffset)
 
         ' LoadGpsRows may set a route; with none, Normal mode is forced, otherwise Auto is chosen
         ' unless Auto or Navigate is already checked.
@@ -86,13 +86,13 @@ Partial Class BaseGPS
         If rbNavigate.Checked Then
             chkXte.Enabled = True
             chkRmb.Enabled = True
-            cboXte.Enabled = True
-            cboRmb.Enabled = True
+            cmbXTEmode.Enabled = True
+            cmbRMBmode.Enabled = True
         Else
             chkXte.Enabled = False
             chkRmb.Enabled = False
-            cboXte.Enabled = False
-            cboRmb.Enabled = False
+            cmbXTEmode.Enabled = False
+            cmbRMBmode.Enabled = False
         End If
 
         If rbAuto.Checked Then
@@ -102,8 +102,8 @@ Partial Class BaseGPS
         End If
 
         ' Each refresh also returns the main form's rudder controls to zero.
-        My.Forms.frmMain.RudderTrackBar2.Value = 0
-        My.Forms.frmMain.udRudder.Value = 0
+        My.Forms.frmMain.trbRudder.Value = 0
+        My.Forms.frmMain.udRudderControl.Value = 0
     End Sub
 
     Private Sub SaveGpsRowsFromControls()
@@ -112,7 +112,7 @@ Partial Class BaseGPS
 
         found = False
         For Each row In BridgeUtilities.GpsTable.Rows
-            If row.GPSID = Me.TabText Then
+            If row.ID = Me.TabText Then
                 found = True
                 Exit For
             End If
@@ -122,67 +122,49 @@ Partial Class BaseGPS
         ' GPSID equals TabText.
         If Not found Then
             row = CType(BridgeUtilities.GpsTable.NewRow(), dsInstruments.GpsRow)
-            row.GPSID = Me.TabText
+            row.ID = Me.TabText
             BridgeUtilities.GpsTable.Rows.Add(row)
         End If
 
         Try
             For Each row In BridgeUtilities.GpsTable.Rows
-                If row.GPSID = Me.TabText Then
-                    row.GPSID = Me.TabText
-                    row.Description = txtDescription.Text
-                    row.Latitude = DegreesInputBox1.Text
-                    row.Longitude = DegreesInputBox2.Text
-                    row.Course = tbCourse.Text
-                    row.Velocity = tbVelocity.Text
-                    row.Altitude = tbAltitude.Text
+                If row.ID = Me.TabText Then
+                    row.ID = Me.TabText
+                    row.Description = tbDesc.Text
+                    row.DegreesInputBox1 = DegreesInputBox1.Text
+                    row.DegreesInputBox2 = DegreesInputBox2.Text
+                    row.tbCourse = tbCourse.Text
+                    row.tbVelocity = tbVelocity.Text
+                    row.tbAltitude = tbAltitude.Text
                     ' CStr of a Date uses the current culture's format, so the saved text depends
                     ' on the machine's regional settings.
                     row.DateTimePicker2 = CStr(DateTimePicker2.Value)
                     row.DateTimePicker1 = CStr(DateTimePicker1.Value)
-                    row.UTCOffset = CStr(udUtcOffset.Value)
-                    row.MagVar = CStr(udMagVar.Value)
-                    row.EastWest = lblEastWest.Text
-                    row.PDOP = CStr(tbPdop.Value)
-                    row.HDOP = CStr(tbHdop.Value)
-                    row.VDOP = CStr(vdopSpin.Value)
-                    row.Height = CStr(tbHeight.Value)
-                    row.Satellites = CStr(tbSats.Value)
-                    row.Fix0 = rbFix0.Checked
-                    row.Fix1 = rbFix1.Checked
-                    row.Fix2 = CStr(rbFix2.Checked)
-                    row.NormalMode = rbNormal.Checked
-                    row.AutoMode = rbAuto.Checked
-                    row.NavigateMode = rbNavigate.Checked
-                    row.GPS = cboGps.Text
-                    row.WAAS = cboWaas.Text
-                    row.Bearing = tbBearing.Text
-                    row.Distance = tbDistance.Text
-                    row.XTE = tbXte.Text
-                    row.Steer = tbSteer.Text
-                    row.Interval = CStr(tbInterval.Value)
-                    row.PosUpdate = CStr(udPosUpdate.Value)
-                    row.GLLCheck = chkGll.Checked
-                    row.RMCCheck = chkRmc.Checked
-                    row.VTGCheck = chkVtg.Checked
-                    row.ZDACheck = chkZda.Checked
-                    row.GGACheck = chkGga.Checked
-                    row.GSACheck = chkGsa.Checked
-                    row.GSVCheck = CStr(chkGsv.Checked)
-                    row.XTECheck = chkXte.Checked
-                    row.RMBCheck = chkRmb.Checked
-                    row.DTMCheck = chkDtm.Checked
-                    row.ChecksumCheck = chkChecksum.Checked
+                    row.udUTCOffset = CStr(udUtcOffset.Value)
+                    row.tbMagVar = CStr(udMagVar.Value)
+                    row.lblEW = lblEastWest.Text
+                    row.udPosUpdate = CStr(udPosUpdate.Value)
+                    row.GllEnabled = chkGll.Checked
+                    row.RmcEnabled = chkRmc.Checked
+                    row.VtgEnabled = chkVtg.Checked
+                    row.ZdaEnabled = chkZda.Checked
+                    row.GgaEnabled = chkGga.Checked
+                    row.GsaEnabled = chkGsa.Checked
+                    row.GsvEnabled = CStr(chkGsv.Checked)
+                    row.XteEnabled = chkXte.Checked
+                    row.RmbEnabled = chkRmb.Checked
+                    row.DtmEnabled = chkDtm.Checked
+                    row.chkCheckSum = chkChecksum.Checked
                     ' SelectedIndex is -1 when no item is selected, and that value is stored as
                     ' is.
-                    row.GLLMode = cboGll.SelectedIndex
-                    row.RMCMode = cboRmc.SelectedIndex
-                    row.VTGMode = cboVtg.SelectedIndex
-                    row.GGAMode = cboGga.SelectedIndex
-                    row.XTEMode = cboXte.SelectedIndex
-                    row.RMBMode = cboRmb.SelectedIndex
-                    row.Status = cboStatus.SelectedIndex
-                    row.ScenarioRoute = lblScenarioRoute.Text
+                    row.cmbGLLmode = cmbGLLmode.SelectedIndex
+                    row.cmbRMCmode = cmbRMCmode.SelectedIndex
+                    row.cmbVTGmode = cmbVTGmode.SelectedIndex
+                    row.cmbGGAmode = cmbGGAmode.SelectedIndex
+                    row.cmbXTEmode = cmbXTEmode.SelectedIndex
+                    row.cmbRMBmode = cmbRMBmode.SelectedIndex
+                    row.cmbStatus = cmbStatus.SelectedIndex
+                    row.lblScenarioRoute = lblScenarioRoute.Text
                     Exit For
                 End If
             Next

@@ -6,63 +6,35 @@ Partial Public Class BaseGPS
             For Each R As dsInstruments.GpsRow In AisInstrumentData.BridgeUtilities.GpsTable.Rows
                 ' Rows are matched on the tab title, so if several rows share a GpsId the last one
                 ' read sets the controls.
-                If (R.GpsId = Me.TabText) Then
-                    _pendingText = R.ScenarioRoute
-                    _lastSentence = R.Velocity
-                    DescriptionBox.Text = R.Description
+                If (R.ID = Me.TabText) Then
+                    _pendingText = R.lblScenarioRoute
+                    _lastSentence = R.tbVelocity
+                    tbDesc.Text = R.Description
                     DegreesInputBox1.Text = R.DegreesInputBox1
                     DegreesInputBox2.Text = R.DegreesInputBox2
-                    tbCourse.Text = R.Course
-                    tbVelocity.Text = R.Velocity
-                    tbAltitude.Text = R.Altitude
+                    tbCourse.Text = R.tbCourse
+                    tbVelocity.Text = R.tbVelocity
+                    tbAltitude.Text = R.tbAltitude
                     DateTimePicker2.Value = CDate(R.DateTimePicker2)
                     DateTimePicker1.Value = CDate(R.DateTimePicker1)
-                    udUtcOffset.Value = CDec(R.UtcOffset)
-                    udMagVar.Value = CDec(R.MagVar)
-                    lblEastWest.Text = R.EastWest
-                    tbPdop.Value = CDec(R.Pdop)
-                    tbHdop.Value = CDec(R.Hdop)
-                    vdopSpin.Value = CDec(R.Vdop)
-                    tbHeight.Value = CDec(R.Height)
-                    tbSats.Value = CDec(R.Satellites)
-                    rbFix0.Checked = R.Fix0
-                    rbFix1.Checked = R.Fix1
-                    rbFix2.Checked = CBool(R.Fix2)
-                    String.Concat(R.GpsCheck, chkGps)
-                    String.Concat(R.WaasCheck, chkWaas)
-                    tbBearing.Text = R.Bearing
-                    tbDistance.Text = R.Distance
-                    tbXte.Text = R.Xte
-                    tbWaypoint.Text = R.Waypoint
-                    tbInterval.Value = CDec(R.Interval)
-                    chkGga.Checked = R.Gga
-                    chkGll.Checked = R.Gll
-                    chkGsa.Checked = R.Gsa
-                    chkGsv.Checked = R.Gsv
-                    chkRmc.Checked = R.Rmc
-                    chkVtg.Checked = R.Vtg
-                    ' The stored Zda value may be Nothing, which is shown as unchecked.
-                    If R.Zda IsNot Nothing Then
-                        chkZda.Checked = CBool(R.Zda)
+                    udUtcOffset.Value = CDec(R.udUTCOffset)
+                    udMagVar.Value = CDec(R.tbMagVar)
+                    lblEastWest.Text = R.lblEW
+                    chkGga.Checked = R.GgaEnabled
+                    chkGll.Checked = R.GllEnabled
+                    chkGsa.Checked = R.GsaEnabled
+                    chkGsv.Checked = R.GsvEnabled
+                    chkRmc.Checked = R.RmcEnabled
+                    chkVtg.Checked = R.VtgEnabled
+                    ' A stored Zda value may be missing (DBNull), which is shown as unchecked.
+                    If Not R.IschkZDANull Then
+                        chkZda.Checked = CBool(R.ZdaEnabled)
                     Else
                         chkZda.Checked = False
                     End If
-                    chkRmb.Checked = R.Rmb
-                    chkBod.Checked = R.Bod
-                    chkBwc.Checked = R.Bwc
-                    chkApb.Checked = R.Apb
-                    cboPort.Text = R.Port
-                    cboBaudRate.Text = R.BaudRate
-                    cboDataBits.Text = R.DataBits
-                    cboParity.Text = R.Parity
-                    cboStopBits.Text = R.StopBits
-                    cboHandshake.Text = R.Handshake
-                    cboTalkerId.Text = R.TalkerId
-                    lblScenarioRoute.Text = R.ScenarioRoute
-                    rbModeStatic.Checked = R.ModeStatic
-                    rbModeManual.Checked = R.ModeManual
-                    rbModeRoute.Checked = R.ModeRoute
-                    udPosUpdate.Value = CDec(R.PosUpdate)
+                    chkRmb.Checked = R.RmbEnabled
+                    lblScenarioRoute.Text = R.lblScenarioRoute
+                    udPosUpdate.Value = CDec(R.udPosUpdate)
                 End If
             Next
         Catch ex As Exception

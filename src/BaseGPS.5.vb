@@ -15,11 +15,11 @@ Partial Public Class BaseGPS
         If lblSelectedPort.Text = ResourceStrings.StringTable.GetString(8230) Then
             UDPRow = CType(BridgeUtilities.SettingsBackupPath.Rows(0), dsSettings.dtUDPsettingsRow)
             returnstring = New StringBuilder
-            returnstring.Append(UDPRow.UDPIPAddress)
+            returnstring.Append(UDPRow.tbIPaddress)
             returnstring.Append(ResourceStrings.StringTable.GetString(8240))
-            returnstring.Append(UDPRow.UDPIPPort)
+            returnstring.Append(UDPRow.tbLocalPort)
             returnstring.Append(ResourceStrings.StringTable.GetString(8240))
-            returnstring.Append(UDPRow.UDPPort)
+            returnstring.Append(UDPRow.tbRemotePort)
             lblPortDetails.Text = returnstring.ToString
         Else
             ' Starting at -1 makes the first port index 0, so _itemCount is the zero-based
@@ -48,28 +48,28 @@ Partial Public Class BaseGPS
         Dim element As Decimal
         Dim tmpString As String
 
-        tmpString = Replace(DegreesInputBox12.Text, ResourceStrings.StringTable.GetString(8246), ResourceStrings.StringTable.GetString(8184))
+        tmpString = Replace(DegreesInputBox1.Text, ResourceStrings.StringTable.GetString(8246), ResourceStrings.StringTable.GetString(8184))
         ' Mid writes exactly one character at a 1-based position and never changes the string's
         ' length.
         Mid(tmpString, 4, 1) = ResourceStrings.StringTable.GetString(8246)
         Mid(tmpString, 14, 1) = ResourceStrings.StringTable.GetString(8246)
-        element = GetLatitudeDecimal(tmpString)
+        element = BridgeUtilities.LatitudeToDecimal(tmpString)
 
         ' The decimal conversion always runs, even when its result is discarded and the typed text
-        ' is left in the box.
+        ' is left in the box. A valid entry is written back in the box's own format.
         If BridgeUtilities.IsLoggingEnabled And Not _isStopped Then
             ToolTip1.ToolTipTitle = ResourceStrings.StringTable.GetString(8252)
-            ToolTip1.Show(ResourceStrings.StringTable.GetString(8300), DegreesInputBox12, 5000)
-            DegreesInputBox12.Focus()
+            ToolTip1.Show(ResourceStrings.StringTable.GetString(8300), DegreesInputBox1, 5000)
+            DegreesInputBox1.Focus()
             ' The title is reset so that other uses of the shared ToolTip1 start without it.
             ToolTip1.ToolTipTitle = ""
         Else
-            DegreesInputBox12.Text = CStr(element)
+            DegreesInputBox1.Text = BridgeUtilities.DecimalToLatitude(element)
         End If
     End Sub
 
     Private Sub ClearSelection(ByVal sender As Object, ByVal e As System.EventArgs)
-        DegreesInputBox12.SelectionStart = 0
+        DegreesInputBox1.SelectionStart = 0
     End Sub
 
     Private Sub ClearSecondarySelection(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -84,7 +84,7 @@ Partial Public Class BaseGPS
         ' These positions are one further along than in the latitude handler.
         Mid(tmpString, 5, 1) = ResourceStrings.StringTable.GetString(8246)
         Mid(tmpString, 15, 1) = ResourceStrings.StringTable.GetString(8246)
-        element = GetLongitudeDecimal(tmpString)
+        element = BridgeUtilities.LongitudeToDecimal(tmpString)
 
         If BridgeUtilities.IsLoggingEnabled And Not _isStopped Then
             ToolTip1.ToolTipTitle = ResourceStrings.StringTable.GetString(8252)
@@ -92,7 +92,7 @@ Partial Public Class BaseGPS
             DegreesInputBox2.Focus()
             ToolTip1.ToolTipTitle = ""
         Else
-            DegreesInputBox2.Text = CStr(element)
+            DegreesInputBox2.Text = BridgeUtilities.DecimalToLongitude(element)
         End If
     End Sub
 
@@ -116,16 +116,23 @@ Partial Public Class BaseGPS
     Private Sub LoadRoutes()
         Dim routeRows As dsTargets.dtRouteRow()
         ' With manual input or no route label, the position boxes are left untouched.
-        If Not rbManualInput.Checked And lblScenarioRoute.Text <> "" Then
+        If Not rbNormal.Checked And lblScenarioRoute.Text <> "" Then
             Try
                 Dim filter As String = ResourceStrings.StringTable.GetString(9416) & _pendingText & ResourceStrings.StringTable.GetString(9440)
                 routeRows = CType(BridgeUtilities.RoutesTable.Select(filter), dsTargets.dtRouteRow())
                 ' The start point is loaded only when the filter returns at least two rows. Even
                 ' then, only the first row is used.
                 If routeRows.Length >= 2 Then
-                    DegreesInputBox12.Text = routeRows(0).Latitude
+                    DegreesInputBox1.Text = routeRows(0).Latitude
                     DegreesInputBox2.Text = routeRows(0).Longitude
                     txtLastSentence.Text = _lastSentence
+                    ' The route's points, as WPL sentences, for the route step and RMB: the ship
+                    ' starts at the first and steers for the second.
+                    _waypoints.Clear()
+                    For Each routeRow As dsTargets.dtRouteRow In routeRows
+                        _waypoints.Add(ToWaypointSentence(routeRow))
+                    Next
+                    _sentenceTotal = 1
                 End If
             Catch ex As Exception
                 MessageBox.Show(ResourceStrings.StringTable.GetString(20438) & ex.Message)
@@ -136,7 +143,7 @@ Partial Public Class BaseGPS
     Private Sub UpdateTimerInterval(ByVal sender As Object, ByVal e As System.EventArgs)
         ' udPosUpdate is in seconds. For example, 2.5 becomes 2500 ms.
         PositionUpdateTimerInterval = CLng(udPosUpdate.Value * 1000)
-        tmrPositionUpdate.Interval = CInt(PositionUpdateTimerInterval)
+        PositionUpdateTimer.Interval = CInt(PositionUpdateTimerInterval)
     End Sub
 
     Public Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -146,12 +153,12 @@ Partial Public Class BaseGPS
         btnStart.Enabled = False
         GroupBox2.Enabled = False
 
-        If Not rbManualInput.Checked And lblScenarioRoute.Text = "" Then
+        If Not rbNormal.Checked And lblScenarioRoute.Text <> "" Then
             LoadRoutes()
         End If
 
         If lblSelectedPort.Text <> "" Then
-            My.Forms.MainWindow.tsslStatus.Text = ResourceStrings.StringTable.GetString(8610) & lblSelectedPort.Text & ResourceStrings.StringTable.GetString(8640)
+            My.Forms.frmMain.ssStatus.Text = ResourceStrings.StringTable.GetString(8610) & lblSelectedPort.Text & ResourceStrings.StringTable.GetString(8640)
             ' This lets the status bar repaint before the port open, which may take a while.
             Application.DoEvents()
 
@@ -166,28 +173,28 @@ Partial Public Class BaseGPS
 
             AppendPortDetails(lblSelectedPort, Nothing)
             _lastFixTime = Now
-            My.Forms.MainWindow.tsslStatus.Text = ""
-            tmrPositionUpdate.Interval = CInt(PositionUpdateTimerInterval)
-            tmrPositionUpdate.Start()
+            My.Forms.frmMain.ssStatus.Text = ""
+            PositionUpdateTimer.Interval = CInt(PositionUpdateTimerInterval)
+            PositionUpdateTimer.Start()
 
             ' An interval of zero or less means a single shot. The position timer is stopped, one
             ' route step and one report run at once, and the buttons return to idle. For example,
             ' 3 seconds becomes 3000 ms.
             If CDbl(tbInterval.Value) > 0 Then
-                tmrInterval.Interval = CInt(tbInterval.Value * 1000)
-                tmrInterval.Start()
+                timerGPS.Interval = CInt(tbInterval.Value * 1000)
+                timerGPS.Start()
             Else
-                tmrPositionUpdate.Stop()
+                PositionUpdateTimer.Stop()
                 ProcessRouteRows(Nothing, Nothing)
                 ComposeTargetReport(Nothing, Nothing)
                 btnStart.Enabled = True
                 btnStop.Enabled = False
             End If
 
-            If CBool(_scenarioSettings.AltitudeSimulation) Then
+            If CBool(m_GeneralSettingsRow.chkAltitudeSim) Then
                 ' Altitude ticks once per second, independent of the position interval.
-                tmrAltitude.Interval = 1000
-                tmrAltitude.Start()
+                AltitudeSimulationTimer.Interval = 1000
+                AltitudeSimulationTimer.Start()
             End If
         Else
             ToolTip1.ToolTipTitle = ResourceStrings.StringTable.GetString(11382)
@@ -197,5 +204,144 @@ Partial Public Class BaseGPS
             ToolTip1.ToolTipTitle = ""
         End If
     End Sub
+
+    ''' <summary>
+    ''' Claims the chosen serial port (PortCollection index) for this document: opens it when it is
+    ''' not open yet and adds the document to the port's users (BridgeUtilities.DataSource, which the
+    ''' communication settings show). False, with the reason shown, when the port cannot be opened.
+    ''' </summary>
+    Private Function OpenSerialPort(ByVal portIndex As Integer, ByVal user As String) As Boolean
+        Dim port As SerialPort
+        Dim users As ArrayList
+        Try
+            port = CType(BridgeUtilities.PortCollection(portIndex), SerialPort)
+            If Not port.IsOpen Then
+                BridgeUtilities.OpenPort(port)
+            End If
+            users = CType(BridgeUtilities.DataSource(port.PortName), ArrayList)
+            If users IsNot Nothing AndAlso Not users.Contains(user) Then
+                users.Add(user)
+            End If
+            Return True
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Releases this document's claim on the serial port it sent through (Stop, closing). The port
+    ''' is closed when no other document uses it. UDP (index 9999) holds no port.
+    ''' </summary>
+    Private Sub SetSettingValue(ByVal portIndex As Integer, ByVal user As String)
+        Dim port As SerialPort
+        Dim users As ArrayList
+        If portIndex < 0 OrElse portIndex >= BridgeUtilities.PortCollection.Count Then
+            Exit Sub
+        End If
+        port = CType(BridgeUtilities.PortCollection(portIndex), SerialPort)
+        users = CType(BridgeUtilities.DataSource(port.PortName), ArrayList)
+        If users IsNot Nothing Then
+            users.Remove(user)
+        End If
+        If (users Is Nothing OrElse users.Count = 0) AndAlso port.IsOpen Then
+            BridgeUtilities.ClosePort(port)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The position step (PositionUpdateTimer): moves the position along tbCourse at tbVelocity for
+    ''' one step. With a route loaded, outside Normal mode, it shows bearing, range and cross-track
+    ''' error to the next waypoint (Auto also steers for it) and, on arriving, goes on to the
+    ''' following one (after the last: back along the route, or round again, or it stays there).
+    ''' A fixed position does not move.
+    ''' </summary>
+    Private Sub ProcessRouteRows(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim here, origin, destination As CourseAndDistance.DecPos
+        Dim leg As CourseAndDistance
+        Dim speed As Decimal
+        Dim nextPos As BridgeUtilities.DecimalPair
+        Dim inv As Globalization.CultureInfo = Globalization.CultureInfo.InvariantCulture
+
+        If rbFixedPosition.Checked Then
+            Exit Sub
+        End If
+        here.DecLat = BridgeUtilities.LatitudeToDecimal(DegreesInputBox1.Text)
+        here.DecLon = BridgeUtilities.LongitudeToDecimal(DegreesInputBox2.Text)
+        ' Knots; under UseKilometers the speed box is km/h, as RMC reads it.
+        speed = CDec(Val(tbVelocity.Text))
+        If CBool(m_GeneralSettingsRow.rbKilometers) Then
+            speed = speed / 1.852D
+        End If
+
+        If Not rbNormal.Checked AndAlso _sentenceTotal > 0 AndAlso _sentenceTotal < _waypoints.Count Then
+            origin = WaypointPosition(_sentenceTotal - 1)
+            destination = WaypointPosition(_sentenceTotal)
+            leg = New CourseAndDistance(here, destination)
+            ' Arrived when the waypoint is no farther than one step.
+            If leg.Distance <= speed * PositionUpdateTimerInterval / 3600000D Then
+                DegreesInputBox1.Text = BridgeUtilities.DecimalToLatitude(destination.DecLat)
+                DegreesInputBox2.Text = BridgeUtilities.DecimalToLongitude(destination.DecLon)
+                If _sentenceTotal < _waypoints.Count - 1 Then
+                    _sentenceTotal += 1
+                ElseIf chkTrackBack.Checked Then
+                    _waypoints.Reverse()
+                    _sentenceTotal = 1
+                ElseIf chkLoop.Checked Then
+                    ' The last waypoint moves to the front: the next leg runs from it to the first.
+                    _waypoints.Insert(0, _waypoints(_waypoints.Count - 1))
+                    _waypoints.RemoveAt(_waypoints.Count - 1)
+                    _sentenceTotal = 1
+                End If
+                Exit Sub
+            End If
+            tbBearing.Text = leg.Course.ToString("0.0", inv)
+            tbDist.Text = leg.Distance.ToString("0.00", inv)
+            tbXTE.Text = Math.Abs(ComputeCrossTrackDistance(origin, destination, here)).ToString("0.00", inv)
+            If rbAuto.Checked Then
+                tbCourse.Text = tbBearing.Text
+            End If
+        End If
+
+        ' ConvertToPosition counts longitude west-positive, the position boxes east-positive.
+        nextPos = ConvertToPosition(here.DecLat, -here.DecLon, CDec(Val(tbCourse.Text)), speed)
+        DegreesInputBox1.Text = BridgeUtilities.DecimalToLatitude(nextPos.FirstValue)
+        DegreesInputBox2.Text = BridgeUtilities.DecimalToLongitude(-nextPos.SecondValue)
+    End Sub
+
+    ''' <summary>
+    ''' A dtRoute row as the WPL sentence GetGPSData reads (its 20422 branch): latitude DDMM.mmmmm,
+    ''' hemisphere, longitude DDDMM.mmmmm, hemisphere, waypoint name. The hemispheres are the
+    ''' strings FormatLatitude and FormatLongitude write.
+    ''' </summary>
+    Private Function ToWaypointSentence(ByVal row As dsTargets.dtRouteRow) As String
+        Dim lat As Decimal = BridgeUtilities.LatitudeToDecimal(row.Latitude)
+        Dim lon As Decimal = BridgeUtilities.LongitudeToDecimal(row.Longitude)
+        Return ResourceStrings.StringTable.GetString(20422) & "," & ToNmeaAngle(lat, "00") & "," & CStr(IIf(lat < 0, ResourceStrings.StringTable.GetString(18096), ResourceStrings.StringTable.GetString(8924))) &
+            "," & ToNmeaAngle(lon, "000") & "," & CStr(IIf(lon < 0, ResourceStrings.StringTable.GetString(17410), ResourceStrings.StringTable.GetString(18084))) & "," & row.WaypointID
+    End Function
+
+    Private Shared Function ToNmeaAngle(ByVal minutes As Decimal, ByVal degreeFormat As String) As String
+        Dim inv As Globalization.CultureInfo = Globalization.CultureInfo.InvariantCulture
+        minutes = Math.Abs(minutes)
+        Return Math.Floor(minutes / 60).ToString(degreeFormat, inv) & (minutes Mod 60).ToString("00.00000", inv)
+    End Function
+
+    ''' <summary>
+    ''' The position (minutes, east and north positive) of waypoint index of _waypoints.
+    ''' </summary>
+    Private Function WaypointPosition(ByVal index As Integer) As CourseAndDistance.DecPos
+        Dim wpl As LabelTexts = GetGPSData(CStr(_waypoints(index)))
+        Dim position As CourseAndDistance.DecPos
+        position.DecLat = CDec(Val(Mid(wpl.Text16, 1, 2)) * 60 + Val(Mid(wpl.Text16, 3)))
+        position.DecLon = CDec(Val(Mid(wpl.Text18, 1, 3)) * 60 + Val(Mid(wpl.Text18, 4)))
+        If wpl.Text17 = ResourceStrings.StringTable.GetString(18096) Then
+            position.DecLat = -position.DecLat
+        End If
+        If wpl.Text19 = ResourceStrings.StringTable.GetString(17410) Then
+            position.DecLon = -position.DecLon
+        End If
+        Return position
+    End Function
 
 End Class

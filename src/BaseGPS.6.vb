@@ -2,9 +2,9 @@ Partial Public Class BaseGPS
     Inherits TD.SandDock.UserTabbedDocument
 
     Public Sub btnStop_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Timer2.Stop()
-        Timer1.Stop()
-        Timer3.Stop()
+        PositionUpdateTimer.Stop()
+        timerGPS.Stop()
+        AltitudeSimulationTimer.Stop()
         btnStop.Enabled = False
         btnStart.Enabled = True
         GroupBox2.Enabled = True
@@ -14,9 +14,9 @@ Partial Public Class BaseGPS
     Private Sub UpdateDistanceDisplay(ByVal e As Object, ByVal o As System.EventArgs)
         If tbInterval.Value > 0.0 Then
             ' Seconds become milliseconds, so 1.5 gives 1500.
-            Timer1.Interval = CInt(tbInterval.Value * 1000)
+            timerGPS.Interval = CInt(tbInterval.Value * 1000)
         Else
-            Timer1.Stop()
+            timerGPS.Stop()
         End If
     End Sub
 
@@ -62,7 +62,7 @@ Partial Public Class BaseGPS
         Select Case _altitudeState
             Case altState.Climb
                 If udAltIncreaseSeconds.Value > 0 Then
-                    My.Forms.MainForm.udAltitude.Value += tY
+                    My.Forms.frmMain.udAltitudeControl.Value += tY
                     udAltIncreaseSeconds.Value -= 1
                 Else
                     ' The phase changes on the tick after its counter reaches zero, and that tick
@@ -71,7 +71,7 @@ Partial Public Class BaseGPS
                 End If
             Case altState.Decent
                 If udAltDecreaseSeconds.Value > 0 Then
-                    My.Forms.MainForm.udAltitude.Value -= navTick
+                    My.Forms.frmMain.udAltitudeControl.Value -= navTick
                     udAltDecreaseSeconds.Value -= 1
                 Else
                     ' When looping is off, the state stays Decent with zero seconds, so later

@@ -3,7 +3,7 @@ Partial Public Class BaseGPS
 
     Private Sub OnModeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Both mode and source handlers set Frame4, so it follows rbManual whichever one fires.
-        If rbManual.Checked Then
+        If rbNormal.Checked Then
             Frame4.Enabled = False
         Else
             Frame4.Enabled = True
@@ -29,7 +29,7 @@ Partial Public Class BaseGPS
     End Sub
 
     Private Sub OnSourceChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If rbManual.Checked Then
+        If rbNormal.Checked Then
             Frame4.Enabled = False
         Else
             Frame4.Enabled = True
@@ -42,7 +42,7 @@ Partial Public Class BaseGPS
     End Sub
 
     Private Sub OnSendClicked(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If rbManual.Checked Then
+        If rbNormal.Checked Then
             tbRouteFile.Text = ""
             tbWaypointFile.Text = ""
             tbAltCurrent.Text = ""
@@ -50,7 +50,7 @@ Partial Public Class BaseGPS
             lblScenarioRoute.Text = ""
             ' Manual mode also clears the main form's path label, so no route from an earlier send
             ' stays on show.
-            My.Forms.MainForm.WplPathLabel.Text = ""
+            My.Forms.frmMain.ToolStripStatusLabelWPLPath.Text = ""
             lblScenarioRoute.Text = ""
         Else
             LoadRoutes()
@@ -69,7 +69,7 @@ Partial Public Class BaseGPS
         ' PI/180 conversion. Example: leg bearing 90, target-to-end bearing 120 and distance 2
         ' give sin(30°) × 2 = 1.0. The sine also absorbs wrap-around, so 10 minus 350 gives the
         ' same result as a 20° difference.
-        Return Math.Sin(CDbl(position2.Bearing - position1.Bearing) * Math.PI / 180) * CDbl(position2.Distance)
+        Return Math.Sin(CDbl(position2.Course - position1.Course) * Math.PI / 180) * CDbl(position2.Distance)
     End Function
 
     Private Sub RefreshDisplay(ByVal sender As System.Object, ByVal e As System.EventArgs)
