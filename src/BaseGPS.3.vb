@@ -37,9 +37,9 @@ Partial Class BaseGPS
 
         Dim initLatitude As Decimal = BridgeUtilities.LatitudeToDecimal(m_GeneralSettingsRow.tbInitLatPos)
         Dim initLongitude As Decimal = BridgeUtilities.LongitudeToDecimal(m_GeneralSettingsRow.tbInitLonPos)
-        Dim initRange As Decimal = CDec(CDbl(m_GeneralSettingsRow.udInitRange))
-        ' A stored range below 1, such as 0 or 0.5, is replaced with 10 before the random start
-        ' position is built.
+        Dim initRange As Decimal = CDec(Val(m_GeneralSettingsRow.udInitRange))
+        ' A stored range below 1, such as 0, 0.5 or none at all, is replaced with 10 before the
+        ' random start position is built.
         If initRange < 1 Then
             initRange = 10
         End If

@@ -157,11 +157,13 @@ Partial Class BaseGPS
         Me.DateTimePicker1.ShowUpDown = True
         Lay(Me.GroupBox2, Me.Label7, "Label7", "UTC offset", 210, 68, 60, 13)
         Lay(Me.GroupBox2, Me.udUTCOffset, "udUTCOffset", Nothing, 270, 65, 60, 20)
-        Spin(Me.udUTCOffset, -13D, 14D, 2, 0D)
+        ' The offset and the variation come from the general settings, so their ranges take any
+        ' stored number (under the string-table stand-in the defaults are id numbers).
+        Spin(Me.udUTCOffset, -100000D, 100000D, 2, 0D)
         Me.udUTCOffset.Increment = 0.25D
         Lay(Me.GroupBox2, Me.Label8, "Label8", "Variation", 210, 92, 60, 13)
         Lay(Me.GroupBox2, Me.udMagVar, "udMagVar", Nothing, 270, 89, 60, 20)
-        Spin(Me.udMagVar, 0D, 180D, 1, 0D)
+        Spin(Me.udMagVar, -100000D, 100000D, 1, 0D)
         Lay(Me.GroupBox2, Me.lblEastWest, "lblEastWest", "", 335, 91, 55, 17)
         Lay(Me.GroupBox2, Me.Label22, "Label22", "Description", 6, 140, 70, 13)
         Lay(Me.GroupBox2, Me.tbDesc, "tbDesc", Nothing, 80, 137, 310, 20)
