@@ -166,7 +166,7 @@ Partial Public Class BaseGPS
                 ' 9999 marks network output in place of a PortCollection index.
                 _itemCount = 9999
             Else
-                If OpenSerialPort(_itemCount, TabText) = False Then
+                If BridgeUtilities.OpenPort(_itemCount, TabText) = False Then
                     Exit Sub
                 End If
             End If
@@ -206,46 +206,12 @@ Partial Public Class BaseGPS
     End Sub
 
     ''' <summary>
-    ''' Claims the chosen serial port (PortCollection index) for this document: opens it when it is
-    ''' not open yet and adds the document to the port's users (BridgeUtilities.DataSource, which the
-    ''' communication settings show). False, with the reason shown, when the port cannot be opened.
-    ''' </summary>
-    Private Function OpenSerialPort(ByVal portIndex As Integer, ByVal user As String) As Boolean
-        Dim port As SerialPort
-        Dim users As ArrayList
-        Try
-            port = CType(BridgeUtilities.PortCollection(portIndex), SerialPort)
-            If Not port.IsOpen Then
-                BridgeUtilities.OpenPort(port)
-            End If
-            users = CType(BridgeUtilities.DataSource(port.PortName), ArrayList)
-            If users IsNot Nothing AndAlso Not users.Contains(user) Then
-                users.Add(user)
-            End If
-            Return True
-        Catch ex As Exception
-            MessageBox.Show(ex.Message)
-            Return False
-        End Try
-    End Function
-
-    ''' <summary>
-    ''' Releases this document's claim on the serial port it sent through (Stop, closing). The port
+    ''' Releases this document's claim on the serial port it sent through (Stop, closing): the port
     ''' is closed when no other document uses it. UDP (index 9999) holds no port.
     ''' </summary>
     Private Sub SetSettingValue(ByVal portIndex As Integer, ByVal user As String)
-        Dim port As SerialPort
-        Dim users As ArrayList
-        If portIndex < 0 OrElse portIndex >= BridgeUtilities.PortCollection.Count Then
-            Exit Sub
-        End If
-        port = CType(BridgeUtilities.PortCollection(portIndex), SerialPort)
-        users = CType(BridgeUtilities.DataSource(port.PortName), ArrayList)
-        If users IsNot Nothing Then
-            users.Remove(user)
-        End If
-        If (users Is Nothing OrElse users.Count = 0) AndAlso port.IsOpen Then
-            BridgeUtilities.ClosePort(port)
+        If portIndex >= 0 AndAlso portIndex < BridgeUtilities.PortCollection.Count Then
+            BridgeUtilities.ClosePort(portIndex, user)
         End If
     End Sub
 

@@ -16,7 +16,7 @@ Partial Public Class frmMain
             grpRudderControl.Enabled = True
             grpVelocityControl.Enabled = True
             grpCourseControl.Enabled = True
-            grpTurnRate.Enabled = True
+            grpAltitudeControl.Enabled = True
             s = CType(SandDockManager1.ActiveTabbedDocument, TD.SandDock.DockControl)
 
             ' Val reads only the leading number in the text and gives 0 when there is none. Each
@@ -24,7 +24,7 @@ Partial Public Class frmMain
             ' throws, and this branch has no Try.
             If s.Tag = Localization.ColumnNames.GetString(9362) Then
                 udVelocityControl.Value = Val(Replace(s.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(17848)).Text, Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774)))
-                udTurnRate.Value = Val(Replace(s.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(9392)).Text, Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774)))
+                udAltitudeControl.Value = Val(Replace(s.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(9392)).Text, Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774)))
                 udCourseControl.Value = Val(s.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(9372)).Text)
                 udRudderControl.Value = Val(s.Controls(Localization.ColumnNames.GetString(19838)).Text)
             End If
@@ -40,8 +40,8 @@ Partial Public Class frmMain
                     trbCourseControl.Value = CInt(CDec(Val(s.Controls(Localization.ColumnNames.GetString(9372)).Text)))
                     udCourseControl.Value = Val(s.Controls(Localization.ColumnNames.GetString(9372)).Text)
                     grpCourseControl.Enabled = True
-                    trbTurnRate.Value = CInt(CDec(Val(s.Controls(Localization.ColumnNames.GetString(9392)).Text)))
-                    grpTurnRate.Enabled = True
+                    tbrAltitudeControl.Value = CInt(CDec(Val(s.Controls(Localization.ColumnNames.GetString(9392)).Text)))
+                    grpAltitudeControl.Enabled = True
                 Catch ex As Exception
                 End Try
             End If
@@ -49,7 +49,7 @@ Partial Public Class frmMain
             ' Leaves only the turn-rate group usable.
             If s.Tag = Localization.ColumnNames.GetString(17812) Then
                 Try
-                    grpTurnRate.Enabled = True
+                    grpAltitudeControl.Enabled = True
                     grpRudderControl.Enabled = False
                     grpVelocityControl.Enabled = False
                     grpCourseControl.Enabled = False
@@ -63,7 +63,7 @@ Partial Public Class frmMain
                     grpRudderControl.Enabled = False
                     grpVelocityControl.Enabled = False
                     grpCourseControl.Enabled = True
-                    grpTurnRate.Enabled = True
+                    grpAltitudeControl.Enabled = True
                 Catch ex As Exception
                 End Try
             End If
@@ -73,21 +73,21 @@ Partial Public Class frmMain
                 grpRudderControl.Enabled = True
                 grpVelocityControl.Enabled = False
                 grpCourseControl.Enabled = True
-                grpTurnRate.Enabled = False
+                grpAltitudeControl.Enabled = False
             End If
 
             If s.Tag = Localization.ColumnNames.GetString(40668) Then
                 grpRudderControl.Enabled = False
                 grpVelocityControl.Enabled = False
                 grpCourseControl.Enabled = False
-                grpTurnRate.Enabled = False
+                grpAltitudeControl.Enabled = False
             End If
 
             If s.Tag = Localization.ColumnNames.GetString(40686) Then
                 grpRudderControl.Enabled = False
                 grpVelocityControl.Enabled = False
                 grpCourseControl.Enabled = False
-                grpTurnRate.Enabled = False
+                grpAltitudeControl.Enabled = False
             End If
 
             s = Nothing
@@ -130,7 +130,7 @@ Partial Public Class frmMain
                             If z.Enabled Then
                                 z.Text = CStr(CType(sender, System.Windows.Forms.NumericUpDown).Value)
                             Else
-                                udCourseControl.Value = CInt(z.Text)
+                                udVelocityControl.Value = CInt(z.Text)
                             End If
                         End If
                     End If

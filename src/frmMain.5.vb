@@ -15,7 +15,7 @@ Partial Public Class frmMain
         Dim target As TD.SandDock.DockControl
         For Each dock As TD.SandDock.DockControl In Me.SandDockManager1.GetDockControls()
             If dock.DockSituation = TD.SandDock.DockSituation.Document AndAlso _
-                Mid(dock.TabText, 1, 3) = ResourceStrings.StringTable.GetString(9362) Then
+                dock.Tag = ResourceStrings.StringTable.GetString(9362) Then
                 target = dock
                 ' A matching panel with this radio button checked is skipped and the search
                 ' goes on to the next matching document. Exit Sub stops after the first panel
@@ -40,12 +40,12 @@ Partial Public Class frmMain
         Me.udRudderControl.Value = CDec(CallByName(sender, ResourceStrings.StringTable.GetString(40736), CallType.Get))
     End Sub
 
-    Private Sub UpdateDockState(ByVal sender As Object, ByVal e As EventArgs) Handles udTurnRate.ValueChanged
-        Me.trbVelocityControl.Value = CInt(CallByName(sender, ResourceStrings.StringTable.GetString(40736), CallType.Get))
+    Private Sub UpdateDockState(ByVal sender As Object, ByVal e As EventArgs) Handles udAltitudeControl.ValueChanged
+        Me.tbrAltitudeControl.Value = CInt(CallByName(sender, ResourceStrings.StringTable.GetString(40736), CallType.Get))
         AisInstrumentData.BridgeUtilities.LastLongitude = CDec(CallByName(sender, ResourceStrings.StringTable.GetString(40750), CallType.Get))
         For Each dock As TD.SandDock.DockControl In Me.SandDockManager1.GetDockControls()
             If dock.DockSituation = TD.SandDock.DockSituation.Document AndAlso _
-                Mid(dock.TabText, 1, 3) = ResourceStrings.StringTable.GetString(9362) Then
+                dock.Tag = ResourceStrings.StringTable.GetString(9362) Then
                 ' Unlike the course handler, the first matching document is written whatever
                 ' its radio button state.
                 dock.Controls(ResourceStrings.StringTable.GetString(7752)).Controls(ResourceStrings.StringTable.GetString(9392)).Text = CStr(DirectCast(sender, NumericUpDown).Value)

@@ -44,9 +44,6 @@ Partial Class frmMain
     Friend WithEvents contextTraceMenuItemCut As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents contextTraceMenuItemPaste As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PauseTraceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents grpTurnRate As System.Windows.Forms.GroupBox
-    Friend WithEvents udTurnRate As System.Windows.Forms.NumericUpDown
-    Friend WithEvents trbTurnRate As System.Windows.Forms.TrackBar
     Friend WithEvents lblSpeedUnits As System.Windows.Forms.Label
     Friend WithEvents lblLoading As System.Windows.Forms.Label
     ' The own-ship/target data shown in wndTarget; BaseSelectTargets writes their Text.
@@ -251,9 +248,6 @@ Partial Class frmMain
         udRudderControl = New NumericUpDown()
         trbRudder = New TrackBar()
         rbRudderCenter = New RadioButton()
-        grpTurnRate = New GroupBox()
-        udTurnRate = New NumericUpDown()
-        trbTurnRate = New TrackBar()
         Panel3 = New Panel()
         btnGPS1 = New Button() : btnGPS2 = New Button() : btnHeading = New Button()
         btnVelocity = New Button() : btnOSD = New Button() : btnSounder = New Button()
@@ -273,9 +267,9 @@ Partial Class frmMain
         pnlGauges.Size = New Size(210, 8 + (gauge + 1) * 20)
         pnlGauges.Name = "pnlGauges"
 
-        Dim groups As GroupBox() = {grpVelocityControl, grpCourseControl, grpAltitudeControl, grpRudderControl, grpTurnRate}
-        Dim numbers As NumericUpDown() = {udVelocityControl, udCourseControl, udAltitudeControl, udRudderControl, udTurnRate}
-        Dim bars As TrackBar() = {trbVelocityControl, trbCourseControl, tbrAltitudeControl, trbRudder, trbTurnRate}
+        Dim groups As GroupBox() = {grpVelocityControl, grpCourseControl, grpAltitudeControl, grpRudderControl}
+        Dim numbers As NumericUpDown() = {udVelocityControl, udCourseControl, udAltitudeControl, udRudderControl}
+        Dim bars As TrackBar() = {trbVelocityControl, trbCourseControl, tbrAltitudeControl, trbRudder}
         Dim captions As String() = {"Velocity", "Course", "Altitude", "Rudder", "Turn rate"}
         For i As Integer = 0 To groups.Length - 1
             groups(i).Text = captions(i)
@@ -288,10 +282,6 @@ Partial Class frmMain
         Next
         udCourseControl.Maximum = 360
         trbCourseControl.Maximum = 360
-        udTurnRate.Minimum = -720
-        udTurnRate.Maximum = 720
-        trbTurnRate.Minimum = -720
-        trbTurnRate.Maximum = 720
         lblSpeedUnits.SetBounds(8, 46, 70, 18)
         grpVelocityControl.Controls.Add(lblSpeedUnits)
         rbRudderCenter.Text = "Rudder center"
