@@ -85,12 +85,15 @@ Public Class CommSettingsTests
         Dim form = MainWindowTests.StartMainWindow()
         Try
             Dim defaults = CType(BridgeUtilities.SettingsBackupPath, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)).ToArray()
+            Dim other As New TD.SandDock.UserTabbedDocument() With {.Manager = form.SandDockManager1, .TabText = "Doc1"}
+            other.Open()
             Dim doc = OpenDocument(form)
             doc.UdpGrid.Rows(3).Cells(doc.IpAddressColumn.Index).Value = "127.0.0.1"
             Answering(DialogResult.Yes, Sub() doc.InfoLabel.GetType().GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(doc.InfoLabel, New Object() {EventArgs.Empty}))
             Dim rows = CType(doc.UdpGrid.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)).ToArray()
             Assert.Equal(defaults, rows)
             Assert.Equal(TD.SandDock.DockSituation.Document, doc.DockSituation)
+            Assert.Equal(TD.SandDock.DockSituation.None, other.DockSituation)
         Finally
             form.Dispose()
         End Try
