@@ -67,4 +67,29 @@ Partial Public Class frmMain
         End Try
     End Sub
 
+    ''' <summary>Ticks the running scenario's vessels.</summary>
+    Private WithEvents _scenarioTimer As New Timer() With {.Interval = 1000}
+
+    ''' <summary>
+    ''' The scenario start (the menu items ImportScenarioVessels disables while it runs): the scenario of
+    ''' the dtScenario rows (the first row's ScenarioID) gets a new vessel list, is imported, and its
+    ''' vessels are ticked until ExportVessels stops it.
+    ''' </summary>
+    Private Sub StartScenario(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnbtnButler.Click, mnbtnWin.Click
+        For Each scenarioRow As dsTargets.dtScenarioRow In AisInstrumentData.BridgeUtilities.TargetsTimestamp.Rows
+            _dataFilePath2 = scenarioRow.ScenarioID
+            Exit For
+        Next
+        Vessels = New ArrayList()
+        ImportScenarioVessels(sender, e)
+        _scenarioTimer.Start()
+    End Sub
+
+    ''' <summary>One tick at a time: a tick that fails leaves the timer stopped.</summary>
+    Private Sub OnScenarioTick(ByVal sender As Object, ByVal e As System.EventArgs) Handles _scenarioTimer.Tick
+        _scenarioTimer.Stop()
+        ProcessVessels(sender, e)
+        _scenarioTimer.Start()
+    End Sub
+
 End Class
