@@ -77,7 +77,7 @@ Partial Public Class frmMain
         ResetHelper()
     End Sub
 
-    Private Sub CloseLogWriter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogFileToolStripButton.Click
+    Private Sub CloseLogWriter(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If CBool(CallByName(sender, "", CallType.Get)) Then
             CallByName(sender, "", CallType.Let, "")
         Else

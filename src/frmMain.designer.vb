@@ -297,6 +297,7 @@ Partial Class frmMain
         rbRudderCenter.Text = "Rudder center"
         rbRudderCenter.SetBounds(8, 46, 190, 20)
         grpRudderControl.Controls.Add(rbRudderCenter)
+        rbRudderCenter.BringToFront()
 
         Dim buttons As Button() = {btnGPS1, btnGPS2, btnHeading, btnVelocity, btnOSD, btnSounder, btnWeather, btnCustom1, btnCustom2}
         Dim buttonTexts As String() = {"GPS 1", "GPS 2", "Heading", "Velocity", "OSD", "Sounder", "Weather", "Custom 1", "Custom 2"}
