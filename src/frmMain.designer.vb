@@ -49,6 +49,8 @@ Partial Class frmMain
     Friend WithEvents trbTurnRate As System.Windows.Forms.TrackBar
     Friend WithEvents lblSpeedUnits As System.Windows.Forms.Label
     Friend WithEvents lblLoading As System.Windows.Forms.Label
+    ' The vessels' refresh step (AIS_ClassA_Vessel divides its rate by it).
+    Friend WithEvents RefreshNumericUpDown As System.Windows.Forms.NumericUpDown
     ' The own-ship/target data shown in wndTarget; BaseSelectTargets writes their Text.
     Friend WithEvents txtClass As System.Windows.Forms.Label
     Friend WithEvents txtDestMMSI As System.Windows.Forms.Label
@@ -309,6 +311,13 @@ Partial Class frmMain
         Panel3.Size = New Size(210, 92)
         Panel3.Name = "Panel3"
 
+        RefreshNumericUpDown = New NumericUpDown()
+        RefreshNumericUpDown.Minimum = 1
+        RefreshNumericUpDown.Maximum = 709
+        RefreshNumericUpDown.Width = 70
+        RefreshNumericUpDown.Name = "RefreshNumericUpDown"
+        ToolTip1.SetToolTip(RefreshNumericUpDown, "Refresh")
+
         lblLoading.Text = "Loading..."
         lblLoading.AutoSize = True
         lblLoading.Visible = False
@@ -320,6 +329,7 @@ Partial Class frmMain
         FlowLayoutPanel2.Controls.Add(pnlGauges)
         FlowLayoutPanel2.Controls.AddRange(groups)
         FlowLayoutPanel2.Controls.Add(Panel3)
+        FlowLayoutPanel2.Controls.Add(RefreshNumericUpDown)
         FlowLayoutPanel2.Controls.Add(lblLoading)
         FlowLayoutPanel2.Name = "FlowLayoutPanel2"
         pnlControl.Controls.Add(FlowLayoutPanel2)
