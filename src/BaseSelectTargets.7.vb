@@ -164,7 +164,7 @@ Partial Public Class BaseSelectTargets
             BridgeUtilities.GenericCommSource.Rows(0)("") = BridgeUtilities.CurrentPortSetting
         End If
         ShutdownSharedState()
-        My.Forms.frmMain.mnuSelectTargets.Enabled = True
+        My.Forms.frmMain.TargetsManagerPanelToolStripMenuItem.Enabled = True
         My.Forms.frmMain.dcSelectTargets.Close()
     End Sub
 
