@@ -209,7 +209,11 @@ Friend Module TabMenus
         If e.Button <> MouseButtons.Right Then Return
         Dim tabs As TabControl = CType(sender, TabControl)
         Dim page As TabPage = TabAt(tabs, e.Location)
-        If page IsNot Nothing Then tabs.SelectedTab = page
+        If page Is Nothing Then Return
+        tabs.SelectedTab = page
+        ' A right-clicked tab's control becomes the active one, as a click on the control would make it.
+        Dim dc As DockControl = TryCast(page.Tag, DockControl)
+        If dc IsNot Nothing Then dc.Activate()
     End Sub
 
     Private Sub OnMouseUp(sender As Object, e As MouseEventArgs)
