@@ -84,4 +84,26 @@ Public Class MainWindowTests
         Assert.Equal("Doc1" & ResourceStrings.StringTable.GetString(40478) & "Doc2", saved.dtStateSettings(0).strAppsToRestore)
         Assert.Equal(1, saved.dtGeneralSettings.Rows.Count)
     End Sub
+    <Fact>
+    Public Sub HelpContentsRunsTheHelpViewerOnTheHelpFile()
+        Dim form = StartMainWindow()
+        Dim folder As String = BridgeUtilities.AppDataDirectory.FullName
+        Dim viewer As String = IO.Path.Combine(folder, "viewer.sh")
+        Dim seen As String = IO.Path.Combine(folder, "viewer.args")
+        IO.File.WriteAllText(viewer, "#!/bin/sh" & vbLf & "echo ""$@"" > '" & seen & "'" & vbLf)
+        Process.Start("chmod", "+x " & viewer).WaitForExit()
+        ' Under Mono the help viewer is the program MONO_HELP_VIEWER names.
+        Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", viewer)
+        Try
+            form.ContentsToolStripMenuItem.PerformClick()
+            Dim until As DateTime = DateTime.Now.AddSeconds(10)
+            Do While Not IO.File.Exists(seen) AndAlso DateTime.Now < until
+                Threading.Thread.Sleep(50)
+            Loop
+            Assert.Contains(form.HelpProvider1.HelpNamespace, IO.File.ReadAllText(seen))
+        Finally
+            Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", Nothing)
+            form.Dispose()
+        End Try
+    End Sub
 End Class
