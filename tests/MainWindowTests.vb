@@ -106,4 +106,32 @@ Public Class MainWindowTests
             form.Dispose()
         End Try
     End Sub
+    <Fact>
+    Public Sub CloseWithPromptRemovesTheDocumentAndItsRow()
+        Dim form = StartMainWindow()
+        Dim gps = CType(BridgeUtilities.GpsTable, DataTable)
+        Dim row = gps.NewRow()
+        row("ID") = "$GPS1"
+        gps.Rows.Add(row)
+        Dim doc As New TD.SandDock.UserTabbedDocument()
+        doc.Manager = form.SandDockManager1
+        doc.TabText = "$GPS1"
+        doc.Open()
+        ' Answer Yes in the prompt when it comes up.
+        Dim answer As New Timer() With {.Interval = 200}
+        AddHandler answer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                        If f IsNot form AndAlso f.Modal Then f.DialogResult = DialogResult.Yes
+                                    Next
+                                End Sub
+        Try
+            answer.Start()
+            form.CloseDocumentToolStripMenuItem.PerformClick()
+            Assert.Equal(0, gps.Select("ID = '$GPS1'").Length)
+            Assert.Equal(TD.SandDock.DockSituation.None, doc.DockSituation)
+        Finally
+            answer.Dispose()
+            form.Dispose()
+        End Try
+    End Sub
 End Class
