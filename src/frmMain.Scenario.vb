@@ -72,17 +72,17 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' The scenario start (the menu items ImportScenarioVessels disables while it runs): the scenario of
-    ''' the dtScenario rows (the first row's ScenarioID) gets a new vessel list, is imported, and its
-    ''' vessels are ticked until ExportVessels stops it.
+    ''' the first dtScenario row (its ScenarioID) gets a new vessel list, is imported, and its vessels
+    ''' are ticked until ExportVessels stops it. With no scenario row there is nothing to start.
     ''' </summary>
     Private Sub StartScenario(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnbtnButler.Click, mnbtnWin.Click
         For Each scenarioRow As dsTargets.dtScenarioRow In AisInstrumentData.BridgeUtilities.TargetsTimestamp.Rows
             _dataFilePath2 = scenarioRow.ScenarioID
+            Vessels = New ArrayList()
+            ImportScenarioVessels(sender, e)
+            _scenarioTimer.Start()
             Exit For
         Next
-        Vessels = New ArrayList()
-        ImportScenarioVessels(sender, e)
-        _scenarioTimer.Start()
     End Sub
 
     ''' <summary>One tick at a time: a tick that fails leaves the timer stopped.</summary>
