@@ -15,8 +15,8 @@ Partial Public Class AIS_ClassA_Vessel
 
         ' An empty ID means a new target, so defaults are filled first. UpdateTargetRows still
         ' runs afterwards and overwrites any field whose backup row matches.
+        PositionUpdateTimerInterval = 1000
         If e = "" Then
-            PositionUpdateTimerInterval = 1000
             If AisInstrumentData.BridgeUtilities.GeneralSource.Rows.Count > 0 Then
                 dr = CType(AisInstrumentData.BridgeUtilities.GeneralSource.Rows(0), dsSettings.dtGeneralSettingsRow)
             End If
@@ -39,8 +39,8 @@ Partial Public Class AIS_ClassA_Vessel
             ' The returned pair fills latitude from FirstValue and longitude from SecondValue.
             x = CheckDecimalRange(initLatitude, initLongitude, initRange)
 
-            MaskedTextBoxLatitude.Text = CStr(x.FirstValue)
-            MaskedTextBoxLongitude.Text = CStr(x.SecondValue)
+            MaskedTextBoxLatitude.Text = ConvertDecimalToObject(x.FirstValue)
+            MaskedTextBoxLongitude.Text = ConvertDecimalToText(x.SecondValue)
 
             ' Mid is 1-based, so this takes characters 2 to 10 of the formatted time and yields at
             ' most 9 characters.

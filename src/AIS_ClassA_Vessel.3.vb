@@ -125,6 +125,7 @@ Partial Class AIS_ClassA_Vessel
             _selectedPortIndex = 9999
         End If
 
+        intArrTimeCode = _selectedPortIndex
         _lastPositionUpdate2 = DateTime.Now
         My.Forms.frmMain.StatusLabel.Text = ""
 
@@ -132,11 +133,11 @@ Partial Class AIS_ClassA_Vessel
         tmrPositionUpdate.Interval = CInt(PositionUpdateTimerInterval)
         tmrPositionUpdate.Start()
 
-        ' Intervals are in milliseconds, so this is 2 s, and the status timer below is 10 s.
-        autopostimer.Interval = 2000
+        ' The message intervals are set in seconds; timer intervals are in milliseconds.
+        autopostimer.Interval = CInt(tbIntervalMessage1.Value * 1000)
         autopostimer.Start()
 
-        tmrStatus.Interval = 10000
+        tmrStatus.Interval = CInt(tbIntervalMessage5.Value * 1000)
         tmrStatus.Start()
 
         ' Port reading is polled only when a link is connected or reading.

@@ -35,7 +35,7 @@ Partial Public Class AIS_ClassA_Vessel
 		objAIS_Msg.userid = CUInt(CDbl(Me.txtMMSI.Text))
 		
 		 ' Navigational status
-		objAIS_Msg.nav_status = CByte(CDbl(Me.cmbNavStatus.Value))
+		objAIS_Msg.nav_status = CByte(CDbl(Me.cmbNavStatus.SelectedIndex))
 		
 		 ' Rate of turn
 		If (Me.chkROT_NotAvailable.Checked = True) Then
@@ -83,13 +83,13 @@ Partial Public Class AIS_ClassA_Vessel
 		End If
 		
 		 ' Position Accuracy Low 0, High 1
-		objAIS_Msg.pos_acc = CByte(CDbl(Me.ugMaxForecast.Value))
+		objAIS_Msg.pos_acc = CByte(CDbl(Me.ugMaxForecast.SelectedIndex))
 		
 		 ' Latitude
-		lati = CDec(Me.deDummyLatitude.Text)
+		lati = ToDecimalValue(Me.DegreesInputBox1.Text)
 		
 			' Longitude
-		longi = CDec(Me.deDummyLongitude.Text)
+		longi = ToDecimalLenient(Me.DegreesInputBox2.Text)
 		
 		' Degrees are multiplied by 10000: 12.5 becomes 125000.
 		objAIS_Msg.longitude = longi * 10000
@@ -204,10 +204,10 @@ Partial Public Class AIS_ClassA_Vessel
 		 ' Set the ship name (20 chars)
 		objAIS_Msg.name = Mid(Me.udShipName.Text, 1, 20).PadRight(20, " "c)
 		 ' Get the ship type data
-		objAIS_Msg.type_of_ship = CByte(CDbl(Me.cmbVesselType.Value))
+		objAIS_Msg.type_of_ship = CByte(CDbl(Me.cmbVesselType.SelectedIndex))
 		' Above 60, the cargo code is added to the vessel type: 70 plus 1 gives 71.
-		If (CDbl(Me.cmbVesselType.Value) > 60) Then
-			objAIS_Msg.type_of_ship += CByte(CDbl(Me.cmbCargoType.Value))
+		If (CDbl(Me.cmbVesselType.SelectedIndex) > 60) Then
+			objAIS_Msg.type_of_ship += CByte(CDbl(Me.cmbCargoType.SelectedIndex))
 		End If
 		 ' Set dimensions
 		objAIS_Msg.bow = CUInt(CDbl(Me.udShipSize_1.Text))
@@ -218,7 +218,7 @@ Partial Public Class AIS_ClassA_Vessel
 		objAIS_Msg.starboard = CByte(CDbl(Me.udShipSize_4.Text))
 
 		 ' Type of device used for fixing
-		objAIS_Msg.type_of_fixing_device = CByte(CDbl(Me.cmbTypeEPFS.Value))
+		objAIS_Msg.type_of_fixing_device = CByte(CDbl(Me.cmbTypeEPFS.SelectedIndex))
 		 ' ETA
 		objAIS_Msg.eta = Format(Me.dtpETA.Value, Localization.ColumnNames.GetString(8714))
 		 ' Draught
@@ -268,7 +268,7 @@ Partial Public Class AIS_ClassA_Vessel
 		sbPart.Append(Format(Me.SelectedIndex, Localization.ColumnNames.GetString(8184)))
 		sbPart.Append(Localization.ColumnNames.GetString(8696))
 		sbPart.Append(Mid(strMessage, 41))
-		' Unlike the first part, the second part has no closing suffix appended.
+		sbPart.Append(Localization.ColumnNames.GetString(8706))
 		strPart2 = sbPart.ToString
 		
 		Me.TargetDocument.Save_class_A_Vessel_AIS_Msg(intArrTimeCode, strPart2, True)

@@ -1,8 +1,6 @@
 Partial Public Class AIS_ClassA_Vessel
     Inherits TD.SandDock.UserTabbedDocument
 
-    Private SequenceNumber As Integer
-
     Private Sub SendPositionReport(ByVal sender As Object, ByVal e As EventArgs)
         Dim Str1 As String
         Dim Str2 As String
@@ -74,7 +72,7 @@ Partial Public Class AIS_ClassA_Vessel
             Dim sb2 As New System.Text.StringBuilder
             AppendText(sb2, Localization.ColumnNames.GetString(8780))
             AppendText(sb2, Localization.ColumnNames.GetString(8790))
-            AppendText(sb2, FormatValue(SequenceNumber, Localization.ColumnNames.GetString(8802)))
+            AppendText(sb2, FormatValue(SequenceValue, Localization.ColumnNames.GetString(8802)))
             AppendText(sb2, Str2)
             AppendText(sb2, Str3)
             AppendText(sb2, Localization.ColumnNames.GetString(8240))
@@ -85,7 +83,7 @@ Partial Public Class AIS_ClassA_Vessel
             AppendText(sb2, Localization.ColumnNames.GetString(8832))
             AppendText(sb2, Localization.ColumnNames.GetString(8240))
             Str1 = BuildText(sb2)
-            ' All three sentences share ReadCount and SequenceNumber, and this method never
+            ' All three sentences share ReadCount and SequenceValue, and this method never
             ' changes either value. Repeated calls therefore reuse the same numbers.
             WriteSentence(GetOutputWindow(Me), ReadCount, Str1, True)
         End If
@@ -94,7 +92,7 @@ Partial Public Class AIS_ClassA_Vessel
             sb = New System.Text.StringBuilder
             AppendText(sb, Localization.ColumnNames.GetString(8780))
             AppendText(sb, Localization.ColumnNames.GetString(8838))
-            AppendText(sb, FormatValue(SequenceNumber, Localization.ColumnNames.GetString(8802)))
+            AppendText(sb, FormatValue(SequenceValue, Localization.ColumnNames.GetString(8802)))
             AppendText(sb, Localization.ColumnNames.GetString(8240))
             AppendText(sb, ReplaceText(FormatValue(CommCourse, Localization.ColumnNames.GetString(8850)), Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774), 1, -1, CompareMethod.Binary))
             AppendText(sb, Localization.ColumnNames.GetString(8240))

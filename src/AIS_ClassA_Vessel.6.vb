@@ -41,7 +41,6 @@ Partial Public Class AIS_ClassA_Vessel
             elapsedSeconds = PositionUpdateTimerInterval / 1000
         Else
             elapsedSeconds = DateDiff(Microsoft.VisualBasic.DateInterval.Second, _lastPositionUpdate2, Now, Microsoft.VisualBasic.FirstDayOfWeek.Sunday, Microsoft.VisualBasic.FirstWeekOfYear.Jan1)
-            elapsedSeconds = 1
         End If
         _lastPositionUpdate2 = Now
 

@@ -24,7 +24,7 @@ Partial Public Class AIS_ClassA_Vessel
         Dim cd As CourseAndDistance
         Dim chartltext As String
 
-        chartltext = "ID = " & RouteName & Localization.ColumnNames.GetString(9440)
+        chartltext = Localization.ColumnNames.GetString(9416) & RouteName & Localization.ColumnNames.GetString(9440)
         wrsr = CType(BridgeUtilities.RouteTable.Select(chartltext), dsTargets.dtRouteRow())
         ' A route needs at least two rows to give a course.
         If wrsr.Length < 2 Then Exit Sub
@@ -43,7 +43,7 @@ Partial Public Class AIS_ClassA_Vessel
             cd = New CourseAndDistance(pt1, x)
 
             Me.lblCRS.Text = CStr(cd.Course)
-            Me.lblHDG.Text = Me.lblCRS.Text
+            Me.tbHDG.Text = Me.lblCRS.Text
 
         Catch ex As Exception
             MessageBox.Show("Al realizar la trayectoria: " & ex.StackTrace)
@@ -99,11 +99,14 @@ Partial Public Class AIS_ClassA_Vessel
         ' before display or comparison; these flips must stay paired.
         m = ComputePosition(curLat, curLon * -1, CDec(Course), CDec(Speed))
 
-        chartltext = "ID = " & RouteName & Localization.ColumnNames.GetString(9440)
+        chartltext = Localization.ColumnNames.GetString(9416) & RouteName & Localization.ColumnNames.GetString(9440)
         rutaswrsr = CType(BridgeUtilities.RouteTable.Select(chartltext), dsTargets.dtRouteRow())
-        ' With fewer than two rows there is no leg, so the position is left unchanged; Speed and
-        ' Course are already refreshed.
-        If rutaswrsr.Length < 2 Then Exit Sub
+        ' With fewer than two rows there is no leg, so the target moves on by dead reckoning.
+        If rutaswrsr.Length < 2 Then
+            Me.mtbLatitude.Text = ConvertDecimalToObject(m.FirstValue)
+            Me.mtbLongitude.Text = ConvertDecimalToText(m.SecondValue * -1)
+            Exit Sub
+        End If
 
         x.DecLat = ToDecimalValue(Me.mtbLatitude.Text)
         x.DecLon = ToDecimalLenient(Me.mtbLongitude.Text)
@@ -167,7 +170,7 @@ Partial Public Class AIS_ClassA_Vessel
         End If
 
         Me.lblCRS.Text = CourseText
-        Me.lblHDG.Text = CourseText
+        Me.tbHDG.Text = CourseText
         Me.mtbLatitude.Text = ConvertDecimalToObject(m.FirstValue)
         Me.mtbLongitude.Text = ConvertDecimalToText(m.SecondValue * -1)
 

@@ -48,7 +48,7 @@ Partial Public Class AIS_ClassA_Vessel
         StopTimer(GetSourceData(Me))
         ' These stores run only after all four StopTimer calls have returned, and each passes an
         ' empty string as its second argument.
-        StoreValueByIndex(m_intCOGmultFactor, "")
+        StoreValueByIndex(_selectedPortIndex, "")
         StoreValueByIndex(ReadCount, "")
     End Sub
 

@@ -20,7 +20,7 @@ Partial Public Class AIS_ClassA_frmUpdate
         ' Upper bound is exclusive, so the value is 9900000 to 9999998, always seven digits.
         randNumber = prng.Next(9900000, 9999999)
 
-        Me.tbMmsi.Text = Mid(Rnd() & "000000000", 2, 9)
+        Me.tbMmsi.Text = Mid(Rnd() & "000000000", 3, 9)
         Me.tbCallSign.Text = ""
         Me.tbImoNumber.Text = Mid(randNumber.ToString, 1, 7)
         Me.tbName.Text = Me.TargetName
@@ -69,6 +69,7 @@ Partial Public Class AIS_ClassA_frmUpdate
                 Me.tbDimC.Text = ac.DimC
                 Me.tbDimD.Text = ac.DimD
 
+                Me.tbDestination.Text = ac.Destination
                 ' With no stored ETA, the picker shows the current time.
                 If ac.IsETANull Then
                     Me.dtpEta.Value = CDate(Now.ToString)

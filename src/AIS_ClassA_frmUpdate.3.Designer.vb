@@ -7,4 +7,33 @@ Partial Class AIS_ClassA_frmUpdate
     Friend WithEvents chkTTM As System.Windows.Forms.CheckBox
     Friend WithEvents chkTLL As System.Windows.Forms.CheckBox
     Friend WithEvents chkOwnShip As System.Windows.Forms.CheckBox
+
+    ''' <summary>The key of the target the dialog edits: its tab text, empty for a new target.</summary>
+    Public Property TargetName As String
+        Get
+            Return Me.TabText
+        End Get
+        Set(ByVal value As String)
+            Me.TabText = value
+            Me.Text = value
+        End Set
+    End Property
+
+    Private Sub WireHandlers()
+        AddHandler Me.Load, AddressOf RefreshTargetInfo
+        AddHandler Me.Closing, AddressOf HandleDockControlClosing
+        AddHandler btnSave.Click, AddressOf OnLoadCompleted
+        AddHandler btnCancel.Click, AddressOf RefreshView
+        AddHandler tsClose.Click, AddressOf OnActivatedRefresh
+        AddHandler tsDock.Click, AddressOf OpenDockedWindow
+        AddHandler tsFloat.Click, Sub(sender As Object, e As EventArgs) Me.OpenFloating()
+    End Sub
+
+    Private Sub CloseTab(ByVal document As TD.SandDock.DockControl)
+        document.Close()
+    End Sub
+
+    Private Function ToErrorMessage(ByVal ex As Exception) As String
+        Return ex.Message
+    End Function
 End Class

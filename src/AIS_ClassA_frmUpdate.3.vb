@@ -24,6 +24,7 @@ Partial Public Class AIS_ClassA_frmUpdate
                     Target.DimB = Me.tbDimB.Text
                     Target.DimC = Me.tbDimC.Text
                     Target.DimD = Me.tbDimD.Text
+                    Target.Destination = Me.tbDestination.Text
                     ' CStr on a Date uses the current culture's format, so the stored ETA text
                     ' differs between machines with different regional settings.
                     Target.ETA = CStr(Me.dtpETA.Value)
@@ -31,13 +32,13 @@ Partial Public Class AIS_ClassA_frmUpdate
                     ' is.
                     Target.ShipType = Me.cmbTypeOfShip.SelectedIndex
                     Target.CargoType = Me.cmbTypeOfCargo.SelectedIndex
-                    Target.RAIMFlag = Me.chkRAIM.Checked
+                    Target.RAIM = Me.chkRAIM.Checked
                     Target.PositionDevice = Me.cmbPositionDevice.SelectedIndex
                     Target.PositionAccuracy = Me.cmbPositionAccuracy.SelectedIndex
                     Target.Draught = Me.tbDraught.Text
                     Target.OwnShip = Me.chkOwnShip.Checked
                     ' CStr on a Boolean stores the text "True" or "False".
-                    Target.TTL = CStr(Me.chkTLL.Checked)
+                    Target.TLL = CStr(Me.chkTLL.Checked)
                     Target.TTM = CStr(Me.chkTTM.Checked)
                     ' Only the first six characters of the combo text are kept. Shorter text is
                     ' kept whole.
@@ -69,15 +70,16 @@ Partial Public Class AIS_ClassA_frmUpdate
             Target.DimB = Me.tbDimB.Text
             Target.DimC = Me.tbDimC.Text
             Target.DimD = Me.tbDimD.Text
+            Target.Destination = Me.tbDestination.Text
             Target.ETA = CStr(Me.dtpETA.Value)
             Target.ShipType = Me.cmbTypeOfShip.SelectedIndex
             Target.CargoType = Me.cmbTypeOfCargo.SelectedIndex
-            Target.RAIMFlag = Me.chkRAIM.Checked
+            Target.RAIM = Me.chkRAIM.Checked
             Target.PositionDevice = Me.cmbPositionDevice.SelectedIndex
             Target.PositionAccuracy = Me.cmbPositionAccuracy.SelectedIndex
             Target.Draught = Me.tbDraught.Text
             Target.OwnShip = Me.chkOwnShip.Checked
-            Target.TTL = CStr(Me.chkTLL.Checked)
+            Target.TLL = CStr(Me.chkTLL.Checked)
             Target.TTM = CStr(Me.chkTTM.Checked)
             Target.ShipTypeCode = Strings.Left(Me.cmbTypeOfShip.Text, 6)
             ' The new row joins the table only if every assignment above succeeded.

@@ -62,6 +62,7 @@ Partial Public Class AIS_ClassA_frmUpdate
 
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
+        WireHandlers()
 
     End Sub
 
