@@ -30,9 +30,9 @@ Partial Public Class AIS_ClassA_Vessel
             MaskedTextBoxLatitude.Text = Localization.ColumnNames.GetString(8048)
             MaskedTextBoxLongitude.Text = Localization.ColumnNames.GetString(8082)
 
-            Dim initLatitude As Decimal = CDec(dr.InitLatitude)
-            Dim initLongitude As Decimal = CDec(dr.InitLongitude)
-            Dim initRange As Decimal = CDec(CDbl(dr.InitRange))
+            Dim initLatitude As Decimal = CDec(dr.tbInitLatPos)
+            Dim initLongitude As Decimal = CDec(dr.tbInitLonPos)
+            Dim initRange As Decimal = CDec(CDbl(dr.udInitRange))
             ' A configured range below 1 is replaced by 10, so a zero or negative setting never
             ' reaches CheckDecimalRange.
             If initRange < 1 Then initRange = 10
@@ -78,10 +78,10 @@ Partial Public Class AIS_ClassA_Vessel
             ' The loop does not stop at a match, so if several rows share the ID, the last one's
             ' values remain.
             For Each row As dsTargets.dtTargetRow In AisInstrumentData.BridgeUtilities.TargetsBackup.Rows
-                If row.TargetID = e Then
-                    Me.TabText = row.TargetID
+                If row.ID = e Then
+                    Me.TabText = row.ID
                     ' Stored MMSIs are cut to their first 9 characters.
-                    TextBoxMMSI.Text = Mid(row.MMSI, 1, 9)
+                    TextBoxMMSI.Text = Mid(row.tbMMSI, 1, 9)
 
                     ' A row without a latitude gets a generated start position instead.
                     If row.IsLatitudeNull() Then
@@ -91,13 +91,13 @@ Partial Public Class AIS_ClassA_Vessel
                         MaskedTextBoxLongitude.Text = row.Longitude
                     End If
 
-                    TextBoxCallSign.Text = row.CallSign
-                    TextBoxIMO.Text = row.IMO
-                    TextBoxVesselName.Text = row.VesselName
-                    TextBoxDimensionA.Text = row.DimensionA
-                    TextBoxDimensionB.Text = row.DimensionB
-                    TextBoxDimensionC.Text = row.DimensionC
-                    TextBoxDimensionD.Text = row.DimensionD
+                    TextBoxCallSign.Text = row.tbCallSign
+                    TextBoxIMO.Text = row.tbIMO_No
+                    TextBoxVesselName.Text = row.tbName
+                    TextBoxDimensionA.Text = row.tbDim_A
+                    TextBoxDimensionB.Text = row.tbDim_B
+                    TextBoxDimensionC.Text = row.tbDim_C
+                    TextBoxDimensionD.Text = row.tbDim_D
 
                     ' An empty dimension, or one equal to the placeholder text, is replaced with a
                     ' per-field default.
@@ -108,33 +108,34 @@ Partial Public Class AIS_ClassA_Vessel
 
                     ' An ETA that does not parse as a date falls back to the current time rather
                     ' than failing.
-                    If Not IsDate(row.ETA) Then
+                    If Not IsDate(row.dtpETA) Then
                         DateTimePickerETA.Value = Now
                     Else
-                        DateTimePickerETA.Value = CDate(row.ETA)
+                        DateTimePickerETA.Value = CDate(row.dtpETA)
                     End If
 
-                    ComboBoxShipType.SelectedIndex = row.ShipTypeIndex
-                    ComboBoxCargoType.SelectedIndex = row.CargoTypeIndex
-                    CheckBoxRAIM.Checked = row.RAIM
-                    ComboBoxPositionDevice.SelectedIndex = row.PositionDeviceIndex
-                    ComboBoxPositionAccuracy.SelectedIndex = row.PositionAccuracyIndex
+                    ComboBoxShipType.SelectedIndex = row.cmbTypeOfShip
+                    ComboBoxCargoType.SelectedIndex = row.cmbTypeOfCargo
+                    CheckBoxRAIM.Checked = row.chkRAIM
+                    ComboBoxPositionDevice.SelectedIndex = row.cmbPositionDevice
+                    ComboBoxPositionAccuracy.SelectedIndex = row.cmbPositionAccuracy
                     ' Message intervals are always reset to 2 and 10, whatever the row holds.
                     NumericUpDownMessage1Interval.Value = 2
                     NumericUpDownMessage5Interval.Value = 10
-                    TextBoxDraught.Text = row.Draught
-                    TextBoxCOG.Text = row.COG
-                    TextBoxSOG.Text = row.SOG
-                    TextBoxHeading.Text = row.Heading
-                    NumericUpDownROT.Text = row.ROT
-                    ComboBoxNavStatus.SelectedIndex = CInt(row.NavStatus)
-                    CheckBoxOwnShip.Checked = row.OwnShip
-                    CheckBoxSpecialManeuver.CheckState = If(row.SpecialManeuver, CheckState.Checked, CheckState.Unchecked)
-                    CheckBoxMessage1.Checked = row.Message1
-                    CheckBoxMessage5.Checked = row.Message5
-                    CheckBoxNoTargetId.Checked = CBool(row.NoTargetID)
+                    TextBoxDraught.Text = row.tbDraught
+                    TextBoxCOG.Text = row.tbCOG
+                    TextBoxSOG.Text = row.tbSOG
+                    TextBoxHeading.Text = row.tbHDG
+                    NumericUpDownROT.Text = row.tbROT
+                    ComboBoxNavStatus.SelectedIndex = CInt(row.cmbNavStatus)
+                    CheckBoxOwnShip.Checked = row.chkOwnShip
+                    CheckBoxSpecialManeuver.CheckState = If(row.chkSpecManInd, CheckState.Checked, CheckState.Unchecked)
+                    CheckBoxMessage1.Checked = row.chkMsg1Xmit
+                    CheckBoxMessage5.Checked = row.chkMsg5Xmit
+                    CheckBoxNoTargetId.Checked = CBool(row.chkNoTI)
                     MaskedTextBoxLatitude.Text = row.Latitude
                     MaskedTextBoxLongitude.Text = row.Longitude
+                    TextBoxDestination.Text = row.tbDestination
                 End If
             Next
         Catch ex As Exception
@@ -154,11 +155,11 @@ Partial Public Class AIS_ClassA_Vessel
             ' Reads the first settings row, so the table must hold at least one row.
             udpRow = CType(AisInstrumentData.BridgeUtilities.SettingsBackupPath.Rows(0), dsSettings.dtUDPsettingsRow)
             settingsText = New StringBuilder
-            settingsText.Append(udpRow.IPAddress)
+            settingsText.Append(udpRow.tbIPaddress)
             settingsText.Append(Localization.ColumnNames.GetString(8240))
-            settingsText.Append(udpRow.LocalPort)
+            settingsText.Append(udpRow.tbLocalPort)
             settingsText.Append(Localization.ColumnNames.GetString(8240))
-            settingsText.Append(udpRow.RemotePort)
+            settingsText.Append(udpRow.tbRemotePort)
             LabelPortSettings.Text = settingsText.ToString
             Exit Sub
         End If

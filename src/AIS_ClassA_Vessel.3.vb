@@ -37,11 +37,11 @@ Partial Class AIS_ClassA_Vessel
                 ' Only the first settings row is read, so an empty table throws here.
                 Dim settingsRow As dsSettings.dtUDPsettingsRow = CType(BridgeUtilities.SettingsBackupPath.Rows(0), dsSettings.dtUDPsettingsRow)
                 Dim udpText As New System.Text.StringBuilder()
-                udpText.Append(settingsRow.IPAddress)
+                udpText.Append(settingsRow.tbIPaddress)
                 udpText.Append(Localization.ColumnNames.GetString(8240))
-                udpText.Append(settingsRow.LocalPort)
+                udpText.Append(settingsRow.tbLocalPort)
                 udpText.Append(Localization.ColumnNames.GetString(8240))
-                udpText.Append(settingsRow.RemotePort)
+                udpText.Append(settingsRow.tbRemotePort)
                 cbSerialPorts.Text = udpText.ToString
             End If
         End If

@@ -115,7 +115,7 @@ Partial Public Class AIS_ClassA_Vessel
     Private Sub SyncDocumentTabs()
         If Not SyncTabsCheckBox.Checked Then Exit Sub
 
-        For Each document As TD.SandDock.TabbedDocument In My.Forms.MainForm.SandDockManager1.GetDockControls(TD.SandDock.DockSituation.Document)
+        For Each document As TD.SandDock.TabbedDocument In My.Forms.frmMain.SandDockManager1.GetDockControls(TD.SandDock.DockSituation.Document)
             If Me.Text = document.Text Then Continue For
             If Mid(document.Text, 1, 3) <> Localization.ColumnNames.GetString(7988) Then Continue For
 
@@ -150,7 +150,7 @@ Partial Public Class AIS_ClassA_Vessel
         ' always exists after the Add.
         LinkTargetComboBox.Items.Clear()
 
-        For Each dockControl As TD.SandDock.DockControl In My.Forms.MainForm.SandDockManager1.GetDockControls()
+        For Each dockControl As TD.SandDock.DockControl In My.Forms.frmMain.SandDockManager1.GetDockControls()
             If dockControl.DockSituation = TD.SandDock.DockSituation.Document Then
                 If Mid(dockControl.Text, 1, 3) = Localization.ColumnNames.GetString(9362) Then
                     LinkTargetComboBox.Items.Add(dockControl.Text)
@@ -174,7 +174,7 @@ Partial Public Class AIS_ClassA_Vessel
 
         If LinkTargetCheckBox.Checked Then
             If Mid(LinkTargetComboBox.Text, 1, 3) = Localization.ColumnNames.GetString(9362) Then
-                For Each dockControl As TD.SandDock.DockControl In My.Forms.MainForm.SandDockManager1.GetDockControls()
+                For Each dockControl As TD.SandDock.DockControl In My.Forms.frmMain.SandDockManager1.GetDockControls()
                     If dockControl.DockSituation = TD.SandDock.DockSituation.Document Then
                         linked = False
                         If dockControl.Text = LinkTargetComboBox.Text Then
@@ -206,8 +206,8 @@ Partial Public Class AIS_ClassA_Vessel
     Private Sub OnRefreshTick(ByVal sender As Object, ByVal e As System.EventArgs)
         ' CInt rounds to nearest even. Refresh 10 gives 71 steps, so a rate of 142 sets refresh to
         ' 2.
-        Dim steps As Integer = CInt(709 / My.Forms.MainForm.RefreshNumericUpDown.Value)
-        My.Forms.MainForm.RefreshNumericUpDown.Value = RateNumericUpDown.Value / steps
+        Dim steps As Integer = CInt(709 / My.Forms.frmMain.RefreshNumericUpDown.Value)
+        My.Forms.frmMain.RefreshNumericUpDown.Value = RateNumericUpDown.Value / steps
     End Sub
 
 End Class

@@ -56,9 +56,9 @@ Partial Public Class AIS_ClassA_Vessel
     ''' </summary>
     Public Sub SetInitialPosition()
         Dim m As BridgeUtilities.DecimalPair
-        Dim lat As Decimal = ToDecimalValue(TargetSettings.InitLatitude)
-        Dim lon As Decimal = ToDecimalLenient(TargetSettings.InitLongitude)
-        Dim range As Decimal = CDec(CDbl(TargetSettings.InitRange))
+        Dim lat As Decimal = ToDecimalValue(TargetSettings.tbInitLatPos)
+        Dim lon As Decimal = ToDecimalLenient(TargetSettings.tbInitLonPos)
+        Dim range As Decimal = CDec(CDbl(TargetSettings.udInitRange))
         ' A range below 1 falls back to 10.
         If range < 1 Then
             range = 10
@@ -84,7 +84,7 @@ Partial Public Class AIS_ClassA_Vessel
         Dim crsnext As CourseAndDistance
         Dim chartltext As String
 
-        If CBool(TargetSettings.NauticalUnits) Then
+        If CBool(TargetSettings.rbNauticalMiles) Then
             Speed = CSng(CDbl(Replace(Me.lblSPD.Text, Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774))))
         Else
             ' Speed is held in knots, so metric input is divided by 1.852, e.g. 18.52 becomes 10
@@ -161,7 +161,7 @@ Partial Public Class AIS_ClassA_Vessel
         End If
 
         CourseText = CStr(dlon)
-        If CBool(TargetSettings.NauticalUnits) Then
+        If CBool(TargetSettings.rbNauticalMiles) Then
             DistanceText = Replace(Format(dlat, "0.0"), Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774))
         Else
             ' The distance is in nautical miles and is shown in km when units are metric, e.g. 5.0

@@ -194,54 +194,88 @@ Partial Class AIS_ClassA_Vessel
 
     ''' <summary>Saves an opened target into its row.</summary>
     Private Sub InitializeTarget()
-        For Each row As dsTargets.dtTargetRow In BridgeUtilities.TargetsBackup.Rows
-            If row.RowState <> DataRowState.Deleted AndAlso row.TargetID = Me.TabText Then
-                FillTargetRow(row)
-                Exit Sub
-            End If
-        Next
+        Dim row As dsTargets.dtTargetRow = AIS_ClassA_frmUpdate.FindTarget(Me.TabText)
+        If row IsNot Nothing Then FillTargetRow(row)
     End Sub
 
-    ''' <summary>Saves a new target as a new row, keyed by its IMO number.</summary>
+    ''' <summary>Saves a new target as a new Class A ("*") row, keyed by its IMO number.</summary>
     Private Sub LoadVesselTargets()
         Dim row As dsTargets.dtTargetRow = CType(BridgeUtilities.TargetsBackup.NewRow(), dsTargets.dtTargetRow)
-        row.TargetID = tbIMOnumber.Text
+        row.ID = tbIMOnumber.Text
+        row.Type = "*"
         FillTargetRow(row)
         BridgeUtilities.TargetsBackup.Rows.Add(row)
-        Me.TabText = row.TargetID
+        Me.TabText = row.ID
     End Sub
 
     ' The columns UpdateTargetRows loads.
     Private Sub FillTargetRow(ByVal row As dsTargets.dtTargetRow)
-        row.MMSI = tbMMSI.Text
-        row.CallSign = tbCallSign.Text
-        row.IMO = tbIMOnumber.Text
-        row.VesselName = tbName.Text
-        row.DimensionA = tbDimA.Text
-        row.DimensionB = tbDimB.Text
-        row.DimensionC = tbDimC.Text
-        row.DimensionD = tbDimD.Text
-        row.Destination = tbDestination.Text
-        row.ETA = CStr(dtpETA.Value)
-        row.ShipTypeIndex = cmbTypeOfShip.SelectedIndex
-        row.CargoTypeIndex = cmbTypeOfCargo.SelectedIndex
-        row.RAIM = chkRAIM.Checked
-        row.PositionDeviceIndex = cmbPositionDevice.SelectedIndex
-        row.PositionAccuracyIndex = cmbPositionAccuracy.SelectedIndex
-        row.Draught = tbDraught.Text
-        row.COG = tbCOG.Text
-        row.SOG = tbSOG.Text
-        row.Heading = tbHDG.Text
-        row.ROT = tbROT.Text
-        row.NavStatus = CStr(cmbNavStatus.SelectedIndex)
-        row.OwnShip = chkOwnShip.Checked
-        row.SpecialManeuver = chkSpecManInd.Checked
-        row.Message1 = chkMsg1Xmit.Checked
-        row.Message5 = chkMsg5Xmit.Checked
-        row.NoTargetID = chkNoTI.Checked
+        row.tbMMSI = tbMMSI.Text
+        row.tbCallSign = tbCallSign.Text
+        row.tbIMO_No = tbIMOnumber.Text
+        row.tbName = tbName.Text
+        row.tbDim_A = tbDimA.Text
+        row.tbDim_B = tbDimB.Text
+        row.tbDim_C = tbDimC.Text
+        row.tbDim_D = tbDimD.Text
+        row.tbDestination = tbDestination.Text
+        row.dtpETA = CStr(dtpETA.Value)
+        row.cmbTypeOfShip = cmbTypeOfShip.SelectedIndex
+        row.cmbTypeOfCargo = cmbTypeOfCargo.SelectedIndex
+        row.chkRAIM = chkRAIM.Checked
+        row.cmbPositionDevice = cmbPositionDevice.SelectedIndex
+        row.cmbPositionAccuracy = cmbPositionAccuracy.SelectedIndex
+        row.tbDraught = tbDraught.Text
+        row.tbCOG = tbCOG.Text
+        row.tbSOG = tbSOG.Text
+        row.tbHDG = tbHDG.Text
+        row.tbROT = tbROT.Text
+        row.cmbNavStatus = CStr(cmbNavStatus.SelectedIndex)
+        row.chkOwnShip = chkOwnShip.Checked
+        row.chkSpecManInd = chkSpecManInd.Checked
+        row.chkMsg1Xmit = chkMsg1Xmit.Checked
+        row.chkMsg5Xmit = chkMsg5Xmit.Checked
+        row.chkNoTI = CStr(chkNoTI.Checked)
         row.Latitude = DegreesInputBox1.Text
         row.Longitude = DegreesInputBox2.Text
     End Sub
+#End Region
+
+#Region " Send path and ports "
+    Private ReadOnly Property TargetDocument As AIS_ClassA_Vessel
+        Get
+            Return Me
+        End Get
+    End Property
+
+    ''' <summary>Sends one AIS sentence through the port at portIndex (9999: UDP).</summary>
+    Private Sub Save_class_A_Vessel_AIS_Msg(ByVal portIndex As Integer, ByVal sentence As String, ByVal appendChecksum As Boolean)
+        WriteSentence(GetOutputWindow(Me), portIndex, sentence, appendChecksum)
+    End Sub
+
+    Private Sub WriteSentence(ByVal portSettings As Object, ByVal portIndex As Integer, ByVal sentence As String, ByVal appendChecksum As Boolean)
+        BridgeUtilities.RunPortLoop(portSettings, portIndex, sentence, appendChecksum)
+    End Sub
+
+    Private Function GetOutputWindow(ByVal doc As AIS_ClassA_Vessel) As Object
+        Return Nothing
+    End Function
+
+    ' Claims the port at index under an owner tag; False when the port cannot be had.
+    Private Function LookupValue(ByVal index As Integer, ByVal owner As String) As Boolean
+        Return BridgeUtilities.ClaimPort(index, owner)
+    End Function
+
+    ' Releases the port at index.
+    Private Sub StoreValueByIndex(ByVal index As Integer, ByVal owner As String)
+        BridgeUtilities.ReleasePort(index, owner)
+    End Sub
+
+    Private ReadOnly Property VesselKey As String
+        Get
+            Return ""
+        End Get
+    End Property
 #End Region
 
 #Region " Port labels "

@@ -50,68 +50,68 @@ Partial Public Class AIS_ClassA_frmUpdate
     ''' </summary>
     Private Sub LoadTargetRows()
         Try
-            Dim targets() As dsTargets.dtTargetRow = CType(AisInstrumentData.BridgeUtilities.TargetsBackup.Select("TargetName = " & Me.TargetName), dsTargets.dtTargetRow())
+            Dim targets() As dsTargets.dtTargetRow = CType(AisInstrumentData.BridgeUtilities.TargetsBackup.Select(CType(AisInstrumentData.BridgeUtilities.TargetsBackup, dsTargets.dtTargetDataTable).IDColumn.ColumnName & " = '" & Me.TargetName & "'"), dsTargets.dtTargetRow())
             If targets.Length > 0 Then
                 Dim ac As dsTargets.dtTargetRow = targets(0)
 
                 ' A row whose name differs is treated the same as no match.
-                If ac.TargetName <> Me.TargetName Then
+                If ac.ID <> Me.TargetName Then
                     Throw New Exception("Target not found")
                 End If
 
-                Me.tbMmsi.Text = Mid(ac.MMSI, 1, 9)
-                Me.tbCallSign.Text = ac.CallSign
-                Me.tbImoNumber.Text = ac.TargetName
-                Me.tbName.Text = ac.ShipName
+                Me.tbMmsi.Text = Mid(ac.tbMMSI, 1, 9)
+                Me.tbCallSign.Text = ac.tbCallSign
+                Me.tbImoNumber.Text = ac.ID
+                Me.tbName.Text = ac.tbName
 
-                Me.tbDimA.Text = ac.DimA
-                Me.tbDimB.Text = ac.DimB
-                Me.tbDimC.Text = ac.DimC
-                Me.tbDimD.Text = ac.DimD
+                Me.tbDimA.Text = ac.tbDim_A
+                Me.tbDimB.Text = ac.tbDim_B
+                Me.tbDimC.Text = ac.tbDim_C
+                Me.tbDimD.Text = ac.tbDim_D
 
-                Me.tbDestination.Text = ac.Destination
+                Me.tbDestination.Text = ac.tbDestination
                 ' With no stored ETA, the picker shows the current time.
-                If ac.IsETANull Then
+                If ac.IsdtpETANull Then
                     Me.dtpEta.Value = CDate(Now.ToString)
                 Else
-                    Me.dtpEta.Value = CDate(ac.ETA)
+                    Me.dtpEta.Value = CDate(ac.dtpETA)
                 End If
 
                 ' Null types fall back to the first entry, the same as the defaults above.
-                If ac.IsTypeOfShipNull Then
+                If ac.IscmbTypeOfShipNull Then
                     Me.cmbTypeOfShip.SelectedIndex = 0
                 Else
-                    Me.cmbTypeOfShip.SelectedIndex = ac.TypeOfShip
+                    Me.cmbTypeOfShip.SelectedIndex = ac.cmbTypeOfShip
                 End If
 
-                If ac.IsTypeOfCargoNull Then
+                If ac.IscmbTypeOfCargoNull Then
                     Me.cmbTypeOfCargo.SelectedIndex = 0
                 Else
-                    Me.cmbTypeOfCargo.SelectedIndex = ac.TypeOfCargo
+                    Me.cmbTypeOfCargo.SelectedIndex = ac.cmbTypeOfCargo
                 End If
 
-                Me.chkRaim.Checked = ac.RAIM
-                Me.cmbPositionDevice.SelectedIndex = ac.PositionDevice
-                Me.cmbPositionAccuracy.SelectedIndex = ac.PositionAccuracy
-                Me.tbDraught.Text = ac.Draught
+                Me.chkRaim.Checked = ac.chkRAIM
+                Me.cmbPositionDevice.SelectedIndex = ac.cmbPositionDevice
+                Me.cmbPositionAccuracy.SelectedIndex = ac.cmbPositionAccuracy
+                Me.tbDraught.Text = ac.tbDraught
 
                 ' Null flags show as unchecked.
-                If ac.IsOwnShipNull Then
+                If ac.IschkOwnShipNull Then
                     Me.chkOwnShip.Checked = False
                 Else
-                    Me.chkOwnShip.Checked = ac.OwnShip
+                    Me.chkOwnShip.Checked = ac.chkOwnShip
                 End If
 
-                If ac.IsTLLNull Then
+                If ac.IschkRadarTLLNull Then
                     Me.chkTLL.Checked = False
                 Else
-                    Me.chkTLL.Checked = CBool(ac.TLL)
+                    Me.chkTLL.Checked = CBool(ac.chkRadarTLL)
                 End If
 
-                If ac.IsTTMNull Then
+                If ac.IschkRadarTTMNull Then
                     Me.chkTTM.Checked = False
                 Else
-                    Me.chkTTM.Checked = CBool(ac.TTM)
+                    Me.chkTTM.Checked = CBool(ac.chkRadarTTM)
                 End If
             Else
                 Throw New Exception("Target not found")

@@ -29,6 +29,14 @@ Partial Class AIS_ClassA_frmUpdate
         AddHandler tsFloat.Click, Sub(sender As Object, e As EventArgs) Me.OpenFloating()
     End Sub
 
+    ''' <summary>The stored row of a target, or Nothing.</summary>
+    Friend Shared Function FindTarget(ByVal key As String) As dsTargets.dtTargetRow
+        For Each row As dsTargets.dtTargetRow In AisInstrumentData.BridgeUtilities.TargetsBackup.Rows
+            If row.RowState <> DataRowState.Deleted AndAlso Not row.IsIDNull() AndAlso row.ID = key Then Return row
+        Next
+        Return Nothing
+    End Function
+
     Private Sub CloseTab(ByVal document As TD.SandDock.DockControl)
         document.Close()
     End Sub

@@ -10,39 +10,39 @@ Partial Public Class AIS_ClassA_frmUpdate
             ' Rows are keyed by Class_Name, which holds the IMO number the target was saved under.
             ' A non-empty tab text is that old key, so the row is found even when the IMO number
             ' is edited.
-            If CStr(Target.Class_Name) = Me.TabText Then
+            If CStr(Target.ID) = Me.TabText Then
                 Try
                     ' The key is rewritten to the new IMO number, so an edited IMO number renames
                     ' the row rather than adding a second one.
-                    Target.Class_Name = Me.tbImoNumber.Text
-                    Target.TargetClass = ""
-                    Target.MMSI = Me.tbMMSI.Text
-                    Target.CallSign = Me.tbCallSign.Text
-                    Target.IMONumber = Me.tbImoNumber.Text
-                    Target.ShipName = Me.tbName.Text
-                    Target.DimA = Me.tbDimA.Text
-                    Target.DimB = Me.tbDimB.Text
-                    Target.DimC = Me.tbDimC.Text
-                    Target.DimD = Me.tbDimD.Text
-                    Target.Destination = Me.tbDestination.Text
+                    Target.ID = Me.tbImoNumber.Text
+                    Target.Type = "*"
+                    Target.tbMMSI = Me.tbMMSI.Text
+                    Target.tbCallSign = Me.tbCallSign.Text
+                    Target.tbIMO_No = Me.tbImoNumber.Text
+                    Target.tbName = Me.tbName.Text
+                    Target.tbDim_A = Me.tbDimA.Text
+                    Target.tbDim_B = Me.tbDimB.Text
+                    Target.tbDim_C = Me.tbDimC.Text
+                    Target.tbDim_D = Me.tbDimD.Text
+                    Target.tbDestination = Me.tbDestination.Text
                     ' CStr on a Date uses the current culture's format, so the stored ETA text
                     ' differs between machines with different regional settings.
-                    Target.ETA = CStr(Me.dtpETA.Value)
+                    Target.dtpETA = CStr(Me.dtpETA.Value)
                     ' SelectedIndex is -1 when nothing is selected, and that value is stored as it
                     ' is.
-                    Target.ShipType = Me.cmbTypeOfShip.SelectedIndex
-                    Target.CargoType = Me.cmbTypeOfCargo.SelectedIndex
-                    Target.RAIM = Me.chkRAIM.Checked
-                    Target.PositionDevice = Me.cmbPositionDevice.SelectedIndex
-                    Target.PositionAccuracy = Me.cmbPositionAccuracy.SelectedIndex
-                    Target.Draught = Me.tbDraught.Text
-                    Target.OwnShip = Me.chkOwnShip.Checked
+                    Target.cmbTypeOfShip = Me.cmbTypeOfShip.SelectedIndex
+                    Target.cmbTypeOfCargo = Me.cmbTypeOfCargo.SelectedIndex
+                    Target.chkRAIM = Me.chkRAIM.Checked
+                    Target.cmbPositionDevice = Me.cmbPositionDevice.SelectedIndex
+                    Target.cmbPositionAccuracy = Me.cmbPositionAccuracy.SelectedIndex
+                    Target.tbDraught = Me.tbDraught.Text
+                    Target.chkOwnShip = Me.chkOwnShip.Checked
                     ' CStr on a Boolean stores the text "True" or "False".
-                    Target.TLL = CStr(Me.chkTLL.Checked)
-                    Target.TTM = CStr(Me.chkTTM.Checked)
+                    Target.chkRadarTLL = CStr(Me.chkTLL.Checked)
+                    Target.chkRadarTTM = CStr(Me.chkTTM.Checked)
                     ' Only the first six characters of the combo text are kept. Shorter text is
                     ' kept whole.
-                    Target.ShipTypeCode = Strings.Left(Me.cmbTypeOfShip.Text, 6)
+                    Target.ShipType = Strings.Left(Me.cmbTypeOfShip.Text, 6)
                     Target.EndEdit()
                     ' Only the first matching row is updated. If no row matches, nothing is saved.
                     Exit Sub
@@ -60,28 +60,28 @@ Partial Public Class AIS_ClassA_frmUpdate
         'Saving data from interface to a new target
         Dim Target As dsTargets.dtTargetRow = CType(AisInstrumentData.BridgeUtilities.TargetsBackup.NewRow(), dsTargets.dtTargetRow)
         Try
-            Target.Class_Name = Me.tbImoNumber.Text
-            Target.TargetClass = ""
-            Target.MMSI = Me.tbMMSI.Text
-            Target.CallSign = Me.tbCallSign.Text
-            Target.IMONumber = Me.tbImoNumber.Text
-            Target.ShipName = Me.tbName.Text
-            Target.DimA = Me.tbDimA.Text
-            Target.DimB = Me.tbDimB.Text
-            Target.DimC = Me.tbDimC.Text
-            Target.DimD = Me.tbDimD.Text
-            Target.Destination = Me.tbDestination.Text
-            Target.ETA = CStr(Me.dtpETA.Value)
-            Target.ShipType = Me.cmbTypeOfShip.SelectedIndex
-            Target.CargoType = Me.cmbTypeOfCargo.SelectedIndex
-            Target.RAIM = Me.chkRAIM.Checked
-            Target.PositionDevice = Me.cmbPositionDevice.SelectedIndex
-            Target.PositionAccuracy = Me.cmbPositionAccuracy.SelectedIndex
-            Target.Draught = Me.tbDraught.Text
-            Target.OwnShip = Me.chkOwnShip.Checked
-            Target.TLL = CStr(Me.chkTLL.Checked)
-            Target.TTM = CStr(Me.chkTTM.Checked)
-            Target.ShipTypeCode = Strings.Left(Me.cmbTypeOfShip.Text, 6)
+            Target.ID = Me.tbImoNumber.Text
+            Target.Type = "*"
+            Target.tbMMSI = Me.tbMMSI.Text
+            Target.tbCallSign = Me.tbCallSign.Text
+            Target.tbIMO_No = Me.tbImoNumber.Text
+            Target.tbName = Me.tbName.Text
+            Target.tbDim_A = Me.tbDimA.Text
+            Target.tbDim_B = Me.tbDimB.Text
+            Target.tbDim_C = Me.tbDimC.Text
+            Target.tbDim_D = Me.tbDimD.Text
+            Target.tbDestination = Me.tbDestination.Text
+            Target.dtpETA = CStr(Me.dtpETA.Value)
+            Target.cmbTypeOfShip = Me.cmbTypeOfShip.SelectedIndex
+            Target.cmbTypeOfCargo = Me.cmbTypeOfCargo.SelectedIndex
+            Target.chkRAIM = Me.chkRAIM.Checked
+            Target.cmbPositionDevice = Me.cmbPositionDevice.SelectedIndex
+            Target.cmbPositionAccuracy = Me.cmbPositionAccuracy.SelectedIndex
+            Target.tbDraught = Me.tbDraught.Text
+            Target.chkOwnShip = Me.chkOwnShip.Checked
+            Target.chkRadarTLL = CStr(Me.chkTLL.Checked)
+            Target.chkRadarTTM = CStr(Me.chkTTM.Checked)
+            Target.ShipType = Strings.Left(Me.cmbTypeOfShip.Text, 6)
             ' The new row joins the table only if every assignment above succeeded.
             AisInstrumentData.BridgeUtilities.TargetsBackup.Rows.Add(Target)
             Target.EndEdit()
