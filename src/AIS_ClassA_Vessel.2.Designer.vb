@@ -270,13 +270,17 @@ Partial Class AIS_ClassA_Vessel
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(719, 100)
         Me.SetLabel(Me.Label3, 7, 20, 11252, 7510)
-        Me.SetLabel(Me.lblAISPort, 70, 20, 7610, 7610)
+        Me.SetLabel(Me.lblAISPort, 70, 18, 7610, 0)
         Me.SetLabel(Me.lblAISPortParameters, 70, 40, 7566, 0)
         Me.SetLabel(Me.Label22, 250, 20, 11236, 7726)
-        Me.SetLabel(Me.lblRadarPort, 320, 20, 7682, 7682)
+        Me.SetLabel(Me.lblRadarPort, 320, 18, 7682, 7682)
         Me.SetLabel(Me.lblRadarPortparameters, 320, 40, 7634, 0)
-        Me.lblAISPort.AllowDrop = True
-        Me.lblRadarPort.AllowDrop = True
+        ' The port labels are boxes; a click on one offers the UDP link and the serial ports.
+        For Each portLabel As System.Windows.Forms.Label In New System.Windows.Forms.Label() {Me.lblAISPort, Me.lblRadarPort}
+            portLabel.AutoSize = False
+            portLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+            portLabel.Size = New System.Drawing.Size(150, 19)
+        Next
         Me.chkLinkGPS.AutoSize = True
         Me.chkLinkGPS.Location = New System.Drawing.Point(7, 68)
         Me.chkLinkGPS.Name = Localization.ColumnNames.GetString(7088)
@@ -345,6 +349,8 @@ Partial Class AIS_ClassA_Vessel
         Me.DockingRules = DockingRules1
         Me.Font = New System.Drawing.Font(Localization.ColumnNames.C9sNMtkrno(4700), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Name = "AIS_ClassA_Vessel"
+        ' Marks the Class A documents (SyncDocumentTabs); GPS documents carry 9362.
+        Me.Tag = Localization.ColumnNames.GetString(7988)
         Me.Size = New System.Drawing.Size(725, 520)
         Me.TabText = Localization.ColumnNames.GetString(4878)
         Me.Text = Me.TabText
@@ -443,10 +449,8 @@ Partial Class AIS_ClassA_Vessel
         AddHandler tsFloat.Click, Sub(sender As Object, e As EventArgs) Me.OpenFloating()
         AddHandler lblAISPort.TextChanged, AddressOf HandlePortRead
         AddHandler lblRadarPort.TextChanged, AddressOf ReadSerialData
-        AddHandler lblAISPort.DragEnter, AddressOf OnPortDragEnter
-        AddHandler lblRadarPort.DragEnter, AddressOf OnPortDragEnter
-        AddHandler lblAISPort.DragDrop, AddressOf OnPortDragDrop
-        AddHandler lblRadarPort.DragDrop, AddressOf OnPortDragDrop
+        AddHandler lblAISPort.Click, AddressOf OnPortLabelClick
+        AddHandler lblRadarPort.Click, AddressOf OnPortLabelClick
         AddHandler PositionUpdateTimer.Tick, Sub(sender As Object, e As EventArgs) UpdateTargetFromRoute()
         AddHandler timerMessage1.Tick, AddressOf BuildPositionReport
         AddHandler timerMessage5.Tick, AddressOf BuildStaticDataReport

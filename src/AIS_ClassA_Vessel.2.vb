@@ -30,9 +30,9 @@ Partial Public Class AIS_ClassA_Vessel
             MaskedTextBoxLatitude.Text = Localization.ColumnNames.GetString(8048)
             MaskedTextBoxLongitude.Text = Localization.ColumnNames.GetString(8082)
 
-            Dim initLatitude As Decimal = CDec(dr.tbInitLatPos)
-            Dim initLongitude As Decimal = CDec(dr.tbInitLonPos)
-            Dim initRange As Decimal = CDec(CDbl(dr.udInitRange))
+            Dim initLatitude As Decimal = ToDecimalValue(dr.tbInitLatPos)
+            Dim initLongitude As Decimal = ToDecimalLenient(dr.tbInitLonPos)
+            Dim initRange As Decimal = CDec(Val(dr.udInitRange))
             ' A configured range below 1 is replaced by 10, so a zero or negative setting never
             ' reaches CheckDecimalRange.
             If initRange < 1 Then initRange = 10
@@ -161,6 +161,10 @@ Partial Public Class AIS_ClassA_Vessel
             settingsText.Append(Localization.ColumnNames.GetString(8240))
             settingsText.Append(udpRow.tbRemotePort)
             LabelPortSettings.Text = settingsText.ToString
+            ' The network link is index 9999 and needs no claim; the radar sentences go out on it.
+            ReadCount = 9999
+            IsConnected = True
+            IsReading = True
             Exit Sub
         End If
 
@@ -189,7 +193,8 @@ Partial Public Class AIS_ClassA_Vessel
             IsReading = False
             IsConnected = False
         Else
-            LookupValue(ReadCount, Localization.ColumnNames.GetString(7998))
+            IsConnected = LookupValue(ReadCount, Localization.ColumnNames.GetString(7998))
+            IsReading = IsConnected
         End If
     End Sub
 

@@ -111,7 +111,7 @@ Partial Class AIS_ClassA_Vessel
             Exit Sub
         End If
 
-        My.Forms.frmMain.StatusLabel.Text = Localization.ColumnNames.GetString(8610) & PortUsed.Text & Localization.ColumnNames.GetString(8640)
+        My.Forms.frmMain.ssStatus.Text = Localization.ColumnNames.GetString(8610) & PortUsed.Text & Localization.ColumnNames.GetString(8640)
         ' DoEvents lets the status text paint before the port lookup runs.
         Application.DoEvents()
 
@@ -127,7 +127,7 @@ Partial Class AIS_ClassA_Vessel
 
         intArrTimeCode = _selectedPortIndex
         _lastPositionUpdate2 = DateTime.Now
-        My.Forms.frmMain.StatusLabel.Text = ""
+        My.Forms.frmMain.ssStatus.Text = ""
 
         ' CInt throws OverflowException if the interval exceeds the Integer range.
         tmrPositionUpdate.Interval = CInt(PositionUpdateTimerInterval)

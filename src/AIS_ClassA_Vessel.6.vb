@@ -117,7 +117,7 @@ Partial Public Class AIS_ClassA_Vessel
 
         For Each document As TD.SandDock.TabbedDocument In My.Forms.frmMain.SandDockManager1.GetDockControls(TD.SandDock.DockSituation.Document)
             If Me.Text = document.Text Then Continue For
-            If Mid(document.Text, 1, 3) <> Localization.ColumnNames.GetString(7988) Then Continue For
+            If document.Tag <> Localization.ColumnNames.GetString(7988) Then Continue For
 
             ' A tab without that nested control chain throws, and the empty Catch skips it.
             Try
@@ -152,7 +152,7 @@ Partial Public Class AIS_ClassA_Vessel
 
         For Each dockControl As TD.SandDock.DockControl In My.Forms.frmMain.SandDockManager1.GetDockControls()
             If dockControl.DockSituation = TD.SandDock.DockSituation.Document Then
-                If Mid(dockControl.Text, 1, 3) = Localization.ColumnNames.GetString(9362) Then
+                If dockControl.Tag = Localization.ColumnNames.GetString(9362) Then
                     LinkTargetComboBox.Items.Add(dockControl.Text)
                     LinkTargetComboBox.Text = CStr(LinkTargetComboBox.Items(0))
                 End If
@@ -173,9 +173,9 @@ Partial Public Class AIS_ClassA_Vessel
         Dim targetDock As TD.SandDock.DockControl
 
         If LinkTargetCheckBox.Checked Then
-            If Mid(LinkTargetComboBox.Text, 1, 3) = Localization.ColumnNames.GetString(9362) Then
+            If LinkTargetComboBox.Items.Contains(LinkTargetComboBox.Text) Then
                 For Each dockControl As TD.SandDock.DockControl In My.Forms.frmMain.SandDockManager1.GetDockControls()
-                    If dockControl.DockSituation = TD.SandDock.DockSituation.Document Then
+                    If dockControl.DockSituation = TD.SandDock.DockSituation.Document AndAlso dockControl.Tag = Localization.ColumnNames.GetString(9362) Then
                         linked = False
                         If dockControl.Text = LinkTargetComboBox.Text Then
                             targetDock = dockControl
@@ -206,8 +206,8 @@ Partial Public Class AIS_ClassA_Vessel
     Private Sub OnRefreshTick(ByVal sender As Object, ByVal e As System.EventArgs)
         ' CInt rounds to nearest even. Refresh 10 gives 71 steps, so a rate of 142 sets refresh to
         ' 2.
-        Dim steps As Integer = CInt(709 / My.Forms.frmMain.RefreshNumericUpDown.Value)
-        My.Forms.frmMain.RefreshNumericUpDown.Value = RateNumericUpDown.Value / steps
+        Dim steps As Integer = CInt(709 / My.Forms.frmMain.udRudderControl.Value)
+        My.Forms.frmMain.udRudderControl.Value = RateNumericUpDown.Value / steps
     End Sub
 
 End Class

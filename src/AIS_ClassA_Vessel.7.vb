@@ -58,7 +58,7 @@ Partial Public Class AIS_ClassA_Vessel
         Dim m As BridgeUtilities.DecimalPair
         Dim lat As Decimal = ToDecimalValue(TargetSettings.tbInitLatPos)
         Dim lon As Decimal = ToDecimalLenient(TargetSettings.tbInitLonPos)
-        Dim range As Decimal = CDec(CDbl(TargetSettings.udInitRange))
+        Dim range As Decimal = CDec(Val(TargetSettings.udInitRange))
         ' A range below 1 falls back to 10.
         If range < 1 Then
             range = 10

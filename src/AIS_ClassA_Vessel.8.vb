@@ -257,35 +257,51 @@ Partial Class AIS_ClassA_Vessel
         BridgeUtilities.RunPortLoop(portSettings, portIndex, sentence, appendChecksum)
     End Sub
 
+    ' The owner RunPortLoop opens a closed serial port for: the document.
     Private Function GetOutputWindow(ByVal doc As AIS_ClassA_Vessel) As Object
-        Return Nothing
+        Return doc.VesselKey
     End Function
 
-    ' Claims the port at index under an owner tag; False when the port cannot be had.
-    Private Function LookupValue(ByVal index As Integer, ByVal owner As String) As Boolean
-        Return BridgeUtilities.ClaimPort(index, owner)
+    ''' <summary>
+    ''' Claims serial port index for this document (the tag names its use: 7988 AIS, 7998 radar).
+    ''' False when there is no such port or it cannot be opened.
+    ''' </summary>
+    Private Function LookupValue(ByVal index As Integer, ByVal tag As String) As Boolean
+        If index < 0 OrElse index >= BridgeUtilities.PortCollection.Count Then Return False
+        Return BridgeUtilities.OpenPort(index, VesselKey)
     End Function
 
-    ' Releases the port at index.
-    Private Sub StoreValueByIndex(ByVal index As Integer, ByVal owner As String)
-        BridgeUtilities.ReleasePort(index, owner)
+    ''' <summary>
+    ''' Leaves serial port index with the given value in place of this document's claim (an empty
+    ''' one on closing): the claim is released. The UDP link (9999) holds no claim.
+    ''' </summary>
+    Private Sub StoreValueByIndex(ByVal index As Integer, ByVal value As Object)
+        If index < 0 OrElse index >= BridgeUtilities.PortCollection.Count Then Exit Sub
+        BridgeUtilities.ClosePort(index, VesselKey)
     End Sub
 
-    Private ReadOnly Property VesselKey As String
+    ' The document, as the owner of the ports it claims.
+    Private ReadOnly Property VesselKey As Object
         Get
-            Return ""
+            Return Me
         End Get
     End Property
 #End Region
 
 #Region " Port labels "
-    ' A port name dropped on the AIS or radar port label selects that port.
-    Private Sub OnPortDragEnter(ByVal sender As Object, ByVal e As DragEventArgs)
-        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
-    End Sub
-
-    Private Sub OnPortDragDrop(ByVal sender As Object, ByVal e As DragEventArgs)
-        CType(sender, Label).Text = CStr(e.Data.GetData(DataFormats.Text))
+    ''' <summary>
+    ''' Offers the UDP link and the serial ports; the one chosen becomes the label's text, which
+    ''' HandlePortRead (AIS) or ReadSerialData (radar) then reads.
+    ''' </summary>
+    Private Sub OnPortLabelClick(ByVal sender As Object, ByVal e As EventArgs)
+        Dim portLabel As Label = CType(sender, Label)
+        Dim menu As New ContextMenuStrip()
+        menu.Items.Add(Localization.ColumnNames.GetString(8230))
+        For Each port As System.IO.Ports.SerialPort In BridgeUtilities.PortCollection
+            menu.Items.Add(port.PortName)
+        Next
+        AddHandler menu.ItemClicked, Sub(s As Object, a As ToolStripItemClickedEventArgs) portLabel.Text = a.ClickedItem.Text
+        menu.Show(portLabel, 0, portLabel.Height)
     End Sub
 #End Region
 

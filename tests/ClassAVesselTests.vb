@@ -1,0 +1,163 @@
+Imports AISTargetsCreator
+Imports AisInstrumentData
+Imports System.Net
+Imports System.Net.Sockets
+
+' The Class A vessel document and its update dialog, opened as the targets manager opens them.
+Public Class ClassAVesselTests
+    Private Shared Function S(id As Integer) As String
+        Return Localization.ColumnNames.GetString(id)
+    End Function
+
+    ''' <summary>The program's main window (My.Forms' instance, as the documents reach it), UDP to listener.</summary>
+    Private Shared Function StartMain(listener As UdpClient) As frmMain
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "aistc-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(folder)
+        BridgeUtilities.AppDataDirectory = New IO.DirectoryInfo(folder)
+        Dim form As frmMain = Global.AISTargetsCreator.My.MyProject.Forms.frmMain
+        form.Show()
+        Application.DoEvents()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+            If TypeOf f Is frmSplash Then f.Close()
+        Next
+        Dim udp = CType(CType(BridgeUtilities.SettingsBackupPath, DataTable).Rows(0), dsSettings.dtUDPsettingsRow)
+        udp.tbIPaddress = "127.0.0.1"
+        udp.tbRemotePort = CStr(CType(listener.Client.LocalEndPoint, IPEndPoint).Port)
+        CType(BridgeUtilities.TargetsBackup, DataTable).Rows.Clear()
+        Return form
+    End Function
+
+    ''' <summary>A vessel document for key ("" adds one), through the calls BaseSelectTargets makes.</summary>
+    Private Shared Function OpenVessel(key As String) As AIS_ClassA_Vessel
+        Dim vessel As Object = New AIS_ClassA_Vessel(key, Global.AISTargetsCreator.My.Resources.QuestionValue, Global.AISTargetsCreator.My.Resources.NewValue)
+        vessel.LoadFromXML = My.Application.Info.DirectoryPath
+        vessel.LoadVesselFromFile = If(key = "", Global.AISTargetsCreator.My.Resources.DefaultMmsi, key)
+        vessel.EditVessel = vessel.LoadVesselFromFile
+        vessel.RegisterXmlEvents()
+        Return CType(vessel, AIS_ClassA_Vessel)
+    End Function
+
+    ''' <summary>Runs action, closing (and recording) the message boxes it shows.</summary>
+    Private Shared Function Dismissing(action As Action) As List(Of String)
+        Dim shown As New List(Of String)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                   If f.GetType().Name.Contains("MessageBox") Then
+                                       shown.Add(f.Controls.Cast(Of Control)().Select(Function(c) c.Text).FirstOrDefault(Function(x) x <> ""))
+                                       f.Close()
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Stop()
+        End Try
+        Return shown
+    End Function
+
+    Private Shared Function Receive(listener As UdpClient, seconds As Double, until As Func(Of List(Of String), Boolean)) As List(Of String)
+        Dim got As New List(Of String)
+        Dim from As New IPEndPoint(IPAddress.Any, 0)
+        Dim deadline = Now.AddSeconds(seconds)
+        Do While Now < deadline AndAlso Not until(got)
+            Application.DoEvents()
+            Do While listener.Available > 0
+                got.Add(Text.Encoding.ASCII.GetString(listener.Receive(from)))
+            Loop
+            Threading.Thread.Sleep(10)
+        Loop
+        Return got
+    End Function
+
+    ' The armoured payload of each AIS sentence whose header (after the reception reason) is header.
+    Private Shared Function Payloads(got As List(Of String), header As String) As List(Of String)
+        Dim found As New List(Of String)
+        For Each d In got
+            Dim at = d.IndexOf(header)
+            If at < 0 OrElse at > 8 Then Continue For
+            Dim rest = d.Substring(at + header.Length)
+            rest = rest.Substring(rest.IndexOf(S(8696)) + S(8696).Length)
+            found.Add(rest.Substring(0, rest.LastIndexOf(S(8706))))
+        Next
+        Return found
+    End Function
+
+    Private Shared Function Bits(payload As String) As String
+        Dim b As New Text.StringBuilder
+        For Each c As Char In payload
+            Dim v = AscW(c) - 48
+            If v > 40 Then v -= 8
+            b.Append(Convert.ToString(v, 2).PadLeft(6, "0"c))
+        Next
+        Return b.ToString()
+    End Function
+
+    Private Shared Function U(b As String, pos As Integer, len As Integer) As Long
+        Return Convert.ToInt64(b.Substring(pos, len), 2)
+    End Function
+
+    Private Shared Function SignedValue(b As String, pos As Integer, len As Integer) As Long
+        Dim v = U(b, pos, len)
+        Return If(b(pos) = "1"c, v - (1L << len), v)
+    End Function
+
+    Private Shared Function T(b As String, pos As Integer, chars As Integer) As String
+        Dim r = ""
+        For i = 0 To chars - 1
+            Dim v = CInt(U(b, pos + 6 * i, 6))
+            r &= ChrW(If(v < 32, v + 64, v))
+        Next
+        Return r.TrimEnd("@"c, " "c)
+    End Function
+
+    Private Shared Sub FillVessel(v As AIS_ClassA_Vessel)
+        v.tbMMSI.Text = "244123456"
+        v.tbIMOnumber.Text = "9074729"
+        v.tbCallSign.Text = "PD1234"
+        v.tbName.Text = "SEA STAR"
+        v.tbCOG.Text = "0"
+        v.tbSOG.Text = "3000"
+        v.tbHDG.Text = "0"
+        v.cmbNavStatus.SelectedIndex = 5
+        v.tbIntervalMessage1.Value = 1
+        v.tbIntervalMessage5.Value = 1
+        ' The boxes' masks are the string table's; the text is what LatitudeToDecimal reads.
+        v.DegreesInputBox1.Mask = ""
+        v.DegreesInputBox2.Mask = ""
+        v.DegreesInputBox1.Text = "30" & S(28202) & "15.2" & S(28230) & S(8924)
+        v.DegreesInputBox2.Text = "10" & S(28202) & "20.2" & S(28230) & S(18084)
+        v.TimeStepNumericUpDown.Value = 1
+    End Sub
+
+    <Fact>
+    Public Sub StartOverUdpSendsMessages1And5OfTheDocumentMovesItAndStopEndsIt()
+        Using listener As New UdpClient(New IPEndPoint(IPAddress.Loopback, 0))
+            Dim form = StartMain(listener)
+            Try
+                Dim v = OpenVessel("")
+                FillVessel(v)
+                ' One position step of 1.5 s after the first reports: 3000 kn north is 1.25' of latitude.
+                v.PositionUpdateTimerInterval = 1500
+                Dim start = v.DegreesInputBox1.Text
+                v.lblAISPort.Text = S(8230)
+                v.btnStart.PerformClick()
+                Dim got = Receive(listener, 6, Function(g) Payloads(g, S(8748)).Count > 0 AndAlso v.DegreesInputBox1.Text <> start)
+                v.btnStop.PerformClick()
+                Assert.False(v.timerMessage1.Enabled OrElse v.timerMessage5.Enabled OrElse v.PositionUpdateTimer.Enabled)
+                Dim m1 = Bits(Payloads(got, S(8682))(0))
+                Assert.Equal({1L, 244123456, 5, 1023, 0, 0}, {U(m1, 0, 6), U(m1, 8, 30), U(m1, 38, 4), U(m1, 50, 10), U(m1, 116, 12), U(m1, 128, 9)})
+                Assert.Equal({6202000L, 18152000L}, {SignedValue(m1, 61, 28), SignedValue(m1, 89, 27)})
+                Dim m5 = Bits(Payloads(got, S(8734))(0) & Payloads(got, S(8748))(0))
+                Assert.Equal({5L, 244123456, 9074729}, {U(m5, 0, 6), U(m5, 8, 30), U(m5, 40, 30)})
+                Assert.Equal({"PD1234", "SEA STAR"}, {T(m5, 70, 7), T(m5, 112, 20)})
+                Assert.Equal(BridgeUtilities.DecimalToLatitude(1816.45D), v.DegreesInputBox1.Text)
+                Assert.Equal(BridgeUtilities.DecimalToLongitude(620.2D), v.DegreesInputBox2.Text)
+            Finally
+                form.Dispose()
+            End Try
+        End Using
+    End Sub
+End Class
