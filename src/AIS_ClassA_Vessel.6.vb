@@ -116,7 +116,7 @@ Partial Public Class AIS_ClassA_Vessel
         If Not SyncTabsCheckBox.Checked Then Exit Sub
 
         For Each document As TD.SandDock.TabbedDocument In My.Forms.frmMain.SandDockManager1.GetDockControls(TD.SandDock.DockSituation.Document)
-            If Me.Text = document.Text Then Continue For
+            If document Is Me Then Continue For
             If document.Tag <> Localization.ColumnNames.GetString(7988) Then Continue For
 
             ' A tab without that nested control chain throws, and the empty Catch skips it.

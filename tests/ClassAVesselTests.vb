@@ -44,7 +44,7 @@ Public Class ClassAVesselTests
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
                                    If f.GetType().Name.Contains("MessageBox") Then
-                                       shown.Add(f.Controls.Cast(Of Control)().Select(Function(c) c.Text).FirstOrDefault(Function(x) x <> ""))
+                                       shown.Add(f.Text)
                                        f.Close()
                                    End If
                                Next
@@ -155,6 +155,80 @@ Public Class ClassAVesselTests
                 Assert.Equal({"PD1234", "SEA STAR"}, {T(m5, 70, 7), T(m5, 112, 20)})
                 Assert.Equal(BridgeUtilities.DecimalToLatitude(1816.45D), v.DegreesInputBox1.Text)
                 Assert.Equal(BridgeUtilities.DecimalToLongitude(620.2D), v.DegreesInputBox2.Text)
+            Finally
+                form.Dispose()
+            End Try
+        End Using
+    End Sub
+    <Fact>
+    Public Sub SaveRefusesASixDigitImoAndEditingOpensTheSavedTargetWithItsDialog()
+        Using listener As New UdpClient(New IPEndPoint(IPAddress.Loopback, 0))
+            Dim form = StartMain(listener)
+            Try
+                Dim v = OpenVessel("")
+                FillVessel(v)
+                v.tbIMOnumber.Text = "907472"
+                Dim shown = Dismissing(Sub()
+                                           Try
+                                               v.btnSave.PerformClick()
+                                           Catch ex As MissingMemberException
+                                           End Try
+                                       End Sub)
+                Assert.Single(shown)
+                Assert.Null(AIS_ClassA_frmUpdate.FindTarget("907472"))
+                v.tbIMOnumber.Text = "9074729"
+                v.btnSave.PerformClick()
+                Assert.Equal("9074729", v.TabText)
+                Dim edited = OpenVessel("9074729")
+                Assert.Equal({"9074729", "244123456", "SEA STAR", "PD1234"}, {edited.TabText, edited.tbMMSI.Text, edited.tbName.Text, edited.tbCallSign.Text})
+                Dim dialog = form.SandDockManager1.GetDockControls().OfType(Of AIS_ClassA_frmUpdate)().Single()
+                Application.DoEvents()
+                Assert.Equal({"9074729", "SEA STAR"}, {dialog.TabText, dialog.tbName.Text})
+            Finally
+                form.Dispose()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheUpdateDialogSavesAndLoadsTllRaimAndDestination()
+        Using listener As New UdpClient(New IPEndPoint(IPAddress.Loopback, 0))
+            Dim form = StartMain(listener)
+            Try
+                Dim added As New AIS_ClassA_frmUpdate()
+                added.Manager = form.SandDockManager1
+                added.Open()
+                Application.DoEvents()
+                added.tbImoNumber.Text = "1234567"
+                added.chkRAIM.Checked = True
+                added.chkTLL.Checked = True
+                added.tbDestination.Text = "ROTTERDAM"
+                added.btnSave.PerformClick()
+                Dim edited As New AIS_ClassA_frmUpdate()
+                edited.TargetName = "1234567"
+                edited.Manager = form.SandDockManager1
+                edited.Open()
+                Application.DoEvents()
+                Assert.True(edited.chkRAIM.Checked AndAlso edited.chkTLL.Checked)
+                Assert.Equal("ROTTERDAM", edited.tbDestination.Text)
+            Finally
+                form.Dispose()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OnlyOneTargetCanBeOwnShip()
+        Using listener As New UdpClient(New IPEndPoint(IPAddress.Loopback, 0))
+            Dim form = StartMain(listener)
+            Try
+                Dim first = OpenVessel("")
+                Dim second = OpenVessel("")
+                first.chkOwnShip.Checked = True
+                Dim shown = Dismissing(Sub() second.chkOwnShip.Checked = True)
+                Assert.Single(shown)
+                Assert.True(first.chkOwnShip.Checked)
+                Assert.False(second.chkOwnShip.Checked)
             Finally
                 form.Dispose()
             End Try
