@@ -234,4 +234,57 @@ Public Class ClassAVesselTests
             End Try
         End Using
     End Sub
+    <Fact>
+    Public Sub RadarSentencesCarryTheCpaAgainstTheOwnShipGps()
+        Using listener As New UdpClient(New IPEndPoint(IPAddress.Loopback, 0))
+            Dim form = StartMain(listener)
+            Try
+                ' A saved GPS state (as GpsTests has it), then GPS 1.
+                Dim table = CType(BridgeUtilities.GpsTable, dsInstruments.dtGPSDataTable)
+                table.Clear()
+                Dim row = CType(table.NewRow(), dsInstruments.GpsRow)
+                row.ID = "" : row.Description = "" : row.DegreesInputBox1 = "" : row.DegreesInputBox2 = ""
+                row.tbCourse = "0" : row.tbVelocity = "0" : row.tbAltitude = "0" : row.udUTCOffset = "0" : row.tbMagVar = "0"
+                row.DateTimePicker1 = CStr(Now) : row.DateTimePicker2 = CStr(Now) : row.lblEW = S(18084)
+                row.GsvEnabled = CStr(False) : row.lblScenarioRoute = "" : row.udPosUpdate = "1"
+                table.Rows.Add(row)
+                form.btnGPS1.PerformClick()
+                Application.DoEvents()
+                ' The own ship: the GPS document under the tab text the radar looks for, at 30°00'N
+                ' 10°00'E heading north at 10 kn (its position boxes under the names Class A reads).
+                Dim gps = CType(form.SandDockManager1.ActiveTabbedDocument, BaseGPS)
+                gps.TabText = S(8762)
+                gps.DegreesInputBox1.Name = S(6458)
+                gps.DegreesInputBox2.Name = S(6386)
+                gps.DegreesInputBox1.Mask = ""
+                gps.DegreesInputBox2.Mask = ""
+                gps.DegreesInputBox1.Text = "30" & S(28202) & "0" & S(28230) & S(8924)
+                gps.DegreesInputBox2.Text = "10" & S(28202) & "0" & S(28230) & S(18084)
+                gps.tbCourse.Text = "0"
+                gps.tbVelocity.Text = "10"
+                ' The target 5' north heading south at 10 kn: they meet (CPA 0) in 15 minutes.
+                Dim v = OpenVessel("")
+                FillVessel(v)
+                v.DegreesInputBox1.Text = "30" & S(28202) & "5" & S(28230) & S(8924)
+                v.DegreesInputBox2.Text = "10" & S(28202) & "0" & S(28230) & S(18084)
+                v.tbCOG.Text = "180"
+                v.tbSOG.Text = "10"
+                v.PositionUpdateTimerInterval = 60000
+                v.lblAISPort.Text = S(8230)
+                v.lblRadarPort.Text = S(8230)
+                v.btnStart.PerformClick()
+                Dim radar = S(8780)
+                Dim got = Receive(listener, 5, Function(g) g.Any(Function(d) d.StartsWith(radar & S(8838))))
+                v.btnStop.PerformClick()
+                Assert.Contains(got, Function(d) d.StartsWith(radar & S(8790)))
+                Assert.Contains(got, Function(d) d.StartsWith(radar & S(8930)))
+                Dim field As Func(Of Double, Integer, String) = Function(x, style) S(8240) & Replace(Format(x, S(style)), S(8240), S(8774)) & S(8240)
+                Dim ttm = got.First(Function(d) d.StartsWith(radar & S(8838)))
+                Assert.Contains(field(5, 8850) & Replace(Format(360, S(8870)), S(8240), S(8774)) & S(8240), ttm)
+                Assert.Contains(field(0, 8850) & Replace(Format(15, S(8902)), S(8240), S(8774)) & S(8240), ttm)
+            Finally
+                form.Dispose()
+            End Try
+        End Using
+    End Sub
 End Class
