@@ -198,11 +198,11 @@ Partial Class AIS_ClassA_Vessel
         If row IsNot Nothing Then FillTargetRow(row)
     End Sub
 
-    ''' <summary>Saves a new target as a new Class A ("*") row, keyed by its IMO number.</summary>
+    ''' <summary>Saves a new target as a new Class A row (the targets manager's marker), keyed by its IMO number.</summary>
     Private Sub LoadVesselTargets()
         Dim row As dsTargets.dtTargetRow = CType(BridgeUtilities.TargetsBackup.NewRow(), dsTargets.dtTargetRow)
         row.ID = tbIMOnumber.Text
-        row.Type = "*"
+        row.Type = Localization.ColumnNames.GetString(5092)
         FillTargetRow(row)
         BridgeUtilities.TargetsBackup.Rows.Add(row)
         Me.TabText = row.ID

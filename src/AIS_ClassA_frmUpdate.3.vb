@@ -15,7 +15,7 @@ Partial Public Class AIS_ClassA_frmUpdate
                     ' The key is rewritten to the new IMO number, so an edited IMO number renames
                     ' the row rather than adding a second one.
                     Target.ID = Me.tbImoNumber.Text
-                    Target.Type = "*"
+                    Target.Type = Localization.ColumnNames.GetString(5092)
                     Target.tbMMSI = Me.tbMMSI.Text
                     Target.tbCallSign = Me.tbCallSign.Text
                     Target.tbIMO_No = Me.tbImoNumber.Text
@@ -61,7 +61,7 @@ Partial Public Class AIS_ClassA_frmUpdate
         Dim Target As dsTargets.dtTargetRow = CType(AisInstrumentData.BridgeUtilities.TargetsBackup.NewRow(), dsTargets.dtTargetRow)
         Try
             Target.ID = Me.tbImoNumber.Text
-            Target.Type = "*"
+            Target.Type = Localization.ColumnNames.GetString(5092)
             Target.tbMMSI = Me.tbMMSI.Text
             Target.tbCallSign = Me.tbCallSign.Text
             Target.tbIMO_No = Me.tbImoNumber.Text
