@@ -108,10 +108,6 @@ Partial Class AIS_ClassA_Vessel
         Me.tsDock = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.tsClose = New System.Windows.Forms.ToolStripMenuItem()
-        CType(Me.tbIntervalMessage5, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.tbIntervalMessage1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.tbROT, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TimeStepNumericUpDown, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'grpMessageData: message 5 (ship and voyage data) above message 1 (navigation data)
@@ -354,10 +350,6 @@ Partial Class AIS_ClassA_Vessel
         Me.Size = New System.Drawing.Size(725, 520)
         Me.TabText = Localization.ColumnNames.GetString(4878)
         Me.Text = Me.TabText
-        CType(Me.tbIntervalMessage5, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.tbIntervalMessage1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.tbROT, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TimeStepNumericUpDown, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         PointAliases()
         WireHandlers()
@@ -391,7 +383,6 @@ Partial Class AIS_ClassA_Vessel
         interval.Maximum = 600
         interval.Value = seconds
         interval.Size = New System.Drawing.Size(60, 21)
-        interval.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
     End Sub
 
     Private Sub PointAliases()
