@@ -41,7 +41,6 @@ Partial Public Class AIS_ClassA_Vessel
             elapsedSeconds = PositionUpdateTimerInterval / 1000
         Else
             elapsedSeconds = DateDiff(Microsoft.VisualBasic.DateInterval.Second, _lastPositionUpdate2, Now, Microsoft.VisualBasic.FirstDayOfWeek.Sunday, Microsoft.VisualBasic.FirstWeekOfYear.Jan1)
-            elapsedSeconds = 1
         End If
         _lastPositionUpdate2 = Now
 
@@ -116,9 +115,9 @@ Partial Public Class AIS_ClassA_Vessel
     Private Sub SyncDocumentTabs()
         If Not SyncTabsCheckBox.Checked Then Exit Sub
 
-        For Each document As TD.SandDock.TabbedDocument In My.Forms.MainForm.SandDockManager1.GetDockControls(TD.SandDock.DockSituation.Document)
-            If Me.Text = document.Text Then Continue For
-            If Mid(document.Text, 1, 3) <> Localization.ColumnNames.GetString(7988) Then Continue For
+        For Each document As TD.SandDock.TabbedDocument In My.Forms.frmMain.SandDockManager1.GetDockControls(TD.SandDock.DockSituation.Document)
+            If document Is Me Then Continue For
+            If document.Tag <> Localization.ColumnNames.GetString(7988) Then Continue For
 
             ' A tab without that nested control chain throws, and the empty Catch skips it.
             Try
@@ -151,9 +150,9 @@ Partial Public Class AIS_ClassA_Vessel
         ' always exists after the Add.
         LinkTargetComboBox.Items.Clear()
 
-        For Each dockControl As TD.SandDock.DockControl In My.Forms.MainForm.SandDockManager1.GetDockControls()
+        For Each dockControl As TD.SandDock.DockControl In My.Forms.frmMain.SandDockManager1.GetDockControls()
             If dockControl.DockSituation = TD.SandDock.DockSituation.Document Then
-                If Mid(dockControl.Text, 1, 3) = Localization.ColumnNames.GetString(9362) Then
+                If dockControl.Tag = Localization.ColumnNames.GetString(9362) Then
                     LinkTargetComboBox.Items.Add(dockControl.Text)
                     LinkTargetComboBox.Text = CStr(LinkTargetComboBox.Items(0))
                 End If
@@ -174,15 +173,15 @@ Partial Public Class AIS_ClassA_Vessel
         Dim targetDock As TD.SandDock.DockControl
 
         If LinkTargetCheckBox.Checked Then
-            If Mid(LinkTargetComboBox.Text, 1, 3) = Localization.ColumnNames.GetString(9362) Then
-                For Each dockControl As TD.SandDock.DockControl In My.Forms.MainForm.SandDockManager1.GetDockControls()
-                    If dockControl.DockSituation = TD.SandDock.DockSituation.Document Then
+            If LinkTargetComboBox.Items.Contains(LinkTargetComboBox.Text) Then
+                For Each dockControl As TD.SandDock.DockControl In My.Forms.frmMain.SandDockManager1.GetDockControls()
+                    If dockControl.DockSituation = TD.SandDock.DockSituation.Document AndAlso dockControl.Tag = Localization.ColumnNames.GetString(9362) Then
                         linked = False
                         If dockControl.Text = LinkTargetComboBox.Text Then
                             targetDock = dockControl
                             TargetIdTextBox.Text = targetDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(9372)).Text
                             ReferenceIdTextBox.Text = TargetIdTextBox.Text
-                            TargetNameTextBox.Text = targetDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(9392)).Text
+                            TargetNameTextBox.Text = targetDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(17848)).Text
                             LatitudeMaskedTextBox.Text = targetDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(6458)).Text
                             LongitudeMaskedTextBox.Text = targetDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(6386)).Text
                             linked = True
@@ -207,8 +206,8 @@ Partial Public Class AIS_ClassA_Vessel
     Private Sub OnRefreshTick(ByVal sender As Object, ByVal e As System.EventArgs)
         ' CInt rounds to nearest even. Refresh 10 gives 71 steps, so a rate of 142 sets refresh to
         ' 2.
-        Dim steps As Integer = CInt(709 / My.Forms.MainForm.RefreshNumericUpDown.Value)
-        My.Forms.MainForm.RefreshNumericUpDown.Value = RateNumericUpDown.Value / steps
+        Dim steps As Integer = CInt(709 / My.Forms.frmMain.udRudderControl.Value)
+        My.Forms.frmMain.udRudderControl.Value = RateNumericUpDown.Value / steps
     End Sub
 
 End Class
