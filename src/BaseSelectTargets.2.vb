@@ -15,15 +15,10 @@ Partial Class BaseSelectTargets
     Friend WithEvents lblPortParameters As System.Windows.Forms.Label
     Friend WithEvents btnUnselectAll As System.Windows.Forms.Button
     Friend WithEvents btnSelectAll As System.Windows.Forms.Button
-    Friend WithEvents ChkSelectDataGridViewCheckBoxColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
-    Friend WithEvents TbIMONoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents TypeDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents TbNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents ShipTypeDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents mnuTargetsGrid As System.Windows.Forms.ContextMenuStrip
 
     Friend Overridable Function GetTargetsDataSet() As dsTargets
-        Return _targetsDataSet
+        Return DsTargets1
     End Function
 
     ''' <summary>
@@ -31,11 +26,11 @@ Partial Class BaseSelectTargets
     ''' is changed separately.
     ''' </summary>
     Friend Overridable Sub SetTargetsDataSet(ByVal value As dsTargets)
-        _targetsDataSet = value
+        DsTargets1 = value
     End Sub
 
     Friend Overridable Function GetTargetBindingSource() As System.Windows.Forms.BindingSource
-        Return _targetBindingSource
+        Return TargetsBindingSource
     End Function
 
     ''' <summary>
@@ -43,14 +38,14 @@ Partial Class BaseSelectTargets
     ''' it.
     ''' </summary>
     Friend Overridable Sub SetTargetBindingSource(ByVal value As System.Windows.Forms.BindingSource)
-        _targetBindingSource = value
+        TargetsBindingSource = value
     End Sub
 
     Friend Overridable Function GetHelpToolTip() As System.Windows.Forms.ToolTip
-        Return _helpToolTip
+        Return ToolTip1
     End Function
 
     Friend Overridable Sub SetHelpToolTip(ByVal value As System.Windows.Forms.ToolTip)
-        _helpToolTip = value
+        ToolTip1 = value
     End Sub
 End Class

@@ -7,7 +7,7 @@ Partial Public Class BaseSelectTargets
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
 
-    Dim _otherFilterList As ArrayList
+    Dim _otherFilterList As New ArrayList
 
     Private Sub LoadSettings(sender As Object, e As EventArgs)
         My.Forms.frmMain.lblLoading.Show()
@@ -54,7 +54,7 @@ Partial Public Class BaseSelectTargets
 
         ' Lets the loading label paint before the grid is refreshed.
         Application.DoEvents()
-        RefreshTargetsGrid()
+        RefreshTargets()
 
         ' A failure while listing ports is only reported; the saved settings below are still read.
         Try
@@ -113,6 +113,6 @@ Partial Public Class BaseSelectTargets
         End If
         SetVesselFromGrid(dgv)
         Application.DoEvents()
-        RefreshTargetsGrid()
+        RefreshTargets()
     End Sub
 End Class

@@ -19,9 +19,9 @@ Partial Public Class BaseSelectTargets
         mmsi = cellMmsi
 
         Select Case Me._currentTarget
-            Case "*"
+            Case ResourceStrings.StringTable.GetString(5092)
                 currentVessel = New AIS_ClassA_Vessel(mmsi, My.Resources.QuestionValue, My.Resources.QuestionValue)
-            Case "#"
+            Case ResourceStrings.StringTable.GetString(10718)
                 currentVessel = New AIS_ClassB_Vessel(mmsi, My.Resources.QuestionValue, My.Resources.QuestionValue)
             Case Else
                 MessageBox.Show(My.Resources.UnknownVesselType & Me._currentTarget & My.Resources.UnknownTypeSuffix, My.Resources.UnknownTypeTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -59,7 +59,7 @@ Partial Public Class BaseSelectTargets
                         ' straight after Delete because deleting a newly added row removes it from
                         ' Rows, which would break the enumeration.
                         For Each data As dsTargets.dtTargetRow In BridgeUtilities.TargetsBackup.Rows
-                            If data.sMMSI = mmsi Then
+                            If data.tbMMSI = mmsi Then
                                 Try
                                     data.Delete()
                                     Me._initialized = True
@@ -97,9 +97,9 @@ Partial Public Class BaseSelectTargets
                 ' ItemArray throws, so they are skipped.
                 If (dtRow.RowState <> DataRowState.Deleted) Then
                     Dim objTmpRow As DataRow = objTmpDataSet.NewRow
-                    If (dtRow.sClass = "*" Or dtRow.sClass = "#") Then
+                    If (dtRow.Type = ResourceStrings.StringTable.GetString(5092) Or dtRow.Type = ResourceStrings.StringTable.GetString(10718)) Then
                         ' The values are copied into a separate table with the same schema. The
-                        ' grid therefore shows class A ("*") and class B ("#") targets only,
+                        ' grid therefore shows class A and class B targets only,
                         ' without binding to the backup rows.
                         objTmpRow.ItemArray = dtRow.ItemArray
                         objTmpDataSet.Rows.Add(objTmpRow)

@@ -18,12 +18,12 @@ Partial Public Class BaseSelectTargets
 
         My.Forms.frmMain.tsslStatus.Text = ResourceStrings.StringTable.GetString(24294)
 
-        ' Copies each grid tick into every backup row whose vessel name matches column 1, so
+        ' Copies each grid tick into every backup row whose vessel name matches column 3, so
         ' targets that share a name all take the tick of the last matching grid row.
         For Each dr As DataGridViewRow In dgvTargets.Rows
-            For Each drt As dsTargets.dtTargetRow In BridgeUtilities.TargetsBackup.dtTarget
-                If drt.VessNa = dr.Cells(1).Value Then
-                    drt.Send_AIS = CBool(dr.Cells(0).Value)
+            For Each drt As dsTargets.dtTargetRow In BridgeUtilities.TargetsBackup.Rows
+                If drt.tbName = dr.Cells(3).Value Then
+                    drt.chkSelect = CBool(dr.Cells(0).Value)
                     drt.EndEdit()
                 End If
             Next
@@ -31,12 +31,12 @@ Partial Public Class BaseSelectTargets
 
         UpdateTargetsBackup()
 
-        My.Forms.frmMain.tsslStatus.Text = ResourceStrings.StringTable.GetString(8610) & cmbTargetSet.Text & ResourceStrings.StringTable.GetString(8640)
+        My.Forms.frmMain.tsslStatus.Text = ResourceStrings.StringTable.GetString(8610) & cmbSelectedPort.Text & ResourceStrings.StringTable.GetString(8640)
         Application.DoEvents()
 
         ' Only this named set skips preparation and writes under id 9999. Any other set aborts
         ' here when preparation fails, before any target is built or a summary is shown.
-        If cmbTargetSet.Text <> ResourceStrings.StringTable.GetString(8230) Then
+        If Not cmbSelectedPort.Text.StartsWith(ResourceStrings.StringTable.GetString(8230)) Then
             If PrepareTargets(TargetId, ResourceStrings.StringTable.GetString(7988)) = False Then
                 Exit Sub
             End If
@@ -46,7 +46,7 @@ Partial Public Class BaseSelectTargets
 
         My.Forms.frmMain.tsslStatus.Text = ""
 
-        If IsLicensed() Then
+        If BridgeUtilities.CheckStartupRegistration() Then
             _rowLimit = 999999
         Else
             _rowLimit = 10
@@ -54,13 +54,13 @@ Partial Public Class BaseSelectTargets
 
         ' The limit counts ticked targets only. On the first one past it the form closes without
         ' FinishTargets or the summary, although earlier targets were already written.
-        For Each drTarget As dsTargets.dtTargetRow In BridgeUtilities.TargetsBackup.dtTarget
-            If drTarget.Send_AIS Then
+        For Each drTarget As dsTargets.dtTargetRow In BridgeUtilities.TargetsBackup.Rows
+            If drTarget.chkSelect Then
                 _rowIndex = _rowIndex + 1
 
                 If _rowIndex > _rowLimit Then
                     MessageBox.Show(ResourceStrings.StringTable.GetString(24326), ResourceStrings.StringTable.GetString(24508), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                    btCreateAIS.Enabled = False
+                    btnCreateTargets.Enabled = False
                     My.Forms.frmMain.btnStart.Enabled = False
                     Me.Close()
                     Exit Sub
@@ -69,30 +69,30 @@ Partial Public Class BaseSelectTargets
                 ' The start position is stored and accepted before any message is built, so every
                 ' report below uses it.
                 Dim position As BridgeUtilities.DecimalPair = CType(SetInitialPosition(), BridgeUtilities.DecimalPair)
-                drTarget.Longitude = position.FirstValue
-                drTarget.Latitude = position.SecondValue
+                drTarget.Latitude = position.FirstValue
+                drTarget.Longitude = position.SecondValue
                 drTarget.AcceptChanges()
 
-                _currentTarget = drTarget.Transponder
+                _currentTarget = drTarget.Type
 
                 ' A transponder matching neither class string produces no messages but still
                 ' counts toward the limit.
                 Select Case _currentTarget
                     Case ResourceStrings.StringTable.GetString(5092)
-                        If drTarget.Send_Msg1 Then
+                        If drTarget.chkMsg1Xmit Then
                             BuildAisMessage(drTarget)
                         End If
-                        If drTarget.Send_Msg5 Then
+                        If drTarget.chkMsg5Xmit Then
                             FillVoyageData(drTarget)
                         End If
                     Case ResourceStrings.StringTable.GetString(10718)
-                        If drTarget.Send_Msg18 Then
+                        If drTarget.chkMsg18Xmit Then
                             FillClassBPosition(drTarget)
                         End If
-                        If drTarget.Send_Msg19 Then
+                        If drTarget.chkMsg19Xmit Then
                             FillExtendedClassBPosition(drTarget)
                         End If
-                        If drTarget.Send_Msg24 Then
+                        If drTarget.chkMsg24Xmit Then
                             BuildType24Message(drTarget)
                         End If
                 End Select
@@ -124,33 +124,33 @@ Partial Public Class BaseSelectTargets
 
         r1.msgid = 1 'AIS MESSAGE 1,2,3.
         r1.repeat = 0
-        r1.userid = CUInt(Val(drt.Vessel_ID))
-        r1.nav_status = CByte(Val(drt.NAVSTATUS))
+        r1.userid = CUInt(Val(drt.tbMMSI))
+        r1.nav_status = CByte(Val(drt.cmbNavStatus))
 
         'Turnrate to AIS coding.
         'Calculation is: ROTAIS = 4.733 * SQRT(ROT)
-        If CBool(drt.NoRateOfTurn) Then
+        If CBool(drt.chkNoTI) Then
             r1.rot = 128
         Else
             ' For example, a rate of 10 gives 4.733 * 3.162 = 14.97, sent as 15. A rate of -10
             ' gives 15, stored as (15 Xor 255) + 1 = 241, the two's complement of -15.
-            irot = drt.Turnrate
+            irot = drt.tbROT
             If irot >= 0 Then
-                irot = drt.Turnrate
+                irot = drt.tbROT
                 r1.rot = CByte(4.733 * Math.Sqrt(irot))
             Else
-                irot = drt.Turnrate * -1
+                irot = drt.tbROT * -1
                 irot = 4.733 * Math.Sqrt(irot)
                 r1.rot = CByte((CByte(irot) Xor 255) + 1)
             End If
         End If
 
         'speed is sent in 1/10 kts
-        If Val(drt.SOG) < 0 Or drt.SOG = "" Then
+        If Val(drt.tbSOG) < 0 Or drt.tbSOG = "" Then
             r1.sog = 0
         Else
             ' For example, 12.3 knots becomes 123. Values above 102.2 knots are capped at 1023.
-            r1.sog = CUShort(CShort(drt.SOG * 10))
+            r1.sog = CUShort(CShort(drt.tbSOG * 10))
             If r1.sog >= 1023 Then
                 r1.sog = 1023
             End If
@@ -158,19 +158,19 @@ Partial Public Class BaseSelectTargets
 
         ' These overrides run after the computed value, so plus or minus 709 map to 127 and 129.
         ' The repeated NoRateOfTurn check comes last, so 128 wins over them.
-        If drt.Turnrate = 709 Then
+        If drt.tbROT = 709 Then
             r1.rot = 127
         End If
 
-        If drt.Turnrate = -709 Then
+        If drt.tbROT = -709 Then
             r1.rot = 129
         End If
 
-        If CBool(drt.NoRateOfTurn) Then
+        If CBool(drt.chkNoTI) Then
             r1.rot = 128
         End If
 
-        r1.pos_acc = CByte(Val(drt.PosAccuracy))
+        r1.pos_acc = CByte(Val(drt.cmbPositionAccuracy))
 
         dLatitude = drt.Latitude
         dLongitude = drt.Longitude
@@ -178,23 +178,23 @@ Partial Public Class BaseSelectTargets
         r1.latitude = dLatitude * 10000
 
         'course is sent in 1/10 degree, 0-3599
-        If drt.COG = "" Then
+        If drt.tbCOG = "" Then
             ' An empty course is replaced with the default and written back to the row before
             ' scaling. For example, 123.4 becomes 1234.
-            drt.COG = ResourceStrings.StringTable.GetString(8184)
+            drt.tbCOG = ResourceStrings.StringTable.GetString(8184)
         End If
-        r1.cog = CShort(drt.COG * 10)
+        r1.cog = CShort(drt.tbCOG * 10)
 
         'trueheading is sent without decimals, 0 - 359,  511 = "no data avail."
-        r1.trueheading = CShort(Val(drt.Heading))
+        r1.trueheading = CShort(Val(drt.tbHDG))
 
         'utc_sec is UTC second when data was generated.
         r1.utc_sec = CByte(Date.UtcNow.Second)
 
         ' Stored value 2 is sent as 0, 1 as 2, and anything else as 1.
-        If drt.Regional = 2 Then
+        If drt.chkSpecManInd = 2 Then
             r1.regional = 0
-        ElseIf drt.Regional = 1 Then
+        ElseIf drt.chkSpecManInd = 1 Then
             r1.regional = 2
         Else
             r1.regional = 1
@@ -216,7 +216,7 @@ Partial Public Class BaseSelectTargets
 
         ' The sentence header depends on own vessel or other vessel. Two fixed parts go before the
         ' payload and a fixed tail goes after it.
-        If drt.OwnVessel Then
+        If drt.chkOwnShip Then
             sHeader = ResourceStrings.StringTable.GetString(8650)
         Else
             sHeader = ResourceStrings.StringTable.GetString(8666)
@@ -232,7 +232,7 @@ Partial Public Class BaseSelectTargets
 
         AISMessage = Messageout.ToString
 
-        AisOutput.PutwriteValidMessage(TargetId, AISMessage, True)
+        BridgeUtilities.RunPortLoop(Nothing, TargetId, AISMessage, True)
 
     End Sub
 

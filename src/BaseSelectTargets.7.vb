@@ -14,6 +14,19 @@ Partial Public Class BaseSelectTargets
 
     Public Sub New()
         InitializeControls()
+        AddHandler Me.Load, AddressOf LoadSettings
+        AddHandler cmbSelectedPort.SelectedIndexChanged, AddressOf UpdateStatusDisplay
+        AddHandler btnAddClassA.Click, AddressOf OnResetClicked
+        AddHandler btnAddClassB.Click, AddressOf OnRefreshRequested
+        AddHandler btnEdit.Click, AddressOf OnDataGridChanged
+        AddHandler dgvTargets.CellDoubleClick, AddressOf OnTargetsCellClick
+        AddHandler ToolStripMenuItem1.Click, AddressOf OnSelectAllClick
+        AddHandler btnDelete.Click, AddressOf OnDeleteClicked
+        AddHandler ToolStripMenuItem2.Click, AddressOf OnUnselectAllClick
+        AddHandler btnSelectAll.Click, AddressOf EnableTargetRows
+        AddHandler btnUnselectAll.Click, AddressOf DisableTargetRows
+        AddHandler btnCreateTargets.Click, AddressOf OnTargetsRefresh
+        AddHandler dgvTargets.CellClick, AddressOf OnTargetCellClick
     End Sub
 
     ''' <summary>
@@ -33,42 +46,42 @@ Partial Public Class BaseSelectTargets
         With msg24A
             .msgid = 24
             .repeat = 0
-            .userid = CUInt(Val(row.MMSI))
+            .userid = CUInt(Val(row.tbMMSI))
             .partnumber = 0
             ' The name is fixed at 20 characters: longer names are cut and shorter ones padded
             ' with spaces.
-            .name = Mid(row.V_Name, 1, 20).PadRight(20, " ")
+            .name = Mid(row.tbName, 1, 20).PadRight(20, " ")
         End With
 
         msg24B = New clsBinaryAISMessage.aismsg_24B
         With msg24B
             .msgid = 24
             .repeat = 0
-            .userid = CUInt(Val(row.MMSI))
+            .userid = CUInt(Val(row.tbMMSI))
             .partnumber = 1
             .type_of_ship = CByte(Val(row.ShipType))
             ' For ship types above 60 the cargo code is added to the type, e.g. type 70 with cargo
             ' 4 gives 74; a sum above 255 makes CByte throw an OverflowException.
             If Val(row.ShipType) > 60 Then
-                .type_of_ship += CByte(Val(row.CargoType))
+                .type_of_ship += CByte(Val(row.cmbTypeOfCargo))
             End If
-            If Len(row.VendorID) <= 0 Then
+            If Len(row.tbVendorId) <= 0 Then
                 .vendorid = ""
             Else
-                .vendorid = row.VendorID
+                .vendorid = row.tbVendorId
             End If
             ' An empty call sign stays empty; any other is cut or padded to 7 characters.
-            If Len(row.CallSign) <= 0 Then
+            If Len(row.tbCallSign) <= 0 Then
                 .call_sign = ""
             Else
-                .call_sign = Mid(row.CallSign, 1, 7).PadRight(7, " ")
+                .call_sign = Mid(row.tbCallSign, 1, 7).PadRight(7, " ")
             End If
             ' Val reads non-numeric text as 0, so such a dimension becomes 0; a negative or
             ' too-large value makes CUShort or CByte throw.
-            .bow = CUShort(Val(row.ToBow))
-            .stern = CUShort(Val(row.ToStern))
-            .port = CByte(Val(row.ToPort))
-            .starboard = CByte(Val(row.ToStarboard))
+            .bow = CUShort(Val(row.tbDim_A))
+            .stern = CUShort(Val(row.tbDim_B))
+            .port = CByte(Val(row.tbDim_C))
+            .starboard = CByte(Val(row.tbDim_D))
             .spare = 0
         End With
 
@@ -83,13 +96,13 @@ Partial Public Class BaseSelectTargets
         tmpSb.Append("")
         ' Only the first 40 characters of the encoded payload go into the sentence.
         tmpSb.Append(Mid(encodedMsg, 1, 40))
-        tmpSb.Append(",0*")
+        tmpSb.Append(",0")
 
         myNMEASentence = tmpSb.ToString
 
         ' Both parts are stored under the current TargetId, which in this class only
         ' UpdateStatusDisplay sets.
-        ShipsList.sbSetItem(Me.DgSelectTargetsGrid, TargetId, myNMEASentence, True)
+        BridgeUtilities.RunPortLoop(Nothing, TargetId, myNMEASentence, True)
 
         encodedMsg = myAISMessage.At_sbGetBinaryMessage(msg24B)
 
@@ -100,11 +113,11 @@ Partial Public Class BaseSelectTargets
         tmpSb2.Append("1,")
         tmpSb2.Append("")
         tmpSb2.Append(Mid(encodedMsg, 1, 40))
-        tmpSb2.Append(",0*")
+        tmpSb2.Append(",0")
 
         myNMEASentence = tmpSb2.ToString
 
-        ShipsList.sbSetItem(Me.DgSelectTargetsGrid, TargetId, myNMEASentence, True)
+        BridgeUtilities.RunPortLoop(Nothing, TargetId, myNMEASentence, True)
     End Sub
 
     Public Function SetInitialPosition() As Object
@@ -116,7 +129,7 @@ Partial Public Class BaseSelectTargets
         If range < 1D Then
             range = 10
         End If
-        Return CalculateRangeResult(latitude, longitude, range)
+        Return BridgeUtilities.CalculateDestinationPoint(latitude, longitude, range)
     End Function
 
     Private Sub UpdateStatusDisplay(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -125,13 +138,13 @@ Partial Public Class BaseSelectTargets
         Dim udpText As System.Text.StringBuilder
         Dim portText As System.Text.StringBuilder
 
-        If cboPort.Text.StartsWith("") Then
+        If cmbSelectedPort.Text.StartsWith(ResourceStrings.StringTable.GetString(8230)) Then
             ' Names of three characters or fewer select settings row 0; longer names use the
             ' number after the third character, e.g. "UDP2" selects row 2.
-            If Len(cboPort.Text) <= 3 Then
+            If Len(cmbSelectedPort.Text) <= 3 Then
                 settingsIndex = 0
             Else
-                settingsIndex = CInt(Mid(cboPort.Text, 4))
+                settingsIndex = CInt(Mid(cmbSelectedPort.Text, 4))
             End If
             udpRow = CType(BridgeUtilities.SettingsBackupPath.Rows(settingsIndex), dsSettings.dtUDPsettingsRow)
             udpText = New System.Text.StringBuilder
@@ -170,22 +183,22 @@ Partial Public Class BaseSelectTargets
 
     Private Sub EnableTargetRows(ByVal sender As Object, ByVal e As System.EventArgs)
         For Each targetRow As dsTargets.dtTargetRow In BridgeUtilities.TargetsBackup.Rows
-            targetRow.Enabled = True
+            targetRow.chkSelect = True
             ' AcceptChanges commits each change, so the rows do not show as modified afterwards.
             targetRow.AcceptChanges()
         Next
         ' Lets pending window messages run before the grid is refreshed.
         Application.DoEvents()
-        RefreshTargetGrid()
+        RefreshTargets()
     End Sub
 
     Private Sub DisableTargetRows(ByVal sender As Object, ByVal e As System.EventArgs)
         For Each targetRow As dsTargets.dtTargetRow In BridgeUtilities.TargetsBackup.Rows
-            targetRow.Enabled = False
+            targetRow.chkSelect = False
             targetRow.AcceptChanges()
         Next
         Application.DoEvents()
-        RefreshTargetGrid()
+        RefreshTargets()
     End Sub
 
     Private Sub OnTargetCellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)

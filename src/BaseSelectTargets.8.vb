@@ -8,13 +8,9 @@ Imports AisInstrumentData
 Partial Public Class BaseSelectTargets
     Inherits TD.SandDock.UserTabbedDocument
 
-    Friend WithEvents dtPortsBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents dsTargets As dsTargets
 
-    Friend WithEvents ttToolTip As System.Windows.Forms.ToolTip
 
 #Region "Form objects"
-    Private _cargoTypeList As ArrayList
 
 #End Region
 
@@ -36,35 +32,35 @@ Partial Public Class BaseSelectTargets
                 ' missing or non-numeric value makes the lookup fail and ends the fill.
                 Dim mmsi As String = CStr(dgvTargets.Rows(index).Cells(1).Value)
                 Me._currentTarget = CStr(dgvTargets.SelectedCells(2).Value)
-                target = BridgeUtilities.TargetsBackup.Select("MMSI=" & mmsi)
+                target = BridgeUtilities.TargetsBackup.Select("[" & BridgeUtilities.TargetsBackup.tbMMSIColumn.ColumnName & "]=" & mmsi)
 
                 f = My.Forms.frmMain
 
                 f.txtClass.Text = target(0).Type
-                f.txtDestMMSI.Text = target(0).MMSI
-                f.txtCallSign.Text = target(0).CallSign
-                f.txtIMO.Text = target(0).TbIMONo
+                f.txtDestMMSI.Text = target(0).tbMMSI
+                f.txtCallSign.Text = target(0).tbCallSign
+                f.txtIMO.Text = target(0).tbIMO_No
                 f.txtName.Text = target(0).TbName
-                f.txtDraught.Text = target(0).Draft
+                f.txtDraught.Text = target(0).tbDraught
                 f.txtShiptype.Text = target(0).Shiptype
                 ' Cargo type, position device and nav status are stored as indexes into the lookup
                 ' lists. Mid from position 5 drops the first four characters, so a 10-character
                 ' entry shows its last 6. An index outside a list throws into the catch.
-                f.txtCargoType.Text = Mid(CStr(Me._cargoTypeList(target(0).CargoType)), 5)
-                f.txtPosDevice.Text = Mid(CStr(Me._classBFilterList(target(0).PosDevice)), 5)
-                f.txtDestination.Text = target(0).Destination
+                f.txtCargoType.Text = Mid(CStr(Me._otherFilterList(target(0).cmbTypeOfCargo)), 5)
+                f.txtPosDevice.Text = Mid(CStr(Me._classBFilterList(target(0).cmbPositionDevice)), 5)
+                f.txtDestination.Text = target(0).tbDestination
                 ' Val returns 0 for empty or non-numeric text, so such an ETA is shown blank.
-                If Val(target(0).Eta) = 0 Then
+                If Val(target(0).dtpETA) = 0 Then
                     f.txtEta.Text = ""
                 Else
-                    f.txtEta.Text = target(0).Eta
+                    f.txtEta.Text = target(0).dtpETA
                 End If
-                f.txtNavStatus.Text = Mid(CStr(Me._classAFilterList(CInt(target(0).NavStatus))), 5)
-                f.txtLat.Text = target(0).Ypos
-                f.txtLong.Text = target(0).Xpos
-                f.txtMotion.Text = target(0).Course
-                f.txtSpeed.Text = target(0).Speed
-                f.txtHeading.Text = target(0).Heading
+                f.txtNavStatus.Text = Mid(CStr(Me._classAFilterList(CInt(target(0).cmbNavStatus))), 5)
+                f.txtLat.Text = target(0).Latitude
+                f.txtLong.Text = target(0).Longitude
+                f.txtMotion.Text = target(0).tbCOG
+                f.txtSpeed.Text = target(0).tbSOG
+                f.txtHeading.Text = target(0).tbHDG
                 f = Nothing
 
             Catch ex As Exception
@@ -102,18 +98,12 @@ Partial Public Class BaseSelectTargets
         Dim current As dsSettings.dtUDPsettingsRow
         Dim i As Integer
 
-        If BridgeUtilities.SettingsBackupPath.dtUDPsettings.Count > 0 Then
+        If BridgeUtilities.SettingsBackupPath.Count > 0 Then
             Try
-                For i = 0 To (BridgeUtilities.SettingsBackupPath.dtUDPsettings.Count - 1)
-                    current = BridgeUtilities.SettingsBackupPath.dtUDPsettings(i)
+                For i = 0 To (BridgeUtilities.SettingsBackupPath.Count - 1)
+                    current = BridgeUtilities.SettingsBackupPath(i)
                     If CBool(current(1)) Then
-                        ' An enabled first row shows the placeholder text instead of its own
-                        ' value.
-                        If i = 0 Then
-                            combo.Items.Add("No port available")
-                        Else
-                            combo.Items.Add(current(0))
-                        End If
+                        combo.Items.Add(current(0))
                     End If
                 Next
 

@@ -14,32 +14,15 @@ Partial Public Class BaseSelectTargets
     'Windows 窗体设计器所必需的
     Private _components As System.ComponentModel.IContainer
 
-    Friend WithEvents _groupBoxOne As System.Windows.Forms.GroupBox
-    Friend WithEvents _targetsGrid As System.Windows.Forms.DataGridView
-    Friend WithEvents _targetsDataSet As AISTargetsCreator.dsTargets
-    Friend WithEvents _targetBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents _addClassAButton As System.Windows.Forms.Button
-    Friend WithEvents _deleteButton As System.Windows.Forms.Button
-    Friend WithEvents _editButton As System.Windows.Forms.Button
-    Friend WithEvents _addClassBButton As System.Windows.Forms.Button
-    Friend WithEvents _groupBoxThree As System.Windows.Forms.GroupBox
-    Friend WithEvents _helpToolTip As System.Windows.Forms.ToolTip
-    Friend WithEvents _createTargetsButton As System.Windows.Forms.Button
-    Friend WithEvents _selectedPortComboBox As System.Windows.Forms.ComboBox
-    Friend WithEvents _filterGroupBox As System.Windows.Forms.GroupBox
-    Friend WithEvents _portLabel As System.Windows.Forms.Label
-    Friend WithEvents _portParametersLabel As System.Windows.Forms.Label
-    Friend WithEvents _unselectAllButton As System.Windows.Forms.Button
-    Friend WithEvents _selectAllButton As System.Windows.Forms.Button
+    Friend WithEvents DsTargets1 As AISTargetsCreator.dsTargets
+    Friend WithEvents TargetsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
 
-    Friend WithEvents _selectCheckColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
-    Friend WithEvents _imoNoColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents _typeColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents _nameColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents _shipTypeColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents _targetsGridContextMenu As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents _firstMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _secondMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents chkSelectColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents tbIMONoColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TypeColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NameColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ShipTypeColumn As System.Windows.Forms.DataGridViewTextBoxColumn
 
 #Region "Global Variables"
     Private _selectedRowIndex As Integer

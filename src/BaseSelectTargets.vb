@@ -246,7 +246,7 @@ Partial Class BaseSelectTargets
         '
         'chkSelectColumn
         '
-        Me.chkSelectColumn.DataPropertyName = ""
+        Me.chkSelectColumn.DataPropertyName = Me.DsTargets1.dtTarget.chkSelectColumn.ColumnName
         ' Fill weights apply only to columns sized in Fill mode. Here the grid keeps the default
         ' None, so Width decides. The widths total 50 + 102 + 58 + 171 + 177 = 558, which leaves
         ' 20 px of the 578 px grid.
@@ -258,7 +258,7 @@ Partial Class BaseSelectTargets
         '
         'tbIMONoColumn
         '
-        Me.tbIMONoColumn.DataPropertyName = ""
+        Me.tbIMONoColumn.DataPropertyName = Me.DsTargets1.dtTarget.tbMMSIColumn.ColumnName
         Me.tbIMONoColumn.FillWeight = 91.26792!
         Me.tbIMONoColumn.HeaderText = ""
         Me.tbIMONoColumn.Name = "tbIMONoColumn"
@@ -269,7 +269,7 @@ Partial Class BaseSelectTargets
         '
         'TypeColumn
         '
-        Me.TypeColumn.DataPropertyName = ""
+        Me.TypeColumn.DataPropertyName = Me.DsTargets1.dtTarget.TypeColumn.ColumnName
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         Me.TypeColumn.DefaultCellStyle = DataGridViewCellStyle2
         Me.TypeColumn.FillWeight = 52.0948!
@@ -280,7 +280,7 @@ Partial Class BaseSelectTargets
         '
         'NameColumn
         '
-        Me.NameColumn.DataPropertyName = ""
+        Me.NameColumn.DataPropertyName = Me.DsTargets1.dtTarget.tbNameColumn.ColumnName
         Me.NameColumn.FillWeight = 153.4094!
         Me.NameColumn.HeaderText = ""
         Me.NameColumn.Name = "NameColumn"
@@ -289,7 +289,7 @@ Partial Class BaseSelectTargets
         '
         'ShipTypeColumn
         '
-        Me.ShipTypeColumn.DataPropertyName = ""
+        Me.ShipTypeColumn.DataPropertyName = Me.DsTargets1.dtTarget.ShipTypeColumn.ColumnName
         Me.ShipTypeColumn.FillWeight = 158.425!
         Me.ShipTypeColumn.HeaderText = ""
         Me.ShipTypeColumn.Name = "ShipTypeColumn"
