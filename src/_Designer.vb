@@ -1,32 +1,24 @@
 Option Strict Off
 Option Explicit On
 
-<Global.System.Serializable(),  _
- Global.System.ComponentModel.ToolboxItem(True),  _
- Global.System.ComponentModel.DesignerCategory("code"),  _
- Global.System.Xml.Serialization.XmlSchemaProvider("GetTypedDataSetSchema"),  _
- Global.System.ComponentModel.Design.HelpKeyword("vs.data.DataSet"),  _
- Global.System.Xml.Serialization.XmlRoot("dsTargets")>  _
 Partial Public Class dsTargets
     Inherits Global.System.Data.DataSet
     
-    <Global.System.Serializable(),  _
-     Global.System.Xml.Serialization.XmlSchemaProvider("GetTypedTableSchema")>  _
     Partial Public Class dtTargetDataTable
         Inherits Global.System.Data.TypedTableBase(Of dtTargetRow)
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitializeColumns()
-            Me.column1 = CType(Me.GetColumnByName(Me.GetColumns(Me), Localization.ColumnNames.GetString(43084)), Global.System.Data.DataColumn)
-            Me.column2 = CType(Me.GetColumnByName(Me.GetColumns(Me), Localization.ColumnNames.GetString(22910)), Global.System.Data.DataColumn)
-            Me.column3 = CType(Me.GetColumnByName(Me.GetColumns(Me), Localization.ColumnNames.GetString(1338)), Global.System.Data.DataColumn)
-            Me.column4 = CType(Me.GetColumnByName(Me.GetColumns(Me), Localization.ColumnNames.GetString(4234)), Global.System.Data.DataColumn)
-            Me.column5 = CType(Me.GetColumnByName(Me.GetColumns(Me), Localization.ColumnNames.GetString(4160)), Global.System.Data.DataColumn)
-            Me.column6 = CType(Me.GetColumnByName(Me.GetColumns(Me), Localization.ColumnNames.GetString(22804)), Global.System.Data.DataColumn)
-            Me.column7 = CType(Me.GetColumnByName(Me.GetColumns(Me), Localization.ColumnNames.GetString(23086)), Global.System.Data.DataColumn)
-            Me.column8 = CType(Me.GetColumnByName(Me.GetColumns(Me), Localization.ColumnNames.GetString(4004)), Global.System.Data.DataColumn)
-            Me.column9 = CType(Me.GetColumnByName(Me.GetColumns(Me), Localization.ColumnNames.GetString(2730)), Global.System.Data.DataColumn)
+            Me.column01 = CType(Me.GetColumnByName(Me.GetColumns(Me), Localization.ColumnNames.GetString(43084)), Global.System.Data.DataColumn)
+            Me.column02 = CType(Me.GetColumnByName(Me.GetColumns(Me), Localization.ColumnNames.GetString(22910)), Global.System.Data.DataColumn)
+            Me.column03 = CType(Me.GetColumnByName(Me.GetColumns(Me), Localization.ColumnNames.GetString(1338)), Global.System.Data.DataColumn)
+            Me.column04 = CType(Me.GetColumnByName(Me.GetColumns(Me), Localization.ColumnNames.GetString(4234)), Global.System.Data.DataColumn)
+            Me.column05 = CType(Me.GetColumnByName(Me.GetColumns(Me), Localization.ColumnNames.GetString(4160)), Global.System.Data.DataColumn)
+            Me.column06 = CType(Me.GetColumnByName(Me.GetColumns(Me), Localization.ColumnNames.GetString(22804)), Global.System.Data.DataColumn)
+            Me.column07 = CType(Me.GetColumnByName(Me.GetColumns(Me), Localization.ColumnNames.GetString(23086)), Global.System.Data.DataColumn)
+            Me.column08 = CType(Me.GetColumnByName(Me.GetColumns(Me), Localization.ColumnNames.GetString(4004)), Global.System.Data.DataColumn)
+            Me.column09 = CType(Me.GetColumnByName(Me.GetColumns(Me), Localization.ColumnNames.GetString(2730)), Global.System.Data.DataColumn)
             Me.column10 = CType(Me.GetColumnByName(Me.GetColumns(Me), Localization.ColumnNames.GetString(2082)), Global.System.Data.DataColumn)
             Me.column11 = CType(Me.GetColumnByName(Me.GetColumns(Me), Localization.ColumnNames.GetString(2192)), Global.System.Data.DataColumn)
             Me.column12 = CType(Me.GetColumnByName(Me.GetColumns(Me), Localization.ColumnNames.GetString(950)), Global.System.Data.DataColumn)
