@@ -8,6 +8,8 @@ Partial Public Class BaseSelectTargets
     Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
 
     Dim _otherFilterList As New ArrayList
+    Private m_MyUDPsettings As dsSettings.dtUDPsettingsRow
+    Private m_MyGenericCommSettings As dsSettings.dtGenericCommSettingsRow
 
     Private Sub LoadSettings(sender As Object, e As EventArgs)
         My.Forms.frmMain.lblLoading.Show()
@@ -59,9 +61,9 @@ Partial Public Class BaseSelectTargets
         ' A failure while listing ports is only reported; the saved settings below are still read.
         Try
             cmbSelectedPort.Items.Clear()
-            LoadCommPorts()
+            BridgeUtilities.ClosePorts()
             For Each row As DataRow In BridgeUtilities.CommSource.Rows
-                cmbSelectedPort.Items.Add(row(""))
+                cmbSelectedPort.Items.Add(CType(row, dsSettings.dtCommSettingsRow).PortName)
             Next
             cmbSelectedPort = cPortComboAddUDP(cmbSelectedPort)
         Catch ex As Exception
@@ -72,24 +74,24 @@ Partial Public Class BaseSelectTargets
         ' unchanged.
         If BridgeUtilities.SettingsBackupPath.Rows.Count > 0 Then
             m_MyUDPsettings = CType(BridgeUtilities.SettingsBackupPath.Rows(0), dsSettings.dtUDPsettingsRow)
-            BridgeUtilities.LastCommand = m_MyUDPsettings.LastCommand
-            BridgeUtilities.ReceiveBuffer = m_MyUDPsettings.ReceiveBuffer
-            BridgeUtilities.ParityMode = m_MyUDPsettings.ParityMode
+            BridgeUtilities.LastCommand = m_MyUDPsettings.tbIPaddress
+            BridgeUtilities.ReceiveBuffer = m_MyUDPsettings.tbLocalPort
+            BridgeUtilities.ParityMode = m_MyUDPsettings.tbRemotePort
         End If
 
         If BridgeUtilities.GenericCommSource.Rows.Count > 0 Then
             m_MyGenericCommSettings = CType(BridgeUtilities.GenericCommSource.Rows(0), dsSettings.dtGenericCommSettingsRow)
             ' A missing flow-control value is treated as disabled.
-            If m_MyGenericCommSettings.FlowControl Is Nothing Then
+            If m_MyGenericCommSettings.chkHandShakingRTS Is Nothing Then
                 BridgeUtilities.FlowControlEnabled = False
             Else
-                BridgeUtilities.FlowControlEnabled = CBool(BridgeUtilities.GenericCommSource.Rows(0)(""))
+                BridgeUtilities.FlowControlEnabled = CBool(m_MyGenericCommSettings.chkHandShakingRTS)
             End If
-            If m_MyGenericCommSettings.PortName = Nothing Then
+            If m_MyGenericCommSettings.CurrentPortIndex = Nothing Then
                 ' With no stored port name, the first entry in the drop-down is selected.
                 BridgeUtilities.SelectedPortIndex = 0
             Else
-                BridgeUtilities.SelectedPortIndex = CInt(BridgeUtilities.GenericCommSource.Rows(0)(""))
+                BridgeUtilities.SelectedPortIndex = CInt(m_MyGenericCommSettings.CurrentPortIndex)
             End If
         End If
 

@@ -75,7 +75,7 @@ Partial Public Class BaseSelectTargets
                         MessageBox.Show(My.Resources.GenericError & vbNewLine & ex.Message, My.Resources.GenericErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
 
-                    DeleteXmlFile()
+                    UpdateTargetsBackup()
                     Me.RefreshTargets()
                 End If
             End If
@@ -116,7 +116,7 @@ Partial Public Class BaseSelectTargets
     Private Sub OnResetClicked(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me._currentTarget = "*"
         Me.SendTargetMessage(Me._currentTarget)
-        DeleteXmlFile()
+        UpdateTargetsBackup()
 
         Me.RefreshTargets()
     End Sub
@@ -125,7 +125,7 @@ Partial Public Class BaseSelectTargets
         ' This handler creates a class B vessel, and the reset handler creates a class A vessel.
         Me._currentTarget = "#"
         Me.SendTargetMessage(Me._currentTarget)
-        DeleteXmlFile()
+        UpdateTargetsBackup()
 
         Me.RefreshTargets()
     End Sub

@@ -202,7 +202,7 @@ Partial Public Class BaseSelectTargets
 
         r1.spare = 0
 
-        If drt.RAIM Then
+        If drt.chkRAIM Then
             r1.raim = 1
         Else
             r1.raim = 0

@@ -30,6 +30,15 @@ Partial Public Class BaseSelectTargets
     End Sub
 
     ''' <summary>
+    ''' Commits the targets table's pending changes (deleted rows leave it) and writes the targets
+    ''' file from it, the file BridgeUtilities.LoadTargetRows writes.
+    ''' </summary>
+    Private Sub UpdateTargetsBackup()
+        BridgeUtilities.TargetsBackup.AcceptChanges()
+        BridgeUtilities.MainDataSet.WriteXml(BridgeUtilities.AppDataDirectory.FullName & ResourceStrings.StringTable.GetString(27388), XmlWriteMode.WriteSchema)
+    End Sub
+
+    ''' <summary>
     ''' Builds both parts of an AIS type 24 static-data report for one target row and adds each
     ''' sentence to the grid, part A first, then part B.
     ''' </summary>
@@ -122,9 +131,9 @@ Partial Public Class BaseSelectTargets
 
     Public Function SetInitialPosition() As Object
         Dim settingsRow As dsSettings.dtGeneralSettingsRow = CType(BridgeUtilities.GeneralSource.Rows(0), dsSettings.dtGeneralSettingsRow)
-        Dim latitude As Decimal = CDec(settingsRow.InitLatitudePos)
-        Dim longitude As Decimal = CDec(settingsRow.InitLongitudePos)
-        Dim range As Decimal = CDec(Val(settingsRow.InitRange))
+        Dim latitude As Decimal = CDec(settingsRow.tbInitLatPos)
+        Dim longitude As Decimal = CDec(settingsRow.tbInitLonPos)
+        Dim range As Decimal = CDec(Val(settingsRow.udInitRange))
         ' A range below 1, including a missing value that Val reads as 0, falls back to 10.
         If range < 1D Then
             range = 10
@@ -148,22 +157,22 @@ Partial Public Class BaseSelectTargets
             End If
             udpRow = CType(BridgeUtilities.SettingsBackupPath.Rows(settingsIndex), dsSettings.dtUDPsettingsRow)
             udpText = New System.Text.StringBuilder
-            udpText.Append(udpRow.RemoteIP)
+            udpText.Append(udpRow.tbIPaddress)
             udpText.Append("")
-            udpText.Append(udpRow.RemotePort)
+            udpText.Append(udpRow.tbRemotePort)
             udpText.Append("")
-            udpText.Append(udpRow.LocalPort)
+            udpText.Append(udpRow.tbLocalPort)
             lblPortParameters.Text = udpText.ToString
         Else
-            TargetId = CInt(CallByName(sender, "", CallType.Get))
+            TargetId = CInt(CallByName(sender, NameOf(ComboBox.SelectedIndex), CallType.Get))
             portText = New System.Text.StringBuilder
-            portText.Append(CallByName(BridgeUtilities.PortCollection(TargetId), "", CallType.Get).ToString())
+            portText.Append(CallByName(BridgeUtilities.PortCollection(TargetId), NameOf(IO.Ports.SerialPort.BaudRate), CallType.Get).ToString())
             portText.Append("")
-            portText.Append(CallByName(BridgeUtilities.PortCollection(TargetId), "", CallType.Get).ToString())
+            portText.Append(CallByName(BridgeUtilities.PortCollection(TargetId), NameOf(IO.Ports.SerialPort.DataBits), CallType.Get).ToString())
             portText.Append("")
-            portText.Append(CallByName(BridgeUtilities.PortCollection(TargetId), "", CallType.Get).ToString())
+            portText.Append(CallByName(BridgeUtilities.PortCollection(TargetId), NameOf(IO.Ports.SerialPort.Parity), CallType.Get).ToString())
             portText.Append("")
-            portText.Append(CallByName(BridgeUtilities.PortCollection(TargetId), "", CallType.Get).ToString())
+            portText.Append(CallByName(BridgeUtilities.PortCollection(TargetId), NameOf(IO.Ports.SerialPort.StopBits), CallType.Get).ToString())
             lblPortParameters.Text = portText.ToString
         End If
     End Sub
@@ -174,9 +183,9 @@ Partial Public Class BaseSelectTargets
     Private Sub OnDockControlClosing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs) Handles MyBase.Closing
         ' The port setting is written only when a first row exists, so an empty table is skipped.
         If BridgeUtilities.GenericCommSource.Rows.Count > 0 Then
-            BridgeUtilities.GenericCommSource.Rows(0)("") = BridgeUtilities.CurrentPortSetting
+            BridgeUtilities.GenericCommSource.Rows(0)(BridgeUtilities.GenericCommSource.CurrentPortIndexColumn) = BridgeUtilities.CurrentPortSetting
         End If
-        ShutdownSharedState()
+        BridgeUtilities.SaveInstrumentSchema()
         My.Forms.frmMain.mnuSelectTargets.Enabled = True
         My.Forms.frmMain.dcSelectTargets.Close()
     End Sub
