@@ -56,7 +56,7 @@ Partial Public Class BaseSelectTargets
 
         ' Lets the loading label paint before the grid is refreshed.
         Application.DoEvents()
-        RefreshTargets()
+        RefreshTargetsGrid()
 
         ' A failure while listing ports is only reported; the saved settings below are still read.
         Try
@@ -115,6 +115,6 @@ Partial Public Class BaseSelectTargets
         End If
         SetVesselFromGrid(dgv)
         Application.DoEvents()
-        RefreshTargets()
+        RefreshTargetsGrid()
     End Sub
 End Class

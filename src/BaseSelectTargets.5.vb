@@ -16,7 +16,7 @@ Partial Public Class BaseSelectTargets
         _errorCount = 0
         _rowIndex = 0
 
-        My.Forms.frmMain.tsslStatus.Text = ResourceStrings.StringTable.GetString(24294)
+        My.Forms.frmMain.ssStatus.Text = ResourceStrings.StringTable.GetString(24294)
 
         ' Copies each grid tick into every backup row whose vessel name matches column 3, so
         ' targets that share a name all take the tick of the last matching grid row.
@@ -31,7 +31,7 @@ Partial Public Class BaseSelectTargets
 
         UpdateTargetsBackup()
 
-        My.Forms.frmMain.tsslStatus.Text = ResourceStrings.StringTable.GetString(8610) & cmbSelectedPort.Text & ResourceStrings.StringTable.GetString(8640)
+        My.Forms.frmMain.ssStatus.Text = ResourceStrings.StringTable.GetString(8610) & cmbSelectedPort.Text & ResourceStrings.StringTable.GetString(8640)
         Application.DoEvents()
 
         ' Only this named set skips preparation and writes under id 9999. Any other set aborts
@@ -44,7 +44,7 @@ Partial Public Class BaseSelectTargets
             TargetId = 9999
         End If
 
-        My.Forms.frmMain.tsslStatus.Text = ""
+        My.Forms.frmMain.ssStatus.Text = ""
 
         If BridgeUtilities.CheckStartupRegistration() Then
             _rowLimit = 999999
@@ -101,9 +101,9 @@ Partial Public Class BaseSelectTargets
 
         Application.DoEvents()
 
-        My.Forms.frmMain.tsslStatus.Text = ""
+        My.Forms.frmMain.ssStatus.Text = ""
 
-        FinishTargets(TargetId, "")
+        FinishTargets(TargetId, ResourceStrings.StringTable.GetString(7988))
 
         MessageBox.Show(ResourceStrings.StringTable.GetString(24564) & _changedCount & ResourceStrings.StringTable.GetString(24590) & _skippedCount & ResourceStrings.StringTable.GetString(24640) & _classBRecordCount & ResourceStrings.StringTable.GetString(24692) & _extendedRecordCount & ResourceStrings.StringTable.GetString(24744) & _errorCount & ResourceStrings.StringTable.GetString(24796), ResourceStrings.StringTable.GetString(24820))
 

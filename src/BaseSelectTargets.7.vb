@@ -39,8 +39,31 @@ Partial Public Class BaseSelectTargets
     End Sub
 
     ''' <summary>
-    ''' Builds both parts of an AIS type 24 static-data report for one target row and adds each
-    ''' sentence to the grid, part A first, then part B.
+    ''' Refreshes the grid; when the targets table is still empty (the manager's first load), it is
+    ''' first read from the targets file UpdateTargetsBackup writes, if there is one.
+    ''' </summary>
+    Private Sub RefreshTargetsGrid()
+        Dim targetsFile As String = BridgeUtilities.AppDataDirectory.FullName & ResourceStrings.StringTable.GetString(27388)
+        If BridgeUtilities.TargetsBackup.Rows.Count = 0 AndAlso IO.File.Exists(targetsFile) Then
+            BridgeUtilities.MainDataSet.ReadXml(targetsFile, XmlReadMode.ReadSchema)
+            BridgeUtilities.TargetsBackup.AcceptChanges()
+        End If
+        RefreshTargets()
+    End Sub
+
+    ''' <summary>Claims the chosen serial port (its index in PortCollection) for the owner tag.</summary>
+    Private Function PrepareTargets(ByVal portIndex As Integer, ByVal ownerTag As String) As Boolean
+        Return BridgeUtilities.OpenPort(portIndex, ownerTag)
+    End Function
+
+    ''' <summary>Releases the port PrepareTargets claimed; UDP (9999) claimed none.</summary>
+    Private Sub FinishTargets(ByVal portIndex As Integer, ByVal ownerTag As String)
+        If portIndex <> 9999 Then BridgeUtilities.ClosePort(portIndex, ownerTag)
+    End Sub
+
+    ''' <summary>
+    ''' Builds both parts of an AIS type 24 static-data report for one target row and sends each
+    ''' sentence through the send path, part A first, then part B.
     ''' </summary>
     Private Sub BuildType24Message(ByVal row As dsTargets.dtTargetRow)
         Dim msg24A As clsBinaryAISMessage.aismsg_24A
@@ -109,8 +132,7 @@ Partial Public Class BaseSelectTargets
 
         myNMEASentence = tmpSb.ToString
 
-        ' Both parts are stored under the current TargetId, which in this class only
-        ' UpdateStatusDisplay sets.
+        ' Both parts are sent through the current TargetId, the chosen port.
         BridgeUtilities.RunPortLoop(Nothing, TargetId, myNMEASentence, True)
 
         encodedMsg = myAISMessage.At_sbGetBinaryMessage(msg24B)
@@ -186,7 +208,7 @@ Partial Public Class BaseSelectTargets
             BridgeUtilities.GenericCommSource.Rows(0)(BridgeUtilities.GenericCommSource.CurrentPortIndexColumn) = BridgeUtilities.CurrentPortSetting
         End If
         BridgeUtilities.SaveInstrumentSchema()
-        My.Forms.frmMain.mnuSelectTargets.Enabled = True
+        My.Forms.frmMain.TargetsManagerPanelToolStripMenuItem.Enabled = True
         My.Forms.frmMain.dcSelectTargets.Close()
     End Sub
 
