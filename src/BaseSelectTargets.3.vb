@@ -82,7 +82,7 @@ Partial Public Class BaseSelectTargets
         If BridgeUtilities.GenericCommSource.Rows.Count > 0 Then
             m_MyGenericCommSettings = CType(BridgeUtilities.GenericCommSource.Rows(0), dsSettings.dtGenericCommSettingsRow)
             ' A missing flow-control value is treated as disabled.
-            If m_MyGenericCommSettings.chkHandShakingRTS Is Nothing Then
+            If m_MyGenericCommSettings.chkHandShakingRTS = Nothing Then
                 BridgeUtilities.FlowControlEnabled = False
             Else
                 BridgeUtilities.FlowControlEnabled = CBool(m_MyGenericCommSettings.chkHandShakingRTS)
