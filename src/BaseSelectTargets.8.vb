@@ -91,8 +91,8 @@ Partial Public Class BaseSelectTargets
     End Sub
 
     ''' <summary>
-    ''' Adds the first field of each enabled UDP row and returns the same combo. With no rows,
-    ''' nothing is added.
+    ''' Adds the first field of each enabled UDP row (one with an address) and returns the same
+    ''' combo. With no rows, nothing is added.
     ''' </summary>
     Public Function cPortComboAddUDP(ByVal combo As ComboBox) As ComboBox
         Dim current As dsSettings.dtUDPsettingsRow
@@ -102,7 +102,7 @@ Partial Public Class BaseSelectTargets
             Try
                 For i = 0 To (BridgeUtilities.SettingsBackupPath.Count - 1)
                     current = BridgeUtilities.SettingsBackupPath(i)
-                    If CBool(current(1)) Then
+                    If current.tbIPaddress <> "" Then
                         combo.Items.Add(current(0))
                     End If
                 Next

@@ -2,7 +2,7 @@ Imports AISTargetsCreator
 
 Public Class AisEncoderTests
     ''' <summary>Reads fields back from an armoured payload.</summary>
-    Private Class Bits
+    Friend Class Bits
         Private ReadOnly _b As String
         Public ReadOnly Length As Integer
         Public Sub New(payload As String, chars As Integer)
