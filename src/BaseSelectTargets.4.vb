@@ -20,9 +20,9 @@ Partial Public Class BaseSelectTargets
 
         Select Case Me._currentTarget
             Case ResourceStrings.StringTable.GetString(5092)
-                currentVessel = New AIS_ClassA_Vessel(mmsi, My.Resources.QuestionValue, My.Resources.QuestionValue)
+                currentVessel = Activator.CreateInstance(Type.GetType("AISTargetsCreator.AIS_ClassA_Vessel"), mmsi, My.Resources.QuestionValue, My.Resources.QuestionValue)
             Case ResourceStrings.StringTable.GetString(10718)
-                currentVessel = New AIS_ClassB_Vessel(mmsi, My.Resources.QuestionValue, My.Resources.QuestionValue)
+                currentVessel = Activator.CreateInstance(Type.GetType("AISTargetsCreator.AIS_ClassB_Vessel"), mmsi, My.Resources.QuestionValue, My.Resources.QuestionValue)
             Case Else
                 MessageBox.Show(My.Resources.UnknownVesselType & Me._currentTarget & My.Resources.UnknownTypeSuffix, My.Resources.UnknownTypeTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
@@ -136,9 +136,9 @@ Partial Public Class BaseSelectTargets
             Case "*"
                 ' The new vessel has an empty MMSI, but its data is loaded from the file for
                 ' DefaultMmsi.
-                currentVessel = New AIS_ClassA_Vessel("", My.Resources.QuestionValue, My.Resources.NewValue)
+                currentVessel = Activator.CreateInstance(Type.GetType("AISTargetsCreator.AIS_ClassA_Vessel"), "", My.Resources.QuestionValue, My.Resources.NewValue)
             Case "#"
-                currentVessel = New AIS_ClassB_Vessel("", My.Resources.QuestionValue, My.Resources.NewValue)
+                currentVessel = Activator.CreateInstance(Type.GetType("AISTargetsCreator.AIS_ClassB_Vessel"), "", My.Resources.QuestionValue, My.Resources.NewValue)
             Case Else
                 MessageBox.Show(My.Resources.UnknownTargetType & target & My.Resources.UnknownTypeSuffix, My.Resources.UnknownTypeTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub

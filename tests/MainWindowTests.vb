@@ -8,7 +8,8 @@ Public Class MainWindowTests
         Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "aistc-" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(folder)
         BridgeUtilities.AppDataDirectory = New IO.DirectoryInfo(folder)
-        Dim form As New frmMain()
+        ' The program's main window is frmMain's default instance (the documents reach it as My.Forms.frmMain).
+        Dim form As frmMain = Global.AISTargetsCreator.My.MyProject.Forms.frmMain
         form.Show()
         Application.DoEvents()
         ' The licence step leaves the registration dialog up on an unregistered machine.
@@ -81,7 +82,8 @@ Public Class MainWindowTests
 
         Dim saved As New dsSettings()
         saved.ReadXml(BridgeUtilities.AppDataDirectory.FullName & ResourceStrings.StringTable.GetString(27524), XmlReadMode.ReadSchema)
-        Assert.Equal("Doc1" & ResourceStrings.StringTable.GetString(40478) & "Doc2", saved.dtStateSettings(0).strAppsToRestore)
+        ' The targets manager the start opens (its tab text) comes first.
+        Assert.Equal(String.Join(ResourceStrings.StringTable.GetString(40478), ResourceStrings.StringTable.GetString(23446), "Doc1", "Doc2"), saved.dtStateSettings(0).strAppsToRestore)
         Assert.Equal(1, saved.dtGeneralSettings.Rows.Count)
     End Sub
 End Class

@@ -1,26 +1,15 @@
 Imports System.Net
-Imports System.Reflection
-Imports System.Windows.Forms
 Imports AISTargetsCreator
+Imports AisInstrumentData
 Imports ResourceStrings
 
 ' The targets manager (BaseSelectTargets) as the program opens it: the main window (its default
-' instance, shown), the manager opened from its menu, buttons clicked, message boxes answered.
+' instance, as MyApplication shows it) opens the manager at start; buttons are clicked and message
+' boxes answered as a user would.
 Public Class TargetsManagerTests
-    Private Const Any As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Static
-    Private Shared ReadOnly Bridge As Type = GetType(frmMain).Assembly.GetType("AisInstrumentData.BridgeUtilities")
-
-    ' A member of the program's own (Friend) surface: field or property, instance or shared.
-    Private Shared Function M(Of T)(owner As Object, name As String) As T
-        Dim type = If(TypeOf owner Is Type, CType(owner, Type), owner.GetType())
-        Dim o = If(TypeOf owner Is Type, Nothing, owner)
-        Dim p = type.GetProperty(name, Any)
-        Return CType(If(p IsNot Nothing, p.GetValue(o), type.GetField(name, Any).GetValue(o)), T)
-    End Function
-
     Private Shared ReadOnly Property Targets As dsTargets.dtTargetDataTable
         Get
-            Return M(Of dsTargets.dtTargetDataTable)(Bridge, "TargetsBackup")
+            Return CType(BridgeUtilities.TargetsBackup, dsTargets.dtTargetDataTable)
         End Get
     End Property
 
@@ -28,32 +17,41 @@ Public Class TargetsManagerTests
         For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
     End Sub
 
-    ' The main window as the program starts it, and a targets manager opened from its menu.
-    Private Shared Function OpenManager(main As frmMain) As BaseSelectTargets
-        If Not main.Visible Then main.Show()
-        Pump()
-        M(Of ToolStripMenuItem)(main, "TargetsManagerPanelToolStripMenuItem").PerformClick()
-        Pump()
-        Return Docs(main).OfType(Of BaseSelectTargets)().Last()
+    ''' <summary>The settings and targets files in a fresh folder; the targets table emptied.</summary>
+    Private Shared Function NewFolder() As String
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "aistc-" & Guid.NewGuid().ToString("N"))
+        BridgeUtilities.AppDataDirectory = IO.Directory.CreateDirectory(folder)
+        Targets.Clear()
+        Return folder
     End Function
 
-    Private Shared Function MainWindow() As frmMain
-        Return M(Of frmMain)(M(Of Object)(GetType(frmMain).Assembly.GetType("AISTargetsCreator.My.MyProject"), "Forms"), "frmMain")
+    ''' <summary>Starts the main window; returns the targets manager it opened.</summary>
+    Private Shared Function Start() As BaseSelectTargets
+        Dim main = Global.AISTargetsCreator.My.MyProject.Forms.frmMain
+        main.Show()
+        Pump()
+        For Each f In Application.OpenForms.OfType(Of frmSplash)().ToList()
+            f.Close()
+        Next
+        Return main.dcSelectTargets
     End Function
 
-    Private Shared Function Docs(main As frmMain) As TD.SandDock.DockControl()
-        Return M(Of TD.SandDock.SandDockManager)(main, "SandDockManager1").GetDockControls()
-    End Function
+    Private Shared Sub Finish()
+        Global.AISTargetsCreator.My.MyProject.Forms.frmMain.Dispose()
+        If _answerer IsNot Nothing Then _answerer.Dispose()
+    End Sub
+
+    Private Shared _answerer As Timer
 
     ' Answers every message box while it is up: Yes where offered, else OK; returns their captions.
     Private Shared Function AnswerBoxes() As List(Of String)
         Dim captions As New List(Of String)
         Dim t As New Timer With {.Interval = 50}
+        _answerer = t
         AddHandler t.Tick, Sub()
                                For Each f In Application.OpenForms.OfType(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
                                    captions.Add(f.Text)
-                                   Dim b = f.Controls.OfType(Of Button)().ToList()
-                                   b.First(Function(x) x.Text = "Yes" OrElse x.Text = "OK").PerformClick()
+                                   f.Controls.OfType(Of Button)().First(Function(x) x.Text = "Yes" OrElse x.Text = "OK").PerformClick()
                                Next
                            End Sub
         t.Start()
@@ -77,14 +75,12 @@ Public Class TargetsManagerTests
     Private Shared Function ChooseUdp(doc As BaseSelectTargets) As Sockets.UdpClient
         Dim listener As New Sockets.UdpClient(New IPEndPoint(IPAddress.Loopback, 0))
         listener.Client.ReceiveTimeout = 2000
-        Dim udp = M(Of dsSettings.dtUDPsettingsDataTable)(Bridge, "SettingsBackupPath")(0)
+        Dim udp = CType(CType(BridgeUtilities.SettingsBackupPath, DataTable).Rows(0), dsSettings.dtUDPsettingsRow)
         udp.tbIPaddress = "127.0.0.1"
         udp.tbRemotePort = CType(listener.Client.LocalEndPoint, IPEndPoint).Port.ToString()
-        Dim general = CType(M(Of DataTable)(Bridge, "GeneralSource").Rows(0), dsSettings.dtGeneralSettingsRow)
+        Dim general = CType(CType(BridgeUtilities.GeneralSource, DataTable).Rows(0), dsSettings.dtGeneralSettingsRow)
         general.tbInitLatPos = "3300" : general.tbInitLonPos = "600" : general.udInitRange = "10"
-        Dim combo = M(Of ComboBox)(doc, "cmbSelectedPort")
-        combo.Items.Clear()
-        doc.cPortComboAddUDP(combo).SelectedIndex = 0
+        doc.cmbSelectedPort.SelectedItem = doc.cmbSelectedPort.Items.Cast(Of String)().First(Function(i) i.StartsWith(StringTable.GetString(8230)))
         Return listener
     End Function
 
@@ -101,8 +97,8 @@ Public Class TargetsManagerTests
         Return all
     End Function
 
-    ' The payload of a sentence: what follows the first of the program's sentence starts it begins
-    ' with (a single sentence, either part of a two-part one, or the type 24 start).
+    ' The payload of a sentence: what follows the program's sentence start it begins with (a single
+    ' sentence, either part of a two-part one, or the type 24 start).
     Private Shared Function Payload(sentence As String, chars As Integer) As String
         Dim h = StringTable.GetString(8666), a = StringTable.GetString(8696)
         Dim starts As New List(Of String) From {h & StringTable.GetString(8682) & a, "1,"}
@@ -115,92 +111,106 @@ Public Class TargetsManagerTests
 
     <Fact>
     Public Sub ManagerOpensAtStartAndListsTheTargetsFile()
-        Dim main = MainWindow()
-        main.Show()
-        Pump()
-        Assert.IsType(Of BaseSelectTargets)(M(Of Object)(main, "dcSelectTargets"))
         Dim file As New dsTargets()
         AddTarget(file.dtTarget, "211000001", "ALPHA", False)
         AddTarget(file.dtTarget, "211000002", "BRAVO", True)
-        file.WriteXml(M(Of IO.DirectoryInfo)(Bridge, "AppDataDirectory").FullName & StringTable.GetString(27388), XmlWriteMode.WriteSchema)
-        Targets.Clear()
-        Dim grid = M(Of DataGridView)(OpenManager(main), "dgvTargets")
-        Assert.Equal({"211000001", "211000002"}, grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).Value)))
-        Assert.Equal("BRAVO", grid.Rows(1).Cells(3).Value)
+        file.WriteXml(NewFolder() & StringTable.GetString(27388), XmlWriteMode.WriteSchema)
+        Try
+            Dim grid = Start().dgvTargets
+            Assert.Equal({"211000001", "211000002"}, grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).Value)))
+            Assert.Equal("BRAVO", grid.Rows(1).Cells(3).Value)
+        Finally
+            Finish()
+        End Try
     End Sub
 
     <Fact>
     Public Sub DeleteAfterConfirmationAndSelectAllChangeTheTargets()
-        Targets.Clear()
+        Dim folder = NewFolder()
         AddTarget(Targets, "211000011", "ALPHA", False).chkSelect = False
         AddTarget(Targets, "211000012", "BRAVO", True).chkSelect = False
-        Dim doc = OpenManager(MainWindow())
-        M(Of Button)(doc, "btnSelectAll").PerformClick()
-        Assert.All(Targets, Sub(r) Assert.True(r.chkSelect))
-        M(Of Button)(doc, "btnUnselectAll").PerformClick()
-        Assert.All(Targets, Sub(r) Assert.False(r.chkSelect))
-        Dim grid = M(Of DataGridView)(doc, "dgvTargets")
-        grid.CurrentCell = grid.Rows(0).Cells(1)
-        Dim boxes = AnswerBoxes()
-        M(Of Button)(doc, "btnDelete").PerformClick()
-        Assert.Equal(1, boxes.Count)
-        Assert.Equal({"211000012"}, Targets.Select(Function(r) r.tbMMSI))
-        Assert.Equal(1, grid.Rows.Count)
+        Try
+            Dim doc = Start()
+            doc.btnSelectAll.PerformClick()
+            Assert.All(Targets, Sub(r) Assert.True(r.chkSelect))
+            doc.btnUnselectAll.PerformClick()
+            Assert.All(Targets, Sub(r) Assert.False(r.chkSelect))
+            doc.dgvTargets.CurrentCell = doc.dgvTargets.Rows(0).Cells(1)
+            Dim boxes = AnswerBoxes()
+            doc.btnDelete.PerformClick()
+            Assert.Equal(1, boxes.Count)
+            Assert.Equal({"211000012"}, Targets.Select(Function(r) r.tbMMSI))
+            Assert.Equal(1, doc.dgvTargets.Rows.Count)
+            Dim saved As New dsTargets()
+            saved.ReadXml(folder & StringTable.GetString(27388), XmlReadMode.ReadSchema)
+            Assert.Equal({"211000012"}, saved.dtTarget.Select(Function(r) r.tbMMSI))
+        Finally
+            Finish()
+        End Try
     End Sub
 
     <Fact>
     Public Sub CreateSendsMessages1And5ForClassAAnd18To24ForClassBOverUdp()
-        Targets.Clear()
+        NewFolder()
         Dim a = AddTarget(Targets, "211000021", "ALPHA", False)
         Dim b = AddTarget(Targets, "211000022", "BRAVO", True)
-        Dim doc = OpenManager(MainWindow())
-        Dim listener = ChooseUdp(doc)
-        Dim boxes = AnswerBoxes()
-        M(Of Button)(doc, "btnCreateTargets").PerformClick()
-        Dim s = Received(listener)
-        Assert.Equal({StringTable.GetString(24820)}, boxes)
-        Assert.Equal(8, s.Count)
-        Dim m1 As New AisEncoderTests.Bits(Payload(s(0), 28), 28)
-        Dim m5 As New AisEncoderTests.Bits(Payload(s(1), 40) & Payload(s(2), 31), 71)
-        Dim m18 As New AisEncoderTests.Bits(Payload(s(3), 28), 28)
-        Dim m19 As New AisEncoderTests.Bits(Payload(s(4), 40) & Payload(s(5), 12), 52)
-        Dim m24a As New AisEncoderTests.Bits(Payload(s(6), 28), 28)
-        Dim m24b As New AisEncoderTests.Bits(Payload(s(7), 28), 28)
-        Assert.Equal({1L, 211000021, 5, 211000021, 18, 211000022, 19, 211000022, 24, 211000022, 24, 211000022},
-                     {m1.U(0, 6), m1.U(8, 30), m5.U(0, 6), m5.U(8, 30), m18.U(0, 6), m18.U(8, 30), m19.U(0, 6), m19.U(8, 30), m24a.U(0, 6), m24a.U(8, 30), m24b.U(0, 6), m24b.U(8, 30)})
-        Assert.Equal({"ALPHA", "BRAVO", "BRAVO"}, {m5.T(112, 20), m19.T(143, 20), m24a.T(40, 20)}.Select(Function(t) t.Trim()))
-        Assert.Equal({70L, 70, 70}, {m5.U(232, 8), m19.U(263, 8), m24b.U(40, 8)})
-        Assert.Equal({CLng(CDec(a.Latitude) * 10000), CLng(CDec(a.Longitude) * 10000), CLng(CDec(b.Latitude) * 10000), CLng(CDec(b.Longitude) * 10000)},
-                     {m1.S(89, 27), m1.S(61, 28), m18.S(85, 27), m18.S(57, 28)})
-        Assert.InRange(CDec(a.Latitude), 3280D, 3320D)
+        Try
+            Dim doc = Start()
+            Dim listener = ChooseUdp(doc)
+            Dim boxes = AnswerBoxes()
+            doc.btnCreateTargets.PerformClick()
+            Dim s = Received(listener)
+            Assert.Equal({StringTable.GetString(24820)}, boxes)
+            Assert.Equal(8, s.Count)
+            Dim m1 As New AisEncoderTests.Bits(Payload(s(0), 28), 28)
+            Dim m5 As New AisEncoderTests.Bits(Payload(s(1), 40) & Payload(s(2), 31), 71)
+            Dim m18 As New AisEncoderTests.Bits(Payload(s(3), 28), 28)
+            Dim m19 As New AisEncoderTests.Bits(Payload(s(4), 40) & Payload(s(5), 12), 52)
+            Dim m24a As New AisEncoderTests.Bits(Payload(s(6), 28), 28)
+            Dim m24b As New AisEncoderTests.Bits(Payload(s(7), 28), 28)
+            Assert.Equal({1L, 211000021, 5, 211000021, 18, 211000022, 19, 211000022, 24, 211000022, 24, 211000022},
+                         {m1.U(0, 6), m1.U(8, 30), m5.U(0, 6), m5.U(8, 30), m18.U(0, 6), m18.U(8, 30), m19.U(0, 6), m19.U(8, 30), m24a.U(0, 6), m24a.U(8, 30), m24b.U(0, 6), m24b.U(8, 30)})
+            Assert.Equal({"ALPHA", "BRAVO", "BRAVO"}, {m5.T(112, 20), m19.T(143, 20), m24a.T(40, 20)}.Select(Function(t) t.Trim()))
+            Assert.Equal({70L, 70, 70}, {m5.U(232, 8), m19.U(263, 8), m24b.U(40, 8)})
+            Assert.Equal({CLng(CDec(a.Latitude) * 10000), CLng(CDec(a.Longitude) * 10000), CLng(CDec(b.Latitude) * 10000), CLng(CDec(b.Longitude) * 10000)},
+                         {m1.S(89, 27), m1.S(61, 28), m18.S(85, 27), m18.S(57, 28)})
+            Assert.InRange(CDec(a.Latitude), 3280D, 3320D)
+        Finally
+            Finish()
+        End Try
     End Sub
 
     <Fact>
     Public Sub UnregisteredStopsAtTheEleventhTickedTarget()
-        Targets.Clear()
+        NewFolder()
         For i = 1 To 11
             AddTarget(Targets, (211000100 + i).ToString(), "T" & i, False)
         Next
-        Dim main = MainWindow()
-        Dim doc = OpenManager(main)
-        Dim listener = ChooseUdp(doc)
-        Dim boxes = AnswerBoxes()
-        M(Of Button)(doc, "btnCreateTargets").PerformClick()
-        Pump()
-        Assert.Equal(30, Received(listener).Count)
-        Assert.Equal({StringTable.GetString(24508)}, boxes)
-        Assert.False(M(Of ToolStripButton)(main, "btnStart").Enabled)
-        Assert.DoesNotContain(doc, Docs(main))
+        Try
+            Dim doc = Start()
+            Dim listener = ChooseUdp(doc)
+            Dim boxes = AnswerBoxes()
+            doc.btnCreateTargets.PerformClick()
+            Assert.Equal(30, Received(listener).Count)
+            Assert.Equal({StringTable.GetString(24508)}, boxes)
+            Assert.False(doc.Parent IsNot Nothing OrElse Global.AISTargetsCreator.My.MyProject.Forms.frmMain.btnStart.Enabled)
+        Finally
+            Finish()
+        End Try
     End Sub
 
     <Fact>
     Public Sub ClickingARowShowsItsDetailsOnTheMainWindow()
-        Targets.Clear()
+        NewFolder()
         AddTarget(Targets, "211000031", "ALPHA", False).tbCallSign = "DABC"
         AddTarget(Targets, "211000032", "BRAVO", True).tbCallSign = "EFGH"
-        Dim main = MainWindow()
-        Dim grid = M(Of DataGridView)(OpenManager(main), "dgvTargets")
-        GetType(DataGridView).GetMethod("OnCellClick", Any).Invoke(grid, {New DataGridViewCellEventArgs(1, 1)})
-        Assert.Equal({"211000032", "BRAVO", "EFGH"}, {"txtDestMMSI", "txtName", "txtCallSign"}.Select(Function(n) M(Of Label)(main, n).Text))
+        Try
+            Dim grid = Start().dgvTargets
+            GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(1, 1)})
+            Dim main = Global.AISTargetsCreator.My.MyProject.Forms.frmMain
+            Assert.Equal({"211000032", "BRAVO", "EFGH"}, {main.txtDestMMSI.Text, main.txtName.Text, main.txtCallSign.Text})
+        Finally
+            Finish()
+        End Try
     End Sub
 End Class

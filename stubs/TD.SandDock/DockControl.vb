@@ -131,12 +131,21 @@ Public Class DockControl
         If m IsNot Nothing Then m.RaiseActivated(Me)
     End Sub
 
+    ' Set while Closing is raised: a Close called from a Closing handler (one that closes the
+    ' control itself) does nothing, the close under way goes on.
+    Private _closing As Boolean
+
     ''' <summary>Raises Closing, then the manager's DockControlClosing; unless one cancels, removes the
     ''' control from its host, raises DockControlClosed and (for a document) disposes it.</summary>
     Public Sub Close()
-        If _situation = DockSituation.None Then Return
+        If _situation = DockSituation.None OrElse _closing Then Return
         Dim e As New DockControlClosingEventArgs(Me)
-        OnClosing(e)
+        _closing = True
+        Try
+            OnClosing(e)
+        Finally
+            _closing = False
+        End Try
         If e.Cancel Then Return
         Dim m As SandDockManager = Manager
         If m IsNot Nothing Then
