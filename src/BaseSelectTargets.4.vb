@@ -13,8 +13,8 @@ Partial Public Class BaseSelectTargets
         ' At least one row must be selected, or indexing SelectedRows(0) throws.
         Me._selectedRowIndex = grid.SelectedRows(0).Index
         cellMmsi = CStr(grid.CurrentRow.Cells(1).Value)
-        ' Column 1 holds the MMSI and column 2 the class marker, which selects the vessel type
-        ' below.
+        ' Column 1 holds the IMO number (the key rows are kept under) and column 2 the class
+        ' marker, which selects the vessel type below.
         Me._currentTarget = CStr(grid.CurrentRow.Cells(2).Value)
         mmsi = cellMmsi
 
@@ -59,7 +59,7 @@ Partial Public Class BaseSelectTargets
                         ' straight after Delete because deleting a newly added row removes it from
                         ' Rows, which would break the enumeration.
                         For Each data As dsTargets.dtTargetRow In BridgeUtilities.TargetsBackup.Rows
-                            If data.tbMMSI = mmsi Then
+                            If data.tbIMO_No = mmsi Then
                                 Try
                                     data.Delete()
                                     Me._initialized = True

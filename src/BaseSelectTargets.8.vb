@@ -28,11 +28,11 @@ Partial Public Class BaseSelectTargets
             Me._selectedRowIndex = index
             dgvTargets.Rows(index).Selected = True
             Try
-                ' Column 1 holds the MMSI, which is joined into the Select filter as it stands. A
-                ' missing or non-numeric value makes the lookup fail and ends the fill.
+                ' Column 1 holds the IMO number (the key), which is joined into the Select filter as
+                ' it stands. A missing or non-numeric value makes the lookup fail and ends the fill.
                 Dim mmsi As String = CStr(dgvTargets.Rows(index).Cells(1).Value)
                 Me._currentTarget = CStr(dgvTargets.SelectedCells(2).Value)
-                target = BridgeUtilities.TargetsBackup.Select("[" & BridgeUtilities.TargetsBackup.tbMMSIColumn.ColumnName & "]=" & mmsi)
+                target = BridgeUtilities.TargetsBackup.Select("[" & BridgeUtilities.TargetsBackup.tbIMO_NoColumn.ColumnName & "]=" & mmsi)
 
                 f = My.Forms.frmMain
 

@@ -258,7 +258,7 @@ Partial Class BaseSelectTargets
         '
         'tbIMONoColumn
         '
-        Me.tbIMONoColumn.DataPropertyName = Me.DsTargets1.dtTarget.tbMMSIColumn.ColumnName
+        Me.tbIMONoColumn.DataPropertyName = Me.DsTargets1.dtTarget.tbIMO_NoColumn.ColumnName
         Me.tbIMONoColumn.FillWeight = 91.26792!
         Me.tbIMONoColumn.HeaderText = ""
         Me.tbIMONoColumn.Name = "tbIMONoColumn"

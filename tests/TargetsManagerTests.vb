@@ -66,7 +66,7 @@ Public Class TargetsManagerTests
         Next
         r.chkOwnShip = False : r.chkSpecManInd = False : r.chkNoTI = "False" : r.tbVendorId = "" : r.dtpETA = ""
         r.Type = StringTable.GetString(If(classB, 10718, 5092))
-        r.ID = mmsi : r.tbMMSI = mmsi : r.tbName = name : r.ShipType = "70" : r.tbSOG = "12.5" : r.tbCOG = "45"
+        r.ID = mmsi : r.tbMMSI = mmsi : r.tbIMO_No = mmsi : r.tbName = name : r.ShipType = "70" : r.tbSOG = "12.5" : r.tbCOG = "45"
         t.AdddtTargetRow(r)
         Return r
     End Function
