@@ -24,7 +24,7 @@ Partial Public Class AIS_ClassA_Vessel
         Dim cd As CourseAndDistance
         Dim chartltext As String
 
-        chartltext = "ID = " & RouteName & Localization.ColumnNames.GetString(9440)
+        chartltext = Localization.ColumnNames.GetString(9416) & RouteName & Localization.ColumnNames.GetString(9440)
         wrsr = CType(BridgeUtilities.RouteTable.Select(chartltext), dsTargets.dtRouteRow())
         ' A route needs at least two rows to give a course.
         If wrsr.Length < 2 Then Exit Sub
@@ -43,7 +43,7 @@ Partial Public Class AIS_ClassA_Vessel
             cd = New CourseAndDistance(pt1, x)
 
             Me.lblCRS.Text = CStr(cd.Course)
-            Me.lblHDG.Text = Me.lblCRS.Text
+            Me.tbHDG.Text = Me.lblCRS.Text
 
         Catch ex As Exception
             MessageBox.Show("Al realizar la trayectoria: " & ex.StackTrace)
@@ -56,9 +56,9 @@ Partial Public Class AIS_ClassA_Vessel
     ''' </summary>
     Public Sub SetInitialPosition()
         Dim m As BridgeUtilities.DecimalPair
-        Dim lat As Decimal = ToDecimalValue(TargetSettings.InitLatitude)
-        Dim lon As Decimal = ToDecimalLenient(TargetSettings.InitLongitude)
-        Dim range As Decimal = CDec(CDbl(TargetSettings.InitRange))
+        Dim lat As Decimal = ToDecimalValue(TargetSettings.tbInitLatPos)
+        Dim lon As Decimal = ToDecimalLenient(TargetSettings.tbInitLonPos)
+        Dim range As Decimal = CDec(Val(TargetSettings.udInitRange))
         ' A range below 1 falls back to 10.
         If range < 1 Then
             range = 10
@@ -84,7 +84,7 @@ Partial Public Class AIS_ClassA_Vessel
         Dim crsnext As CourseAndDistance
         Dim chartltext As String
 
-        If CBool(TargetSettings.NauticalUnits) Then
+        If CBool(TargetSettings.rbNauticalMiles) Then
             Speed = CSng(CDbl(Replace(Me.lblSPD.Text, Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774))))
         Else
             ' Speed is held in knots, so metric input is divided by 1.852, e.g. 18.52 becomes 10
@@ -99,11 +99,14 @@ Partial Public Class AIS_ClassA_Vessel
         ' before display or comparison; these flips must stay paired.
         m = ComputePosition(curLat, curLon * -1, CDec(Course), CDec(Speed))
 
-        chartltext = "ID = " & RouteName & Localization.ColumnNames.GetString(9440)
+        chartltext = Localization.ColumnNames.GetString(9416) & RouteName & Localization.ColumnNames.GetString(9440)
         rutaswrsr = CType(BridgeUtilities.RouteTable.Select(chartltext), dsTargets.dtRouteRow())
-        ' With fewer than two rows there is no leg, so the position is left unchanged; Speed and
-        ' Course are already refreshed.
-        If rutaswrsr.Length < 2 Then Exit Sub
+        ' With fewer than two rows there is no leg, so the target moves on by dead reckoning.
+        If rutaswrsr.Length < 2 Then
+            Me.mtbLatitude.Text = ConvertDecimalToObject(m.FirstValue)
+            Me.mtbLongitude.Text = ConvertDecimalToText(m.SecondValue * -1)
+            Exit Sub
+        End If
 
         x.DecLat = ToDecimalValue(Me.mtbLatitude.Text)
         x.DecLon = ToDecimalLenient(Me.mtbLongitude.Text)
@@ -158,7 +161,7 @@ Partial Public Class AIS_ClassA_Vessel
         End If
 
         CourseText = CStr(dlon)
-        If CBool(TargetSettings.NauticalUnits) Then
+        If CBool(TargetSettings.rbNauticalMiles) Then
             DistanceText = Replace(Format(dlat, "0.0"), Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774))
         Else
             ' The distance is in nautical miles and is shown in km when units are metric, e.g. 5.0
@@ -167,7 +170,7 @@ Partial Public Class AIS_ClassA_Vessel
         End If
 
         Me.lblCRS.Text = CourseText
-        Me.lblHDG.Text = CourseText
+        Me.tbHDG.Text = CourseText
         Me.mtbLatitude.Text = ConvertDecimalToObject(m.FirstValue)
         Me.mtbLongitude.Text = ConvertDecimalToText(m.SecondValue * -1)
 
@@ -190,7 +193,7 @@ Partial Public Class AIS_ClassA_Vessel
                         CurrentVessel = Window
                         ' Val yields 0 for text that is not numeric.
                         info.Mmsi = Val(CurrentVessel.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(9372)).Text)
-                        info.Imo = Val(CurrentVessel.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(9392)).Text)
+                        info.Imo = Val(CurrentVessel.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(17848)).Text)
                         info.CallSign = CurrentVessel.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(6458)).Text
                         info.VesselName = CurrentVessel.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(6386)).Text
                         Exit For

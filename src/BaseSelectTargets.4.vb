@@ -20,7 +20,7 @@ Partial Public Class BaseSelectTargets
 
         Select Case Me._currentTarget
             Case ResourceStrings.StringTable.GetString(5092)
-                currentVessel = Activator.CreateInstance(Type.GetType("AISTargetsCreator.AIS_ClassA_Vessel"), mmsi, My.Resources.QuestionValue, My.Resources.QuestionValue)
+                currentVessel = New AIS_ClassA_Vessel(mmsi, My.Resources.QuestionValue, My.Resources.QuestionValue)
             Case ResourceStrings.StringTable.GetString(10718)
                 currentVessel = Activator.CreateInstance(Type.GetType("AISTargetsCreator.AIS_ClassB_Vessel"), mmsi, My.Resources.QuestionValue, My.Resources.QuestionValue)
             Case Else
@@ -136,7 +136,7 @@ Partial Public Class BaseSelectTargets
             Case "*"
                 ' The new vessel has an empty MMSI, but its data is loaded from the file for
                 ' DefaultMmsi.
-                currentVessel = Activator.CreateInstance(Type.GetType("AISTargetsCreator.AIS_ClassA_Vessel"), "", My.Resources.QuestionValue, My.Resources.NewValue)
+                currentVessel = New AIS_ClassA_Vessel("", My.Resources.QuestionValue, My.Resources.NewValue)
             Case "#"
                 currentVessel = Activator.CreateInstance(Type.GetType("AISTargetsCreator.AIS_ClassB_Vessel"), "", My.Resources.QuestionValue, My.Resources.NewValue)
             Case Else

@@ -150,6 +150,32 @@ Public Class TargetsManagerTests
     End Sub
 
     <Fact>
+    Public Sub EditAndAddAClassATargetThroughItsVesselDocument()
+        NewFolder()
+        AddTarget(Targets, "9074729", "ALPHA", False).dtpETA = CStr(Date.Today)
+        Try
+            Dim doc = Start()
+            Dim boxes = AnswerBoxes()
+            Dim vessels = Function() Global.AISTargetsCreator.My.MyProject.Forms.frmMain.SandDockManager1.GetDockControls().OfType(Of AIS_ClassA_Vessel)()
+            doc.dgvTargets.CurrentCell = doc.dgvTargets.Rows(0).Cells(1)
+            doc.btnEdit.PerformClick()
+            Dim edited = vessels().Single()
+            Assert.Equal("ALPHA", edited.tbName.Text)
+            edited.tbName.Text = "ALPHA II"
+            edited.Activate() : edited.btnSave.PerformClick()
+            doc.Activate() : doc.btnAddClassA.PerformClick()
+            Dim added = vessels().Last()
+            added.tbIMOnumber.Text = "9074730" : added.tbName.Text = "BRAVO"
+            added.Activate() : added.btnSave.PerformClick()
+            doc.Activate() : doc.btnSelectAll.PerformClick()
+            Assert.Equal({"ALPHA II", "BRAVO"}, doc.dgvTargets.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(3).Value)))
+            Assert.Empty(boxes)
+        Finally
+            Finish()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub CreateSendsMessages1And5ForClassAAnd18To24ForClassBOverUdp()
         NewFolder()
         Dim a = AddTarget(Targets, "211000021", "ALPHA", False)
