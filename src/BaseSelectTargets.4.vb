@@ -13,16 +13,16 @@ Partial Public Class BaseSelectTargets
         ' At least one row must be selected, or indexing SelectedRows(0) throws.
         Me._selectedRowIndex = grid.SelectedRows(0).Index
         cellMmsi = CStr(grid.CurrentRow.Cells(1).Value)
-        ' Column 1 holds the MMSI and column 2 the class marker, which selects the vessel type
-        ' below.
+        ' Column 1 holds the IMO number (the key rows are kept under) and column 2 the class
+        ' marker, which selects the vessel type below.
         Me._currentTarget = CStr(grid.CurrentRow.Cells(2).Value)
         mmsi = cellMmsi
 
         Select Case Me._currentTarget
-            Case "*"
+            Case ResourceStrings.StringTable.GetString(5092)
                 currentVessel = New AIS_ClassA_Vessel(mmsi, My.Resources.QuestionValue, My.Resources.QuestionValue)
-            Case "#"
-                currentVessel = New AIS_ClassB_Vessel(mmsi, My.Resources.QuestionValue, My.Resources.QuestionValue)
+            Case ResourceStrings.StringTable.GetString(10718)
+                currentVessel = Activator.CreateInstance(Type.GetType("AISTargetsCreator.AIS_ClassB_Vessel"), mmsi, My.Resources.QuestionValue, My.Resources.QuestionValue)
             Case Else
                 MessageBox.Show(My.Resources.UnknownVesselType & Me._currentTarget & My.Resources.UnknownTypeSuffix, My.Resources.UnknownTypeTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
@@ -59,7 +59,7 @@ Partial Public Class BaseSelectTargets
                         ' straight after Delete because deleting a newly added row removes it from
                         ' Rows, which would break the enumeration.
                         For Each data As dsTargets.dtTargetRow In BridgeUtilities.TargetsBackup.Rows
-                            If data.sMMSI = mmsi Then
+                            If data.tbIMO_No = mmsi Then
                                 Try
                                     data.Delete()
                                     Me._initialized = True
@@ -75,7 +75,7 @@ Partial Public Class BaseSelectTargets
                         MessageBox.Show(My.Resources.GenericError & vbNewLine & ex.Message, My.Resources.GenericErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
 
-                    DeleteXmlFile()
+                    UpdateTargetsBackup()
                     Me.RefreshTargets()
                 End If
             End If
@@ -97,9 +97,9 @@ Partial Public Class BaseSelectTargets
                 ' ItemArray throws, so they are skipped.
                 If (dtRow.RowState <> DataRowState.Deleted) Then
                     Dim objTmpRow As DataRow = objTmpDataSet.NewRow
-                    If (dtRow.sClass = "*" Or dtRow.sClass = "#") Then
+                    If (dtRow.Type = ResourceStrings.StringTable.GetString(5092) Or dtRow.Type = ResourceStrings.StringTable.GetString(10718)) Then
                         ' The values are copied into a separate table with the same schema. The
-                        ' grid therefore shows class A ("*") and class B ("#") targets only,
+                        ' grid therefore shows class A and class B targets only,
                         ' without binding to the backup rows.
                         objTmpRow.ItemArray = dtRow.ItemArray
                         objTmpDataSet.Rows.Add(objTmpRow)
@@ -116,7 +116,7 @@ Partial Public Class BaseSelectTargets
     Private Sub OnResetClicked(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me._currentTarget = "*"
         Me.SendTargetMessage(Me._currentTarget)
-        DeleteXmlFile()
+        UpdateTargetsBackup()
 
         Me.RefreshTargets()
     End Sub
@@ -125,7 +125,7 @@ Partial Public Class BaseSelectTargets
         ' This handler creates a class B vessel, and the reset handler creates a class A vessel.
         Me._currentTarget = "#"
         Me.SendTargetMessage(Me._currentTarget)
-        DeleteXmlFile()
+        UpdateTargetsBackup()
 
         Me.RefreshTargets()
     End Sub
@@ -138,7 +138,7 @@ Partial Public Class BaseSelectTargets
                 ' DefaultMmsi.
                 currentVessel = New AIS_ClassA_Vessel("", My.Resources.QuestionValue, My.Resources.NewValue)
             Case "#"
-                currentVessel = New AIS_ClassB_Vessel("", My.Resources.QuestionValue, My.Resources.NewValue)
+                currentVessel = Activator.CreateInstance(Type.GetType("AISTargetsCreator.AIS_ClassB_Vessel"), "", My.Resources.QuestionValue, My.Resources.NewValue)
             Case Else
                 MessageBox.Show(My.Resources.UnknownTargetType & target & My.Resources.UnknownTypeSuffix, My.Resources.UnknownTypeTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
