@@ -954,6 +954,18 @@ Partial Public Class AIS_ClassB_Vessel
         Me.grpTransmission.PerformLayout()
         Me.ResumeLayout(False)
         Me.PerformLayout()
+        AddHandler Me.Closing, AddressOf OnDocumentClosing
+        AddHandler Me.btnSave.Click, AddressOf OnVesselLoad
+        AddHandler Me.lblAisPort.TextChanged, AddressOf CollectPortData
+        AddHandler Me.lblRadarPort.TextChanged, AddressOf BuildPortReport
+        AddHandler Me.DegreesInputBox1.Leave, AddressOf ParseTotalField
+        AddHandler Me.DegreesInputBox2.Leave, AddressOf ParseAmountField
+        AddHandler Me.DegreesInputBox1.Enter, AddressOf ClearPrimaryControl
+        AddHandler Me.DegreesInputBox2.Enter, AddressOf ClearSecondaryControl
+        AddHandler Me.DegreesInputBox1.KeyDown, AddressOf HandleSpaceKeyDown
+        AddHandler Me.DegreesInputBox2.KeyDown, AddressOf HandleSpaceKeyDown
+        AddHandler Me.chkLinkGPS.CheckedChanged, AddressOf HandleDockLayoutChanged
+        AddHandler Me.cbGPS.SelectedIndexChanged, AddressOf HandleDockLayoutChanged
 
     End Sub
 

@@ -49,8 +49,8 @@ Partial Public Class AIS_ClassB_Vessel
 
         Dim latitude, longitude As Decimal
 
-        latitude = ParseLatitude(GetSettingsLatitude(ClassBVesselGeneralSettingsRow))
-        longitude = ParseLongitude(GetSettingsLongitude(ClassBVesselGeneralSettingsRow))
+        latitude = LatitudeToDecimal(GetSettingsLatitude(ClassBVesselGeneralSettingsRow))
+        longitude = LongitudeToDecimal(GetSettingsLongitude(ClassBVesselGeneralSettingsRow))
 
         Dim sectorRange As Decimal
         sectorRange = ToRangeNumber(GetSettingsSectorRange(ClassBVesselGeneralSettingsRow))
@@ -59,10 +59,10 @@ Partial Public Class AIS_ClassB_Vessel
             sectorRange = 10
         End If
 
-        position = DefineBaseStationView(latitude, longitude, sectorRange)
+        position = CalculateDestinationPoint(latitude, longitude, sectorRange)
 
-        SetMaskedText(GetLatitudeBox(Me), ToLatitudeText(position.FirstValue))
-        SetMaskedText(GetLongitudeBox(Me), ToLongitudeText(position.SecondValue))
+        SetMaskedText(GetLatitudeBox(Me), DecimalToLatitude(position.FirstValue))
+        SetMaskedText(GetLongitudeBox(Me), DecimalToLongitude(position.SecondValue))
 
         ' Mid is 1-based, so this keeps characters 2 through 10 of the formatted seed: the first
         ' character is dropped and at most nine remain.
@@ -97,8 +97,8 @@ Partial Public Class AIS_ClassB_Vessel
             ' The loop does not stop at a match, so if several rows share the key, the last one's
             ' values remain.
             For Each row As dsTargets.dtTargetRow In AisInstrumentData.BridgeUtilities.TargetsBackup.Rows
-                If GetRowKey(row) = mmsi Then
-                    ApplyTarget(Me, GetRowKey(row))
+                If GetImoNumber(row) = mmsi Then
+                    ApplyTarget(Me, GetImoNumber(row))
                     ' Keeps at most the first nine characters of the stored value.
                     SetText(GetMmsiTextBox(Me), Mid(GetRowMmsi(row), 1, 9))
                     SetText(GetCallSignTextBox(Me), GetRowCallSign(row))

@@ -131,7 +131,7 @@ Partial Public Class AIS_ClassB_Vessel
         text = Replace(GetTextBoxText(GetTotalTextBox(Me)), Localization.ColumnNames.GetString(8246), Localization.ColumnNames.GetString(8184), 1, -1, CompareMethod.Binary)
         Mid(text, 4, 1) = Localization.ColumnNames.GetString(8246)
         Mid(text, 14, 1) = Localization.ColumnNames.GetString(8246)
-        value = ParseTotalValue(text)
+        value = LatitudeToDecimal(text)
 
         ' While logging is on, the parsed value is discarded and the field keeps the typed text.
         If BridgeUtilities.IsLoggingEnabled And Not _isUpdating Then
@@ -143,7 +143,7 @@ Partial Public Class AIS_ClassB_Vessel
             ' component.
             SetToolTipTitle(InvokeVesselSetup(Me), "")
         Else
-            SetControlText(GetTotalTextBox(Me), FormatTotalValue(value))
+            SetControlText(GetTotalTextBox(Me), DecimalToLatitude(value))
         End If
 
     End Sub
@@ -156,7 +156,7 @@ Partial Public Class AIS_ClassB_Vessel
         ' Separators go at positions 5 and 15 here, one place later than in the total field.
         Mid(text, 5, 1) = Localization.ColumnNames.GetString(8246)
         Mid(text, 15, 1) = Localization.ColumnNames.GetString(8246)
-        value = ParseAmountValue(text)
+        value = LongitudeToDecimal(text)
 
         If BridgeUtilities.IsLoggingEnabled And Not _isUpdating Then
             SetToolTipTitle(InvokeVesselSetup(Me), Localization.ColumnNames.GetString(8252))
@@ -164,7 +164,7 @@ Partial Public Class AIS_ClassB_Vessel
             FocusControl(GetAmountTextBox(Me))
             SetToolTipTitle(InvokeVesselSetup(Me), "")
         Else
-            SetControlText(GetAmountTextBox(Me), FormatAmountValue(value))
+            SetControlText(GetAmountTextBox(Me), DecimalToLongitude(value))
         End If
 
     End Sub

@@ -25,12 +25,12 @@ Partial Public Class AIS_ClassB_Vessel
 		aismsg14.msgid = 14
 		aismsg14.repeat = 0
 		' Val turns non-numeric text into 0, and CUInt throws on a negative value.
-		aismsg14.userid = CUInt(Val(Me.txtMMSI.Text))
+		aismsg14.userid = CUInt(Val(Me.tbMMSI.Text))
 		aismsg14.spare = 0
 
 		' Fragment n takes characters 40n-39 to 40n, so fragment 2 takes 41 to 80. A start past
 		' the text yields an empty fragment, and a fragment number below 1 makes Mid throw.
-		aismsg14.safetytext = Mid(Me.txtSafetyText.Text, (fragment_number * 40) - 39, 40)
+		aismsg14.safetytext = Mid(Me.tbSafetyMessage.Text, (fragment_number * 40) - 39, 40)
 
 		bindata_string = New clsBinaryAISMessage().Build_AIS_Message_ID_14(aismsg14)
 

@@ -36,7 +36,6 @@ Partial Public Class AIS_ClassB_Vessel
 
         If timerMode = 0 Then
             elapsedSeconds = DateDiff(DateInterval.Second, _lastRadarUpdate, Now)
-            elapsedSeconds = 1
         Else
             elapsedSeconds = PositionUpdateTimerInterval / 1000
         End If
@@ -104,14 +103,14 @@ Partial Public Class AIS_ClassB_Vessel
 
     Private Function RefreshDockControls() As Boolean
         Dim result As Boolean
-        cmbGps.Items.Clear()
+        cbGPS.Items.Clear()
         ' Only document tabs whose first three characters match the localized prefix are offered
         ' as sources.
         For Each dock As DockControl In frmMain.SandDockManager1.GetDockControls()
             If dock.DockSituation = DockSituation.Document Then
                 If Mid(dock.TabText, 1, 3) = Localization.ColumnNames.GetString(9362) Then
-                    cmbGps.Items.Add(dock.TabText)
-                    cmbGps.Text = CStr(cmbGps.Items(0))
+                    cbGPS.Items.Add(dock.TabText)
+                    cbGPS.Text = CStr(cbGPS.Items(0))
                 End If
             End If
         Next
@@ -129,17 +128,17 @@ Partial Public Class AIS_ClassB_Vessel
         ' Course, speed and position are copied from the matching window; heading is set equal to
         ' course.
         If chkLinkGps.Checked Then
-            If Mid(cmbGps.Text, 1, 3) = Localization.ColumnNames.GetString(9362) Then
+            If Mid(cbGPS.Text, 1, 3) = Localization.ColumnNames.GetString(9362) Then
                 For Each dock As DockControl In frmMain.SandDockManager1.GetDockControls()
                     If dock.DockSituation = DockSituation.Document Then
                         linked = False
-                        If dock.TabText = cmbGps.Text Then
+                        If dock.TabText = cbGPS.Text Then
                             sourceDock = dock
-                            txtCourse.Text = sourceDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(9372)).Text
-                            txtHeading.Text = txtCourse.Text
-                            txtSpeed.Text = sourceDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(9392)).Text
-                            txtLatitude.Text = sourceDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(6458)).Text
-                            txtLongitude.Text = sourceDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(6386)).Text
+                            tbCOG.Text = sourceDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(9372)).Text
+                            tbHDG.Text = tbCOG.Text
+                            tbSOG.Text = sourceDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(9392)).Text
+                            DegreesInputBox1.Text = sourceDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(6458)).Text
+                            DegreesInputBox2.Text = sourceDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(6386)).Text
                             linked = True
                             Exit For
                         End If
@@ -163,17 +162,17 @@ Partial Public Class AIS_ClassB_Vessel
         If routeRows.Length >= 2 Then
             Try
                 _routeIndex = 0
-                txtLatitude.Text = routeRows(_routeIndex).Latitude
-                txtLongitude.Text = routeRows(_routeIndex).Longitude
+                DegreesInputBox1.Text = routeRows(_routeIndex).Latitude
+                DegreesInputBox2.Text = routeRows(_routeIndex).Longitude
                 ' The index stays at 1, the waypoint the first leg steers toward.
                 _routeIndex += 1
-                startPos.DecLat = LatitudeToDecimal(txtLatitude.Text)
-                startPos.DecLon = LongitudeToDecimal(txtLongitude.Text)
+                startPos.DecLat = LatitudeToDecimal(DegreesInputBox1.Text)
+                startPos.DecLon = LongitudeToDecimal(DegreesInputBox2.Text)
                 endPos.DecLat = LatitudeToDecimal(routeRows(_routeIndex).Latitude)
                 endPos.DecLon = LongitudeToDecimal(routeRows(_routeIndex).Longitude)
                 leg = New CourseAndDistance(startPos, endPos)
-                txtCourse.Text = CStr(leg.Course)
-                txtHeading.Text = txtCourse.Text
+                tbCOG.Text = CStr(leg.Course)
+                tbHDG.Text = tbCOG.Text
             Catch ex As Exception
                 MessageBox.Show(Localization.ColumnNames.GetString(9446) & ex.Message)
             End Try
@@ -182,16 +181,16 @@ Partial Public Class AIS_ClassB_Vessel
 
     Public Sub SetInitialPosition()
         Dim position As BridgeUtilities.DecimalPair
-        Dim ownLat As Decimal = LatitudeToDecimal(_ownShip.Latitude)
-        Dim ownLon As Decimal = LongitudeToDecimal(_ownShip.Longitude)
-        Dim range As Decimal = CDec(Val(_ownShip.Range))
+        Dim ownLat As Decimal = LatitudeToDecimal(GetSettingsLatitude(ClassBVesselGeneralSettingsRow))
+        Dim ownLon As Decimal = LongitudeToDecimal(GetSettingsLongitude(ClassBVesselGeneralSettingsRow))
+        Dim range As Decimal = CDec(Val(GetSettingsSectorRange(ClassBVesselGeneralSettingsRow)))
         ' Val returns 0 for non-numeric text, so a missing or invalid range falls back to 10.
         If range < 1 Then
             range = 10
         End If
-        position = GetStartPosition(ownLat, ownLon, range)
-        txtLatitude.Text = DecimalToLatitude(position.FirstValue)
-        txtLongitude.Text = DecimalToLongitude(position.SecondValue)
+        position = CalculateDestinationPoint(ownLat, ownLon, range)
+        DegreesInputBox1.Text = DecimalToLatitude(position.FirstValue)
+        DegreesInputBox2.Text = DecimalToLongitude(position.SecondValue)
     End Sub
 
 End Class

@@ -25,16 +25,16 @@ Partial Public Class AIS_ClassB_Vessel
         Dim projectedLeg As CourseAndDistance
         Dim prevPos As CourseAndDistance.DecPos
 
-        If rbNauticalMiles.Checked Then
-            Speed = CSng(CDbl(Replace(txtSpeed.Text, "", "")))
+        If CBool(ClassBVesselGeneralSettingsRow.rbNauticalMiles) Then
+            Speed = CSng(CDbl(Replace(tbSOG.Text, "", "")))
         Else
             ' Metric input is divided by 1.852 so Speed is always in nautical units; 18.52 becomes
             ' 10.
-            Speed = CSng(CDbl(Replace(txtSpeed.Text, "", "")) / 1.852)
+            Speed = CSng(CDbl(Replace(tbSOG.Text, "", "")) / 1.852)
         End If
-        Course = CSng(CDbl(txtCourse.Text))
-        lat = CDec(txtLatitude.Text)
-        lon = CDec(txtLongitude.Text)
+        Course = CSng(CDbl(tbCOG.Text))
+        lat = CDec(DegreesInputBox1.Text)
+        lon = CDec(DegreesInputBox2.Text)
         ' Longitude goes in negated and every longitude read back is negated again, so the screen
         ' keeps its own sign.
         newPos = BuildPosition(lat, lon * -1, CDec(Course), CDec(Speed), 0D)
@@ -44,8 +44,8 @@ Partial Public Class AIS_ClassB_Vessel
         ' A route needs at least two points; otherwise nothing moves.
         If dr.Length < 2 Then Exit Sub
 
-        currentPos.DecLat = CDec(txtLatitude.Text)
-        currentPos.DecLon = CDec(txtLongitude.Text)
+        currentPos.DecLat = CDec(DegreesInputBox1.Text)
+        currentPos.DecLon = CDec(DegreesInputBox2.Text)
         If _routeIndex = 0 Then
             prevLat = dr(dr.Length - 1).Latitude
             prevLon = dr(dr.Length - 1).Longitude
@@ -77,12 +77,12 @@ Partial Public Class AIS_ClassB_Vessel
             _routeIndex += 1
             ' Passing the last row ends the route: all timers stop and only Start stays enabled.
             If dr.Length <= _routeIndex Then
-                tmrPositionReport.Stop()
-                tmrStaticReportA.Stop()
-                tmrStaticReportB.Stop()
-                tmrRoute.Stop()
-                tmrDisplay.Stop()
-                tmrSend.Stop()
+                timerMessage18.Stop()
+                timerMessage19.Stop()
+                timerMessage24.Stop()
+                PositionUpdateTimer.Stop()
+                timerMessage14.Stop()
+                timerRadar.Stop()
                 btnStart.Enabled = True
                 btnStop.Enabled = False
             Else
@@ -90,10 +90,10 @@ Partial Public Class AIS_ClassB_Vessel
                 nextPos.DecLon = CDec(dr(_routeIndex).Longitude)
                 ' The boxes are written first so the course and distance below are measured from
                 ' the waypoint just reached.
-                txtLatitude.Text = CStr(newPos.FirstValue)
-                txtLongitude.Text = CStr(newPos.SecondValue * -1)
-                currentPos.DecLat = CDec(txtLatitude.Text)
-                currentPos.DecLon = CDec(txtLongitude.Text)
+                DegreesInputBox1.Text = CStr(newPos.FirstValue)
+                DegreesInputBox2.Text = CStr(newPos.SecondValue * -1)
+                currentPos.DecLat = CDec(DegreesInputBox1.Text)
+                currentPos.DecLon = CDec(DegreesInputBox2.Text)
                 Dim latLonDistance1 As New CourseAndDistance(currentPos, nextPos)
                 dToNextPoint = latLonDistance1.Distance
                 cToNextPoint = latLonDistance1.Course
@@ -101,7 +101,7 @@ Partial Public Class AIS_ClassB_Vessel
         End If
 
         _aisSentence = CStr(cToNextPoint)
-        If rbNauticalMiles.Checked Then
+        If CBool(ClassBVesselGeneralSettingsRow.rbNauticalMiles) Then
             _distanceText = Replace(Format(dToNextPoint, ""), "", "")
         Else
             ' 5 nautical miles shows as 9.26.
@@ -109,10 +109,10 @@ Partial Public Class AIS_ClassB_Vessel
         End If
         ' Course is read back from this box on the next step, so the vessel keeps steering for the
         ' waypoint.
-        txtCourse.Text = _aisSentence
-        txtHeading.Text = _aisSentence
-        txtLatitude.Text = CStr(newPos.FirstValue)
-        txtLongitude.Text = CStr(newPos.SecondValue * -1)
+        tbCOG.Text = _aisSentence
+        tbHDG.Text = _aisSentence
+        DegreesInputBox1.Text = CStr(newPos.FirstValue)
+        DegreesInputBox2.Text = CStr(newPos.SecondValue * -1)
     End Sub
 
 
@@ -126,7 +126,7 @@ Partial Public Class AIS_ClassB_Vessel
         Dim found As DockControl
         Dim p As New DockSnapshot
         Try
-            Dim pames() As DockControl = MainForm.dcManager.GetDockControls
+            Dim pames() As DockControl = frmMain.SandDockManager1.GetDockControls
             i = 0
             While i < pames.Length
                 cp = pames(i)

@@ -16,12 +16,12 @@ Partial Public Class AIS_ClassB_frmUpdate
         Dim s As Long
 
         Randomize()
-        ' The upper bound is exclusive, so s runs from 9900000 to 9999998 and always has 7 digits.
-        ' Mid therefore keeps the whole number, e.g. 9912345 gives "9912345".
-        s = New Random().Next(9900000, 9999999)
+        ' The upper bound is exclusive, so s runs from 990000000 to 999999998 and always has the
+        ' 9 digits of an MMSI. Mid therefore keeps the whole number, e.g. 991234567.
+        s = New Random().Next(990000000, 999999999)
 
         tbCallSign.Text = ""
-        tbMMSI.Text = Mid(s.ToString(), 1, 7)
+        tbMMSI.Text = Mid(s.ToString(), 1, 9)
         tbName.Text = Me.TabText
         tbDimA.Text = CStr(14)
         tbDimB.Text = CStr(1)
@@ -42,25 +42,25 @@ Partial Public Class AIS_ClassB_frmUpdate
 
         Try
             ' Only the first matching row is used.
-            Dim rows As dsTargets.dtTargetRow() = CType(AisInstrumentData.BridgeUtilities.TargetsBackup.Select("" & Me.TabText), dsTargets.dtTargetRow())
+            Dim rows As dsTargets.dtTargetRow() = CType(AisInstrumentData.BridgeUtilities.TargetsBackup.Select("[" & AisInstrumentData.BridgeUtilities.TargetsBackup.tbIMO_NoColumn.ColumnName & "] = '" & Me.TabText & "'"), dsTargets.dtTargetRow())
 
             If rows.Length > 0 Then
                 row = rows(0)
 
                 ' A first row whose IMONumber differs from the tab text is treated the same as no
                 ' row at all.
-                If row.IMONumber <> Me.TabText Then
+                If row.tbIMO_No <> Me.TabText Then
                     Throw New System.Exception("No target data found!" & Chr(13) & Chr(10) &
                                                "Please restart the program.")
                 End If
 
-                tbMMSI.Text = row.IMONumber
-                tbCallSign.Text = row.CallSign
-                tbName.Text = row.TargetName
-                tbDimA.Text = row.DimA
-                tbDimB.Text = row.DimB
-                tbDimC.Text = row.DimC
-                tbDimD.Text = row.DimD
+                tbMMSI.Text = row.tbMMSI
+                tbCallSign.Text = row.tbCallSign
+                tbName.Text = row.tbName
+                tbDimA.Text = row.tbDim_A
+                tbDimB.Text = row.tbDim_B
+                tbDimC.Text = row.tbDim_C
+                tbDimD.Text = row.tbDim_D
 
                 If row.IsTypeOfShipNull() Then
                     cmbTypeOfShip.SelectedIndex = 0
@@ -68,50 +68,50 @@ Partial Public Class AIS_ClassB_frmUpdate
                     ' The stored value is used directly as the item index. An index outside the
                     ' list throws, the Catch reports it, and the fields after this point keep
                     ' their earlier values.
-                    cmbTypeOfShip.SelectedIndex = row.TypeOfShip
+                    cmbTypeOfShip.SelectedIndex = row.cmbTypeOfShip
                 End If
 
                 If row.IsTypeOfCargoNull() Then
                     cmbTypeOfCargo.SelectedIndex = 0
                 Else
-                    cmbTypeOfCargo.SelectedIndex = row.TypeOfCargo
+                    cmbTypeOfCargo.SelectedIndex = row.cmbTypeOfCargo
                 End If
 
-                chkRAIM.Checked = row.RAIM
-                chkUnitFlag.Checked = row.ClassBUnit
-                chkDisplayFlag.Checked = row.ClassBDisplay
-                chkDscFlag.Checked = row.ClassBDSC
-                chkBandFlag.Checked = row.ClassBBand
-                chkMsg22Flag.Checked = row.ClassBMsg22
-                chkAssignedModeFlag.Checked = row.AssignedMode
-                chkDTE.Checked = row.DTE
-                chkMsg18Xmit.Checked = row.Msg18Xmit
-                chkMsg19Xmit.Checked = row.Msg19Xmit
-                chkMsg24Xmit.Checked = row.Msg24Xmit
-                chkMsg14Xmit.Checked = row.Msg14Xmit
-                tbSafetyMessage.Text = row.Msg14SafetyMessage
-                tbVendorId.Text = row.VendorId
-                cmbPositionDevice.SelectedIndex = row.PositionDevice
-                cmbPositionAccuracy.SelectedIndex = row.PositionAccuracy
-                tbDraught.Text = row.Draught
+                chkRAIM.Checked = row.chkRAIM
+                chkUnitFlag.Checked = row.chkClassB_Unit
+                chkDisplayFlag.Checked = row.chkClassB_Display
+                chkDscFlag.Checked = row.chkClassB_DSC
+                chkBandFlag.Checked = row.chkClassB_Band
+                chkMsg22Flag.Checked = row.chkClassB_Msg22
+                chkAssignedModeFlag.Checked = row.chkAssignedMode
+                chkDTE.Checked = row.chkDTE
+                chkMsg18Xmit.Checked = row.chkMsg18Xmit
+                chkMsg19Xmit.Checked = row.chkMsg19Xmit
+                chkMsg24Xmit.Checked = row.chkMsg24Xmit
+                chkMsg14Xmit.Checked = row.chkMsg14Xmit
+                tbSafetyMessage.Text = row.tbMsg14SafetyMessage
+                tbVendorId.Text = row.tbVendorId
+                cmbPositionDevice.SelectedIndex = row.cmbPositionDevice
+                cmbPositionAccuracy.SelectedIndex = row.cmbPositionAccuracy
+                tbDraught.Text = row.tbDraught
 
                 ' A null flag shows as unchecked rather than failing the load.
                 If row.IsOwnShipNull() Then
                     chkOwnShip.Checked = False
                 Else
-                    chkOwnShip.Checked = row.OwnShip
+                    chkOwnShip.Checked = row.chkOwnShip
                 End If
 
                 If row.IsRadarTLLNull() Then
-                    chkTLL.Checked = False
+                    TllCheck.Checked = False
                 Else
-                    chkTLL.Checked = CBool(row.RadarTLL)
+                    TllCheck.Checked = CBool(row.chkRadarTLL)
                 End If
 
                 If row.IsRadarTTMNull() Then
-                    chkTTM.Checked = False
+                    TtmCheck.Checked = False
                 Else
-                    chkTTM.Checked = CBool(row.RadarTTM)
+                    TtmCheck.Checked = CBool(row.chkRadarTTM)
                 End If
             Else
                 Throw New System.Exception("No target data found!" & Chr(13) & Chr(10) &

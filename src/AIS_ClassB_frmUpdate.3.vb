@@ -10,50 +10,49 @@ Partial Public Class AIS_ClassB_frmUpdate
         For Each dr As dsTargets.dtTargetRow In AisInstrumentData.BridgeUtilities.TargetsBackup.Rows
             ' The tab text holds the IMO number of the target being edited. If no row matches,
             ' nothing is changed and no message is shown.
-            If dr.IMONumber = Me.TabText Then
+            If dr.tbIMO_No = Me.TabText Then
 
                 Try
 
-                    dr.TargetId = Me.tbMssi.Text
-                    dr.TargetType = ""
-                    dr.MSSI = Me.tbMssi.Text
-                    dr.CallSign = Me.tbCallSign.Text
-                    dr.Name = Me.tbName.Text
-                    dr.DimensionA = Me.tbDimA.Text
-                    dr.DimensionB = Me.tbDimB.Text
-                    dr.DimensionC = Me.tbDimC.Text
-                    dr.DimensionD = Me.tbDimD.Text
-                    dr.ShipTypeIndex = Me.cmbTypeOfShip.SelectedIndex
-                    dr.CargoTypeIndex = Me.cmbTypeOfCargo.SelectedIndex
-                    dr.RAIM = Me.chkRAIM.Checked
-                    dr.ClassBUnit = Me.chkUnitFlag.Checked
-                    dr.DisplayFlag = Me.chkDisplayFlag.Checked
-                    dr.DSCFlag = Me.chkDscFlag.Checked
-                    dr.BandFlag = Me.chkBandFlag.Checked
-                    dr.Msg22Flag = Me.chkMsg22Flag.Checked
-                    dr.AssignedMode = Me.chkAssignedModeFlag.Checked
-                    dr.DTE = Me.chkDTE.Checked
-                    dr.CommStateSelected = True
+                    dr.ID = Me.tbMmsi.Text
+                    dr.Type = Localization.ColumnNames.GetString(10718)
+                    dr.tbMMSI = Me.tbMmsi.Text
+                    dr.tbCallSign = Me.tbCallSign.Text
+                    dr.tbName = Me.tbName.Text
+                    dr.tbDim_A = Me.tbDimA.Text
+                    dr.tbDim_B = Me.tbDimB.Text
+                    dr.tbDim_C = Me.tbDimC.Text
+                    dr.tbDim_D = Me.tbDimD.Text
+                    dr.cmbTypeOfShip = Me.cmbTypeOfShip.SelectedIndex
+                    dr.cmbTypeOfCargo = Me.cmbTypeOfCargo.SelectedIndex
+                    dr.chkRAIM = Me.chkRAIM.Checked
+                    dr.chkClassB_Unit = Me.chkUnitFlag.Checked
+                    dr.chkClassB_Display = Me.chkDisplayFlag.Checked
+                    dr.chkClassB_DSC = Me.chkDscFlag.Checked
+                    dr.chkClassB_Band = Me.chkBandFlag.Checked
+                    dr.chkClassB_Msg22 = Me.chkMsg22Flag.Checked
+                    dr.chkAssignedMode = Me.chkAssignedModeFlag.Checked
+                    dr.chkDTE = Me.chkDTE.Checked
+                    dr.CommStateSelFlag = True
                     ' The same fixed comm state value is written when adding a target, so keep
                     ' both places in step.
                     dr.CommState = CStr(393222)
-                    dr.OwnShip = Me.chkOwnShip.Checked
-                    dr.ClassBMsg18Xmit = Me.chkMsg18Xmit.Checked
-                    dr.ClassBMsg19Xmit = Me.chkMsg19Xmit.Checked
-                    dr.ClassBMsg24Xmit = Me.chkMsg24Xmit.Checked
-                    dr.ClassBMsg14Xmit = Me.chkMsg14Xmit.Checked
-                    dr.SafetyMessage = Me.tbSafetyMessage.Text
+                    dr.chkOwnShip = Me.chkOwnShip.Checked
+                    dr.chkMsg18Xmit = Me.chkMsg18Xmit.Checked
+                    dr.chkMsg19Xmit = Me.chkMsg19Xmit.Checked
+                    dr.chkMsg24Xmit = Me.chkMsg24Xmit.Checked
+                    dr.chkMsg14Xmit = Me.chkMsg14Xmit.Checked
+                    dr.tbMsg14SafetyMessage = Me.tbSafetyMessage.Text
 
-                    dr.VendorId = Me.tbVendorId.Text
-                    dr.PositionDevice = Me.cmbPositionDevice.SelectedIndex
-                    dr.PositionAccuracy = Me.cmbPositionAccuracy.SelectedIndex
-                    dr.Draught = Me.tbDraught.Text
-                    dr.RadarTLL = CStr(Me.TllCheck.Checked)
-                    dr.RadarTTM = CStr(Me.TtmCheck.Checked)
-                    ' This drops the first six characters of the ship type text. Text shorter than
-                    ' six characters throws, which lands in the Catch after the earlier fields
-                    ' have already been written to the row.
-                    dr.ShipType = Me.cmbTypeOfShip.Text.Substring(6)
+                    dr.tbVendorId = Me.tbVendorId.Text
+                    dr.cmbPositionDevice = Me.cmbPositionDevice.SelectedIndex
+                    dr.cmbPositionAccuracy = Me.cmbPositionAccuracy.SelectedIndex
+                    dr.tbDraught = Me.tbDraught.Text
+                    dr.chkRadarTLL = CStr(Me.TllCheck.Checked)
+                    dr.chkRadarTTM = CStr(Me.TtmCheck.Checked)
+                    ' The ship type code is the start of the type text, as the vessel document
+                    ' keeps it.
+                    dr.ShipType = Mid(Me.cmbTypeOfShip.Text, 1, 5)
 
                     ' Accepting changes marks the edit as Unchanged, so change tracking on the
                     ' table won't report it.
@@ -79,45 +78,45 @@ Partial Public Class AIS_ClassB_frmUpdate
 
         Try
 
-            drNew.TargetId = Me.tbMssi.Text
-            drNew.TargetType = ""
-            drNew.MSSI = Me.tbMssi.Text
-            drNew.CallSign = Me.tbCallSign.Text
+            drNew.ID = Me.tbMmsi.Text
+            drNew.Type = Localization.ColumnNames.GetString(10718)
+            drNew.tbMMSI = Me.tbMmsi.Text
+            drNew.tbCallSign = Me.tbCallSign.Text
             ' The IMO number is taken from the MSSI text, so a later edit of this target is
             ' matched by that value.
-            drNew.IMONumber = Me.tbMssi.Text
-            drNew.Name = Me.tbName.Text
-            drNew.DimensionA = Me.tbDimA.Text
-            drNew.DimensionB = Me.tbDimB.Text
-            drNew.DimensionC = Me.tbDimC.Text
-            drNew.DimensionD = Me.tbDimD.Text
-            drNew.ShipTypeIndex = Me.cmbTypeOfShip.SelectedIndex
-            drNew.CargoTypeIndex = Me.cmbTypeOfCargo.SelectedIndex
-            drNew.RAIM = Me.chkRAIM.Checked
-            drNew.ClassBUnit = Me.chkUnitFlag.Checked
-            drNew.DisplayFlag = Me.chkDisplayFlag.Checked
-            drNew.DSCFlag = Me.chkDscFlag.Checked
-            drNew.BandFlag = Me.chkBandFlag.Checked
-            drNew.Msg22Flag = Me.chkMsg22Flag.Checked
-            drNew.AssignedMode = Me.chkAssignedModeFlag.Checked
-            drNew.DTE = Me.chkDTE.Checked
-            drNew.CommStateSelected = True
+            drNew.tbIMO_No = Me.tbMmsi.Text
+            drNew.tbName = Me.tbName.Text
+            drNew.tbDim_A = Me.tbDimA.Text
+            drNew.tbDim_B = Me.tbDimB.Text
+            drNew.tbDim_C = Me.tbDimC.Text
+            drNew.tbDim_D = Me.tbDimD.Text
+            drNew.cmbTypeOfShip = Me.cmbTypeOfShip.SelectedIndex
+            drNew.cmbTypeOfCargo = Me.cmbTypeOfCargo.SelectedIndex
+            drNew.chkRAIM = Me.chkRAIM.Checked
+            drNew.chkClassB_Unit = Me.chkUnitFlag.Checked
+            drNew.chkClassB_Display = Me.chkDisplayFlag.Checked
+            drNew.chkClassB_DSC = Me.chkDscFlag.Checked
+            drNew.chkClassB_Band = Me.chkBandFlag.Checked
+            drNew.chkClassB_Msg22 = Me.chkMsg22Flag.Checked
+            drNew.chkAssignedMode = Me.chkAssignedModeFlag.Checked
+            drNew.chkDTE = Me.chkDTE.Checked
+            drNew.CommStateSelFlag = True
             drNew.CommState = CStr(393222)
-            drNew.OwnShip = Me.chkOwnShip.Checked
-            drNew.ClassBMsg18Xmit = Me.chkMsg18Xmit.Checked
-            drNew.ClassBMsg19Xmit = Me.chkMsg19Xmit.Checked
-            drNew.ClassBMsg24Xmit = Me.chkMsg24Xmit.Checked
-            drNew.ClassBMsg14Xmit = Me.chkMsg14Xmit.Checked
-            drNew.SafetyMessage = Me.tbSafetyMessage.Text
+            drNew.chkOwnShip = Me.chkOwnShip.Checked
+            drNew.chkMsg18Xmit = Me.chkMsg18Xmit.Checked
+            drNew.chkMsg19Xmit = Me.chkMsg19Xmit.Checked
+            drNew.chkMsg24Xmit = Me.chkMsg24Xmit.Checked
+            drNew.chkMsg14Xmit = Me.chkMsg14Xmit.Checked
+            drNew.tbMsg14SafetyMessage = Me.tbSafetyMessage.Text
 
-            drNew.VendorId = Me.tbVendorId.Text
-            drNew.PositionDevice = Me.cmbPositionDevice.SelectedIndex
-            drNew.PositionAccuracy = Me.cmbPositionAccuracy.SelectedIndex
-            drNew.Draught = Me.tbDraught.Text
-            drNew.OwnShip = Me.chkOwnShip.Checked
-            drNew.RadarTLL = CStr(Me.TllCheck.Checked)
-            drNew.RadarTTM = CStr(Me.TtmCheck.Checked)
-            drNew.ShipType = Me.cmbTypeOfShip.Text.Substring(6)
+            drNew.tbVendorId = Me.tbVendorId.Text
+            drNew.cmbPositionDevice = Me.cmbPositionDevice.SelectedIndex
+            drNew.cmbPositionAccuracy = Me.cmbPositionAccuracy.SelectedIndex
+            drNew.tbDraught = Me.tbDraught.Text
+            drNew.chkOwnShip = Me.chkOwnShip.Checked
+            drNew.chkRadarTLL = CStr(Me.TllCheck.Checked)
+            drNew.chkRadarTTM = CStr(Me.TtmCheck.Checked)
+            drNew.ShipType = Mid(Me.cmbTypeOfShip.Text, 1, 5)
             ' The row is added before AcceptChanges, so it ends up Unchanged rather than Added. A
             ' failure before this line leaves the table untouched.
             AisInstrumentData.BridgeUtilities.TargetsBackup.Rows.Add(drNew)

@@ -730,6 +730,13 @@ Partial Class AIS_ClassB_frmUpdate
         Me.ContextMenuStrip1.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()
+        AddHandler Me.Load, AddressOf SendPositionUpdate
+        AddHandler Me.Closing, AddressOf HandleDockControlClosing
+        AddHandler Me.btnSave.Click, AddressOf OnUpdateRequested
+        AddHandler Me.btnCancel.Click, AddressOf OnReloadClicked
+        AddHandler Me.tsFloat.Click, AddressOf OnFormShown
+        AddHandler Me.tsDock.Click, AddressOf OnOpenWindowClicked
+        AddHandler Me.tsClose.Click, AddressOf OnRefreshClicked
 
     End Sub
 
