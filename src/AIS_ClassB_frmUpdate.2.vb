@@ -62,7 +62,7 @@ Partial Public Class AIS_ClassB_frmUpdate
                 tbDimC.Text = row.tbDim_C
                 tbDimD.Text = row.tbDim_D
 
-                If row.IsTypeOfShipNull() Then
+                If row.IscmbTypeOfShipNull() Then
                     cmbTypeOfShip.SelectedIndex = 0
                 Else
                     ' The stored value is used directly as the item index. An index outside the
@@ -71,7 +71,7 @@ Partial Public Class AIS_ClassB_frmUpdate
                     cmbTypeOfShip.SelectedIndex = row.cmbTypeOfShip
                 End If
 
-                If row.IsTypeOfCargoNull() Then
+                If row.IscmbTypeOfCargoNull() Then
                     cmbTypeOfCargo.SelectedIndex = 0
                 Else
                     cmbTypeOfCargo.SelectedIndex = row.cmbTypeOfCargo
@@ -96,19 +96,19 @@ Partial Public Class AIS_ClassB_frmUpdate
                 tbDraught.Text = row.tbDraught
 
                 ' A null flag shows as unchecked rather than failing the load.
-                If row.IsOwnShipNull() Then
+                If row.IschkOwnShipNull() Then
                     chkOwnShip.Checked = False
                 Else
                     chkOwnShip.Checked = row.chkOwnShip
                 End If
 
-                If row.IsRadarTLLNull() Then
+                If row.IschkRadarTLLNull() Then
                     TllCheck.Checked = False
                 Else
                     TllCheck.Checked = CBool(row.chkRadarTLL)
                 End If
 
-                If row.IsRadarTTMNull() Then
+                If row.IschkRadarTTMNull() Then
                     TtmCheck.Checked = False
                 Else
                     TtmCheck.Checked = CBool(row.chkRadarTTM)
