@@ -16,8 +16,8 @@ Partial Public Class AIS_ClassB_Vessel
         StopTimer(GetTimer4(Me))
         StopTimer(GetTimer5(Me))
         StopTimer(GetTimer6(Me))
-        WriteEntry(_nameTagIndex, ResourceStrings.StringTable.GetString(7988))
-        WriteEntry(ReportId, ResourceStrings.StringTable.GetString(7998))
+        ClosePort(_nameTagIndex, ResourceStrings.StringTable.GetString(7988))
+        ClosePort(ReportId, ResourceStrings.StringTable.GetString(7998))
     End Sub
 
 #Region " Loading settings "

@@ -62,7 +62,7 @@ Partial Public Class AIS_ClassB_Vessel
         ' The label is not cleared before the loop. If no port matches, text left from an earlier
         ' selection decides this test, and ReportId keeps its old value.
         If GetControlText(GetRadarPortParametersLabel(Me)) <> String.Empty Then
-            ReportPortSelection(ReportId, Localization.ColumnNames.GetString(7998))
+            OpenPort(ReportId, Localization.ColumnNames.GetString(7998))
         Else
             ' The recording and verbose flags are cleared only on the radar path. CollectPortData
             ' has no such branch.
@@ -113,7 +113,7 @@ Partial Public Class AIS_ClassB_Vessel
         Next
 
         If GetControlText(GetAisPortParametersLabel(Me)) <> String.Empty Then
-            ReportPortSelection(_nameTagIndex, Localization.ColumnNames.GetString(7988))
+            OpenPort(_nameTagIndex, Localization.ColumnNames.GetString(7988))
         End If
 
     End Sub
