@@ -37,11 +37,11 @@ Partial Class AIS_ClassA_Vessel
                 ' Only the first settings row is read, so an empty table throws here.
                 Dim settingsRow As dsSettings.dtUDPsettingsRow = CType(BridgeUtilities.SettingsBackupPath.Rows(0), dsSettings.dtUDPsettingsRow)
                 Dim udpText As New System.Text.StringBuilder()
-                udpText.Append(settingsRow.IPAddress)
+                udpText.Append(settingsRow.tbIPaddress)
                 udpText.Append(Localization.ColumnNames.GetString(8240))
-                udpText.Append(settingsRow.LocalPort)
+                udpText.Append(settingsRow.tbLocalPort)
                 udpText.Append(Localization.ColumnNames.GetString(8240))
-                udpText.Append(settingsRow.RemotePort)
+                udpText.Append(settingsRow.tbRemotePort)
                 cbSerialPorts.Text = udpText.ToString
             End If
         End If
@@ -111,7 +111,7 @@ Partial Class AIS_ClassA_Vessel
             Exit Sub
         End If
 
-        My.Forms.frmMain.StatusLabel.Text = Localization.ColumnNames.GetString(8610) & PortUsed.Text & Localization.ColumnNames.GetString(8640)
+        My.Forms.frmMain.ssStatus.Text = Localization.ColumnNames.GetString(8610) & PortUsed.Text & Localization.ColumnNames.GetString(8640)
         ' DoEvents lets the status text paint before the port lookup runs.
         Application.DoEvents()
 
@@ -125,18 +125,19 @@ Partial Class AIS_ClassA_Vessel
             _selectedPortIndex = 9999
         End If
 
+        intArrTimeCode = _selectedPortIndex
         _lastPositionUpdate2 = DateTime.Now
-        My.Forms.frmMain.StatusLabel.Text = ""
+        My.Forms.frmMain.ssStatus.Text = ""
 
         ' CInt throws OverflowException if the interval exceeds the Integer range.
         tmrPositionUpdate.Interval = CInt(PositionUpdateTimerInterval)
         tmrPositionUpdate.Start()
 
-        ' Intervals are in milliseconds, so this is 2 s, and the status timer below is 10 s.
-        autopostimer.Interval = 2000
+        ' The message intervals are set in seconds; timer intervals are in milliseconds.
+        autopostimer.Interval = CInt(tbIntervalMessage1.Value * 1000)
         autopostimer.Start()
 
-        tmrStatus.Interval = 10000
+        tmrStatus.Interval = CInt(tbIntervalMessage5.Value * 1000)
         tmrStatus.Start()
 
         ' Port reading is polled only when a link is connected or reading.

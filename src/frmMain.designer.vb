@@ -44,11 +44,10 @@ Partial Class frmMain
     Friend WithEvents contextTraceMenuItemCut As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents contextTraceMenuItemPaste As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PauseTraceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents grpTurnRate As System.Windows.Forms.GroupBox
-    Friend WithEvents udTurnRate As System.Windows.Forms.NumericUpDown
-    Friend WithEvents trbTurnRate As System.Windows.Forms.TrackBar
     Friend WithEvents lblSpeedUnits As System.Windows.Forms.Label
     Friend WithEvents lblLoading As System.Windows.Forms.Label
+    ' The vessels' refresh step (AIS_ClassA_Vessel divides its rate by it).
+    Friend WithEvents RefreshNumericUpDown As System.Windows.Forms.NumericUpDown
     ' The own-ship/target data shown in wndTarget; BaseSelectTargets writes their Text.
     Friend WithEvents txtClass As System.Windows.Forms.Label
     Friend WithEvents txtDestMMSI As System.Windows.Forms.Label
@@ -251,9 +250,6 @@ Partial Class frmMain
         udRudderControl = New NumericUpDown()
         trbRudder = New TrackBar()
         rbRudderCenter = New RadioButton()
-        grpTurnRate = New GroupBox()
-        udTurnRate = New NumericUpDown()
-        trbTurnRate = New TrackBar()
         Panel3 = New Panel()
         btnGPS1 = New Button() : btnGPS2 = New Button() : btnHeading = New Button()
         btnVelocity = New Button() : btnOSD = New Button() : btnSounder = New Button()
@@ -273,9 +269,9 @@ Partial Class frmMain
         pnlGauges.Size = New Size(210, 8 + (gauge + 1) * 20)
         pnlGauges.Name = "pnlGauges"
 
-        Dim groups As GroupBox() = {grpVelocityControl, grpCourseControl, grpAltitudeControl, grpRudderControl, grpTurnRate}
-        Dim numbers As NumericUpDown() = {udVelocityControl, udCourseControl, udAltitudeControl, udRudderControl, udTurnRate}
-        Dim bars As TrackBar() = {trbVelocityControl, trbCourseControl, tbrAltitudeControl, trbRudder, trbTurnRate}
+        Dim groups As GroupBox() = {grpVelocityControl, grpCourseControl, grpAltitudeControl, grpRudderControl}
+        Dim numbers As NumericUpDown() = {udVelocityControl, udCourseControl, udAltitudeControl, udRudderControl}
+        Dim bars As TrackBar() = {trbVelocityControl, trbCourseControl, tbrAltitudeControl, trbRudder}
         Dim captions As String() = {"Velocity", "Course", "Altitude", "Rudder", "Turn rate"}
         For i As Integer = 0 To groups.Length - 1
             groups(i).Text = captions(i)
@@ -288,15 +284,12 @@ Partial Class frmMain
         Next
         udCourseControl.Maximum = 360
         trbCourseControl.Maximum = 360
-        udTurnRate.Minimum = -720
-        udTurnRate.Maximum = 720
-        trbTurnRate.Minimum = -720
-        trbTurnRate.Maximum = 720
         lblSpeedUnits.SetBounds(8, 46, 70, 18)
         grpVelocityControl.Controls.Add(lblSpeedUnits)
         rbRudderCenter.Text = "Rudder center"
         rbRudderCenter.SetBounds(8, 46, 190, 20)
         grpRudderControl.Controls.Add(rbRudderCenter)
+        rbRudderCenter.BringToFront()
 
         Dim buttons As Button() = {btnGPS1, btnGPS2, btnHeading, btnVelocity, btnOSD, btnSounder, btnWeather, btnCustom1, btnCustom2}
         Dim buttonTexts As String() = {"GPS 1", "GPS 2", "Heading", "Velocity", "OSD", "Sounder", "Weather", "Custom 1", "Custom 2"}
@@ -307,6 +300,13 @@ Partial Class frmMain
         Next
         Panel3.Size = New Size(210, 92)
         Panel3.Name = "Panel3"
+
+        RefreshNumericUpDown = New NumericUpDown()
+        RefreshNumericUpDown.Minimum = 1
+        RefreshNumericUpDown.Maximum = 709
+        RefreshNumericUpDown.Width = 70
+        RefreshNumericUpDown.Name = "RefreshNumericUpDown"
+        ToolTip1.SetToolTip(RefreshNumericUpDown, "Refresh")
 
         lblLoading.Text = "Loading..."
         lblLoading.AutoSize = True
@@ -319,6 +319,7 @@ Partial Class frmMain
         FlowLayoutPanel2.Controls.Add(pnlGauges)
         FlowLayoutPanel2.Controls.AddRange(groups)
         FlowLayoutPanel2.Controls.Add(Panel3)
+        FlowLayoutPanel2.Controls.Add(RefreshNumericUpDown)
         FlowLayoutPanel2.Controls.Add(lblLoading)
         FlowLayoutPanel2.Name = "FlowLayoutPanel2"
         pnlControl.Controls.Add(FlowLayoutPanel2)
