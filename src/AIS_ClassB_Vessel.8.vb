@@ -104,11 +104,10 @@ Partial Public Class AIS_ClassB_Vessel
     Private Function RefreshDockControls() As Boolean
         Dim result As Boolean
         cbGPS.Items.Clear()
-        ' Only document tabs whose first three characters match the localized prefix are offered
-        ' as sources.
+        ' Only the GPS documents (their Tag is the GPS marker) are offered as sources.
         For Each dock As DockControl In frmMain.SandDockManager1.GetDockControls()
             If dock.DockSituation = DockSituation.Document Then
-                If Mid(dock.TabText, 1, 3) = Localization.ColumnNames.GetString(9362) Then
+                If dock.Tag = Localization.ColumnNames.GetString(9362) Then
                     cbGPS.Items.Add(dock.TabText)
                     cbGPS.Text = CStr(cbGPS.Items(0))
                 End If
@@ -128,15 +127,15 @@ Partial Public Class AIS_ClassB_Vessel
         ' Course, speed and position are copied from the matching window; heading is set equal to
         ' course.
         If chkLinkGps.Checked Then
-            If Mid(cbGPS.Text, 1, 3) = Localization.ColumnNames.GetString(9362) Then
+            If cbGPS.Items.Contains(cbGPS.Text) Then
                 For Each dock As DockControl In frmMain.SandDockManager1.GetDockControls()
-                    If dock.DockSituation = DockSituation.Document Then
+                    If dock.DockSituation = DockSituation.Document AndAlso dock.Tag = Localization.ColumnNames.GetString(9362) Then
                         linked = False
                         If dock.TabText = cbGPS.Text Then
                             sourceDock = dock
                             tbCOG.Text = sourceDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(9372)).Text
                             tbHDG.Text = tbCOG.Text
-                            tbSOG.Text = sourceDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(9392)).Text
+                            tbSOG.Text = sourceDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(17848)).Text
                             DegreesInputBox1.Text = sourceDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(6458)).Text
                             DegreesInputBox2.Text = sourceDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(6386)).Text
                             linked = True
