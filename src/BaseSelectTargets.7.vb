@@ -14,11 +14,56 @@ Partial Public Class BaseSelectTargets
 
     Public Sub New()
         InitializeControls()
+        AddHandler Me.Load, AddressOf LoadSettings
+        AddHandler cmbSelectedPort.SelectedIndexChanged, AddressOf UpdateStatusDisplay
+        AddHandler btnAddClassA.Click, AddressOf OnResetClicked
+        AddHandler btnAddClassB.Click, AddressOf OnRefreshRequested
+        AddHandler btnEdit.Click, AddressOf OnDataGridChanged
+        AddHandler dgvTargets.CellDoubleClick, AddressOf OnTargetsCellClick
+        AddHandler ToolStripMenuItem1.Click, AddressOf OnSelectAllClick
+        AddHandler btnDelete.Click, AddressOf OnDeleteClicked
+        AddHandler ToolStripMenuItem2.Click, AddressOf OnUnselectAllClick
+        AddHandler btnSelectAll.Click, AddressOf EnableTargetRows
+        AddHandler btnUnselectAll.Click, AddressOf DisableTargetRows
+        AddHandler btnCreateTargets.Click, AddressOf OnTargetsRefresh
+        AddHandler dgvTargets.CellClick, AddressOf OnTargetCellClick
     End Sub
 
     ''' <summary>
-    ''' Builds both parts of an AIS type 24 static-data report for one target row and adds each
-    ''' sentence to the grid, part A first, then part B.
+    ''' Commits the targets table's pending changes (deleted rows leave it) and writes the targets
+    ''' file from it, the file BridgeUtilities.LoadTargetRows writes.
+    ''' </summary>
+    Private Sub UpdateTargetsBackup()
+        BridgeUtilities.TargetsBackup.AcceptChanges()
+        BridgeUtilities.MainDataSet.WriteXml(BridgeUtilities.AppDataDirectory.FullName & ResourceStrings.StringTable.GetString(27388), XmlWriteMode.WriteSchema)
+    End Sub
+
+    ''' <summary>
+    ''' Refreshes the grid; when the targets table is still empty (the manager's first load), it is
+    ''' first read from the targets file UpdateTargetsBackup writes, if there is one.
+    ''' </summary>
+    Private Sub RefreshTargetsGrid()
+        Dim targetsFile As String = BridgeUtilities.AppDataDirectory.FullName & ResourceStrings.StringTable.GetString(27388)
+        If BridgeUtilities.TargetsBackup.Rows.Count = 0 AndAlso IO.File.Exists(targetsFile) Then
+            BridgeUtilities.MainDataSet.ReadXml(targetsFile, XmlReadMode.ReadSchema)
+            BridgeUtilities.TargetsBackup.AcceptChanges()
+        End If
+        RefreshTargets()
+    End Sub
+
+    ''' <summary>Claims the chosen serial port (its index in PortCollection) for the owner tag.</summary>
+    Private Function PrepareTargets(ByVal portIndex As Integer, ByVal ownerTag As String) As Boolean
+        Return BridgeUtilities.OpenPort(portIndex, ownerTag)
+    End Function
+
+    ''' <summary>Releases the port PrepareTargets claimed; UDP (9999) claimed none.</summary>
+    Private Sub FinishTargets(ByVal portIndex As Integer, ByVal ownerTag As String)
+        If portIndex <> 9999 Then BridgeUtilities.ClosePort(portIndex, ownerTag)
+    End Sub
+
+    ''' <summary>
+    ''' Builds both parts of an AIS type 24 static-data report for one target row and sends each
+    ''' sentence through the send path, part A first, then part B.
     ''' </summary>
     Private Sub BuildType24Message(ByVal row As dsTargets.dtTargetRow)
         Dim msg24A As clsBinaryAISMessage.aismsg_24A
@@ -33,42 +78,42 @@ Partial Public Class BaseSelectTargets
         With msg24A
             .msgid = 24
             .repeat = 0
-            .userid = CUInt(Val(row.MMSI))
+            .userid = CUInt(Val(row.tbMMSI))
             .partnumber = 0
             ' The name is fixed at 20 characters: longer names are cut and shorter ones padded
             ' with spaces.
-            .name = Mid(row.V_Name, 1, 20).PadRight(20, " ")
+            .name = Mid(row.tbName, 1, 20).PadRight(20, " ")
         End With
 
         msg24B = New clsBinaryAISMessage.aismsg_24B
         With msg24B
             .msgid = 24
             .repeat = 0
-            .userid = CUInt(Val(row.MMSI))
+            .userid = CUInt(Val(row.tbMMSI))
             .partnumber = 1
             .type_of_ship = CByte(Val(row.ShipType))
             ' For ship types above 60 the cargo code is added to the type, e.g. type 70 with cargo
             ' 4 gives 74; a sum above 255 makes CByte throw an OverflowException.
             If Val(row.ShipType) > 60 Then
-                .type_of_ship += CByte(Val(row.CargoType))
+                .type_of_ship += CByte(Val(row.cmbTypeOfCargo))
             End If
-            If Len(row.VendorID) <= 0 Then
+            If Len(row.tbVendorId) <= 0 Then
                 .vendorid = ""
             Else
-                .vendorid = row.VendorID
+                .vendorid = row.tbVendorId
             End If
             ' An empty call sign stays empty; any other is cut or padded to 7 characters.
-            If Len(row.CallSign) <= 0 Then
+            If Len(row.tbCallSign) <= 0 Then
                 .call_sign = ""
             Else
-                .call_sign = Mid(row.CallSign, 1, 7).PadRight(7, " ")
+                .call_sign = Mid(row.tbCallSign, 1, 7).PadRight(7, " ")
             End If
             ' Val reads non-numeric text as 0, so such a dimension becomes 0; a negative or
             ' too-large value makes CUShort or CByte throw.
-            .bow = CUShort(Val(row.ToBow))
-            .stern = CUShort(Val(row.ToStern))
-            .port = CByte(Val(row.ToPort))
-            .starboard = CByte(Val(row.ToStarboard))
+            .bow = CUShort(Val(row.tbDim_A))
+            .stern = CUShort(Val(row.tbDim_B))
+            .port = CByte(Val(row.tbDim_C))
+            .starboard = CByte(Val(row.tbDim_D))
             .spare = 0
         End With
 
@@ -83,13 +128,12 @@ Partial Public Class BaseSelectTargets
         tmpSb.Append("")
         ' Only the first 40 characters of the encoded payload go into the sentence.
         tmpSb.Append(Mid(encodedMsg, 1, 40))
-        tmpSb.Append(",0*")
+        tmpSb.Append(",0")
 
         myNMEASentence = tmpSb.ToString
 
-        ' Both parts are stored under the current TargetId, which in this class only
-        ' UpdateStatusDisplay sets.
-        ShipsList.sbSetItem(Me.DgSelectTargetsGrid, TargetId, myNMEASentence, True)
+        ' Both parts are sent through the current TargetId, the chosen port.
+        BridgeUtilities.RunPortLoop(Nothing, TargetId, myNMEASentence, True)
 
         encodedMsg = myAISMessage.At_sbGetBinaryMessage(msg24B)
 
@@ -100,23 +144,23 @@ Partial Public Class BaseSelectTargets
         tmpSb2.Append("1,")
         tmpSb2.Append("")
         tmpSb2.Append(Mid(encodedMsg, 1, 40))
-        tmpSb2.Append(",0*")
+        tmpSb2.Append(",0")
 
         myNMEASentence = tmpSb2.ToString
 
-        ShipsList.sbSetItem(Me.DgSelectTargetsGrid, TargetId, myNMEASentence, True)
+        BridgeUtilities.RunPortLoop(Nothing, TargetId, myNMEASentence, True)
     End Sub
 
     Public Function SetInitialPosition() As Object
         Dim settingsRow As dsSettings.dtGeneralSettingsRow = CType(BridgeUtilities.GeneralSource.Rows(0), dsSettings.dtGeneralSettingsRow)
-        Dim latitude As Decimal = CDec(settingsRow.InitLatitudePos)
-        Dim longitude As Decimal = CDec(settingsRow.InitLongitudePos)
-        Dim range As Decimal = CDec(Val(settingsRow.InitRange))
+        Dim latitude As Decimal = CDec(settingsRow.tbInitLatPos)
+        Dim longitude As Decimal = CDec(settingsRow.tbInitLonPos)
+        Dim range As Decimal = CDec(Val(settingsRow.udInitRange))
         ' A range below 1, including a missing value that Val reads as 0, falls back to 10.
         If range < 1D Then
             range = 10
         End If
-        Return CalculateRangeResult(latitude, longitude, range)
+        Return BridgeUtilities.CalculateDestinationPoint(latitude, longitude, range)
     End Function
 
     Private Sub UpdateStatusDisplay(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -125,32 +169,32 @@ Partial Public Class BaseSelectTargets
         Dim udpText As System.Text.StringBuilder
         Dim portText As System.Text.StringBuilder
 
-        If cboPort.Text.StartsWith("") Then
+        If cmbSelectedPort.Text.StartsWith(ResourceStrings.StringTable.GetString(8230)) Then
             ' Names of three characters or fewer select settings row 0; longer names use the
             ' number after the third character, e.g. "UDP2" selects row 2.
-            If Len(cboPort.Text) <= 3 Then
+            If Len(cmbSelectedPort.Text) <= 3 Then
                 settingsIndex = 0
             Else
-                settingsIndex = CInt(Mid(cboPort.Text, 4))
+                settingsIndex = CInt(Mid(cmbSelectedPort.Text, 4))
             End If
             udpRow = CType(BridgeUtilities.SettingsBackupPath.Rows(settingsIndex), dsSettings.dtUDPsettingsRow)
             udpText = New System.Text.StringBuilder
-            udpText.Append(udpRow.RemoteIP)
+            udpText.Append(udpRow.tbIPaddress)
             udpText.Append("")
-            udpText.Append(udpRow.RemotePort)
+            udpText.Append(udpRow.tbRemotePort)
             udpText.Append("")
-            udpText.Append(udpRow.LocalPort)
+            udpText.Append(udpRow.tbLocalPort)
             lblPortParameters.Text = udpText.ToString
         Else
-            TargetId = CInt(CallByName(sender, "", CallType.Get))
+            TargetId = CInt(CallByName(sender, NameOf(ComboBox.SelectedIndex), CallType.Get))
             portText = New System.Text.StringBuilder
-            portText.Append(CallByName(BridgeUtilities.PortCollection(TargetId), "", CallType.Get).ToString())
+            portText.Append(CallByName(BridgeUtilities.PortCollection(TargetId), NameOf(IO.Ports.SerialPort.BaudRate), CallType.Get).ToString())
             portText.Append("")
-            portText.Append(CallByName(BridgeUtilities.PortCollection(TargetId), "", CallType.Get).ToString())
+            portText.Append(CallByName(BridgeUtilities.PortCollection(TargetId), NameOf(IO.Ports.SerialPort.DataBits), CallType.Get).ToString())
             portText.Append("")
-            portText.Append(CallByName(BridgeUtilities.PortCollection(TargetId), "", CallType.Get).ToString())
+            portText.Append(CallByName(BridgeUtilities.PortCollection(TargetId), NameOf(IO.Ports.SerialPort.Parity), CallType.Get).ToString())
             portText.Append("")
-            portText.Append(CallByName(BridgeUtilities.PortCollection(TargetId), "", CallType.Get).ToString())
+            portText.Append(CallByName(BridgeUtilities.PortCollection(TargetId), NameOf(IO.Ports.SerialPort.StopBits), CallType.Get).ToString())
             lblPortParameters.Text = portText.ToString
         End If
     End Sub
@@ -161,31 +205,31 @@ Partial Public Class BaseSelectTargets
     Private Sub OnDockControlClosing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs) Handles MyBase.Closing
         ' The port setting is written only when a first row exists, so an empty table is skipped.
         If BridgeUtilities.GenericCommSource.Rows.Count > 0 Then
-            BridgeUtilities.GenericCommSource.Rows(0)("") = BridgeUtilities.CurrentPortSetting
+            BridgeUtilities.GenericCommSource.Rows(0)(BridgeUtilities.GenericCommSource.CurrentPortIndexColumn) = BridgeUtilities.CurrentPortSetting
         End If
-        ShutdownSharedState()
+        BridgeUtilities.SaveInstrumentSchema()
         My.Forms.frmMain.TargetsManagerPanelToolStripMenuItem.Enabled = True
         My.Forms.frmMain.dcSelectTargets.Close()
     End Sub
 
     Private Sub EnableTargetRows(ByVal sender As Object, ByVal e As System.EventArgs)
         For Each targetRow As dsTargets.dtTargetRow In BridgeUtilities.TargetsBackup.Rows
-            targetRow.Enabled = True
+            targetRow.chkSelect = True
             ' AcceptChanges commits each change, so the rows do not show as modified afterwards.
             targetRow.AcceptChanges()
         Next
         ' Lets pending window messages run before the grid is refreshed.
         Application.DoEvents()
-        RefreshTargetGrid()
+        RefreshTargets()
     End Sub
 
     Private Sub DisableTargetRows(ByVal sender As Object, ByVal e As System.EventArgs)
         For Each targetRow As dsTargets.dtTargetRow In BridgeUtilities.TargetsBackup.Rows
-            targetRow.Enabled = False
+            targetRow.chkSelect = False
             targetRow.AcceptChanges()
         Next
         Application.DoEvents()
-        RefreshTargetGrid()
+        RefreshTargets()
     End Sub
 
     Private Sub OnTargetCellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
