@@ -22,7 +22,7 @@ Partial Public Class BaseSelectTargets
             Case ResourceStrings.StringTable.GetString(5092)
                 currentVessel = New AIS_ClassA_Vessel(mmsi, My.Resources.QuestionValue, My.Resources.QuestionValue)
             Case ResourceStrings.StringTable.GetString(10718)
-                currentVessel = Activator.CreateInstance(Type.GetType("AISTargetsCreator.AIS_ClassB_Vessel"), mmsi, My.Resources.QuestionValue, My.Resources.QuestionValue)
+                currentVessel = New AIS_ClassB_Vessel(mmsi, My.Resources.QuestionValue, My.Resources.QuestionValue)
             Case Else
                 MessageBox.Show(My.Resources.UnknownVesselType & Me._currentTarget & My.Resources.UnknownTypeSuffix, My.Resources.UnknownTypeTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
@@ -138,7 +138,7 @@ Partial Public Class BaseSelectTargets
                 ' DefaultMmsi.
                 currentVessel = New AIS_ClassA_Vessel("", My.Resources.QuestionValue, My.Resources.NewValue)
             Case "#"
-                currentVessel = Activator.CreateInstance(Type.GetType("AISTargetsCreator.AIS_ClassB_Vessel"), "", My.Resources.QuestionValue, My.Resources.NewValue)
+                currentVessel = New AIS_ClassB_Vessel("", My.Resources.QuestionValue, My.Resources.NewValue)
             Case Else
                 MessageBox.Show(My.Resources.UnknownTargetType & target & My.Resources.UnknownTypeSuffix, My.Resources.UnknownTypeTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub

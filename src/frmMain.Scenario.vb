@@ -80,6 +80,8 @@ Partial Public Class frmMain
             _dataFilePath2 = scenarioRow.ScenarioID
             Vessels = New ArrayList()
             ImportScenarioVessels(sender, e)
+            ' Disposed with the window's components.
+            _components.Add(_scenarioTimer)
             _scenarioTimer.Start()
             Exit For
         Next
