@@ -20,6 +20,16 @@ Partial Class frmMain
 
     ' Controls the code uses that no piece declared.
     Friend WithEvents NewDocTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenDocTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveDocTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveDocAsTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintPreviewTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UndoTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CutTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasteTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectAllTSMI As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NewDocTSB As System.Windows.Forms.ToolStripButton
     Friend WithEvents CloseDocumentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CloseAllDocumentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -100,6 +110,16 @@ Partial Class frmMain
         MenuStrip1 = New MenuStrip()
         FileToolStripMenuItem = New ToolStripMenuItem("&File")
         NewDocTSMI = New ToolStripMenuItem("&New document")
+        OpenDocTSMI = New ToolStripMenuItem("&Open...", Nothing, AddressOf ForwardHelpAction)
+        SaveDocTSMI = New ToolStripMenuItem("&Save", Nothing, AddressOf HandleSaveCommand)
+        SaveDocAsTSMI = New ToolStripMenuItem("Save &as...", Nothing, AddressOf SaveDocumentAs)
+        PrintPreviewTSMI = New ToolStripMenuItem("Print pre&view", Nothing, AddressOf HandleLoad)
+        EditToolStripMenuItem = New ToolStripMenuItem("&Edit")
+        UndoTSMI = New ToolStripMenuItem("&Undo", Nothing, AddressOf OnClearClick)
+        CutTSMI = New ToolStripMenuItem("Cu&t", Nothing, AddressOf OnSaveClick2)
+        CopyTSMI = New ToolStripMenuItem("&Copy", Nothing, AddressOf OnResetClick)
+        PasteTSMI = New ToolStripMenuItem("&Paste", Nothing, AddressOf OnSendClick)
+        SelectAllTSMI = New ToolStripMenuItem("Select &all", Nothing, AddressOf OnRefreshClick)
         CloseDocumentToolStripMenuItem = New ToolStripMenuItem("&Close document")
         CloseAllDocumentsToolStripMenuItem = New ToolStripMenuItem("Close &all documents")
         toolStripSeparator = New ToolStripSeparator()
@@ -134,11 +154,12 @@ Partial Class frmMain
         ToolStripSeparator3 = New ToolStripSeparator()
         CheckForUpdatesToolStripMenuItem = New ToolStripMenuItem("Check for &updates")
         AboutToolStripMenuItem = New ToolStripMenuItem("&About...")
-        FileToolStripMenuItem.DropDownItems.AddRange(New ToolStripItem() {NewDocTSMI, CloseDocumentToolStripMenuItem, CloseAllDocumentsToolStripMenuItem, toolStripSeparator, ImportTargetsToolStripMenuItem, toolStripSeparator1, ExitToolStripMenuItem})
+        FileToolStripMenuItem.DropDownItems.AddRange(New ToolStripItem() {NewDocTSMI, OpenDocTSMI, SaveDocTSMI, SaveDocAsTSMI, PrintPreviewTSMI, CloseDocumentToolStripMenuItem, CloseAllDocumentsToolStripMenuItem, toolStripSeparator, ImportTargetsToolStripMenuItem, toolStripSeparator1, ExitToolStripMenuItem})
         ViewToolStripMenuItem.DropDownItems.AddRange(New ToolStripItem() {InstantiateOwnShipDataPanelToolStripMenuItem, ObjectExplorerPanelToolStripMenuItem, OwnShipControlsPanelToolStripMenuItem, TraceIOPanelToolStripMenuItem, ToolStripMenuItem3, TargetsManagerPanelToolStripMenuItem, ToolStripSeparator5, mnuDockLayout, mnbtnToggleDocks, tsmiDockOption1, tsmiDockOption2, optstrp_ShowItemList, optstrp_PreviewResult})
         ToolsToolStripMenuItem.DropDownItems.AddRange(New ToolStripItem() {CommunicationsSettingsToolStripMenuItem, GeneralSettingsToolStripMenuItem, ToolStripSeparator2, FreezeToolStripMenuItem, mnbtnButler, mnbtnWin})
         HelpToolStripMenuItem.DropDownItems.AddRange(New ToolStripItem() {ContentsToolStripMenuItem, IndexToolStripMenuItem, SearchToolStripMenuItem, ToolStripSeparator3, CheckForUpdatesToolStripMenuItem, AboutToolStripMenuItem})
-        MenuStrip1.Items.AddRange(New ToolStripItem() {FileToolStripMenuItem, ViewToolStripMenuItem, ToolsToolStripMenuItem, HelpToolStripMenuItem})
+        EditToolStripMenuItem.DropDownItems.AddRange(New ToolStripItem() {UndoTSMI, CutTSMI, CopyTSMI, PasteTSMI, SelectAllTSMI})
+        MenuStrip1.Items.AddRange(New ToolStripItem() {FileToolStripMenuItem, EditToolStripMenuItem, ViewToolStripMenuItem, ToolsToolStripMenuItem, HelpToolStripMenuItem})
         MenuStrip1.Name = "MenuStrip1"
         mnuDockLayout.CheckOnClick = True
         FreezeToolStripMenuItem.CheckOnClick = True

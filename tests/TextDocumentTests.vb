@@ -3,10 +3,6 @@ Imports AISTargetsCreator
 
 ' Text documents in the main window (under xvfb): new, open, the edit commands and the print preview.
 Public Class TextDocumentTests
-    Private Shared Sub Invoke(ByVal form As frmMain, ByVal name As String)
-        GetType(frmMain).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, New Object() {Nothing, EventArgs.Empty})
-    End Sub
-
     Private Shared Function TextBoxOf(ByVal doc As Control) As RichTextBox
         Return CType(doc.Controls(ResourceStrings.StringTable.GetString(7752)).Controls(0), RichTextBox)
     End Function
@@ -33,7 +29,7 @@ Public Class TextDocumentTests
         IO.File.WriteAllText(file, "line one" & vbLf & "line two")
         Try
             ' Mono's file dialog: the file name is typed and Open is pressed.
-            RegistrationTests.WhileModal(Sub() Invoke(form, "OpenTextEditor"),
+            RegistrationTests.WhileModal(Sub() form.OpenDocTSMI.PerformClick(),
                 Sub(dialog)
                     Dim fields = GetType(FileDialog)
                     CType(fields.GetField("fileNameComboBox", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form.OpenFileDialog1), ComboBox).Text = file
@@ -57,11 +53,11 @@ Public Class TextDocumentTests
             Dim text = TextBoxOf(doc)
             text.Text = "abc"
             doc.ActiveControl = text
-            form.ResetInputControls()
-            form.ClearInputControls()
+            form.SelectAllTSMI.PerformClick()
+            form.CutTSMI.PerformClick()
             Assert.Equal("", text.Text)
             Assert.Equal("abc", Clipboard.GetText())
-            form.SwapInputControl()
+            form.PasteTSMI.PerformClick()
             Assert.StartsWith("abc", text.Text)
         Finally
             form.Dispose()
@@ -80,7 +76,7 @@ Public Class TextDocumentTests
             ' With no printer installed (this machine), the preview dialog says so; the pages come
             ' from its document's PrintPage over the text the preview took.
             Dim previewed As Boolean = False
-            RegistrationTests.WhileModal(Sub() Invoke(form, "InitializePrintPreview"), Sub(dialog)
+            RegistrationTests.WhileModal(Sub() form.PrintPreviewTSMI.PerformClick(), Sub(dialog)
                                                                                         previewed = previewed Or TypeOf dialog Is PrintPreviewDialog
                                                                                         dialog.Close()
                                                                                     End Sub)
