@@ -181,7 +181,7 @@ Partial Public Class AIS_ClassA_Vessel
                             targetDock = dockControl
                             TargetIdTextBox.Text = targetDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(9372)).Text
                             ReferenceIdTextBox.Text = TargetIdTextBox.Text
-                            TargetNameTextBox.Text = targetDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(17848)).Text
+                            TargetNameTextBox.Text = targetDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(9392)).Text
                             LatitudeMaskedTextBox.Text = targetDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(6458)).Text
                             LongitudeMaskedTextBox.Text = targetDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(6386)).Text
                             linked = True

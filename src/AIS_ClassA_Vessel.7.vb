@@ -193,7 +193,7 @@ Partial Public Class AIS_ClassA_Vessel
                         CurrentVessel = Window
                         ' Val yields 0 for text that is not numeric.
                         info.Mmsi = Val(CurrentVessel.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(9372)).Text)
-                        info.Imo = Val(CurrentVessel.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(17848)).Text)
+                        info.Imo = Val(CurrentVessel.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(9392)).Text)
                         info.CallSign = CurrentVessel.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(6458)).Text
                         info.VesselName = CurrentVessel.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(6386)).Text
                         Exit For

@@ -263,7 +263,7 @@ Partial Class AIS_ClassA_Vessel
     End Function
 
     ''' <summary>
-    ''' Claims serial port index for this document (the tag names its use: 7988 AIS, 7998 radar).
+    ''' Claims serial port index for this document (its callers pass 7988 for the AIS port, 7998 for the radar port).
     ''' False when there is no such port or it cannot be opened.
     ''' </summary>
     Private Function LookupValue(ByVal index As Integer, ByVal tag As String) As Boolean

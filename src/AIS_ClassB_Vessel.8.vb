@@ -135,7 +135,7 @@ Partial Public Class AIS_ClassB_Vessel
                             sourceDock = dock
                             tbCOG.Text = sourceDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(9372)).Text
                             tbHDG.Text = tbCOG.Text
-                            tbSOG.Text = sourceDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(17848)).Text
+                            tbSOG.Text = sourceDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(9392)).Text
                             DegreesInputBox1.Text = sourceDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(6458)).Text
                             DegreesInputBox2.Text = sourceDock.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(6386)).Text
                             linked = True

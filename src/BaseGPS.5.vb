@@ -126,7 +126,7 @@ Partial Public Class BaseGPS
                     DegreesInputBox1.Text = routeRows(0).Latitude
                     DegreesInputBox2.Text = routeRows(0).Longitude
                     txtLastSentence.Text = _lastSentence
-                    ' The route's points, as WPL sentences, for the route step and RMB: the ship
+                    ' The route's points, as ToWaypointSentence writes them, for the route step and RMB: the ship
                     ' starts at the first and steers for the second.
                     _waypoints.Clear()
                     For Each routeRow As dsTargets.dtRouteRow In routeRows
@@ -276,7 +276,7 @@ Partial Public Class BaseGPS
     End Sub
 
     ''' <summary>
-    ''' A dtRoute row as the WPL sentence GetGPSData reads (its 20422 branch): latitude DDMM.mmmmm,
+    ''' A dtRoute row as the sentence GetGPSData's 20422 branch reads: latitude DDMM.mmmmm,
     ''' hemisphere, longitude DDDMM.mmmmm, hemisphere, waypoint name. The hemispheres are the
     ''' strings FormatLatitude and FormatLongitude write.
     ''' </summary>

@@ -271,14 +271,14 @@ Partial Public Class BaseGPS
                                 gsvText.Append(Localization.ColumnNames.GetString(8240))
                                 gsvText.Append(Me.chkGPS.Items(satIndex).ToString)
                                 gsvText.Append(Localization.ColumnNames.GetString(8240))
-                                ' Elevation 0 to 90, azimuth 0 to 359 (the 21086 format, as
-                                ' longitude degrees) and SNR 0 to 99 (the 8802 format, as latitude
-                                ' degrees) are random on every call, not taken from the form.
+                                ' Elevation 0 to 90, and azimuth 0 to 359 and the last value 0 to
+                                ' 99, each formatted with the 21086 string, are random on every
+                                ' call, not taken from the form.
                                 gsvText.Append(Math.Round(Rnd() * 90).ToString)
                                 gsvText.Append(Localization.ColumnNames.GetString(8240))
                                 gsvText.Append(Math.Round(Rnd() * 359).ToString(Localization.ColumnNames.GetString(21086)))
                                 gsvText.Append(Localization.ColumnNames.GetString(8240))
-                                gsvText.Append(Math.Round(Rnd() * 99).ToString(Localization.ColumnNames.GetString(8802)))
+                                gsvText.Append(Math.Round(Rnd() * 99).ToString(Localization.ColumnNames.GetString(21086)))
                                 satsInMsg = satsInMsg + 1
                             End If
                             satIndex = satIndex + 1
@@ -301,7 +301,7 @@ Partial Public Class BaseGPS
                                 gsvText.Append(Localization.ColumnNames.GetString(8240))
                                 gsvText.Append(Math.Round(Rnd() * 359).ToString(Localization.ColumnNames.GetString(21086)))
                                 gsvText.Append(Localization.ColumnNames.GetString(8240))
-                                gsvText.Append(Math.Round(Rnd() * 99).ToString(Localization.ColumnNames.GetString(8802)))
+                                gsvText.Append(Math.Round(Rnd() * 99).ToString(Localization.ColumnNames.GetString(21086)))
                                 satsInMsg = satsInMsg + 1
                             End If
                             satIndex = satIndex + 1

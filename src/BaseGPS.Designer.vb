@@ -118,7 +118,7 @@ Partial Class BaseGPS
         Me.ToolTip1 = New ToolTip(Me._components) : Me.OpenFileDialog1 = New OpenFileDialog()
         Me.SuspendLayout()
 
-        'Port: the chosen port's name (UDP is the string table's 8230 entry) and its settings
+        'Port: the chosen port's name (the 8230 entry takes the UDP settings) and its settings
         Lay(Me, Me.GroupBox1, "GroupBox1", "Port", 3, 3, 400, 70)
         Lay(Me.GroupBox1, Me.Label100, "Label100", "Port", 6, 20, 40, 13)
         Lay(Me.GroupBox1, Me.lblSelectedPort, "lblSelectedPort", "", 50, 17, 120, 19)

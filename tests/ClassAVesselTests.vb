@@ -250,8 +250,8 @@ Public Class ClassAVesselTests
                 table.Rows.Add(row)
                 form.btnGPS1.PerformClick()
                 Application.DoEvents()
-                ' The own ship: the GPS document under the tab text the radar looks for, at 30°00'N
-                ' 10°00'E heading north at 10 kn (its position boxes under the names Class A reads).
+                ' The own ship: the GPS document under the tab text the radar looks for, at latitude 30,
+                ' longitude 10, course 0 at 10 kn (its boxes under the names Class A reads).
                 Dim gps = CType(form.SandDockManager1.ActiveTabbedDocument, BaseGPS)
                 gps.TabText = S(8762)
                 gps.DegreesInputBox1.Name = S(6458)
@@ -261,7 +261,7 @@ Public Class ClassAVesselTests
                 gps.DegreesInputBox1.Text = "30" & S(28202) & "0" & S(28230) & S(8924)
                 gps.DegreesInputBox2.Text = "10" & S(28202) & "0" & S(28230) & S(18084)
                 gps.tbCourse.Text = "0"
-                gps.tbVelocity.Text = "10"
+                gps.Controls(S(7752)).Controls(S(9392)).Text = "10"
                 ' The target 5' north heading south at 10 kn: they meet (CPA 0) in 15 minutes.
                 Dim v = OpenVessel("")
                 FillVessel(v)

@@ -160,12 +160,11 @@ Public Class GpsTests
                 Assert.StartsWith(S(20906) & f(10) & S(20924) & f(5) & S(20934), Sentence(got, 20906))
                 ' ZDA's zone: 5.75 hours is 5 hours and 45 minutes.
                 Assert.EndsWith("5" & S(8240) & "45", Sentence(got, 20962))
-                ' GSV: azimuth in the three-digit (longitude degrees) and SNR in the two-digit
-                ' (latitude degrees) format.
+                ' GSV: azimuth and the last value in the 21086 format.
                 Dim fields = Sentence(got, 21068).Substring(S(21068).Length).Split({S(8240)}, StringSplitOptions.None)
                 For i = 3 To fields.Length - 4 Step 4
                     Assert.Contains(fields(i + 2), Enumerable.Range(0, 360).Select(Function(n) CDbl(n).ToString(S(21086))))
-                    Assert.Contains(fields(i + 3), Enumerable.Range(0, 100).Select(Function(n) CDbl(n).ToString(S(8802))))
+                    Assert.Contains(fields(i + 3), Enumerable.Range(0, 100).Select(Function(n) CDbl(n).ToString(S(21086))))
                 Next
                 ' GLL's fraction of a second has two digits.
                 Dim gll = Sentence(got, 18542)
@@ -184,7 +183,7 @@ Public Class GpsTests
             Dim form As frmMain = Nothing
             Dim gps = OpenGps(listener, form)
             Try
-                ' The route's waypoints as WPL sentences (what LoadRoutes makes of dtRoute rows);
+                ' The route's waypoints as LoadRoutes makes them of dtRoute rows;
                 ' the ship is at the first and steers for the second, 60 NM north.
                 Dim waypoints = CType(GetType(BaseGPS).GetField("_waypoints", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(gps), ArrayList)
                 waypoints.Add(S(20422) & ",3015.20000," & S(8924) & ",01020.20000," & S(18084) & ",WP1")
