@@ -1,6 +1,5 @@
-' frmMain's parts that open or use the communication settings document (BaseCommSettings). Kept out
-' of the build until BaseCommSettings compiles; SaveStateOnClose calls UpdateCommSettingsOnClose as a
-' partial method.
+' frmMain's parts that open or use the communication settings document (BaseCommSettings);
+' SaveStateOnClose calls UpdateCommSettingsOnClose as a partial method.
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 

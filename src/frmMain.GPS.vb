@@ -1,5 +1,4 @@
-' frmMain's parts that open the own-ship GPS document (BaseGPS). Kept out of the build until BaseGPS
-' compiles.
+' frmMain's parts that open the own-ship GPS document (BaseGPS).
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 

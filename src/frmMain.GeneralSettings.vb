@@ -1,5 +1,4 @@
-' frmMain's parts that open the general settings document (BaseGeneralSettings, which no file holds
-' yet). Kept out of the build until BaseGeneralSettings compiles.
+' frmMain's parts that open the general settings document (BaseGeneralSettings).
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 

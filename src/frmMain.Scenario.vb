@@ -1,7 +1,6 @@
 Imports TD.SandDock
 
-' frmMain's scenario start, which creates AIS_ClassA_Vessel and AIS_ClassB_Vessel documents. Kept out of
-' the build until the vessel documents compile.
+' frmMain's scenario start, which creates AIS_ClassA_Vessel and AIS_ClassB_Vessel documents.
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 

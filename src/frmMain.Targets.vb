@@ -1,5 +1,5 @@
-' frmMain's parts that open the targets manager document (BaseSelectTargets). Kept out of the build
-' until BaseSelectTargets compiles; the rest of frmMain calls OpenTargetsManager as a partial method.
+' frmMain's parts that open the targets manager document (BaseSelectTargets); the rest of frmMain
+' calls OpenTargetsManager as a partial method.
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 

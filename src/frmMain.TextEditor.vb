@@ -1,7 +1,6 @@
 Imports System.IO
 
-' frmMain's parts that create, open and save text documents (BaseTextEditor, which no file holds yet).
-' Kept out of the build until BaseTextEditor compiles.
+' frmMain's parts that create, open and save text documents (BaseTextEditor).
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
