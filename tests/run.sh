@@ -9,7 +9,7 @@ out=$(mktemp)
 set +e
 # A fresh home for each run: Mono keeps its registry and its file dialog's last folder there.
 home=$(mktemp -d)
-HOME="$home" timeout 1800 xvfb-run -a mono "$runner" tests/bin/Debug/net48/AISTargetsCreator.Tests.dll -noshadow -parallel none "$@" | tee "$out"
+HOME="$home" timeout 1800 xvfb-run -a mono "$runner" tests/bin/Debug/net48/AISTargetsCreator.Tests.dll -noshadow -noappdomain -parallel none "$@" | tee "$out"
 rc=${PIPESTATUS[0]}
 set -e
 summary=$(grep -oE 'Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+' "$out" | tail -1)
