@@ -79,7 +79,7 @@ Public Class BaseGeneralSettings
             End If
             editor.Text = value
             editor.Width = 200
-            AddHandler editor.TextChanged, AddressOf OnTextChanged
+            AddHandler editor.TextChanged, AddressOf OnFieldTextChanged
         End If
 
         editor.Name = columnName
@@ -110,7 +110,7 @@ Public Class BaseGeneralSettings
         _row(CType(sender, Control).Name) = CStr(CType(sender, NumericUpDown).Value)
     End Sub
 
-    Private Sub OnTextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnFieldTextChanged(ByVal sender As Object, ByVal e As EventArgs)
         _row(CType(sender, Control).Name) = CType(sender, Control).Text
     End Sub
 
