@@ -85,34 +85,6 @@ Public Class ClassAVesselTests
         Return found
     End Function
 
-    Private Shared Function Bits(payload As String) As String
-        Dim b As New Text.StringBuilder
-        For Each c As Char In payload
-            Dim v = AscW(c) - 48
-            If v > 40 Then v -= 8
-            b.Append(Convert.ToString(v, 2).PadLeft(6, "0"c))
-        Next
-        Return b.ToString()
-    End Function
-
-    Private Shared Function U(b As String, pos As Integer, len As Integer) As Long
-        Return Convert.ToInt64(b.Substring(pos, len), 2)
-    End Function
-
-    Private Shared Function SignedValue(b As String, pos As Integer, len As Integer) As Long
-        Dim v = U(b, pos, len)
-        Return If(b(pos) = "1"c, v - (1L << len), v)
-    End Function
-
-    Private Shared Function T(b As String, pos As Integer, chars As Integer) As String
-        Dim r = ""
-        For i = 0 To chars - 1
-            Dim v = CInt(U(b, pos + 6 * i, 6))
-            r &= ChrW(If(v < 32, v + 64, v))
-        Next
-        Return r.TrimEnd("@"c, " "c)
-    End Function
-
     Private Shared Sub FillVessel(v As AIS_ClassA_Vessel)
         v.tbMMSI.Text = "244123456"
         v.tbIMOnumber.Text = "9074729"
@@ -147,12 +119,12 @@ Public Class ClassAVesselTests
                 Dim got = Receive(listener, 6, Function(g) Payloads(g, S(8748)).Count > 0 AndAlso v.DegreesInputBox1.Text <> start)
                 v.btnStop.PerformClick()
                 Assert.False(v.timerMessage1.Enabled OrElse v.timerMessage5.Enabled OrElse v.PositionUpdateTimer.Enabled)
-                Dim m1 = Bits(Payloads(got, S(8682))(0))
-                Assert.Equal({1L, 244123456, 5, 1023, 0, 0}, {U(m1, 0, 6), U(m1, 8, 30), U(m1, 38, 4), U(m1, 50, 10), U(m1, 116, 12), U(m1, 128, 9)})
-                Assert.Equal({6202000L, 18152000L}, {SignedValue(m1, 61, 28), SignedValue(m1, 89, 27)})
-                Dim m5 = Bits(Payloads(got, S(8734))(0) & Payloads(got, S(8748))(0))
-                Assert.Equal({5L, 244123456, 9074729}, {U(m5, 0, 6), U(m5, 8, 30), U(m5, 40, 30)})
-                Assert.Equal({"PD1234", "SEA STAR"}, {T(m5, 70, 7), T(m5, 112, 20)})
+                Dim m1 As New AisEncoderTests.Bits(Payloads(got, S(8682))(0), 28)
+                Assert.Equal({1L, 244123456, 5, 1023, 0, 0}, {m1.U(0, 6), m1.U(8, 30), m1.U(38, 4), m1.U(50, 10), m1.U(116, 12), m1.U(128, 9)})
+                Assert.Equal({6202000L, 18152000L}, {m1.S(61, 28), m1.S(89, 27)})
+                Dim m5 As New AisEncoderTests.Bits(Payloads(got, S(8734))(0) & Payloads(got, S(8748))(0), 71)
+                Assert.Equal({5L, 244123456, 9074729}, {m5.U(0, 6), m5.U(8, 30), m5.U(40, 30)})
+                Assert.Equal({"PD1234", "SEA STAR"}, {m5.T(70, 7).TrimEnd("@"c, " "c), m5.T(112, 20).TrimEnd("@"c, " "c)})
                 Assert.Equal(BridgeUtilities.DecimalToLatitude(1816.45D), v.DegreesInputBox1.Text)
                 Assert.Equal(BridgeUtilities.DecimalToLongitude(620.2D), v.DegreesInputBox2.Text)
             Finally

@@ -8,17 +8,8 @@ Public Class ClassBVesselTests
     Private Shared ReadOnly ClassB As String = Localization.ColumnNames.GetString(10718)
 
     Private Shared Function StartMainWindow() As frmMain
-        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "aistc-" & Guid.NewGuid().ToString("N"))
-        IO.Directory.CreateDirectory(folder)
-        BridgeUtilities.AppDataDirectory = New IO.DirectoryInfo(folder)
         CType(BridgeUtilities.TargetsBackup, DataTable).Rows.Clear()
-        Dim form As frmMain = Global.AISTargetsCreator.My.MyProject.Forms.frmMain
-        form.Show()
-        Application.DoEvents()
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-            If TypeOf f Is frmSplash Then f.Close()
-        Next
-        Return form
+        Return MainWindowTests.StartMainWindow()
     End Function
 
     ''' <summary>What BaseSelectTargets does to add ("" key) or edit a target.</summary>
