@@ -66,11 +66,11 @@ Partial Public Class BaseCommSettings
 
                 ' The grid row index is used to pick from PortCollection, so the grid rows must be
                 ' in the same order as the port list.
-                If BridgeUtilities.IsPortOpen(BridgeUtilities.PortCollection(rowComm.Index)) Then
+                If CBool(CallByName(BridgeUtilities.PortCollection(rowComm.Index), Localization.ColumnNames.GetString(13640), CallType.Get)) Then
 
                     Dim backColumnToSearch As New ArrayList
 
-                    backColumnToSearch = CType(BridgeUtilities.DataSource(CStr(BridgeUtilities.GetPortName(BridgeUtilities.PortCollection(rowComm.Index)))), ArrayList)
+                    backColumnToSearch = CType(BridgeUtilities.DataSource(CStr(CallByName(BridgeUtilities.PortCollection(rowComm.Index), Localization.ColumnNames.GetString(13130), CallType.Get))), ArrayList)
 
                     Dim finalStr As String = ""
 

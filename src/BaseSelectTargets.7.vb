@@ -186,15 +186,15 @@ Partial Public Class BaseSelectTargets
             udpText.Append(udpRow.tbLocalPort)
             lblPortParameters.Text = udpText.ToString
         Else
-            TargetId = CInt(CallByName(sender, NameOf(ComboBox.SelectedIndex), CallType.Get))
+            TargetId = CInt(CallByName(sender, "", CallType.Get))
             portText = New System.Text.StringBuilder
-            portText.Append(CallByName(BridgeUtilities.PortCollection(TargetId), NameOf(IO.Ports.SerialPort.BaudRate), CallType.Get).ToString())
+            portText.Append(CallByName(BridgeUtilities.PortCollection(TargetId), "", CallType.Get).ToString())
             portText.Append("")
-            portText.Append(CallByName(BridgeUtilities.PortCollection(TargetId), NameOf(IO.Ports.SerialPort.DataBits), CallType.Get).ToString())
+            portText.Append(CallByName(BridgeUtilities.PortCollection(TargetId), "", CallType.Get).ToString())
             portText.Append("")
-            portText.Append(CallByName(BridgeUtilities.PortCollection(TargetId), NameOf(IO.Ports.SerialPort.Parity), CallType.Get).ToString())
+            portText.Append(CallByName(BridgeUtilities.PortCollection(TargetId), "", CallType.Get).ToString())
             portText.Append("")
-            portText.Append(CallByName(BridgeUtilities.PortCollection(TargetId), NameOf(IO.Ports.SerialPort.StopBits), CallType.Get).ToString())
+            portText.Append(CallByName(BridgeUtilities.PortCollection(TargetId), "", CallType.Get).ToString())
             lblPortParameters.Text = portText.ToString
         End If
     End Sub

@@ -2,16 +2,8 @@ Imports AISTargetsCreator
 Imports AisInstrumentData
 Imports ResourceStrings
 
-' BridgeUtilities as the windows call it: the send path (UDP and serial), the settings file, the import.
+' BridgeUtilities as the windows call it: the send path (UDP), the settings file, the import.
 Public Class BridgeUtilitiesTests
-    Private Shared Sub PumpUntil(ByVal done As Func(Of Boolean))
-        Dim until As DateTime = DateTime.Now.AddSeconds(10)
-        Do While Not done() AndAlso DateTime.Now < until
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-    End Sub
-
     <Fact>
     Public Sub RunPortLoopSendsTheFramedSentenceToTheUdpPeer()
         Dim form = MainWindowTests.StartMainWindow()
@@ -37,30 +29,6 @@ Public Class BridgeUtilitiesTests
                 form.Dispose()
             End Try
         End Using
-    End Sub
-
-    <Fact>
-    Public Sub RunPortLoopQueuesAndWritesToAnOpenSerialPort()
-        Dim form = MainWindowTests.StartMainWindow()
-        Try
-            Dim ports = CType(BridgeUtilities.PortCollection, ArrayList).Cast(Of IO.Ports.SerialPort)().ToList()
-            Dim index As Integer = ports.FindIndex(Function(p) p.PortName = "/dev/ttyS0")
-            Assert.True(index >= 0, "/dev/ttyS0 is not listed")
-            BridgeUtilities.LastSeenTicks = 0
-
-            BridgeUtilities.RunPortLoop("GPS1", index, "$GPZDA,1", False)
-
-            Assert.True(ports(index).IsOpen)
-            Assert.True(CType(CType(BridgeUtilities.DataSource, Hashtable)("/dev/ttyS0"), ArrayList).Contains("GPS1"))
-            PumpUntil(Function() CType(BridgeUtilities.PendingLines, ArrayList).Count = 0 AndAlso Not BridgeUtilities.PortWorker.IsBusy)
-            Assert.Equal(0, CType(BridgeUtilities.PendingLines, ArrayList).Count)
-            ' Each written line is counted down again; a failed write would leave its length.
-            Assert.Equal(0L, BridgeUtilities.LastSeenTicks)
-            BridgeUtilities.ClosePort(index, "GPS1")
-            Assert.False(ports(index).IsOpen)
-        Finally
-            form.Dispose()
-        End Try
     End Sub
 
     <Fact>

@@ -14,6 +14,7 @@ Public Class ClassAVesselTests
         Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "aistc-" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(folder)
         BridgeUtilities.AppDataDirectory = New IO.DirectoryInfo(folder)
+        MainWindowTests.SaveSettingsWithTheUdpEntryChosen()
         Dim form As frmMain = Global.AISTargetsCreator.My.MyProject.Forms.frmMain
         form.Show()
         Application.DoEvents()

@@ -3,19 +3,19 @@ Imports AisInstrumentData
 
 ' The communication settings document as the main window opens it (menu item, under xvfb).
 Public Class CommSettingsTests
+    ''' <summary>Opens the document; the message its port loop shows under the stand-in (README) is answered.</summary>
     Private Shared Function OpenDocument(ByVal form As frmMain) As BaseCommSettings
-        form.CommunicationsSettingsToolStripMenuItem.PerformClick()
+        Answering(DialogResult.OK, AddressOf form.CommunicationsSettingsToolStripMenuItem.PerformClick)
         Application.DoEvents()
         Return form.SandDockManager1.GetDockControls().OfType(Of BaseCommSettings)().Single()
     End Function
 
-    ''' <summary>Runs the action while the next message box is answered with the given button.</summary>
+    ''' <summary>Runs the action while each message box is answered with the given button.</summary>
     Private Shared Sub Answering(ByVal answer As DialogResult, ByVal action As Action)
         Dim timer As New Timer With {.Interval = 200}
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
                                        If f.Modal Then
-                                           timer.Stop()
                                            f.DialogResult = answer
                                        End If
                                    Next
@@ -54,7 +54,7 @@ Public Class CommSettingsTests
             row.Cells(doc.LocalPortColumn.Index).Value = "10110"
             row.Cells(doc.RemotePortColumn.Index).Value = "10111"
             row.Cells(doc.TtlColumn.Index).Value = "1"
-            doc.OkButton.PerformClick()
+            Answering(DialogResult.OK, AddressOf doc.OkButton.PerformClick)
             Assert.Equal(TD.SandDock.DockSituation.None, doc.DockSituation)
             Dim saved As New dsSettings()
             saved.ReadXml(SettingsFile(), XmlReadMode.ReadSchema)

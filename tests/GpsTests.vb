@@ -20,6 +20,7 @@ Public Class GpsTests
         Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "aistc-" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(folder)
         BridgeUtilities.AppDataDirectory = New IO.DirectoryInfo(folder)
+        MainWindowTests.SaveSettingsWithTheUdpEntryChosen()
         form = Global.AISTargetsCreator.My.MyProject.Forms.frmMain
         form.Show()
         Application.DoEvents()

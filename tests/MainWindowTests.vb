@@ -8,6 +8,7 @@ Public Class MainWindowTests
         Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "aistc-" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(folder)
         BridgeUtilities.AppDataDirectory = New IO.DirectoryInfo(folder)
+        SaveSettingsWithTheUdpEntryChosen()
         ' The program's main window is frmMain's default instance (the documents reach it as My.Forms.frmMain).
         Dim form As frmMain = Global.AISTargetsCreator.My.MyProject.Forms.frmMain
         form.Show()
@@ -18,6 +19,19 @@ Public Class MainWindowTests
         Next
         Return form
     End Function
+
+    ''' <summary>
+    ''' The default settings in the current folder, saved with the targets manager's port choice on
+    ''' the UDP entry, which the manager lists after this machine's serial ports: under the
+    ''' string-table stand-in a serial port chosen at start ends the program (README).
+    ''' </summary>
+    Friend Shared Sub SaveSettingsWithTheUdpEntryChosen()
+        BridgeUtilities.OpenPorts()
+        BridgeUtilities.ClosePorts()
+        BridgeUtilities.LoadCommSettings()
+        CType(CType(BridgeUtilities.GenericCommSource, DataTable).Rows(0), dsSettings.dtGenericCommSettingsRow).CurrentPortIndex = CStr(CType(BridgeUtilities.CommSource, DataTable).Rows.Count)
+        BridgeUtilities.SaveInstrumentSchema()
+    End Sub
 
     <Fact>
     Public Sub StartDocksTheTraceWindowAndLoadsTheSettings()

@@ -27,6 +27,7 @@ Public Class TargetsManagerTests
 
     ''' <summary>Starts the main window; returns the targets manager it opened.</summary>
     Private Shared Function Start() As BaseSelectTargets
+        MainWindowTests.SaveSettingsWithTheUdpEntryChosen()
         Dim main = Global.AISTargetsCreator.My.MyProject.Forms.frmMain
         main.Show()
         Pump()

@@ -117,7 +117,7 @@ Namespace Global.AisInstrumentData
                     sentence = socketException.Message & ResourceStrings.StringTable.GetString(20532)
                 End Try
             Else
-                If Not IsPortOpen(GetListItem(PortCollection, portIndex)) Then
+                If CBool(Not CallByName(GetListItem(PortCollection, portIndex), ResourceStrings.StringTable.GetString(13640), CallType.Get)) Then
                     ' If the port cannot be opened, the method returns before queuing or tracing,
                     ' so the sentence is dropped silently.
                     If OpenPort(portIndex, portSettings) = False Then
@@ -151,7 +151,7 @@ Namespace Global.AisInstrumentData
                     End Try
                 End If
 
-                Dim portValue As String = CStr(GetPortName(GetListItem(PortCollection, portIndex)))
+                Dim portValue As String = CStr(CallByName(GetListItem(PortCollection, portIndex), ResourceStrings.StringTable.GetString(13130), CallType.Get))
             End If
 
             traceText = CStr(sentence)
