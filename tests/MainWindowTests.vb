@@ -62,21 +62,52 @@ Public Class MainWindowTests
         End Try
     End Sub
 
+    ''' <summary>A right click on the tab strip's first tab, through the strip's own mouse events.</summary>
+    Private Shared Sub RightClickFirstTab(ByVal tabs As TabControl)
+        Dim r As Rectangle = tabs.GetTabRect(0)
+        Dim e As New MouseEventArgs(MouseButtons.Right, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
+        For Each name As String In New String() {"OnMouseDown", "OnMouseUp"}
+            GetType(Control).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(tabs, New Object() {e})
+        Next
+    End Sub
+
     <Fact>
-    Public Sub FloatAndDockMoveTheActiveDocument()
+    Public Sub AFloatedWindowDocksBackFromItsOwnTabsMenu()
         Dim form = StartMainWindow()
         Try
-            Dim doc As New TD.SandDock.UserTabbedDocument()
-            doc.Manager = form.SandDockManager1
-            doc.TabText = "Doc1"
-            doc.Open()
-            Assert.Equal(TD.SandDock.DockSituation.Document, doc.DockSituation)
+            For Each dc As TD.SandDock.DockControl In New TD.SandDock.DockControl() {form.dcSelectTargets, form.wndTraceIO}
+                Dim home As TD.SandDock.DockSituation = dc.DockSituation
+                dc.Activate()
+                form.cmnuFloat.PerformClick()
+                Assert.Equal(TD.SandDock.DockSituation.Floating, dc.DockSituation)
+                ' Another window active: the right click is what makes the menu act on the floated one.
+                form.wndTarget.Activate()
+                RightClickFirstTab(CType(dc.Parent.Parent, TabControl))
+                Assert.True(form.cmnuWindow.Visible)
+                form.cmnuDock.PerformClick()
+                form.cmnuWindow.Close()
+                Assert.Equal(home, dc.DockSituation)
+            Next
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AutoHideAfterFloatingTheOnlyDocumentLeavesTheProgramRunning()
+        Dim form = StartMainWindow()
+        Try
+            form.dcSelectTargets.Activate()
             form.cmnuFloat.PerformClick()
-            Assert.Equal(TD.SandDock.DockSituation.Floating, doc.DockSituation)
-            form.cmnuDock.PerformClick()
-            Assert.Equal(TD.SandDock.DockSituation.Document, doc.DockSituation)
-            form.CloseAllDocumentsToolStripMenuItem.PerformClick()
-            Assert.Equal(TD.SandDock.DockSituation.None, doc.DockSituation)
+            form.wndTraceIO.Activate()
+            form.cmnuAutoHide.PerformClick()
+            Assert.True(form.wndTraceIO.Collapsed)
+            form.Refresh()
+            For i As Integer = 1 To 20
+                Application.DoEvents()
+                Threading.Thread.Sleep(10)
+            Next
+            Assert.Contains(form, Application.OpenForms.Cast(Of Form)())
         Finally
             form.Dispose()
         End Try

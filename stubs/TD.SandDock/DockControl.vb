@@ -13,7 +13,8 @@ Public Class DockControl
     Private _dockingRules As New DockingRules()
     Private _floatSize As Size = Size.Empty
 
-    ' The current host: the tab page it sits on (document area or container), or its floating form.
+    ' The current host: the tab page it sits on (document area, container or floating form), and
+    ' its floating form.
     Friend Page As TabPage
     Friend FloatForm As Form
     ' The DockContainer a DockableWindow belongs to (docking puts it back there).
@@ -100,7 +101,7 @@ Public Class DockControl
         Activate()
     End Sub
 
-    ''' <summary>Moves the control into its own window.</summary>
+    ''' <summary>Moves the control into its own window, on a tab of its own (its context menu).</summary>
     Public Sub OpenFloating()
         If _situation = DockSituation.Floating Then
             Activate()
@@ -120,8 +121,15 @@ Public Class DockControl
         f.StartPosition = FormStartPosition.Manual
         f.ClientSize = clientSize
         If owner IsNot Nothing Then f.Location = owner.Location + New Size(40, 60)
+        Dim tabs As New TabControl()
+        tabs.Dock = DockStyle.Fill
+        TabMenus.Hook(tabs)
+        Page = New TabPage(Caption)
+        Page.Tag = Me
         Dock = DockStyle.Fill
-        f.Controls.Add(Me)
+        Page.Controls.Add(Me)
+        tabs.TabPages.Add(Page)
+        f.Controls.Add(tabs)
         FloatForm = f
         _situation = DockSituation.Floating
         AddHandler f.FormClosing, AddressOf OnFloatFormClosing

@@ -182,14 +182,17 @@ Public Class SandDockManager
     End Sub
 End Class
 
-''' <summary>The tab strips of the document area and of the DockContainers: right click on a tab
-''' selects it and asks the tab's manager for the context menu, at the click relative to the tab's
-''' dock control; pages are taken off with the focus moved out of them first.</summary>
+''' <summary>The tab strips of the document area, the DockContainers and the floating windows: right
+''' click on a tab selects it and asks the tab's manager for the context menu, at the click relative
+''' to the tab's dock control; pages are taken off with the focus moved out of them first.</summary>
 Friend Module TabMenus
-    ''' <summary>Mono's TabControl fails when a removed page held the focus (it re-enters the control
-    ''' with the old selected index), so the focus goes to the TabControl first.</summary>
+    ''' <summary>Mono's TabControl fails when a removed page held the focus or its form's active
+    ''' control (it re-enters the control with the old selected index, which it then keeps), so both
+    ''' go to the TabControl first.</summary>
     Friend Sub RemovePage(tabs As TabControl, page As TabPage)
         If page.ContainsFocus Then tabs.Focus()
+        Dim owner As ContainerControl = TryCast(tabs.GetContainerControl(), ContainerControl)
+        If owner IsNot Nothing AndAlso page.Contains(owner.ActiveControl) AndAlso tabs.CanSelect Then owner.ActiveControl = tabs
         tabs.TabPages.Remove(page)
     End Sub
 
