@@ -11,16 +11,7 @@ Public Class ClassAVesselTests
 
     ''' <summary>The program's main window (My.Forms' instance, as the documents reach it), UDP to listener.</summary>
     Private Shared Function StartMain(listener As UdpClient) As frmMain
-        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "aistc-" & Guid.NewGuid().ToString("N"))
-        IO.Directory.CreateDirectory(folder)
-        BridgeUtilities.AppDataDirectory = New IO.DirectoryInfo(folder)
-        MainWindowTests.SaveSettingsWithTheUdpEntryChosen()
-        Dim form As frmMain = Global.AISTargetsCreator.My.MyProject.Forms.frmMain
-        form.Show()
-        Application.DoEvents()
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-            If TypeOf f Is frmSplash Then f.Close()
-        Next
+        Dim form As frmMain = MainWindowTests.StartMainWindow()
         Dim udp = CType(CType(BridgeUtilities.SettingsBackupPath, DataTable).Rows(0), dsSettings.dtUDPsettingsRow)
         udp.tbIPaddress = "127.0.0.1"
         udp.tbRemotePort = CStr(CType(listener.Client.LocalEndPoint, IPEndPoint).Port)

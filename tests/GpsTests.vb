@@ -17,16 +17,7 @@ Public Class GpsTests
     ' settings, the UDP row pointing at the listener and a saved GPS state (ID "", the tab text
     ' OpenGpsTarget gives); then GPS 1.
     Private Shared Function OpenGps(listener As UdpClient, ByRef form As frmMain) As BaseGPS
-        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "aistc-" & Guid.NewGuid().ToString("N"))
-        IO.Directory.CreateDirectory(folder)
-        BridgeUtilities.AppDataDirectory = New IO.DirectoryInfo(folder)
-        MainWindowTests.SaveSettingsWithTheUdpEntryChosen()
-        form = Global.AISTargetsCreator.My.MyProject.Forms.frmMain
-        form.Show()
-        Application.DoEvents()
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-            If TypeOf f Is frmSplash Then f.Close()
-        Next
+        form = MainWindowTests.StartMainWindow()
         Dim udp = CType(CType(BridgeUtilities.SettingsBackupPath, DataTable).Rows(0), dsSettings.dtUDPsettingsRow)
         udp.tbIPaddress = "127.0.0.1"
         udp.tbRemotePort = CType(listener.Client.LocalEndPoint, IPEndPoint).Port.ToString()
