@@ -15,7 +15,7 @@ Partial Public Class BaseSelectTargets
     Public Sub New()
         InitializeControls()
         AddHandler Me.Load, AddressOf LoadSettings
-        AddHandler cmbSelectedPort.SelectedIndexChanged, AddressOf UpdateStatusDisplay
+        AddHandler cmbSelectedPort.SelectionChangeCommitted, AddressOf UpdateStatusDisplay
         AddHandler btnAddClassA.Click, AddressOf OnResetClicked
         AddHandler btnAddClassB.Click, AddressOf OnRefreshRequested
         AddHandler btnEdit.Click, AddressOf OnDataGridChanged

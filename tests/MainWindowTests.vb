@@ -3,12 +3,11 @@ Imports AisInstrumentData
 
 ' The main window as the program builds it (under xvfb): start, trace and log, window management, exit.
 Public Class MainWindowTests
-    ''' <summary>A main window started (Load and Shown) with the settings in a fresh folder.</summary>
+    ''' <summary>A main window started (Load and Shown) with nothing saved yet in a fresh folder.</summary>
     Friend Shared Function StartMainWindow() As frmMain
         Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "aistc-" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(folder)
         BridgeUtilities.AppDataDirectory = New IO.DirectoryInfo(folder)
-        SaveSettingsWithTheUdpEntryChosen()
         ' The program's main window is frmMain's default instance (the documents reach it as My.Forms.frmMain).
         Dim form As frmMain = Global.AISTargetsCreator.My.MyProject.Forms.frmMain
         form.Show()
@@ -20,19 +19,6 @@ Public Class MainWindowTests
         Return form
     End Function
 
-    ''' <summary>
-    ''' The default settings in the current folder, saved with the targets manager's port choice on
-    ''' the UDP entry, which the manager lists after this machine's serial ports: under the
-    ''' string-table stand-in a serial port chosen at start ends the program (README).
-    ''' </summary>
-    Friend Shared Sub SaveSettingsWithTheUdpEntryChosen()
-        BridgeUtilities.OpenPorts()
-        BridgeUtilities.ClosePorts()
-        BridgeUtilities.LoadCommSettings()
-        CType(CType(BridgeUtilities.GenericCommSource, DataTable).Rows(0), dsSettings.dtGenericCommSettingsRow).CurrentPortIndex = CStr(CType(BridgeUtilities.CommSource, DataTable).Rows.Count)
-        BridgeUtilities.SaveInstrumentSchema()
-    End Sub
-
     <Fact>
     Public Sub StartDocksTheTraceWindowAndLoadsTheSettings()
         Dim form = StartMainWindow()
@@ -41,6 +27,9 @@ Public Class MainWindowTests
             Assert.Same(form.wndTraceIO, form.rtbTrace.Parent)
             Assert.Equal(1, CType(BridgeUtilities.GeneralSource, DataTable).Rows.Count)
             Assert.Same(form, Application.OpenForms(ResourceStrings.StringTable.GetString(28142)))
+            ' The targets manager opened at start on the default port choice, the first listed port.
+            Assert.Equal(TD.SandDock.DockSituation.Document, form.dcSelectTargets.DockSituation)
+            Assert.Equal(0, form.dcSelectTargets.cmbSelectedPort.SelectedIndex)
         Finally
             form.Dispose()
         End Try

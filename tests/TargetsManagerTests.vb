@@ -27,7 +27,6 @@ Public Class TargetsManagerTests
 
     ''' <summary>Starts the main window; returns the targets manager it opened.</summary>
     Private Shared Function Start() As BaseSelectTargets
-        MainWindowTests.SaveSettingsWithTheUdpEntryChosen()
         Dim main = Global.AISTargetsCreator.My.MyProject.Forms.frmMain
         main.Show()
         Pump()
@@ -72,7 +71,8 @@ Public Class TargetsManagerTests
         Return r
     End Function
 
-    ' UDP settings row 0 to a listener on 127.0.0.1, the start area set, the UDP entry chosen.
+    ' UDP settings row 0 to a listener on 127.0.0.1, the start area set, the UDP entry chosen as a
+    ' user chooses it in the port list.
     Private Shared Function ChooseUdp(doc As BaseSelectTargets) As Sockets.UdpClient
         Dim listener As New Sockets.UdpClient(New IPEndPoint(IPAddress.Loopback, 0))
         listener.Client.ReceiveTimeout = 2000
@@ -82,6 +82,7 @@ Public Class TargetsManagerTests
         Dim general = CType(CType(BridgeUtilities.GeneralSource, DataTable).Rows(0), dsSettings.dtGeneralSettingsRow)
         general.tbInitLatPos = "3300" : general.tbInitLonPos = "600" : general.udInitRange = "10"
         doc.cmbSelectedPort.SelectedItem = doc.cmbSelectedPort.Items.Cast(Of String)().First(Function(i) i.StartsWith(StringTable.GetString(8230)))
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(doc.cmbSelectedPort, New Object() {EventArgs.Empty})
         Return listener
     End Function
 
@@ -184,6 +185,7 @@ Public Class TargetsManagerTests
         Try
             Dim doc = Start()
             Dim listener = ChooseUdp(doc)
+            Assert.StartsWith("127.0.0.1", doc.lblPortParameters.Text)
             Dim boxes = AnswerBoxes()
             doc.btnCreateTargets.PerformClick()
             Dim s = Received(listener)
