@@ -49,6 +49,11 @@ Partial Public Class AIS_ClassB_Vessel
             ' The type code comes from the start of the combo's displayed text, limited by the 5
             ' passed here, not from its selected value.
             SetShipTypeCode(drWork, LeftPart(GetComboText(GetShipTypeComboBox(Me)), 5))
+            SetLatitude(drWork, GetInputValue(GetLatitudeInput(Me)))
+            SetLongitude(drWork, GetInputValue(GetLongitudeInput(Me)))
+            SetCourseOverGround(drWork, GetControlText(GetCogTextBox(Me)))
+            SetSpeedOverGround(drWork, GetControlText(GetSogTextBox(Me)))
+            SetHeading(drWork, GetControlText(GetHeadingTextBox(Me)))
             ' The row joins the table only after every field above is set, so a failure in any
             ' setter skips this add.
             AddRow(GetRows(AisInstrumentData.BridgeUtilities.TargetsBackup), drWork)
@@ -107,8 +112,7 @@ Partial Public Class AIS_ClassB_Vessel
                     SetPositionDevice(drWork, GetComboValue(GetPositionDeviceComboBox(Me)))
                     SetPositionAccuracy(drWork, GetComboValue(GetPositionAccuracyComboBox(Me)))
                     SetDraught(drWork, GetControlText(GetDraughtTextBox(Me)))
-                    ' Position, course, speed and heading are written only here, on update.
-                    ' ApplyTargetRow does not copy them into a new row.
+                    ' Position, course, speed and heading, as ApplyTargetRow writes them into a new row.
                     SetLatitude(drWork, GetInputValue(GetLatitudeInput(Me)))
                     SetLongitude(drWork, GetInputValue(GetLongitudeInput(Me)))
                     SetCourseOverGround(drWork, GetControlText(GetCogTextBox(Me)))

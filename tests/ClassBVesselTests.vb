@@ -52,6 +52,9 @@ Public Class ClassBVesselTests
             Assert.Equal(TD.SandDock.DockSituation.Document, doc.DockSituation)
             doc.tbName.Text = "NEW B"
             doc.chkDSC.Checked = True
+            doc.tbCOG.Text = "45.5"
+            doc.tbSOG.Text = "6.3"
+            doc.tbHDG.Text = "44"
             doc.btnSave.PerformClick()
 
             Assert.Equal(before + 1, table.Count)
@@ -61,6 +64,10 @@ Public Class ClassBVesselTests
             Assert.Equal("NEW B", row.tbName)
             Assert.True(row.chkClassB_DSC)
             Assert.False(row.chkClassB_Band)
+            Assert.Equal("45.5", row.tbCOG)
+            Assert.Equal("6.3", row.tbSOG)
+            Assert.Equal("44", row.tbHDG)
+            Assert.Equal(doc.DegreesInputBox1.Text, row.Latitude)
         Finally
             form.Dispose()
         End Try
