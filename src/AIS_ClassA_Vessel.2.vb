@@ -139,6 +139,7 @@ Partial Public Class AIS_ClassA_Vessel
                 End If
             Next
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 

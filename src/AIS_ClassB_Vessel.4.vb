@@ -160,6 +160,7 @@ Partial Public Class AIS_ClassB_Vessel
                 End If
             Next
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
         ' This runs whether or not a target matched, so each interval field's enabled state always
