@@ -117,6 +117,9 @@ Partial Class AIS_ClassA_Vessel
 
         If PortUsed.Text <> Localization.ColumnNames.GetString(8230) Then
             If LookupValue(_selectedPortIndex, Localization.ColumnNames.GetString(7988)) = False Then
+                dtLblCur.Enabled = False
+                btnStart.Enabled = True
+                My.Forms.frmMain.ssStatus.Text = ""
                 Exit Sub
             End If
         Else

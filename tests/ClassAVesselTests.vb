@@ -106,6 +106,11 @@ Public Class ClassAVesselTests
                 ' One position step of 1.5 s after the first reports: 3000 kn north is 1.25' of latitude.
                 v.PositionUpdateTimerInterval = 1500
                 Dim start = v.DegreesInputBox1.Text
+                ' On a machine without serial ports, Start on a serial port name stays usable.
+                BridgeUtilities.PortCollection.Clear()
+                v.lblAISPort.Text = "COM9"
+                v.btnStart.PerformClick()
+                Assert.True(v.btnStart.Enabled)
                 v.lblAISPort.Text = S(8230)
                 v.btnStart.PerformClick()
                 Dim got = Receive(listener, 6, Function(g) Payloads(g, S(8748)).Count > 0 AndAlso v.DegreesInputBox1.Text <> start)
