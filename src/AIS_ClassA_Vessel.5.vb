@@ -21,12 +21,13 @@ Partial Public Class AIS_ClassA_Vessel
         Dim MyTimeReal As Double
         Dim MyCPA As CpaCalculator.CPA_Dist_and_Time
         Dim sb As System.Text.StringBuilder
+        Dim CpaValid As Boolean = True
 
         ' If this lookup yields Nothing, the first field read inside the Try throws and lands
         ' in the catch.
         RadarPoint = CType(GetDockLayoutInfo(Localization.ColumnNames.GetString(8762)), DockInfo)
         ' If any conversion or the CPA call throws, every result not yet assigned keeps its
-        ' default of zero. The sentences below are still built and sent with those zeros.
+        ' default of zero. The sentence carrying those values is then not sent.
         Try
             mypt.DecLat = ToDecimalValue(RadarPoint.Latitude)
             ' Latitude and longitude go through different converters, ToDecimalValue and
@@ -56,6 +57,7 @@ Partial Public Class AIS_ClassA_Vessel
             CommCourse = MyDistanceReal
             CommSpeed = MyTimeReal
         Catch ex As System.Exception
+            CpaValid = False
         End Try
 
         ' Latitude is cut from the masked text at fixed offsets: 2 characters from 1, 8 from 5
@@ -88,7 +90,7 @@ Partial Public Class AIS_ClassA_Vessel
             WriteSentence(GetOutputWindow(Me), ReadCount, Str1, True)
         End If
 
-        If IsReading Then
+        If IsReading AndAlso CpaValid Then
             sb = New System.Text.StringBuilder
             AppendText(sb, Localization.ColumnNames.GetString(8780))
             AppendText(sb, Localization.ColumnNames.GetString(8838))
