@@ -79,6 +79,7 @@ Partial Public Class AIS_ClassB_Vessel
 
                 Try
 
+                    drWork.BeginEdit()
                     ' The update rewrites the MMSI and source MMSI but not the user ID, which
                     ' keeps whatever value the row already had.
                     SetMmsi(drWork, GetControlText(GetMmsiTextBox(Me)))
@@ -125,9 +126,10 @@ Partial Public Class AIS_ClassB_Vessel
                     Return
 
                 Catch ex As Exception
-                    ' A failing setter leaves the fields already written on this row in place, and
-                    ' the loop then goes on to compare the remaining rows.
+                    ' A failing setter cancels the edit on this row, and the loop stops there.
+                    drWork.CancelEdit()
                     MessageBox.Show("Save failure: " + ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Return
                 End Try
 
             End If
