@@ -199,7 +199,8 @@ Partial Public Class AIS_ClassB_Vessel
     ''' matches at any depth are found.
     ''' </summary>
     Private Sub ParseTreeView(ByVal ts As System.Windows.Forms.TreeNode)
-        For Each tn As System.Windows.Forms.TreeNode In ts.Nodes
+        For i As Integer = ts.Nodes.Count - 1 To 0 Step -1
+            Dim tn As System.Windows.Forms.TreeNode = ts.Nodes(i)
             If tn.Text.Split(New Char() {" "c})(0) = GetCurrentMmsi(Me) Then
                 tn.Remove()
             End If
