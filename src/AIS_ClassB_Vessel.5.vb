@@ -41,6 +41,7 @@ Partial Public Class AIS_ClassB_Vessel
         ' Starting at -1 lets the first port get index 0, so ReportId is the port's position in
         ' PortCollection.
         portIndex = -1
+        SetLabelText(GetRadarPortParametersLabel(Me), String.Empty)
         For Each port In BridgeUtilities.PortCollection
             portIndex += 1
             ' The loop never exits early, so if several ports share the name, the last match sets
@@ -59,8 +60,8 @@ Partial Public Class AIS_ClassB_Vessel
             End If
         Next
 
-        ' The label is not cleared before the loop. If no port matches, text left from an earlier
-        ' selection decides this test, and ReportId keeps its old value.
+        ' The label is cleared before the loop. If no port matches, it stays empty and no port
+        ' selection is reported.
         If GetControlText(GetRadarPortParametersLabel(Me)) <> String.Empty Then
             OpenPort(ReportId, Localization.ColumnNames.GetString(7998))
         Else
@@ -96,6 +97,7 @@ Partial Public Class AIS_ClassB_Vessel
         End If
 
         portIndex = -1
+        SetLabelText(GetAisPortParametersLabel(Me), String.Empty)
         For Each port In BridgeUtilities.PortCollection
             portIndex += 1
             If port.PortName = GetControlText(GetAisPortLabel(Me)) Then
