@@ -103,12 +103,15 @@ Namespace Global.AisInstrumentData
                         udpRow = CType(CType(SettingsBackupPath, DataTable).Rows(0), AISTargetsCreator.dsSettings.dtUDPsettingsRow)
 
                         Dim udpClient As New Socket(AddressFamily.InterNetwork, SocketType.Dgram, ProtocolType.Udp) '' Create new socket
+                        Try
                         Dim udpIP As IPAddress = IPAddress.Parse(udpRow.tbIPaddress) '' Destination IP
                         Dim packetData() As Byte = Encoding.ASCII.GetBytes(CStr(sentence)) '' Prepare data to send
                         Dim destinationPoint As New IPEndPoint(udpIP, CInt(udpRow.tbRemotePort)) '' Create new endpoint (destination)
 
                         udpClient.SendTo(packetData, destinationPoint) '' Send data
+                        Finally
                         udpClient.Close() '' Close the socket
+                        End Try
                     End If
                 Catch socketException As SocketException
                     ' On a socket error the trace shows the error message instead of the sentence.
