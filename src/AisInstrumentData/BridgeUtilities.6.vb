@@ -13,6 +13,7 @@ Namespace Global.AisInstrumentData
             Dim FileName As String
 
             MyStreamReader = New StreamReader(StringTable.GetString(28792))
+            Try
             ii = 0
             ' Peek returns -1 only at end of stream, so the last line is read even without a
             ' trailing newline.
@@ -223,6 +224,9 @@ Namespace Global.AisInstrumentData
                 End If
                 ii += 1
             Loop
+            Finally
+                MyStreamReader.Close()
+            End Try
 
             ' The schema is written with the data so a reload restores column types rather than
             ' treating every value as text.
