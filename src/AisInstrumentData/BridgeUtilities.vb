@@ -133,10 +133,11 @@ Partial Module BridgeUtilities
         RunSecondaryAction()
         Application.DoEvents()
 
-        ' Any exception ends the loop with no report, and ports after the failing one are not
-        ' visited.
-        Try
-            For Each Port As System.IO.Ports.SerialPort In PortCollection
+        ' A port that fails does not stop the others; the first exception is raised after every
+        ' port has been visited.
+        Dim firstError As Exception = Nothing
+        For Each Port As System.IO.Ports.SerialPort In PortCollection
+            Try
                 If Port.IsOpen Then
                     ' Zero timeouts make any later read or write on this port fail at once instead
                     ' of waiting.
@@ -148,9 +149,11 @@ Partial Module BridgeUtilities
                     Port.DiscardOutBuffer()
                     Port.Close()
                 End If
-            Next
-        Catch ex As Exception
-        End Try
+            Catch ex As Exception
+                If firstError Is Nothing Then firstError = ex
+            End Try
+        Next
+        If firstError IsNot Nothing Then Throw New System.InvalidOperationException(firstError.Message, firstError)
 
     End Sub
 
