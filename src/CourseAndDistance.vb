@@ -72,11 +72,11 @@ Public Class CourseAndDistance
         RadToDeg = 57.29577951
 
         If PosLat = Lat Then
-            If From.DecLon < [To].DecLon Then
+            If IEEERemainder(Lon - PosLon, 360.0#) > 0 Then
                 Course = 270.0#
             End If
 
-            If From.DecLon >= [To].DecLon Then
+            If IEEERemainder(Lon - PosLon, 360.0#) <= 0 Then
                 Course = 90.0#
             End If
 
@@ -86,7 +86,7 @@ Public Class CourseAndDistance
             PosLat /= RadToDeg
             ' Departure along the parallel; e.g. 1 degree of longitude at latitude 60 gives 60 * 1
             ' * 0.5 = 30 NM.
-            dDistance = 60 * ((Lon - PosLon) * Cos(PosLat))
+            dDistance = 60 * (IEEERemainder(Lon - PosLon, 360.0#) * Cos(PosLat))
 
             If dDistance < 0 Then
                 dDistance *= -1
@@ -95,7 +95,7 @@ Public Class CourseAndDistance
             m_Distance = CDec(dDistance)
         Else
             'Calculate the angle for our course
-            Dim DiffLon As Double = PI * (PosLon - Lon) / 180.0#
+            Dim DiffLon As Double = PI * IEEERemainder(PosLon - Lon, 360.0#) / 180.0#
             Dim ToMerc As Double = (45.0# + Lat / 2.0#) / RadToDeg
             Dim FromMerc As Double = 45.0# + PosLat / 2.0#
             FromMerc /= RadToDeg
@@ -108,7 +108,7 @@ Public Class CourseAndDistance
             Course *= RadToDeg
 
             If PosLat <= Lat Then
-                If PosLon < Lon Then
+                If DiffLon < 0 Then
                     Course += 360.0#
                 End If
 

@@ -23,6 +23,15 @@ Public Class NavigationTests
         ' South-west quadrant.
         Dim sw As New CourseAndDistance(Pos(3000D, 600D), Pos(2940D, 540D))
         Assert.InRange(CDbl(sw.Course), 180.0, 270.0)
+
+        ' Across the 180th meridian the short way: 179.5 E to 179.5 W along latitude 60 is one
+        ' degree east, and so is the leg from 50 N to 51 N.
+        Dim eastOverTheDateLine As New CourseAndDistance(Pos(3600D, 10770D), Pos(3600D, -10770D))
+        Assert.Equal(90D, eastOverTheDateLine.Course)
+        Assert.InRange(CDbl(eastOverTheDateLine.Distance), 29.9, 30.1)
+        Dim northEastOverTheDateLine As New CourseAndDistance(Pos(3000D, 10770D), Pos(3060D, -10770D))
+        Assert.InRange(CDbl(northEastOverTheDateLine.Course), 0.0, 90.0)
+        Assert.InRange(CDbl(northEastOverTheDateLine.Distance), 60.0, 80.0)
     End Sub
 
     <Fact>
