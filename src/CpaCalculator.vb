@@ -35,8 +35,16 @@ Public Class CpaCalculator
         c1 = a1 * vx + b1 * vy
         v = vx * vx + vy * vy
         c2 = 2 * c1
+
+        ' No relative motion: the range stays as it is now.
+        If v = 0 Then
+            result.Distance = RangeTarget
+            result.Minutes = 0.0
+            Return result
+        End If
+
         ' Squared miss distance is range squared minus the squared closing component. A zero v
-        ' gives infinity or NaN here, not an exception.
+        ' has already returned above.
         dcpa2 = RangeTarget * RangeTarget - (c2 * c2 / (4 * v))
 
         ' Tiny negatives from rounding count as a zero-distance pass.

@@ -51,5 +51,10 @@ Public Class NavigationTests
         ' Target 4 NM ahead running away north at 10 kn: the CPA lies in the past.
         Dim past = CType(calc.CalcCPA(0, 0, 10, 0, 4, 0), CpaCalculator.CPA_Dist_and_Time)
         Assert.True(past.Minutes < 0)
+
+        ' Same course and speed as the own ship: the range stays 3 NM.
+        Dim abeam = CType(calc.CalcCPA(10, 45, 10, 45, 3, 90), CpaCalculator.CPA_Dist_and_Time)
+        Assert.Equal(3.0, abeam.Distance, 6)
+        Assert.Equal(0.0, abeam.Minutes, 6)
     End Sub
 End Class
