@@ -81,7 +81,7 @@ Public Class clsCourseAndDistance
         ' east-west is handled separately.
         If lat1 <> lat2 Then
 
-            dLon = Math.PI * (lon1 - lon2) / 180.0
+            dLon = Math.PI * Math.IEEERemainder(lon1 - lon2, 360.0) / 180.0
             t2 = (45.0 + lat2 / 2.0) / r2d
             t1 = 45.0 + lat1 / 2.0
             t1 /= r2d
@@ -93,7 +93,7 @@ Public Class clsCourseAndDistance
             crs *= r2d
 
             If lat1 <= lat2 Then
-                If lon1 < lon2 Then
+                If dLon < 0.0 Then
                     crs += 360.0
                 End If
                 If lon1 = lon2 Then
@@ -111,7 +111,7 @@ Public Class clsCourseAndDistance
                 End If
             End If
 
-            mCourse = CDec(Val(Format(crs, fmt)))
+            mCourse = CDec(Format(crs, fmt))
 
             crs /= r2d
             ' Latitude change over cos(course), in minutes: one degree north on course 060 gives
@@ -122,10 +122,10 @@ Public Class clsCourseAndDistance
 
         Else
 
-            If Pos.DecLon < Pos1.DecLon Then
+            If Math.IEEERemainder(lon2 - lon1, 360.0) > 0.0 Then
                 crs = 270.0
             End If
-            If Pos.DecLon >= Pos1.DecLon Then
+            If Math.IEEERemainder(lon2 - lon1, 360.0) <= 0.0 Then
                 crs = 90.0
             End If
 
@@ -133,7 +133,7 @@ Public Class clsCourseAndDistance
 
             lat1 /= r2d
             ' Departure along the parallel, made positive below.
-            dist = 60.0 * ((lon2 - lon1) * Math.Cos(lat1))
+            dist = 60.0 * (Math.IEEERemainder(lon2 - lon1, 360.0) * Math.Cos(lat1))
 
             If dist < 0.0 Then
                 dist *= -1.0
