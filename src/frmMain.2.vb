@@ -28,11 +28,12 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Runs Undo on the focused control of the active tab, and expects a tabbed document to be
+    ''' Runs Undo on the focused control of the active tab, and does nothing when no tabbed document is
     ''' active. RichTextBox, TextBox and MaskedTextBox each derive from TextBoxBase and not from one
     ''' another, so at most one branch runs. Any other focused control is left alone.
     ''' </summary>
     Friend Sub ClearInputFields()
+        If Me.SandDockManager1.ActiveTabbedDocument Is Nothing Then Exit Sub
         If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is System.Windows.Forms.RichTextBox Then
             Dim richText As New System.Windows.Forms.RichTextBox
             richText = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, System.Windows.Forms.RichTextBox)
@@ -55,6 +56,7 @@ Partial Public Class frmMain
     ''' the same single-branch rule as ClearInputFields.
     ''' </summary>
     Friend Sub ResetInputFields()
+        If Me.SandDockManager1.ActiveTabbedDocument Is Nothing Then Exit Sub
         If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is System.Windows.Forms.RichTextBox Then
             Dim richText As New System.Windows.Forms.RichTextBox
             richText = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, System.Windows.Forms.RichTextBox)

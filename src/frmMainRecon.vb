@@ -11,6 +11,7 @@ Partial Public Class frmMain
     ''' </summary>
     ''' <remarks></remarks>
     Friend Sub SwapInputControl()
+        If Me.SandDockManager1.ActiveTabbedDocument Is Nothing Then Exit Sub
 
         ' Only one of these checks can match, since these control types do not derive from one
         ' another; any other active control is left untouched.
@@ -39,6 +40,7 @@ Partial Public Class frmMain
     ''' </summary>
     ''' <remarks></remarks>
     Friend Sub ResetInputControls()
+        If Me.SandDockManager1.ActiveTabbedDocument Is Nothing Then Exit Sub
 
         If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
             Dim rtb As New RichTextBox
@@ -71,6 +73,7 @@ Partial Public Class frmMain
     ''' </summary>
     ''' <remarks></remarks>
     Friend Sub ClearInputControls()
+        If Me.SandDockManager1.ActiveTabbedDocument Is Nothing Then Exit Sub
 
         If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
             Dim rtb As New RichTextBox

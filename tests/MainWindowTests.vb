@@ -143,6 +143,21 @@ Public Class MainWindowTests
         End Try
     End Sub
     <Fact>
+    Public Sub TheEditMenuDoesNothingWithNoTabbedDocumentOpen()
+        Dim form = StartMainWindow()
+        Try
+            For Each doc In form.SandDockManager1.GetDockControls().Where(Function(d) d.DockSituation = TD.SandDock.DockSituation.Document).ToArray()
+                doc.Close()
+            Next
+            Assert.Null(form.SandDockManager1.ActiveTabbedDocument)
+            For Each item In {form.UndoTSMI, form.CutTSMI, form.CopyTSMI, form.PasteTSMI, form.SelectAllTSMI}
+                item.PerformClick()
+            Next
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+    <Fact>
     Public Sub CloseWithPromptRemovesTheDocumentAndItsRow()
         Dim form = StartMainWindow()
         Dim gps = CType(BridgeUtilities.GpsTable, DataTable)
