@@ -57,7 +57,7 @@ Partial Public Class frmMain
         If Result = DialogResult.Cancel Then Return
 
         If Result = DialogResult.Yes Then
-            ' Any exception here is swallowed. If the export throws, the removal is skipped and
+            ' Any exception here is reported. If the export throws, the removal is skipped and
             ' the document stays open.
             Try
                 ' The export must run before the removal, because both calls look up the active
@@ -65,6 +65,7 @@ Partial Public Class frmMain
                 Call ExportSentence(GetDockControlTabText(GetManagerActiveDocument(GetDockManager(Me))))
                 Call RemoveDockControl(GetManagerActiveDocument(GetDockManager(Me)))
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
         End If
     End Sub
