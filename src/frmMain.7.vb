@@ -125,6 +125,7 @@ Partial Public Class frmMain
         ' chars returns how many characters fit inside the margins.
         e.Graphics.MeasureString(_logFilePath, myFont, e.MarginBounds.Size, StringFormat.GenericTypographic, chars, lines)
         e.Graphics.DrawString(_logFilePath, myFont, Brushes.Black, e.MarginBounds, StringFormat.GenericTypographic)
+        myFont.Dispose()
 
         ' Drops the part already drawn. For example, 5000 characters with 3200 fitting leaves
         ' 1800, so another page follows.
