@@ -7,24 +7,24 @@ Partial Public Class frmMain
     Private Sub OnNoOpEventTwo(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub OnClearClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ClearInputFields()
+    Private Sub OnUndoClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        UndoActiveControl()
     End Sub
 
-    Private Sub OnSaveClick2(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ClearInputControls()
+    Private Sub OnCutClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        CutActiveControl()
     End Sub
 
-    Private Sub OnResetClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ResetInputFields()
+    Private Sub OnCopyClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        CopyActiveControl()
     End Sub
 
-    Private Sub OnSendClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        SwapInputControl()
+    Private Sub OnPasteClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        PasteActiveControl()
     End Sub
 
-    Private Sub OnRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ResetInputControls()
+    Private Sub OnSelectAllClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        SelectAllActiveControl()
     End Sub
 
     ''' <summary>
@@ -32,7 +32,7 @@ Partial Public Class frmMain
     ''' active. RichTextBox, TextBox and MaskedTextBox each derive from TextBoxBase and not from one
     ''' another, so at most one branch runs. Any other focused control is left alone.
     ''' </summary>
-    Friend Sub ClearInputFields()
+    Friend Sub UndoActiveControl()
         If Me.SandDockManager1.ActiveTabbedDocument Is Nothing Then Exit Sub
         If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is System.Windows.Forms.RichTextBox Then
             Dim richText As New System.Windows.Forms.RichTextBox
@@ -53,9 +53,9 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' Copies the selection of the focused text control to the clipboard, with the same checks and
-    ''' the same single-branch rule as ClearInputFields.
+    ''' the same single-branch rule as UndoActiveControl.
     ''' </summary>
-    Friend Sub ResetInputFields()
+    Friend Sub CopyActiveControl()
         If Me.SandDockManager1.ActiveTabbedDocument Is Nothing Then Exit Sub
         If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is System.Windows.Forms.RichTextBox Then
             Dim richText As New System.Windows.Forms.RichTextBox

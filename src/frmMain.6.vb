@@ -10,16 +10,16 @@ Partial Public Class frmMain
 
 #Region "Others"
 
-    Private Sub ForwardOpenAction(ByVal e As System.Object, ByVal o As System.EventArgs)
-        OnSaveClick2(e, o)
+    Private Sub ForwardCutAction(ByVal e As System.Object, ByVal o As System.EventArgs)
+        OnCutClick(e, o)
     End Sub
 
-    Private Sub ForwardSettingsAction(ByVal e As System.Object, ByVal o As System.EventArgs)
-        OnResetClick(e, o)
+    Private Sub ForwardCopyAction(ByVal e As System.Object, ByVal o As System.EventArgs)
+        OnCopyClick(e, o)
     End Sub
 
-    Private Sub ForwardExportAction(ByVal e As System.Object, ByVal o As System.EventArgs)
-        OnSendClick(e, o)
+    Private Sub ForwardPasteAction(ByVal e As System.Object, ByVal o As System.EventArgs)
+        OnPasteClick(e, o)
     End Sub
 
     Private Sub ForwardWebAction(ByVal e As System.Object, ByVal o As System.EventArgs)

@@ -10,7 +10,7 @@ Partial Public Class frmMain
     ''' Paste into the active input control
     ''' </summary>
     ''' <remarks></remarks>
-    Friend Sub SwapInputControl()
+    Friend Sub PasteActiveControl()
         If Me.SandDockManager1.ActiveTabbedDocument Is Nothing Then Exit Sub
 
         ' Only one of these checks can match, since these control types do not derive from one
@@ -39,7 +39,7 @@ Partial Public Class frmMain
     ''' Select all text of the active input control
     ''' </summary>
     ''' <remarks></remarks>
-    Friend Sub ResetInputControls()
+    Friend Sub SelectAllActiveControl()
         If Me.SandDockManager1.ActiveTabbedDocument Is Nothing Then Exit Sub
 
         If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
@@ -72,7 +72,7 @@ Partial Public Class frmMain
     ''' Cut the selection of the active input control
     ''' </summary>
     ''' <remarks></remarks>
-    Friend Sub ClearInputControls()
+    Friend Sub CutActiveControl()
         If Me.SandDockManager1.ActiveTabbedDocument Is Nothing Then Exit Sub
 
         If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
