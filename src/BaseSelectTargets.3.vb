@@ -61,7 +61,7 @@ Partial Public Class BaseSelectTargets
         ' A failure while listing ports is only reported; the saved settings below are still read.
         Try
             cmbSelectedPort.Items.Clear()
-            BridgeUtilities.ClosePorts()
+            BridgeUtilities.FillCommSettingsRows()
             For Each row As DataRow In BridgeUtilities.CommSource.Rows
                 cmbSelectedPort.Items.Add(CType(row, dsSettings.dtCommSettingsRow).PortName)
             Next

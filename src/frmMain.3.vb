@@ -25,10 +25,10 @@ Partial Public Class frmMain
         End If
 
         ssStatus.Text = Localization.ColumnNames.GetString(40416)
-        StartTracking()
-        StopTracking()
-        SaveState()
-        LoadState()
+        ListSerialPorts()
+        FillCommSettingsRows()
+        LoadCommSettings()
+        LoadInstrumentTables()
         ssStatus.Text = ""
 
         ' Requires the general settings table to hold at least one row; only row 0 is read.
@@ -115,7 +115,7 @@ Partial Public Class frmMain
         End Try
 
         AisInstrumentData.BridgeUtilities.IsDirty = True
-        ApplyLocalChanges()
+        RunPortWorker()
         CheckForUpdates(False)
 
         ' Status bar date and time are UTC, formatted with the current culture.

@@ -1,8 +1,8 @@
 Imports System.IO
 Imports TD.SandDock
 
-' frmMain's members that the other pieces call and no piece held: the start's settings steps, the
-' licence step, the exit steps and the small docking/control helpers of frmMain.6.
+' frmMain's members that the other pieces call and no piece held: the licence step, the exit steps
+' and the small docking/control helpers of frmMain.6.
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
@@ -14,34 +14,6 @@ Partial Public Class frmMain
     Private Function IsStateValid() As Boolean
         Return AisInstrumentData.BridgeUtilities.CheckStartupRegistration()
     End Function
-
-    ''' <summary>Lists this machine's serial ports (PortCollection).</summary>
-    Private Sub StartTracking()
-        AisInstrumentData.BridgeUtilities.OpenPorts()
-    End Sub
-
-    ''' <summary>Puts the listed ports into the communication settings rows.</summary>
-    Private Sub StopTracking()
-        AisInstrumentData.BridgeUtilities.ClosePorts()
-    End Sub
-
-    ''' <summary>
-    ''' Reads the settings file; its port rows replace the listed ones. Without a file the defaults
-    ''' are made.
-    ''' </summary>
-    Private Sub SaveState()
-        AisInstrumentData.BridgeUtilities.LoadCommSettings()
-    End Sub
-
-    ''' <summary>Reads the instruments file.</summary>
-    Private Sub LoadState()
-        AisInstrumentData.BridgeUtilities.LoadInstrumentTables()
-    End Sub
-
-    ''' <summary>Creates the worker that writes the serial send queue.</summary>
-    Private Sub ApplyLocalChanges()
-        AisInstrumentData.BridgeUtilities.RunPortWorker()
-    End Sub
 
     ''' <summary>
     ''' Tells the user what the update check found (a newer version and where to get it, none, or

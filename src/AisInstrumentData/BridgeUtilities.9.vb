@@ -124,12 +124,12 @@ Partial Module BridgeUtilities
 
     ''' <summary>The communication settings document's refresh: this machine's serial ports.</summary>
     Public Sub RefreshPortList()
-        OpenPorts()
+        ListSerialPorts()
     End Sub
 
     ''' <summary>The ports' settings into the communication settings rows.</summary>
     Public Sub SaveCommSettings()
-        ClosePorts()
+        FillCommSettingsRows()
     End Sub
 
     ''' <summary>The index of the serial port the targets are sent through.</summary>

@@ -62,7 +62,7 @@ Partial Module BridgeUtilities
     ''' Ports are created but not opened. Both collections are rebuilt from scratch, so with no
     ''' ports found they end up empty.
     ''' </summary>
-    Public Sub OpenPorts()
+    Public Sub ListSerialPorts()
 
         Dim sPorts() As String
         Dim i As Integer
@@ -109,7 +109,7 @@ Partial Module BridgeUtilities
     ''' Only lists port settings, one row per port in PortCollection. Rows are cleared first, so
     ''' repeated calls do not add duplicates.
     ''' </summary>
-    Public Sub ClosePorts()
+    Public Sub FillCommSettingsRows()
 
         CommSource.Rows.Clear()
 
