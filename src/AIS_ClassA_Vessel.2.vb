@@ -17,8 +17,8 @@ Partial Public Class AIS_ClassA_Vessel
         ' runs afterwards and overwrites any field whose backup row matches.
         PositionUpdateTimerInterval = 1000
         If e = "" Then
-            If AisInstrumentData.BridgeUtilities.GeneralSource.Rows.Count > 0 Then
-                dr = CType(AisInstrumentData.BridgeUtilities.GeneralSource.Rows(0), dsSettings.dtGeneralSettingsRow)
+            If AisInstrumentData.BridgeUtilities.GeneralSettingsTable.Rows.Count > 0 Then
+                dr = CType(AisInstrumentData.BridgeUtilities.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
             End If
             ' Bumps the shared sequence and keeps this tab's own copy, so each new target gets a
             ' distinct number.
@@ -77,7 +77,7 @@ Partial Public Class AIS_ClassA_Vessel
         Try
             ' The loop does not stop at a match, so if several rows share the ID, the last one's
             ' values remain.
-            For Each row As dsTargets.dtTargetRow In AisInstrumentData.BridgeUtilities.TargetsBackup.Rows
+            For Each row As dsTargets.dtTargetRow In AisInstrumentData.BridgeUtilities.TargetsTable.Rows
                 If row.ID = e Then
                     Me.TabText = row.ID
                     ' Stored MMSIs are cut to their first 9 characters.
@@ -154,7 +154,7 @@ Partial Public Class AIS_ClassA_Vessel
 
         If LabelPort.Text = Localization.ColumnNames.GetString(8230) Then
             ' Reads the first settings row, so the table must hold at least one row.
-            udpRow = CType(AisInstrumentData.BridgeUtilities.SettingsBackupPath.Rows(0), dsSettings.dtUDPsettingsRow)
+            udpRow = CType(AisInstrumentData.BridgeUtilities.UdpSettingsTable.Rows(0), dsSettings.dtUDPsettingsRow)
             settingsText = New StringBuilder
             settingsText.Append(udpRow.tbIPaddress)
             settingsText.Append(Localization.ColumnNames.GetString(8240))

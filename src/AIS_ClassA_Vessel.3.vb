@@ -35,7 +35,7 @@ Partial Class AIS_ClassA_Vessel
                 End If
             Else
                 ' Only the first settings row is read, so an empty table throws here.
-                Dim settingsRow As dsSettings.dtUDPsettingsRow = CType(BridgeUtilities.SettingsBackupPath.Rows(0), dsSettings.dtUDPsettingsRow)
+                Dim settingsRow As dsSettings.dtUDPsettingsRow = CType(BridgeUtilities.UdpSettingsTable.Rows(0), dsSettings.dtUDPsettingsRow)
                 Dim udpText As New System.Text.StringBuilder()
                 udpText.Append(settingsRow.tbIPaddress)
                 udpText.Append(Localization.ColumnNames.GetString(8240))

@@ -188,7 +188,7 @@ Partial Class AIS_ClassA_Vessel
 
     Private ReadOnly Property TargetSettings As dsSettings.dtGeneralSettingsRow
         Get
-            Return CType(BridgeUtilities.GeneralSource.Rows(0), dsSettings.dtGeneralSettingsRow)
+            Return CType(BridgeUtilities.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
         End Get
     End Property
 
@@ -200,11 +200,11 @@ Partial Class AIS_ClassA_Vessel
 
     ''' <summary>Saves a new target as a new Class A row (the targets manager's marker), keyed by its IMO number.</summary>
     Private Sub LoadVesselTargets()
-        Dim row As dsTargets.dtTargetRow = CType(BridgeUtilities.TargetsBackup.NewRow(), dsTargets.dtTargetRow)
+        Dim row As dsTargets.dtTargetRow = CType(BridgeUtilities.TargetsTable.NewRow(), dsTargets.dtTargetRow)
         row.ID = tbIMOnumber.Text
         row.Type = Localization.ColumnNames.GetString(5092)
         FillTargetRow(row)
-        BridgeUtilities.TargetsBackup.Rows.Add(row)
+        BridgeUtilities.TargetsTable.Rows.Add(row)
         Me.TabText = row.ID
     End Sub
 

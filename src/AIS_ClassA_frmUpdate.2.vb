@@ -50,7 +50,7 @@ Partial Public Class AIS_ClassA_frmUpdate
     ''' </summary>
     Private Sub LoadTargetRows()
         Try
-            Dim targets() As dsTargets.dtTargetRow = CType(AisInstrumentData.BridgeUtilities.TargetsBackup.Select("[" & CType(AisInstrumentData.BridgeUtilities.TargetsBackup, dsTargets.dtTargetDataTable).IDColumn.ColumnName & "] = '" & Me.TargetName & "'"), dsTargets.dtTargetRow())
+            Dim targets() As dsTargets.dtTargetRow = CType(AisInstrumentData.BridgeUtilities.TargetsTable.Select("[" & CType(AisInstrumentData.BridgeUtilities.TargetsTable, dsTargets.dtTargetDataTable).IDColumn.ColumnName & "] = '" & Me.TargetName & "'"), dsTargets.dtTargetRow())
             If targets.Length > 0 Then
                 Dim ac As dsTargets.dtTargetRow = targets(0)
 

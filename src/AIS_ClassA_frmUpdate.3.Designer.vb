@@ -31,7 +31,7 @@ Partial Class AIS_ClassA_frmUpdate
 
     ''' <summary>The stored row of a target, or Nothing.</summary>
     Friend Shared Function FindTarget(ByVal key As String) As dsTargets.dtTargetRow
-        For Each row As dsTargets.dtTargetRow In AisInstrumentData.BridgeUtilities.TargetsBackup.Rows
+        For Each row As dsTargets.dtTargetRow In AisInstrumentData.BridgeUtilities.TargetsTable.Rows
             If row.RowState <> DataRowState.Deleted AndAlso Not row.IsIDNull() AndAlso row.ID = key Then Return row
         Next
         Return Nothing

@@ -6,7 +6,7 @@ Partial Public Class AIS_ClassA_frmUpdate
     Private Sub UpdateTargetRows()
 
         'Saving data from interface to the existing target
-        For Each Target As dsTargets.dtTargetRow In AisInstrumentData.BridgeUtilities.TargetsBackup.Rows
+        For Each Target As dsTargets.dtTargetRow In AisInstrumentData.BridgeUtilities.TargetsTable.Rows
             ' Rows are keyed by Class_Name, which holds the IMO number the target was saved under.
             ' A non-empty tab text is that old key, so the row is found even when the IMO number
             ' is edited.
@@ -58,7 +58,7 @@ Partial Public Class AIS_ClassA_frmUpdate
     Private Sub UpdateCurrentTarget()
 
         'Saving data from interface to a new target
-        Dim Target As dsTargets.dtTargetRow = CType(AisInstrumentData.BridgeUtilities.TargetsBackup.NewRow(), dsTargets.dtTargetRow)
+        Dim Target As dsTargets.dtTargetRow = CType(AisInstrumentData.BridgeUtilities.TargetsTable.NewRow(), dsTargets.dtTargetRow)
         Try
             Target.ID = Me.tbImoNumber.Text
             Target.Type = Localization.ColumnNames.GetString(5092)
@@ -83,7 +83,7 @@ Partial Public Class AIS_ClassA_frmUpdate
             Target.chkRadarTTM = CStr(Me.chkTTM.Checked)
             Target.ShipType = Strings.Left(Me.cmbTypeOfShip.Text, 6)
             ' The new row joins the table only if every assignment above succeeded.
-            AisInstrumentData.BridgeUtilities.TargetsBackup.Rows.Add(Target)
+            AisInstrumentData.BridgeUtilities.TargetsTable.Rows.Add(Target)
             Target.EndEdit()
         Catch ex As Exception
             MessageBox.Show("" & ex.Message, "Mistake", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -6,7 +6,7 @@ Partial Public Class AIS_ClassB_Vessel
     ''' </summary>
     Private Sub ApplyTargetRow()
 
-        Dim drWork As dsTargets.dtTargetRow = DirectCast(NewTargetRow(AisInstrumentData.BridgeUtilities.TargetsBackup), dsTargets.dtTargetRow)
+        Dim drWork As dsTargets.dtTargetRow = DirectCast(NewTargetRow(AisInstrumentData.BridgeUtilities.TargetsTable), dsTargets.dtTargetRow)
 
         Try
 
@@ -56,7 +56,7 @@ Partial Public Class AIS_ClassB_Vessel
             SetHeading(drWork, GetControlText(GetHeadingTextBox(Me)))
             ' The row joins the table only after every field above is set, so a failure in any
             ' setter skips this add.
-            AddRow(GetRows(AisInstrumentData.BridgeUtilities.TargetsBackup), drWork)
+            AddRow(GetRows(AisInstrumentData.BridgeUtilities.TargetsTable), drWork)
             EndRowEdit(drWork)
 
         Catch ex As Exception
@@ -71,7 +71,7 @@ Partial Public Class AIS_ClassB_Vessel
     ''' </summary>
     Private Sub ApplyAllTargetRows()
 
-        For Each drWork As dsTargets.dtTargetRow In GetRows(AisInstrumentData.BridgeUtilities.TargetsBackup)
+        For Each drWork As dsTargets.dtTargetRow In GetRows(AisInstrumentData.BridgeUtilities.TargetsTable)
 
             ' The IMO number is the only key used to find the row. If no row matches, nothing
             ' changes and no message is shown.

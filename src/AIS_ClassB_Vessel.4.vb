@@ -31,8 +31,8 @@ Partial Public Class AIS_ClassB_Vessel
         PositionUpdateTimerInterval = 1000
 
         ' With no settings rows, the settings row keeps whatever value it already held.
-        If AisInstrumentData.BridgeUtilities.GeneralSource.Rows.Count > 0 Then
-            ClassBVesselGeneralSettingsRow = CType(AisInstrumentData.BridgeUtilities.GeneralSource.Rows(0), dsSettings.dtGeneralSettingsRow)
+        If AisInstrumentData.BridgeUtilities.GeneralSettingsTable.Rows.Count > 0 Then
+            ClassBVesselGeneralSettingsRow = CType(AisInstrumentData.BridgeUtilities.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
         End If
 
         ' The shared sequence is raised before it is read, so each document that loads takes a
@@ -96,7 +96,7 @@ Partial Public Class AIS_ClassB_Vessel
         Try
             ' The loop does not stop at a match, so if several rows share the key, the last one's
             ' values remain.
-            For Each row As dsTargets.dtTargetRow In AisInstrumentData.BridgeUtilities.TargetsBackup.Rows
+            For Each row As dsTargets.dtTargetRow In AisInstrumentData.BridgeUtilities.TargetsTable.Rows
                 If GetImoNumber(row) = mmsi Then
                     ApplyTarget(Me, GetImoNumber(row))
                     ' Keeps at most the first nine characters of the stored value.

@@ -27,7 +27,7 @@ Partial Public Class AIS_ClassB_Vessel
         ' Entry 8230 reports network settings from the first row of the settings table instead of
         ' a serial port. Rows(0) throws if that table has no rows.
         If GetControlText(GetRadarPortLabel(Me)) = Localization.ColumnNames.GetString(8230) Then
-            row = CType(BridgeUtilities.SettingsBackupPath.Rows(0), dsSettings.dtUDPsettingsRow)
+            row = CType(BridgeUtilities.UdpSettingsTable.Rows(0), dsSettings.dtUDPsettingsRow)
             report = New StringBuilder()
             AppendText(report, GetRowDescription(row))
             AppendText(report, Localization.ColumnNames.GetString(8240))
@@ -85,7 +85,7 @@ Partial Public Class AIS_ClassB_Vessel
         End If
 
         If GetControlText(GetAisPortLabel(Me)) = Localization.ColumnNames.GetString(8230) Then
-            row = CType(BridgeUtilities.SettingsBackupPath.Rows(0), dsSettings.dtUDPsettingsRow)
+            row = CType(BridgeUtilities.UdpSettingsTable.Rows(0), dsSettings.dtUDPsettingsRow)
             report = New StringBuilder()
             AppendText(report, GetRowDescription(row))
             AppendText(report, Localization.ColumnNames.GetString(8240))

@@ -42,7 +42,7 @@ Partial Public Class AIS_ClassB_frmUpdate
 
         Try
             ' Only the first matching row is used.
-            Dim rows As dsTargets.dtTargetRow() = CType(AisInstrumentData.BridgeUtilities.TargetsBackup.Select("[" & AisInstrumentData.BridgeUtilities.TargetsBackup.tbIMO_NoColumn.ColumnName & "] = '" & Me.TabText & "'"), dsTargets.dtTargetRow())
+            Dim rows As dsTargets.dtTargetRow() = CType(AisInstrumentData.BridgeUtilities.TargetsTable.Select("[" & AisInstrumentData.BridgeUtilities.TargetsTable.tbIMO_NoColumn.ColumnName & "] = '" & Me.TabText & "'"), dsTargets.dtTargetRow())
 
             If rows.Length > 0 Then
                 row = rows(0)

@@ -7,7 +7,7 @@ Partial Public Class AIS_ClassB_frmUpdate
 
     Private Sub ProcessTargetRows()
 
-        For Each dr As dsTargets.dtTargetRow In AisInstrumentData.BridgeUtilities.TargetsBackup.Rows
+        For Each dr As dsTargets.dtTargetRow In AisInstrumentData.BridgeUtilities.TargetsTable.Rows
             ' The tab text holds the IMO number of the target being edited. If no row matches,
             ' nothing is changed and no message is shown.
             If dr.tbIMO_No = Me.TabText Then
@@ -74,7 +74,7 @@ Partial Public Class AIS_ClassB_frmUpdate
     Private Sub UpdateSelectedTarget()
         Dim drNew As dsTargets.dtTargetRow
 
-        drNew = AisInstrumentData.BridgeUtilities.TargetsBackup.NewRow()
+        drNew = AisInstrumentData.BridgeUtilities.TargetsTable.NewRow()
 
         Try
 
@@ -119,7 +119,7 @@ Partial Public Class AIS_ClassB_frmUpdate
             drNew.ShipType = Mid(Me.cmbTypeOfShip.Text, 1, 5)
             ' The row is added before AcceptChanges, so it ends up Unchanged rather than Added. A
             ' failure before this line leaves the table untouched.
-            AisInstrumentData.BridgeUtilities.TargetsBackup.Rows.Add(drNew)
+            AisInstrumentData.BridgeUtilities.TargetsTable.Rows.Add(drNew)
             drNew.AcceptChanges()
 
         Catch ex As Exception

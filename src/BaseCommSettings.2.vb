@@ -18,10 +18,10 @@ Partial Public Class BaseCommSettings
         PrepareReset()
 
         Try
-            RestoreSettingsFile(AisInstrumentData.BridgeUtilities.CommSource)
+            RestoreSettingsFile(AisInstrumentData.BridgeUtilities.CommSettingsTable)
             ReloadSettings()
             ClearRows(CommSettingsGrid.Rows)
-            LoadGridData(CommSettingsGrid, AisInstrumentData.BridgeUtilities.CommSource)
+            LoadGridData(CommSettingsGrid, AisInstrumentData.BridgeUtilities.CommSettingsTable)
         Catch ex As Exception
         End Try
 
@@ -106,7 +106,7 @@ Partial Public Class BaseCommSettings
 #Region "UDP"
 
     Private Sub RefreshTitle()
-        LoadGridData(UdpGrid, AisInstrumentData.BridgeUtilities.SettingsBackupPath)
+        LoadGridData(UdpGrid, AisInstrumentData.BridgeUtilities.UdpSettingsTable)
     End Sub
 
     Private Sub OnCellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles CommSettingsGrid.CellFormatting

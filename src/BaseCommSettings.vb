@@ -8,7 +8,7 @@ Partial Public Class BaseCommSettings
 
         Try
             Me.CommSettingsGrid.Rows.Clear()
-            Me.CommSettingsGrid.DataSource = BridgeUtilities.CommSource
+            Me.CommSettingsGrid.DataSource = BridgeUtilities.CommSettingsTable
         Catch ex As Exception
         End Try
 
@@ -17,8 +17,8 @@ Partial Public Class BaseCommSettings
         ApplyCommSettings()
         RefreshTitle()
 
-        If BridgeUtilities.GenericCommSource.Rows.Count() > 0 Then
-            genericSettingsRow = CType(BridgeUtilities.GenericCommSource.Rows(0), dsSettings.dtGenericCommSettingsRow)
+        If BridgeUtilities.GenericCommSettingsTable.Rows.Count() > 0 Then
+            genericSettingsRow = CType(BridgeUtilities.GenericCommSettingsTable.Rows(0), dsSettings.dtGenericCommSettingsRow)
 
             If genericSettingsRow.chkHandShakingRTS Is Nothing Then
                 Me.HandShakingCheckBox.Checked = False
@@ -37,11 +37,11 @@ Partial Public Class BaseCommSettings
 
     Friend Sub ApplyCommSettings()
 
-        If BridgeUtilities.CommSource.Rows.Count() = 0 Then
+        If BridgeUtilities.CommSettingsTable.Rows.Count() = 0 Then
             BridgeUtilities.SaveCommSettings()
         End If
 
-        For Each commRow As DataRow In BridgeUtilities.CommSource.Rows
+        For Each commRow As DataRow In BridgeUtilities.CommSettingsTable.Rows
 
             'get the port that matches the settings row
             For Each currPort As IO.Ports.SerialPort In BridgeUtilities.PortCollection
@@ -104,20 +104,20 @@ Partial Public Class BaseCommSettings
         ' are kept even if a check below fails.
         UpdateComPortSettings()
         BridgeUtilities.RefreshPortList()
-        Me.CommSettingsGrid.DataSource = BridgeUtilities.CommSource
+        Me.CommSettingsGrid.DataSource = BridgeUtilities.CommSettingsTable
         BridgeUtilities.FlowControlEnabled = Me.HandShakingCheckBox.Checked
         ApplyCommSettings()
 
         ' The table is cleared so it holds a single row, which OnLoadSettings reads as Rows(0).
-        BridgeUtilities.GenericCommSource.Clear()
+        BridgeUtilities.GenericCommSettingsTable.Clear()
 
         Dim nwRow As dsSettings.dtGenericCommSettingsRow
-        nwRow = CType(BridgeUtilities.GenericCommSource.NewRow(), dsSettings.dtGenericCommSettingsRow)
+        nwRow = CType(BridgeUtilities.GenericCommSettingsTable.NewRow(), dsSettings.dtGenericCommSettingsRow)
         ' Flow control is stored as text, and the load step reads it back with CBool.
         nwRow.chkHandShakingRTS = CStr(Me.HandShakingCheckBox.Checked)
-        BridgeUtilities.GenericCommSource.Rows.Add(nwRow)
+        BridgeUtilities.GenericCommSettingsTable.Rows.Add(nwRow)
 
-        For Each udpRow As dsSettings.dtUDPsettingsRow In BridgeUtilities.SettingsBackupPath.Rows
+        For Each udpRow As dsSettings.dtUDPsettingsRow In BridgeUtilities.UdpSettingsTable.Rows
 
             If IsNothing(udpRow.tbIPaddress) Or udpRow.tbIPaddress = String.Empty Then
                 Continue For

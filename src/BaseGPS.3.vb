@@ -8,8 +8,8 @@ Partial Class BaseGPS
     Private Sub RefreshPositionDisplay(sender As Object, e As EventArgs)
         PositionUpdateTimerInterval = 1000
 
-        If BridgeUtilities.GeneralSource.Rows.Count > 0 Then
-            m_GeneralSettingsRow = CType(BridgeUtilities.GeneralSource.Rows(0), dsSettings.dtGeneralSettingsRow)
+        If BridgeUtilities.GeneralSettingsTable.Rows.Count > 0 Then
+            m_GeneralSettingsRow = CType(BridgeUtilities.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
         End If
 
         ' A missing value is stored in the settings row as CStr(False), so CBool below reads it as

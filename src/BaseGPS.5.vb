@@ -13,7 +13,7 @@ Partial Public Class BaseGPS
         Dim portDetails As StringBuilder
 
         If lblSelectedPort.Text = ResourceStrings.StringTable.GetString(8230) Then
-            UDPRow = CType(BridgeUtilities.SettingsBackupPath.Rows(0), dsSettings.dtUDPsettingsRow)
+            UDPRow = CType(BridgeUtilities.UdpSettingsTable.Rows(0), dsSettings.dtUDPsettingsRow)
             returnstring = New StringBuilder
             returnstring.Append(UDPRow.tbIPaddress)
             returnstring.Append(ResourceStrings.StringTable.GetString(8240))

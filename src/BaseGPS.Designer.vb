@@ -46,7 +46,7 @@ Partial Class BaseGPS
     Friend WithEvents tbAltCurrent As System.Windows.Forms.TextBox
     Friend WithEvents tbAltRouteFile As System.Windows.Forms.TextBox
 
-    ' The general settings row (BridgeUtilities.GeneralSource.Rows(0)), read when the document loads.
+    ' The general settings row (BridgeUtilities.GeneralSettingsTable.Rows(0)), read when the document loads.
     Private m_GeneralSettingsRow As dsSettings.dtGeneralSettingsRow
 
     Private _tabIndex As Integer

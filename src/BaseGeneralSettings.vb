@@ -1,6 +1,6 @@
 ' The general settings document (no file of the first commit held it), opened by frmMain's
 ' SaveGeneralSettings. It edits the one general-settings row (dsSettings.dtGeneralSettings,
-' BridgeUtilities.GeneralSource), whose columns are named after the controls that edit them: one control
+' BridgeUtilities.GeneralSettingsTable), whose columns are named after the controls that edit them: one control
 ' per column, made from the column's name (chk: CheckBox, rb: RadioButton, cmb: ComboBox,
 ' ud: NumericUpDown, else TextBox). An edit goes straight into the row, so the settings file holds it
 ' the next time the settings are saved.
@@ -23,7 +23,7 @@ Public Class BaseGeneralSettings
         Dim group As FlowLayoutPanel
         Dim editor As Control
 
-        _row = CType(AisInstrumentData.BridgeUtilities.GeneralSource.Rows(0), dsSettings.dtGeneralSettingsRow)
+        _row = CType(AisInstrumentData.BridgeUtilities.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
 
         tlpSettings = New TableLayoutPanel()
         tlpSettings.Name = "tlpSettings"

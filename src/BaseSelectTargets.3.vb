@@ -62,7 +62,7 @@ Partial Public Class BaseSelectTargets
         Try
             cmbSelectedPort.Items.Clear()
             BridgeUtilities.FillCommSettingsRows()
-            For Each row As DataRow In BridgeUtilities.CommSource.Rows
+            For Each row As DataRow In BridgeUtilities.CommSettingsTable.Rows
                 cmbSelectedPort.Items.Add(CType(row, dsSettings.dtCommSettingsRow).PortName)
             Next
             cmbSelectedPort = cPortComboAddUDP(cmbSelectedPort)
@@ -72,15 +72,15 @@ Partial Public Class BaseSelectTargets
 
         ' Only the first settings row is read; with none, the BridgeUtilities values stay
         ' unchanged.
-        If BridgeUtilities.SettingsBackupPath.Rows.Count > 0 Then
-            m_MyUDPsettings = CType(BridgeUtilities.SettingsBackupPath.Rows(0), dsSettings.dtUDPsettingsRow)
+        If BridgeUtilities.UdpSettingsTable.Rows.Count > 0 Then
+            m_MyUDPsettings = CType(BridgeUtilities.UdpSettingsTable.Rows(0), dsSettings.dtUDPsettingsRow)
             BridgeUtilities.LastCommand = m_MyUDPsettings.tbIPaddress
             BridgeUtilities.ReceiveBuffer = m_MyUDPsettings.tbLocalPort
             BridgeUtilities.ParityMode = m_MyUDPsettings.tbRemotePort
         End If
 
-        If BridgeUtilities.GenericCommSource.Rows.Count > 0 Then
-            m_MyGenericCommSettings = CType(BridgeUtilities.GenericCommSource.Rows(0), dsSettings.dtGenericCommSettingsRow)
+        If BridgeUtilities.GenericCommSettingsTable.Rows.Count > 0 Then
+            m_MyGenericCommSettings = CType(BridgeUtilities.GenericCommSettingsTable.Rows(0), dsSettings.dtGenericCommSettingsRow)
             ' A missing flow-control value is treated as disabled.
             If m_MyGenericCommSettings.chkHandShakingRTS = Nothing Then
                 BridgeUtilities.FlowControlEnabled = False

@@ -58,7 +58,7 @@ Partial Public Class BaseSelectTargets
                         ' Only the first row with a matching MMSI is deleted. The loop exits
                         ' straight after Delete because deleting a newly added row removes it from
                         ' Rows, which would break the enumeration.
-                        For Each data As dsTargets.dtTargetRow In BridgeUtilities.TargetsBackup.Rows
+                        For Each data As dsTargets.dtTargetRow In BridgeUtilities.TargetsTable.Rows
                             If data.tbIMO_No = mmsi Then
                                 Try
                                     data.Delete()
@@ -86,13 +86,13 @@ Partial Public Class BaseSelectTargets
     Private Sub RefreshTargets()
         Try
             Me.dgvTargets.Rows.Clear()
-            Me.dgvTargets.DataSource = BridgeUtilities.TargetsBackup
+            Me.dgvTargets.DataSource = BridgeUtilities.TargetsTable
         Catch ex As Exception
         End Try
 
         Try
             Dim objTmpDataSet As New dsTargets.dtTargetDataTable
-            For Each dtRow As dsTargets.dtTargetRow In BridgeUtilities.TargetsBackup.Rows
+            For Each dtRow As dsTargets.dtTargetRow In BridgeUtilities.TargetsTable.Rows
                 ' Deleted rows stay in the table until changes are accepted, and reading their
                 ' ItemArray throws, so they are skipped.
                 If (dtRow.RowState <> DataRowState.Deleted) Then

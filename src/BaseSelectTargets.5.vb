@@ -21,7 +21,7 @@ Partial Public Class BaseSelectTargets
         ' Copies each grid tick into every backup row whose vessel name matches column 3, so
         ' targets that share a name all take the tick of the last matching grid row.
         For Each dr As DataGridViewRow In dgvTargets.Rows
-            For Each drt As dsTargets.dtTargetRow In BridgeUtilities.TargetsBackup.Rows
+            For Each drt As dsTargets.dtTargetRow In BridgeUtilities.TargetsTable.Rows
                 If drt.tbName = dr.Cells(3).Value Then
                     drt.chkSelect = CBool(dr.Cells(0).Value)
                     drt.EndEdit()
@@ -54,7 +54,7 @@ Partial Public Class BaseSelectTargets
 
         ' The limit counts ticked targets only. On the first one past it the form closes without
         ' FinishTargets or the summary, although earlier targets were already written.
-        For Each drTarget As dsTargets.dtTargetRow In BridgeUtilities.TargetsBackup.Rows
+        For Each drTarget As dsTargets.dtTargetRow In BridgeUtilities.TargetsTable.Rows
             If drTarget.chkSelect Then
                 _rowIndex = _rowIndex + 1
 

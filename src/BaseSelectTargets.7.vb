@@ -34,8 +34,8 @@ Partial Public Class BaseSelectTargets
     ''' file from it, the file BridgeUtilities.LoadTargetRows writes.
     ''' </summary>
     Private Sub UpdateTargetsBackup()
-        BridgeUtilities.TargetsBackup.AcceptChanges()
-        BridgeUtilities.MainDataSet.WriteXml(BridgeUtilities.AppDataDirectory.FullName & ResourceStrings.StringTable.GetString(27388), XmlWriteMode.WriteSchema)
+        BridgeUtilities.TargetsTable.AcceptChanges()
+        BridgeUtilities.TargetsDataSet.WriteXml(BridgeUtilities.AppDataDirectory.FullName & ResourceStrings.StringTable.GetString(27388), XmlWriteMode.WriteSchema)
     End Sub
 
     ''' <summary>
@@ -44,9 +44,9 @@ Partial Public Class BaseSelectTargets
     ''' </summary>
     Private Sub RefreshTargetsGrid()
         Dim targetsFile As String = BridgeUtilities.AppDataDirectory.FullName & ResourceStrings.StringTable.GetString(27388)
-        If BridgeUtilities.TargetsBackup.Rows.Count = 0 AndAlso IO.File.Exists(targetsFile) Then
-            BridgeUtilities.MainDataSet.ReadXml(targetsFile, XmlReadMode.ReadSchema)
-            BridgeUtilities.TargetsBackup.AcceptChanges()
+        If BridgeUtilities.TargetsTable.Rows.Count = 0 AndAlso IO.File.Exists(targetsFile) Then
+            BridgeUtilities.TargetsDataSet.ReadXml(targetsFile, XmlReadMode.ReadSchema)
+            BridgeUtilities.TargetsTable.AcceptChanges()
         End If
         RefreshTargets()
     End Sub
@@ -152,7 +152,7 @@ Partial Public Class BaseSelectTargets
     End Sub
 
     Public Function SetInitialPosition() As Object
-        Dim settingsRow As dsSettings.dtGeneralSettingsRow = CType(BridgeUtilities.GeneralSource.Rows(0), dsSettings.dtGeneralSettingsRow)
+        Dim settingsRow As dsSettings.dtGeneralSettingsRow = CType(BridgeUtilities.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
         Dim latitude As Decimal = CDec(settingsRow.tbInitLatPos)
         Dim longitude As Decimal = CDec(settingsRow.tbInitLonPos)
         Dim range As Decimal = CDec(Val(settingsRow.udInitRange))
@@ -177,7 +177,7 @@ Partial Public Class BaseSelectTargets
             Else
                 settingsIndex = CInt(Mid(cmbSelectedPort.Text, 4))
             End If
-            udpRow = CType(BridgeUtilities.SettingsBackupPath.Rows(settingsIndex), dsSettings.dtUDPsettingsRow)
+            udpRow = CType(BridgeUtilities.UdpSettingsTable.Rows(settingsIndex), dsSettings.dtUDPsettingsRow)
             udpText = New System.Text.StringBuilder
             udpText.Append(udpRow.tbIPaddress)
             udpText.Append("")
@@ -204,8 +204,8 @@ Partial Public Class BaseSelectTargets
 
     Private Sub OnDockControlClosing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs) Handles MyBase.Closing
         ' The port setting is written only when a first row exists, so an empty table is skipped.
-        If BridgeUtilities.GenericCommSource.Rows.Count > 0 Then
-            BridgeUtilities.GenericCommSource.Rows(0)(BridgeUtilities.GenericCommSource.CurrentPortIndexColumn) = BridgeUtilities.CurrentPortSetting
+        If BridgeUtilities.GenericCommSettingsTable.Rows.Count > 0 Then
+            BridgeUtilities.GenericCommSettingsTable.Rows(0)(BridgeUtilities.GenericCommSettingsTable.CurrentPortIndexColumn) = BridgeUtilities.CurrentPortSetting
         End If
         BridgeUtilities.SaveInstrumentSchema()
         My.Forms.frmMain.TargetsManagerPanelToolStripMenuItem.Enabled = True
@@ -213,7 +213,7 @@ Partial Public Class BaseSelectTargets
     End Sub
 
     Private Sub EnableTargetRows(ByVal sender As Object, ByVal e As System.EventArgs)
-        For Each targetRow As dsTargets.dtTargetRow In BridgeUtilities.TargetsBackup.Rows
+        For Each targetRow As dsTargets.dtTargetRow In BridgeUtilities.TargetsTable.Rows
             targetRow.chkSelect = True
             ' AcceptChanges commits each change, so the rows do not show as modified afterwards.
             targetRow.AcceptChanges()
@@ -224,7 +224,7 @@ Partial Public Class BaseSelectTargets
     End Sub
 
     Private Sub DisableTargetRows(ByVal sender As Object, ByVal e As System.EventArgs)
-        For Each targetRow As dsTargets.dtTargetRow In BridgeUtilities.TargetsBackup.Rows
+        For Each targetRow As dsTargets.dtTargetRow In BridgeUtilities.TargetsTable.Rows
             targetRow.chkSelect = False
             targetRow.AcceptChanges()
         Next

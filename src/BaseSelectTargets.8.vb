@@ -32,7 +32,7 @@ Partial Public Class BaseSelectTargets
                 ' it stands. A missing or non-numeric value makes the lookup fail and ends the fill.
                 Dim mmsi As String = CStr(dgvTargets.Rows(index).Cells(1).Value)
                 Me._currentTarget = CStr(dgvTargets.SelectedCells(2).Value)
-                target = BridgeUtilities.TargetsBackup.Select("[" & BridgeUtilities.TargetsBackup.tbIMO_NoColumn.ColumnName & "]=" & mmsi)
+                target = BridgeUtilities.TargetsTable.Select("[" & BridgeUtilities.TargetsTable.tbIMO_NoColumn.ColumnName & "]=" & mmsi)
 
                 f = My.Forms.frmMain
 
@@ -98,10 +98,10 @@ Partial Public Class BaseSelectTargets
         Dim current As dsSettings.dtUDPsettingsRow
         Dim i As Integer
 
-        If BridgeUtilities.SettingsBackupPath.Count > 0 Then
+        If BridgeUtilities.UdpSettingsTable.Count > 0 Then
             Try
-                For i = 0 To (BridgeUtilities.SettingsBackupPath.Count - 1)
-                    current = BridgeUtilities.SettingsBackupPath(i)
+                For i = 0 To (BridgeUtilities.UdpSettingsTable.Count - 1)
+                    current = BridgeUtilities.UdpSettingsTable(i)
                     If current.tbIPaddress <> "" Then
                         combo.Items.Add(current(0))
                     End If

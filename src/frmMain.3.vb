@@ -32,7 +32,7 @@ Partial Public Class frmMain
         ssStatus.Text = ""
 
         ' Requires the general settings table to hold at least one row; only row 0 is read.
-        Dim generalRow As dsSettings.dtGeneralSettingsRow = CType(AisInstrumentData.BridgeUtilities.GeneralSource.Rows(0), dsSettings.dtGeneralSettingsRow)
+        Dim generalRow As dsSettings.dtGeneralSettingsRow = CType(AisInstrumentData.BridgeUtilities.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
 
         ' A null limit falls back to 10000 for altitude and 30 for velocity and rudder.
         If generalRow.IsudCCMaxAltitudeNull() Then
@@ -89,25 +89,25 @@ Partial Public Class frmMain
             _isEnabled = CBool(generalRow.chkNewVersion)
         End If
 
-        For Each gpsRow As dsInstruments.GpsRow In AisInstrumentData.BridgeUtilities.BackupDataSet.dtGPS.Rows
+        For Each gpsRow As dsInstruments.GpsRow In AisInstrumentData.BridgeUtilities.InstrumentsDataSet.dtGPS.Rows
         Next
-        For Each weatherRow As dsInstruments.dtWeatherRow In AisInstrumentData.BridgeUtilities.BackupDataSet.dtWeather.Rows
+        For Each weatherRow As dsInstruments.dtWeatherRow In AisInstrumentData.BridgeUtilities.InstrumentsDataSet.dtWeather.Rows
         Next
-        For Each headingRow As dsInstruments.dtHeadingRow In AisInstrumentData.BridgeUtilities.BackupDataSet.dtHeading.Rows
+        For Each headingRow As dsInstruments.dtHeadingRow In AisInstrumentData.BridgeUtilities.InstrumentsDataSet.dtHeading.Rows
         Next
-        For Each sounderRow As dsInstruments.dtSounderRow In AisInstrumentData.BridgeUtilities.BackupDataSet.dtSounder.Rows
+        For Each sounderRow As dsInstruments.dtSounderRow In AisInstrumentData.BridgeUtilities.InstrumentsDataSet.dtSounder.Rows
         Next
-        For Each velocityRow As dsInstruments.dtVelocityRow In AisInstrumentData.BridgeUtilities.BackupDataSet.dtVelocity.Rows
+        For Each velocityRow As dsInstruments.dtVelocityRow In AisInstrumentData.BridgeUtilities.InstrumentsDataSet.dtVelocity.Rows
         Next
-        For Each customRow As dsInstruments.dtCustomRow In AisInstrumentData.BridgeUtilities.BackupDataSet.dtCustom.Rows
+        For Each customRow As dsInstruments.dtCustomRow In AisInstrumentData.BridgeUtilities.InstrumentsDataSet.dtCustom.Rows
         Next
-        For Each osdRow As dsInstruments.dtOSDRow In AisInstrumentData.BridgeUtilities.BackupDataSet.dtOSD.Rows
+        For Each osdRow As dsInstruments.dtOSDRow In AisInstrumentData.BridgeUtilities.InstrumentsDataSet.dtOSD.Rows
         Next
 
         ' Any exception while reading AppsToRestore is caught here, so startup continues.
         Try
-            If AisInstrumentData.BridgeUtilities.SettingsPath.Rows.Count > 0 Then
-                Dim apps As String() = CType(AisInstrumentData.BridgeUtilities.SettingsPath.Rows(0), dsSettings.dtStateSettingsRow).strAppsToRestore.Split(New Char() {";"c})
+            If AisInstrumentData.BridgeUtilities.StateSettingsTable.Rows.Count > 0 Then
+                Dim apps As String() = CType(AisInstrumentData.BridgeUtilities.StateSettingsTable.Rows(0), dsSettings.dtStateSettingsRow).strAppsToRestore.Split(New Char() {";"c})
                 For Each app As String In apps
                 Next
             End If

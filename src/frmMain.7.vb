@@ -15,11 +15,11 @@ Partial Public Class frmMain
         Dim _sIdent As String = Mid(e, 1, 3)
         Select Case _sIdent
             Case "$AR"
-                For Each dr As dsInstruments.dtWeatherRow In BridgeUtilities.InstrumentsFile.Rows
+                For Each dr As dsInstruments.dtWeatherRow In BridgeUtilities.WeatherTable.Rows
                     If dr.ID = e Then
                         ' Exit For is required: removing a row changes the collection, so the loop
                         ' must not advance its enumerator afterwards.
-                        BridgeUtilities.InstrumentsFile.Rows.Remove(dr)
+                        BridgeUtilities.WeatherTable.Rows.Remove(dr)
                         Exit For
                     End If
                 Next
@@ -31,9 +31,9 @@ Partial Public Class frmMain
                     End If
                 Next
             Case "$DB"
-                For Each dr As dsInstruments.dtSounderRow In BridgeUtilities.InstrumentsTimestamp.Rows
+                For Each dr As dsInstruments.dtSounderRow In BridgeUtilities.SounderTable.Rows
                     If dr.ID = e Then
-                        BridgeUtilities.InstrumentsTimestamp.Rows.Remove(dr)
+                        BridgeUtilities.SounderTable.Rows.Remove(dr)
                         Exit For
                     End If
                 Next
@@ -45,16 +45,16 @@ Partial Public Class frmMain
                     End If
                 Next
             Case "$VD"
-                For Each dr As dsInstruments.dtVelocityRow In BridgeUtilities.InstrumentsOwner.Rows
+                For Each dr As dsInstruments.dtVelocityRow In BridgeUtilities.VelocityTable.Rows
                     If dr.ID = e Then
-                        BridgeUtilities.InstrumentsOwner.Rows.Remove(dr)
+                        BridgeUtilities.VelocityTable.Rows.Remove(dr)
                         Exit For
                     End If
                 Next
             Case "$RA"
-                For Each dr As dsInstruments.dtRadarRow In BridgeUtilities.InstrumentsDirectory.Rows
+                For Each dr As dsInstruments.dtRadarRow In BridgeUtilities.RadarTable.Rows
                     If dr.ID = e Then
-                        BridgeUtilities.InstrumentsDirectory.Rows.Remove(dr)
+                        BridgeUtilities.RadarTable.Rows.Remove(dr)
                         Exit For
                     End If
                 Next
@@ -66,9 +66,9 @@ Partial Public Class frmMain
                     End If
                 Next
             Case "TGT"
-                For Each dr As dsInstruments.dtTargetRow In BridgeUtilities.TargetTable.Rows
+                For Each dr As dsInstruments.dtTargetRow In BridgeUtilities.InstrumentTargetTable.Rows
                     If dr.ID = e Then
-                        BridgeUtilities.TargetTable.Rows.Remove(dr)
+                        BridgeUtilities.InstrumentTargetTable.Rows.Remove(dr)
                         Exit For
                     End If
                 Next

@@ -45,8 +45,8 @@ Partial Public Class frmMain
         Dim strLineToWrite As StringBuilder
 
         ' With no settings row, nothing is logged.
-        If AisInstrumentData.BridgeUtilities.GeneralSource.Rows.Count > 0 Then
-            dtGeneralSettings = CType(AisInstrumentData.BridgeUtilities.GeneralSource.Rows(0), dsSettings.dtGeneralSettingsRow)
+        If AisInstrumentData.BridgeUtilities.GeneralSettingsTable.Rows.Count > 0 Then
+            dtGeneralSettings = CType(AisInstrumentData.BridgeUtilities.GeneralSettingsTable.Rows(0), dsSettings.dtGeneralSettingsRow)
 
             ' An empty or missing path falls back to Command.txt in the app data folder, and the
             ' default is stored in the settings row for later calls.

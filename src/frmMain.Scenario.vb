@@ -20,7 +20,7 @@ Partial Public Class frmMain
         Me.SetDockControlsEnabled(False)
 
         strFilter = "ScenarioId = " & Me._dataFilePath2 & ""
-        dtScenario = CType(AisInstrumentData.BridgeUtilities.TargetsTimestamp.Select(strFilter), dsTargets.dtScenarioRow())
+        dtScenario = CType(AisInstrumentData.BridgeUtilities.ScenarioTable.Select(strFilter), dsTargets.dtScenarioRow())
 
         ' If the filter matches no rows, no vessels are added.
         For Each dtScenarioData In dtScenario
@@ -75,7 +75,7 @@ Partial Public Class frmMain
     ''' are ticked until ExportVessels stops it. With no scenario row there is nothing to start.
     ''' </summary>
     Private Sub StartScenario(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnbtnButler.Click, mnbtnWin.Click
-        For Each scenarioRow As dsTargets.dtScenarioRow In AisInstrumentData.BridgeUtilities.TargetsTimestamp.Rows
+        For Each scenarioRow As dsTargets.dtScenarioRow In AisInstrumentData.BridgeUtilities.ScenarioTable.Rows
             _dataFilePath2 = scenarioRow.ScenarioID
             Vessels = New ArrayList()
             ImportScenarioVessels(sender, e)

@@ -74,7 +74,7 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub RunExternalCleanup()
         AisInstrumentData.BridgeUtilities.SaveInstrumentSchema()
-        AisInstrumentData.BridgeUtilities.WriteDataSetXml(AisInstrumentData.BridgeUtilities.BackupDataSet, AisInstrumentData.BridgeUtilities.ConcatStrings(AisInstrumentData.BridgeUtilities.GetFullName(AisInstrumentData.BridgeUtilities.AppDataDirectory), ResourceStrings.StringTable.GetString(27452)), XmlWriteMode.WriteSchema)
+        AisInstrumentData.BridgeUtilities.WriteDataSetXml(AisInstrumentData.BridgeUtilities.InstrumentsDataSet, AisInstrumentData.BridgeUtilities.ConcatStrings(AisInstrumentData.BridgeUtilities.GetFullName(AisInstrumentData.BridgeUtilities.AppDataDirectory), ResourceStrings.StringTable.GetString(27452)), XmlWriteMode.WriteSchema)
     End Sub
 
     ''' <summary>Marks the data as changed after a document's row was removed.</summary>

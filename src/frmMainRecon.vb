@@ -242,10 +242,10 @@ Partial Public Class frmMain
 
         ' Clearing the table first leaves a single state row, so the new list replaces the one
         ' saved before.
-        AisInstrumentData.BridgeUtilities.SettingsPath.Clear()
-        OP = CType(AisInstrumentData.BridgeUtilities.SettingsPath.NewRow(), dsSettings.dtStateSettingsRow)
+        AisInstrumentData.BridgeUtilities.StateSettingsTable.Clear()
+        OP = CType(AisInstrumentData.BridgeUtilities.StateSettingsTable.NewRow(), dsSettings.dtStateSettingsRow)
         OP.strAppsToRestore = sFile
-        AisInstrumentData.BridgeUtilities.SettingsPath.Rows.Add(OP)
+        AisInstrumentData.BridgeUtilities.StateSettingsTable.Rows.Add(OP)
         RunExternalCleanup()
     End Sub
 

@@ -9,7 +9,7 @@ Public Class BridgeUtilitiesTests
         Dim form = MainWindowTests.StartMainWindow()
         Using listener As New Net.Sockets.UdpClient(New Net.IPEndPoint(Net.IPAddress.Loopback, 0))
             Try
-                Dim row = CType(CType(BridgeUtilities.SettingsBackupPath, DataTable).Rows(0), dsSettings.dtUDPsettingsRow)
+                Dim row = CType(CType(BridgeUtilities.UdpSettingsTable, DataTable).Rows(0), dsSettings.dtUDPsettingsRow)
                 row.tbIPaddress = "127.0.0.1"
                 row.tbRemotePort = CStr(CType(listener.Client.LocalEndPoint, Net.IPEndPoint).Port)
                 listener.Client.ReceiveTimeout = 5000
@@ -38,10 +38,10 @@ Public Class BridgeUtilitiesTests
         BridgeUtilities.AppDataDirectory = New IO.DirectoryInfo(folder)
 
         BridgeUtilities.LoadCommSettings()
-        Assert.Equal(1, CType(BridgeUtilities.GeneralSource, DataTable).Rows.Count)
-        Assert.Equal(16, CType(BridgeUtilities.SettingsBackupPath, DataTable).Rows.Count)
+        Assert.Equal(1, CType(BridgeUtilities.GeneralSettingsTable, DataTable).Rows.Count)
+        Assert.Equal(16, CType(BridgeUtilities.UdpSettingsTable, DataTable).Rows.Count)
 
-        Dim comm = CType(BridgeUtilities.CommSource, DataTable)
+        Dim comm = CType(BridgeUtilities.CommSettingsTable, DataTable)
         comm.Rows.Clear()
         comm.Rows.Add(New Object() {"/dev/ttyS0", 4800, 7, BridgeUtilities.Items(IO.Ports.Parity.Even), BridgeUtilities.AlternateItems(IO.Ports.StopBits.Two), ""})
         BridgeUtilities.SaveInstrumentSchema()
@@ -52,7 +52,7 @@ Public Class BridgeUtilitiesTests
         Assert.Equal(IO.Ports.Parity.Even, port.Parity)
         Assert.Equal(IO.Ports.StopBits.Two, port.StopBits)
         Assert.Equal(4800, port.BaudRate)
-        Assert.Equal(1, CType(BridgeUtilities.GeneralSource, DataTable).Rows.Count)
+        Assert.Equal(1, CType(BridgeUtilities.GeneralSettingsTable, DataTable).Rows.Count)
     End Sub
 
     <Fact>
@@ -68,10 +68,10 @@ Public Class BridgeUtilitiesTests
                                     Next
                                 End Sub
         Try
-            Dim before As Integer = CType(BridgeUtilities.TargetsBackup, DataTable).Rows.Count
+            Dim before As Integer = CType(BridgeUtilities.TargetsTable, DataTable).Rows.Count
             closer.Start()
             form.ImportTargetsToolStripMenuItem.PerformClick()
-            Dim rows = CType(BridgeUtilities.TargetsBackup, DataTable).Rows
+            Dim rows = CType(BridgeUtilities.TargetsTable, DataTable).Rows
             Assert.Equal(before + 3, rows.Count)
             Assert.Equal("BRAVO", CType(rows(before + 1), dsTargets.dtTargetRow).tbName)
             Assert.True(IO.File.Exists(BridgeUtilities.AppDataDirectory.FullName & StringTable.GetString(27388)))

@@ -12,10 +12,10 @@ Public Class ClassAVesselTests
     ''' <summary>The program's main window (My.Forms' instance, as the documents reach it), UDP to listener.</summary>
     Private Shared Function StartMain(listener As UdpClient) As frmMain
         Dim form As frmMain = MainWindowTests.StartMainWindow()
-        Dim udp = CType(CType(BridgeUtilities.SettingsBackupPath, DataTable).Rows(0), dsSettings.dtUDPsettingsRow)
+        Dim udp = CType(CType(BridgeUtilities.UdpSettingsTable, DataTable).Rows(0), dsSettings.dtUDPsettingsRow)
         udp.tbIPaddress = "127.0.0.1"
         udp.tbRemotePort = CStr(CType(listener.Client.LocalEndPoint, IPEndPoint).Port)
-        CType(BridgeUtilities.TargetsBackup, DataTable).Rows.Clear()
+        CType(BridgeUtilities.TargetsTable, DataTable).Rows.Clear()
         Return form
     End Function
 

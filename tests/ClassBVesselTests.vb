@@ -8,7 +8,7 @@ Public Class ClassBVesselTests
     Private Shared ReadOnly ClassB As String = Localization.ColumnNames.GetString(10718)
 
     Private Shared Function StartMainWindow() As frmMain
-        CType(BridgeUtilities.TargetsBackup, DataTable).Rows.Clear()
+        CType(BridgeUtilities.TargetsTable, DataTable).Rows.Clear()
         Return MainWindowTests.StartMainWindow()
     End Function
 
@@ -25,7 +25,7 @@ Public Class ClassBVesselTests
 
     ''' <summary>A Class B row as the targets file holds one: every column set.</summary>
     Private Shared Function AddTarget(ByVal imo As String, ByVal name As String) As dsTargets.dtTargetRow
-        Dim table = CType(BridgeUtilities.TargetsBackup, dsTargets.dtTargetDataTable)
+        Dim table = CType(BridgeUtilities.TargetsTable, dsTargets.dtTargetDataTable)
         Dim row = table.NewdtTargetRow()
         For Each c As DataColumn In table.Columns
             If c.DataType Is GetType(String) Then row(c) = "1"
@@ -46,7 +46,7 @@ Public Class ClassBVesselTests
     Public Sub SavingANewTargetAddsAClassBRowWithTheDocumentsData()
         Dim form = StartMainWindow()
         Try
-            Dim table = CType(BridgeUtilities.TargetsBackup, dsTargets.dtTargetDataTable)
+            Dim table = CType(BridgeUtilities.TargetsTable, dsTargets.dtTargetDataTable)
             Dim before As Integer = table.Count
             Dim doc = OpenVessel("")
             Assert.Equal(TD.SandDock.DockSituation.Document, doc.DockSituation)

@@ -84,7 +84,7 @@ Public Class CommSettingsTests
     Public Sub ResetGivesBackTheDefaultRows()
         Dim form = MainWindowTests.StartMainWindow()
         Try
-            Dim defaults = CType(BridgeUtilities.SettingsBackupPath, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)).ToArray()
+            Dim defaults = CType(BridgeUtilities.UdpSettingsTable, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)).ToArray()
             Dim other As New TD.SandDock.UserTabbedDocument() With {.Manager = form.SandDockManager1, .TabText = "Doc1"}
             other.Open()
             Dim doc = OpenDocument(form)

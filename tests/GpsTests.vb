@@ -18,10 +18,10 @@ Public Class GpsTests
     ' OpenGpsTarget gives); then GPS 1.
     Private Shared Function OpenGps(listener As UdpClient, ByRef form As frmMain) As BaseGPS
         form = MainWindowTests.StartMainWindow()
-        Dim udp = CType(CType(BridgeUtilities.SettingsBackupPath, DataTable).Rows(0), dsSettings.dtUDPsettingsRow)
+        Dim udp = CType(CType(BridgeUtilities.UdpSettingsTable, DataTable).Rows(0), dsSettings.dtUDPsettingsRow)
         udp.tbIPaddress = "127.0.0.1"
         udp.tbRemotePort = CType(listener.Client.LocalEndPoint, IPEndPoint).Port.ToString()
-        Dim general = CType(CType(BridgeUtilities.GeneralSource, DataTable).Rows(0), dsSettings.dtGeneralSettingsRow)
+        Dim general = CType(CType(BridgeUtilities.GeneralSettingsTable, DataTable).Rows(0), dsSettings.dtGeneralSettingsRow)
         general.tbMagVar = "0"
         general.tbUTCoffset = "0"
         general.rbVersion230 = CStr(False)

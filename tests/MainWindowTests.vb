@@ -25,7 +25,7 @@ Public Class MainWindowTests
         Try
             Assert.Equal(TD.SandDock.DockSituation.Docked, form.wndTraceIO.DockSituation)
             Assert.Same(form.wndTraceIO, form.rtbTrace.Parent)
-            Assert.Equal(1, CType(BridgeUtilities.GeneralSource, DataTable).Rows.Count)
+            Assert.Equal(1, CType(BridgeUtilities.GeneralSettingsTable, DataTable).Rows.Count)
             Assert.Same(form, Application.OpenForms(ResourceStrings.StringTable.GetString(28142)))
             ' The targets manager opened at start on the default port choice, the first listed port.
             Assert.Equal(TD.SandDock.DockSituation.Document, form.dcSelectTargets.DockSituation)
@@ -40,7 +40,7 @@ Public Class MainWindowTests
         Dim form = StartMainWindow()
         Dim logFile As String = IO.Path.Combine(BridgeUtilities.AppDataDirectory.FullName, "log.txt")
         Try
-            Dim row = CType(CType(BridgeUtilities.GeneralSource, DataTable).Rows(0), dsSettings.dtGeneralSettingsRow)
+            Dim row = CType(CType(BridgeUtilities.GeneralSettingsTable, DataTable).Rows(0), dsSettings.dtGeneralSettingsRow)
             row.tbLogFilePath = logFile
             form.LogFileToolStripButton.Checked = True
             form.WriteToTrace("GPS::Send::Tick| $GPGLL,1" & vbCrLf, Color.Blue)

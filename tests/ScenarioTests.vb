@@ -8,7 +8,7 @@ Public Class ScenarioTests
     Public Sub TheStartCreatesTheVesselsOfTheScenarioRows()
         Dim form = MainWindowTests.StartMainWindow()
         Try
-            Dim scenario = CType(BridgeUtilities.TargetsTimestamp, dsTargets.dtScenarioDataTable)
+            Dim scenario = CType(BridgeUtilities.ScenarioTable, dsTargets.dtScenarioDataTable)
             scenario.Clear()
             For Each imo As String In New String() {"9074729", "9321483"}
                 Dim row = scenario.NewdtScenarioRow()

@@ -9,7 +9,7 @@ Imports ResourceStrings
 Public Class TargetsManagerTests
     Private Shared ReadOnly Property Targets As dsTargets.dtTargetDataTable
         Get
-            Return CType(BridgeUtilities.TargetsBackup, dsTargets.dtTargetDataTable)
+            Return CType(BridgeUtilities.TargetsTable, dsTargets.dtTargetDataTable)
         End Get
     End Property
 
@@ -76,10 +76,10 @@ Public Class TargetsManagerTests
     Private Shared Function ChooseUdp(doc As BaseSelectTargets) As Sockets.UdpClient
         Dim listener As New Sockets.UdpClient(New IPEndPoint(IPAddress.Loopback, 0))
         listener.Client.ReceiveTimeout = 2000
-        Dim udp = CType(CType(BridgeUtilities.SettingsBackupPath, DataTable).Rows(0), dsSettings.dtUDPsettingsRow)
+        Dim udp = CType(CType(BridgeUtilities.UdpSettingsTable, DataTable).Rows(0), dsSettings.dtUDPsettingsRow)
         udp.tbIPaddress = "127.0.0.1"
         udp.tbRemotePort = CType(listener.Client.LocalEndPoint, IPEndPoint).Port.ToString()
-        Dim general = CType(CType(BridgeUtilities.GeneralSource, DataTable).Rows(0), dsSettings.dtGeneralSettingsRow)
+        Dim general = CType(CType(BridgeUtilities.GeneralSettingsTable, DataTable).Rows(0), dsSettings.dtGeneralSettingsRow)
         general.tbInitLatPos = "3300" : general.tbInitLonPos = "600" : general.udInitRange = "10"
         doc.cmbSelectedPort.SelectedItem = doc.cmbSelectedPort.Items.Cast(Of String)().First(Function(i) i.StartsWith(StringTable.GetString(8230)))
         GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(doc.cmbSelectedPort, New Object() {EventArgs.Empty})

@@ -13,26 +13,26 @@ Namespace Global.AisInstrumentData
             Try
                 ' ReadSchema loads the schema stored in the file along with its rows. The loops
                 ' below run after this read, so rows from the file are included.
-                ReadDataSetXml(BackupDataSet, ConcatStrings(GetFullName(AppDataDirectory), StringTable.GetString(27452)), XmlReadMode.ReadSchema)
+                ReadDataSetXml(InstrumentsDataSet, ConcatStrings(GetFullName(AppDataDirectory), StringTable.GetString(27452)), XmlReadMode.ReadSchema)
                 For Each drGPS As dsInstruments.GpsRow In GetTableRows(GpsTable)
                     AddToList(RecordQueue, ToStringValue(GetGpsRowId(drGPS)))
                 Next
                 For Each drHeading As dsInstruments.dtHeadingRow In GetTableRows(HeadingTable)
                     AddToList(RecordQueue, ToStringValue(GetHeadingRowId(drHeading)))
                 Next
-                For Each drRadar As dsInstruments.dtRadarRow In GetTableRows(InstrumentsDirectory)
+                For Each drRadar As dsInstruments.dtRadarRow In GetTableRows(RadarTable)
                     AddToList(RecordQueue, ToStringValue(GetRadarRowId(drRadar)))
                 Next
-                For Each drSounder As dsInstruments.dtSounderRow In GetTableRows(InstrumentsTimestamp)
+                For Each drSounder As dsInstruments.dtSounderRow In GetTableRows(SounderTable)
                     AddToList(RecordQueue, ToStringValue(GetSounderRowId(drSounder)))
                 Next
-                For Each drVelocity As dsInstruments.dtVelocityRow In GetTableRows(InstrumentsOwner)
+                For Each drVelocity As dsInstruments.dtVelocityRow In GetTableRows(VelocityTable)
                     AddToList(RecordQueue, ToStringValue(GetVelocityRowId(drVelocity)))
                 Next
-                For Each drWeather As dsInstruments.dtWeatherRow In GetTableRows(InstrumentsFile)
+                For Each drWeather As dsInstruments.dtWeatherRow In GetTableRows(WeatherTable)
                     AddToList(RecordQueue, ToStringValue(GetWeatherRowId(drWeather)))
                 Next
-                For Each drTarget As dsInstruments.dtTargetRow In GetTableRows(TargetTable)
+                For Each drTarget As dsInstruments.dtTargetRow In GetTableRows(InstrumentTargetTable)
                     AddToList(RecordQueue, ToStringValue(GetTargetRowId(drTarget)))
                 Next
                 For Each drOSD As dsInstruments.dtOSDRow In GetTableRows(OsdTable)
@@ -48,7 +48,7 @@ Namespace Global.AisInstrumentData
         Public Sub SaveInstrumentSchema()
             ' The delete and the write use the same file name entry, so both must change together.
             DeleteFile(ConcatStrings(GetFullName(AppDataDirectory), StringTable.GetString(27524)))
-            WriteDataSetXml(SchemaTarget, ConcatStrings(GetFullName(AppDataDirectory), StringTable.GetString(27524)), XmlWriteMode.WriteSchema)
+            WriteDataSetXml(SettingsDataSet, ConcatStrings(GetFullName(AppDataDirectory), StringTable.GetString(27524)), XmlWriteMode.WriteSchema)
         End Sub
 
     End Module

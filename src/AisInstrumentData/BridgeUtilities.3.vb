@@ -20,11 +20,11 @@ Partial Module BridgeUtilities
         If File.Exists(AppDataDirectory.FullName & ResourceStrings.StringTable.GetString(27524)) Then
             Try
                 ' The file replaces what the tables hold (ReadXml alone would add its rows to them).
-                SchemaTarget.Clear()
-                SchemaTarget.ReadXml(AppDataDirectory.FullName & ResourceStrings.StringTable.GetString(27524), XmlReadMode.ReadSchema)
+                SettingsDataSet.Clear()
+                SettingsDataSet.ReadXml(AppDataDirectory.FullName & ResourceStrings.StringTable.GetString(27524), XmlReadMode.ReadSchema)
                 PortCollection.Clear()
                 DataSource.Clear()
-                For Each commRow As AISTargetsCreator.dsSettings.dtCommSettingsRow In CommSource.Rows
+                For Each commRow As AISTargetsCreator.dsSettings.dtCommSettingsRow In CommSettingsTable.Rows
                     ForwardToHelper(New SerialPort(commRow.PortName))
                     GetHelperValue().BaudRate = CInt(commRow.BaudRate)
                     GetHelperValue().Parity = CType(Array.IndexOf(CType(Items, String()), commRow.Parity), Parity)
@@ -34,8 +34,8 @@ Partial Module BridgeUtilities
                     portEntries = New ArrayList()
                     DataSource.Add(GetHelperValue().PortName, portEntries)
                 Next
-                FlowControlEnabled = CBool(GenericCommSource.Rows(0).chkHandShakingRTS)
-                ListeningPort = CInt(GenericCommSource.Rows(0).CurrentPortIndex)
+                FlowControlEnabled = CBool(GenericCommSettingsTable.Rows(0).chkHandShakingRTS)
+                ListeningPort = CInt(GenericCommSettingsTable.Rows(0).CurrentPortIndex)
             Catch ex As Exception
                 GetExceptionMessage(ex)
                 setDefaultAISStates()
@@ -44,8 +44,8 @@ Partial Module BridgeUtilities
         Else
             Directory.CreateDirectory(AppDataDirectory.FullName & ResourceStrings.StringTable.GetString(27590))
 
-            GeneralSource.Rows.Clear()
-            generalRow = GeneralSource.NewRow()
+            GeneralSettingsTable.Rows.Clear()
+            generalRow = GeneralSettingsTable.NewRow()
             generalRow.rbKilometers = CStr(False)
             generalRow.rbMagVarEast = CStr(False)
             generalRow.rbMagVarWest = CStr(True)
@@ -67,11 +67,11 @@ Partial Module BridgeUtilities
             generalRow.rbSaveAlways = CStr(True)
             generalRow.rbSaveNever = CStr(False)
             generalRow.rbSaveAsk = CStr(False)
-            GeneralSource.Rows.Add(generalRow)
+            GeneralSettingsTable.Rows.Add(generalRow)
 
-            SettingsBackupPath.Rows.Clear()
+            UdpSettingsTable.Rows.Clear()
             For i = 0 To 15
-                udpRow = SettingsBackupPath.NewRow()
+                udpRow = UdpSettingsTable.NewRow()
                 udpRow.Tag = ResourceStrings.StringTable.GetString(8230) & i.ToString()
                 If i = 0 Then
                     udpRow.tbIPaddress = ResourceStrings.StringTable.GetString(27786)
@@ -80,19 +80,19 @@ Partial Module BridgeUtilities
                     udpRow.tbIPaddress = ""
                     udpRow.tbLocalPort = ""
                 End If
-                SettingsBackupPath.Rows.Add(udpRow)
+                UdpSettingsTable.Rows.Add(udpRow)
             Next
 
-            SettingsPath.Rows.Clear()
-            stateRow = SettingsPath.NewRow()
+            StateSettingsTable.Rows.Clear()
+            stateRow = StateSettingsTable.NewRow()
             stateRow.strAppsToRestore = ""
-            SettingsPath.Rows.Add(stateRow)
+            StateSettingsTable.Rows.Add(stateRow)
 
-            GenericCommSource.Rows.Clear()
-            genericRow = GenericCommSource.NewRow()
+            GenericCommSettingsTable.Rows.Clear()
+            genericRow = GenericCommSettingsTable.NewRow()
             genericRow.chkHandShakingRTS = ResourceStrings.StringTable.GetString(27798)
             genericRow.CurrentPortIndex = CStr(0)
-            GenericCommSource.Rows.Add(genericRow)
+            GenericCommSettingsTable.Rows.Add(genericRow)
         End If
     End Sub
 

@@ -99,8 +99,8 @@ Namespace Global.AisInstrumentData
                 Try
                     ' Only the first settings row is used. If the table is empty, nothing is sent,
                     ' but the sentence is still traced below.
-                    If CType(SettingsBackupPath, DataTable).Rows.Count > 0 Then
-                        udpRow = CType(CType(SettingsBackupPath, DataTable).Rows(0), AISTargetsCreator.dsSettings.dtUDPsettingsRow)
+                    If CType(UdpSettingsTable, DataTable).Rows.Count > 0 Then
+                        udpRow = CType(CType(UdpSettingsTable, DataTable).Rows(0), AISTargetsCreator.dsSettings.dtUDPsettingsRow)
 
                         Dim udpClient As New Socket(AddressFamily.InterNetwork, SocketType.Dgram, ProtocolType.Udp) '' Create new socket
                         Try

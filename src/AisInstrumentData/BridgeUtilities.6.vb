@@ -22,7 +22,7 @@ Namespace Global.AisInstrumentData
                 ' throw. An empty line yields a single field and throws at index 1. Only the case
                 ' at the end of the Select reads a fifth field.
                 teststr = MyStreamReader.ReadLine.Split(";"c)
-                drtarget = CType(TargetsBackup.NewRow, AISTargetsCreator.dsTargets.dtTargetRow)
+                drtarget = CType(TargetsTable.NewRow, AISTargetsCreator.dsTargets.dtTargetRow)
 
                 ' Columns of the two matched data types get False or 0, so they hold a value
                 ' before the typed setters run. Columns of any other type keep their defaults
@@ -220,7 +220,7 @@ Namespace Global.AisInstrumentData
                 ' row is detached from NewRow, so discarding it leaves nothing in the table. The
                 ' ii counter still counts it.
                 If teststr(0) <> StringTable.GetString(30338) Then
-                    TargetsBackup.Rows.Add(drtarget)
+                    TargetsTable.Rows.Add(drtarget)
                 End If
                 ii += 1
             Loop
@@ -230,10 +230,10 @@ Namespace Global.AisInstrumentData
 
             ' The schema is written with the data so a reload restores column types rather than
             ' treating every value as text.
-            MainDataSet.WriteXml(AppDataDirectory.FullName & StringTable.GetString(27388), XmlWriteMode.WriteSchema)
+            TargetsDataSet.WriteXml(AppDataDirectory.FullName & StringTable.GetString(27388), XmlWriteMode.WriteSchema)
             ' The count is taken from the first table of the dataset after saving, so it includes
             ' rows that were present before this load.
-            MsgBox(CStr(MainDataSet.Tables(0).Rows.Count) & StringTable.GetString(30348))
+            MsgBox(CStr(TargetsDataSet.Tables(0).Rows.Count) & StringTable.GetString(30348))
         End Sub
     End Module
 End Namespace

@@ -165,10 +165,10 @@ Partial Module BridgeUtilities
     ''' </summary>
     Friend Sub setDefaultAISStates()
         Dim stateRow As AISTargetsCreator.dsSettings.dtStateSettingsRow
-        SettingsPath.Rows.Clear()
-        stateRow = SettingsPath.NewRow()
+        StateSettingsTable.Rows.Clear()
+        stateRow = StateSettingsTable.NewRow()
         stateRow.strAppsToRestore = ""
-        SettingsPath.Rows.Add(stateRow)
+        StateSettingsTable.Rows.Add(stateRow)
     End Sub
 
 #End Region

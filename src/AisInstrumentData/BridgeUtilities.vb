@@ -16,28 +16,28 @@ Partial Module BridgeUtilities
     Friend ParityMode As Object
     Friend Items As Object = New String() {ResourceStrings.StringTable.GetString(13440), ResourceStrings.StringTable.GetString(13452), ResourceStrings.StringTable.GetString(13462), ResourceStrings.StringTable.GetString(13474), ResourceStrings.StringTable.GetString(13486)}
     Friend AlternateItems As Object = New String() {ResourceStrings.StringTable.GetString(13440), ResourceStrings.StringTable.GetString(13520), ResourceStrings.StringTable.GetString(13558), ResourceStrings.StringTable.GetString(13530)}
-    Friend SchemaTarget As Object = New AISTargetsCreator.dsSettings
-    Friend SettingsPath As Object = SchemaTarget.Tables(ResourceStrings.StringTable.GetString(25932))
-    Friend CommSource As Object = SchemaTarget.dtCommSettings
-    Friend SettingsBackupPath As Object = SchemaTarget.dtUDPsettings
-    Friend GeneralSource As Object = SchemaTarget.dtGeneralSettings
-    Friend GenericCommSource As Object = SchemaTarget.dtGenericCommSettings
-    Friend SettingsOwner As Object = SchemaTarget.Tables(ResourceStrings.StringTable.GetString(26112))
+    Friend SettingsDataSet As Object = New AISTargetsCreator.dsSettings
+    Friend StateSettingsTable As Object = SettingsDataSet.Tables(ResourceStrings.StringTable.GetString(25932))
+    Friend CommSettingsTable As Object = SettingsDataSet.dtCommSettings
+    Friend UdpSettingsTable As Object = SettingsDataSet.dtUDPsettings
+    Friend GeneralSettingsTable As Object = SettingsDataSet.dtGeneralSettings
+    Friend GenericCommSettingsTable As Object = SettingsDataSet.dtGenericCommSettings
+    Friend SettingsOwner As Object = SettingsDataSet.Tables(ResourceStrings.StringTable.GetString(26112))
     Private _lastError As Object = ResourceStrings.StringTable.GetString(26150)
-    Friend BackupDataSet As Object = New AISTargetsCreator.dsInstruments
-    Friend GpsTable As Object = BackupDataSet.dtGPS
-    Friend InstrumentsFile As Object = BackupDataSet.dtWeather
-    Friend HeadingTable As Object = BackupDataSet.dtHeading
-    Friend InstrumentsDirectory As Object = BackupDataSet.dtRadar
-    Friend InstrumentsTimestamp As Object = BackupDataSet.dtSounder
-    Friend InstrumentsOwner As Object = BackupDataSet.dtVelocity
-    Friend CustomTable As Object = BackupDataSet.dtCustom
-    Friend TargetTable As Object = BackupDataSet.dtTarget
-    Friend OsdTable As Object = BackupDataSet.dtOSD
-    Friend MainDataSet As Object = New AISTargetsCreator.dsTargets
-    Friend TargetsBackup As Object = MainDataSet.dtTarget
-    Friend SecondaryTargetTable As Object = MainDataSet.Tables(ResourceStrings.StringTable.GetString(26694))
-    Friend TargetsTimestamp As Object = MainDataSet.dtScenario
+    Friend InstrumentsDataSet As Object = New AISTargetsCreator.dsInstruments
+    Friend GpsTable As Object = InstrumentsDataSet.dtGPS
+    Friend WeatherTable As Object = InstrumentsDataSet.dtWeather
+    Friend HeadingTable As Object = InstrumentsDataSet.dtHeading
+    Friend RadarTable As Object = InstrumentsDataSet.dtRadar
+    Friend SounderTable As Object = InstrumentsDataSet.dtSounder
+    Friend VelocityTable As Object = InstrumentsDataSet.dtVelocity
+    Friend CustomTable As Object = InstrumentsDataSet.dtCustom
+    Friend InstrumentTargetTable As Object = InstrumentsDataSet.dtTarget
+    Friend OsdTable As Object = InstrumentsDataSet.dtOSD
+    Friend TargetsDataSet As Object = New AISTargetsCreator.dsTargets
+    Friend TargetsTable As Object = TargetsDataSet.dtTarget
+    Friend SecondaryTargetTable As Object = TargetsDataSet.Tables(ResourceStrings.StringTable.GetString(26694))
+    Friend ScenarioTable As Object = TargetsDataSet.dtScenario
     Private PortIndex As Integer = 0
     Private StopRequested As Boolean = False
     Friend DisplayFont As Object = New System.Drawing.Font(ResourceStrings.StringTable.GetString(26736), 9.0!, System.Drawing.FontStyle.Regular)
@@ -111,12 +111,12 @@ Partial Module BridgeUtilities
     ''' </summary>
     Public Sub FillCommSettingsRows()
 
-        CommSource.Rows.Clear()
+        CommSettingsTable.Rows.Clear()
 
         For Each Port As System.IO.Ports.SerialPort In PortCollection
-            ' Rows.Add fills columns by position, so this order must match CommSource's column
+            ' Rows.Add fills columns by position, so this order must match CommSettingsTable's column
             ' order. Parity and StopBits go in as the names the grid shows (Items, AlternateItems).
-            CommSource.Rows.Add(New Object() {Port.PortName, Port.BaudRate, Port.DataBits, Items(CInt(Port.Parity)), AlternateItems(CInt(Port.StopBits)), ResourceStrings.StringTable.GetString(14924)})
+            CommSettingsTable.Rows.Add(New Object() {Port.PortName, Port.BaudRate, Port.DataBits, Items(CInt(Port.Parity)), AlternateItems(CInt(Port.StopBits)), ResourceStrings.StringTable.GetString(14924)})
         Next
 
     End Sub
