@@ -1,6 +1,6 @@
 ' dtOSD members no piece holds (constructors, column fields and properties, build and binding,
 ' events, Count, Item, AdddtOSDRow(row)) and dtOSDRow's table fields and constructor. The pieces
-' dsInstruments.25/.26.Designer.vb hold another table's binding and build (README). Columns are
+' dsInstruments.dtOSDDataTable.ForeignBindings/.ForeignColumns.Designer.vb hold another table's binding and build (README). Columns are
 ' named like their row properties.
 Partial Public Class dsInstruments
 

@@ -1,6 +1,6 @@
 ' dtTarget members no piece holds: column fields, the column properties after Longitude, Count,
 ' Item, the RowChanging/RowChanged events and the binding (InitializeColumns2; the piece
-' dsInstruments.5.Designer.vb holds another table's binding under that name), and dtTargetRow's
+' dsInstruments.dtTargetDataTable.ForeignBindings.Designer.vb holds another table's binding under that name), and dtTargetRow's
 ' table fields and constructor.
 Partial Public Class dsInstruments
 
