@@ -194,7 +194,7 @@ Partial Public Class AIS_ClassA_Vessel
             IsReading = False
             IsConnected = False
         Else
-            IsConnected = LookupValue(ReadCount, Localization.ColumnNames.GetString(7998))
+            IsConnected = ClaimPort(ReadCount, Localization.ColumnNames.GetString(7998))
             IsReading = IsConnected
         End If
     End Sub

@@ -31,7 +31,7 @@ Partial Class AIS_ClassA_Vessel
                 Next
 
                 If cbSerialPorts.Text <> String.Empty Then
-                    LookupValue(_selectedPortIndex, Localization.ColumnNames.GetString(7988))
+                    ClaimPort(_selectedPortIndex, Localization.ColumnNames.GetString(7988))
                 End If
             Else
                 ' Only the first settings row is read, so an empty table throws here.
@@ -116,7 +116,7 @@ Partial Class AIS_ClassA_Vessel
         Application.DoEvents()
 
         If PortUsed.Text <> Localization.ColumnNames.GetString(8230) Then
-            If LookupValue(_selectedPortIndex, Localization.ColumnNames.GetString(7988)) = False Then
+            If ClaimPort(_selectedPortIndex, Localization.ColumnNames.GetString(7988)) = False Then
                 dtLblCur.Enabled = False
                 btnStart.Enabled = True
                 My.Forms.frmMain.ssStatus.Text = ""
@@ -158,8 +158,8 @@ Partial Class AIS_ClassA_Vessel
         tmrPortRead.Stop()
         dtLblCur.Enabled = False
         btnStart.Enabled = True
-        StoreValueByIndex(_selectedPortIndex, VesselKey)
-        StoreValueByIndex(ReadCount, VesselKey)
+        ReleasePort(_selectedPortIndex, VesselKey)
+        ReleasePort(ReadCount, VesselKey)
     End Sub
 
     Private Sub OnDocumentActivated(ByVal e As Object, ByVal o As System.EventArgs)

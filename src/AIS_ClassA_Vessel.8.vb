@@ -266,7 +266,7 @@ Partial Class AIS_ClassA_Vessel
     ''' Claims serial port index for this document (its callers pass 7988 for the AIS port, 7998 for the radar port).
     ''' False when there is no such port or it cannot be opened.
     ''' </summary>
-    Private Function LookupValue(ByVal index As Integer, ByVal tag As String) As Boolean
+    Private Function ClaimPort(ByVal index As Integer, ByVal tag As String) As Boolean
         If index < 0 OrElse index >= BridgeUtilities.PortCollection.Count Then Return False
         Return BridgeUtilities.OpenPort(index, VesselKey)
     End Function
@@ -275,7 +275,7 @@ Partial Class AIS_ClassA_Vessel
     ''' Leaves serial port index with the given value in place of this document's claim (an empty
     ''' one on closing): the claim is released. The UDP link (9999) holds no claim.
     ''' </summary>
-    Private Sub StoreValueByIndex(ByVal index As Integer, ByVal value As Object)
+    Private Sub ReleasePort(ByVal index As Integer, ByVal value As Object)
         If index < 0 OrElse index >= BridgeUtilities.PortCollection.Count Then Exit Sub
         BridgeUtilities.ClosePort(index, VesselKey)
     End Sub

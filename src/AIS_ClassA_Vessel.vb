@@ -48,8 +48,8 @@ Partial Public Class AIS_ClassA_Vessel
         StopTimer(GetSourceData(Me))
         ' These stores run only after all four StopTimer calls have returned, and each passes an
         ' empty string as its second argument.
-        StoreValueByIndex(_selectedPortIndex, "")
-        StoreValueByIndex(ReadCount, "")
+        ReleasePort(_selectedPortIndex, "")
+        ReleasePort(ReadCount, "")
     End Sub
 
 

@@ -11,12 +11,12 @@ Partial Public Class AIS_ClassB_Vessel
         Try
 
             ' When a row is created, the one MMSI text box feeds the MMSI, the source MMSI and the
-            ' user ID.
+            ' IMO number, the key the document finds the row by.
             SetMmsi(drWork, GetControlText(GetMmsiTextBox(Me)))
             SetTargetClass(drWork, Localization.ColumnNames.GetString(10718))
             SetSourceMmsi(drWork, GetControlText(GetMmsiTextBox(Me)))
             SetCallSign(drWork, GetControlText(GetCallSignTextBox(Me)))
-            SetUserId(drWork, GetControlText(GetMmsiTextBox(Me)))
+            SetImoNumber(drWork, GetControlText(GetMmsiTextBox(Me)))
             SetShipName(drWork, GetControlText(GetNameTextBox(Me)))
             SetDimA(drWork, GetControlText(GetDimATextBox(Me)))
             SetDimB(drWork, GetControlText(GetDimBTextBox(Me)))
@@ -75,13 +75,13 @@ Partial Public Class AIS_ClassB_Vessel
 
             ' The IMO number is the only key used to find the row. If no row matches, nothing
             ' changes and no message is shown.
-            If GetImoNumber(drWork) = GetVesselImo(Me) Then
+            If GetImoNumber(drWork) = GetVesselKey(Me) Then
 
                 Try
 
                     drWork.BeginEdit()
-                    ' The update rewrites the MMSI and source MMSI but not the user ID, which
-                    ' keeps whatever value the row already had.
+                    ' The update rewrites the MMSI and source MMSI but not the IMO number, the key
+                    ' the document found the row by.
                     SetMmsi(drWork, GetControlText(GetMmsiTextBox(Me)))
                     SetTargetClass(drWork, Localization.ColumnNames.GetString(10718))
                     SetSourceMmsi(drWork, GetControlText(GetMmsiTextBox(Me)))

@@ -120,21 +120,6 @@ Partial Public Class AIS_ClassB_Vessel
     End Function
 
     <MethodImpl(MethodImplOptions.NoInlining)>
-    Friend Shared Function GetAuxTextBox1(e As AIS_ClassB_Vessel) As TextBox
-        Return e.tbCOG
-    End Function
-
-    <MethodImpl(MethodImplOptions.NoInlining)>
-    Friend Shared Function GetAuxTextBox2(e As AIS_ClassB_Vessel) As TextBox
-        Return e.tbHDG
-    End Function
-
-    <MethodImpl(MethodImplOptions.NoInlining)>
-    Friend Shared Function GetAuxTextBox3(e As AIS_ClassB_Vessel) As TextBox
-        Return e.tbSOG
-    End Function
-
-    <MethodImpl(MethodImplOptions.NoInlining)>
     Friend Shared Function GetLatitudeBox(e As AIS_ClassB_Vessel) As MaskedTextBox
         Return e.DegreesInputBox1
     End Function
@@ -350,7 +335,7 @@ Partial Public Class AIS_ClassB_Vessel
     End Function
 
     <MethodImpl(MethodImplOptions.NoInlining)>
-    Friend Shared Function GetVesselImo(e As AIS_ClassB_Vessel) As String
+    Friend Shared Function GetVesselKey(e As AIS_ClassB_Vessel) As String
         Return e.Text
     End Function
 
@@ -658,17 +643,17 @@ Partial Public Class AIS_ClassB_Vessel
     End Function
 
     <MethodImpl(MethodImplOptions.NoInlining)>
-    Friend Shared Function GetRowAuxText1(e As Object) As String
+    Friend Shared Function GetRowCog(e As Object) As String
         Return DirectCast(e, dsTargets.dtTargetRow).tbCOG
     End Function
 
     <MethodImpl(MethodImplOptions.NoInlining)>
-    Friend Shared Function GetRowAuxText2(e As Object) As String
+    Friend Shared Function GetRowHeading(e As Object) As String
         Return DirectCast(e, dsTargets.dtTargetRow).tbHDG
     End Function
 
     <MethodImpl(MethodImplOptions.NoInlining)>
-    Friend Shared Function GetRowAuxText3(e As Object) As String
+    Friend Shared Function GetRowSog(e As Object) As String
         Return DirectCast(e, dsTargets.dtTargetRow).tbSOG
     End Function
 
@@ -725,7 +710,7 @@ Partial Public Class AIS_ClassB_Vessel
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining)>
-    Friend Shared Sub SetUserId(e As Object, o As Object)
+    Friend Shared Sub SetImoNumber(e As Object, o As Object)
         DirectCast(e, dsTargets.dtTargetRow).tbIMO_No = DirectCast(o, String)
     End Sub
 

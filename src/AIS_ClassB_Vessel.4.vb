@@ -74,9 +74,9 @@ Partial Public Class AIS_ClassB_Vessel
         SetText(GetDimBTextBox(Me), CStr(20))
         SetText(GetDimCTextBox(Me), CStr(5))
         SetText(GetDimDTextBox(Me), CStr(15))
-        SetText(GetAuxTextBox1(Me), ResourceStrings.StringTable.GetString(8184))
-        SetText(GetAuxTextBox2(Me), ResourceStrings.StringTable.GetString(8190))
-        SetText(GetAuxTextBox3(Me), ResourceStrings.StringTable.GetString(8184))
+        SetText(GetCogTextBox(Me), ResourceStrings.StringTable.GetString(8184))
+        SetText(GetHeadingTextBox(Me), ResourceStrings.StringTable.GetString(8190))
+        SetText(GetSogTextBox(Me), ResourceStrings.StringTable.GetString(8184))
 
         SetSelectedIndex(GetPositionAccuracyComboBox(Me), 0)
         SetSelectedIndex(GetPositionDeviceComboBox(Me), 0)
@@ -136,7 +136,7 @@ Partial Public Class AIS_ClassB_Vessel
                     SetChecked(GetMsg22CheckBox(Me), GetRowMsg22(row))
                     SetChecked(GetAssignedModeCheckBox(Me), GetRowAssignedMode(row))
                     SetChecked(GetDteCheckBox(Me), GetRowDte(row))
-                    SetText(GetAuxTextBox3(Me), _defaultText)
+                    SetText(GetSogTextBox(Me), _defaultText)
                     SetChecked(GetOwnShipCheckBox(Me), False)
                     ' The intervals are reset to 5 for every loaded target; they are not read from
                     ' the row.
@@ -152,9 +152,9 @@ Partial Public Class AIS_ClassB_Vessel
                     SetText(GetVendorIdTextBox(Me), GetRowVendorId(row))
                     SetMaskedText(GetLatitudeBox(Me), GetRowLatitude(row))
                     SetMaskedText(GetLongitudeBox(Me), GetRowLongitude(row))
-                    SetText(GetAuxTextBox1(Me), GetRowAuxText1(row))
-                    SetText(GetAuxTextBox3(Me), GetRowAuxText3(row))
-                    SetText(GetAuxTextBox2(Me), GetRowAuxText2(row))
+                    SetText(GetCogTextBox(Me), GetRowCog(row))
+                    SetText(GetSogTextBox(Me), GetRowSog(row))
+                    SetText(GetHeadingTextBox(Me), GetRowHeading(row))
                     SetSelectedIndex(GetPositionDeviceComboBox(Me), GetRowPositionDevice(row))
                     SetSelectedIndex(GetPositionAccuracyComboBox(Me), GetRowPositionAccuracy(row))
                 End If
