@@ -9,14 +9,14 @@ Partial Public Class AIS_ClassA_Vessel
         Dim RealTime As Double
         Dim CommCourse As Double
         Dim CommSpeed As Double
-        Dim RadarPoint As DockInfo
+        Dim OwnShip As OwnShipInfo
         Dim mypt As CourseAndDistance.DecPos
         Dim myPoint As CourseAndDistance.DecPos
         Dim MyDistance As Decimal
-        Dim CommCOGReal As Double
-        Dim CommSOGReal As Double
-        Dim MyCourseReal As Double
-        Dim MySpeedReal As Double
+        Dim OwnSpeedReal As Double
+        Dim OwnCourseReal As Double
+        Dim TargetSpeedReal As Double
+        Dim TargetCourseReal As Double
         Dim MyDistanceReal As Double
         Dim MyTimeReal As Double
         Dim MyCPA As CpaCalculator.CPA_Dist_and_Time
@@ -25,31 +25,31 @@ Partial Public Class AIS_ClassA_Vessel
 
         ' If this lookup yields Nothing, the first field read inside the Try throws and lands
         ' in the catch.
-        RadarPoint = CType(GetDockLayoutInfo(Localization.ColumnNames.GetString(8762)), DockInfo)
+        OwnShip = CType(GetOwnShipInfo(Localization.ColumnNames.GetString(8762)), OwnShipInfo)
         ' If any conversion or the CPA call throws, every result not yet assigned keeps its
         ' default of zero. The sentence carrying those values is then not sent.
         Try
-            mypt.DecLat = ToDecimalValue(RadarPoint.Latitude)
+            mypt.DecLat = ToDecimalValue(OwnShip.Latitude)
             ' Latitude and longitude go through different converters, ToDecimalValue and
             ' ToDecimalLenient. Keep each one paired with its axis.
-            mypt.DecLon = ToDecimalLenient(RadarPoint.Longitude)
+            mypt.DecLon = ToDecimalLenient(OwnShip.Longitude)
             myPoint.DecLat = ToDecimalValue(GetMaskedText(GetLatitudeBox(Me)))
             myPoint.DecLon = ToDecimalLenient(GetMaskedText(GetLongitudeBox(Me)))
             Dim vCad As New CourseAndDistance(mypt, myPoint)
             MyDistance = GetDistance(vCad)
             Dim twCourse As Decimal = GetCourse(vCad)
-            CommCOGReal = ToDoubleValue(RadarPoint.COG)
-            CommSOGReal = ToDoubleValue(RadarPoint.SOG)
+            OwnSpeedReal = ToDoubleValue(OwnShip.Speed)
+            OwnCourseReal = ToDoubleValue(OwnShip.Course)
             ' Every occurrence of the 8240 text is replaced (start 1, count -1, binary
             ' compare) before parsing. The same replacement wraps each formatted value below,
             ' because 8240 is also the text appended between fields.
-            MyCourseReal = ParseDouble(ReplaceText(GetTextBoxText(GetCourseBox(Me)), Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774), 1, -1, CompareMethod.Binary))
-            MySpeedReal = ParseDouble(ReplaceText(GetTextBoxText(GetSpeedBox(Me)), Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774), 1, -1, CompareMethod.Binary))
+            TargetSpeedReal = ParseDouble(ReplaceText(GetTextBoxText(GetSogBox(Me)), Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774), 1, -1, CompareMethod.Binary))
+            TargetCourseReal = ParseDouble(ReplaceText(GetTextBoxText(GetCogBox(Me)), Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774), 1, -1, CompareMethod.Binary))
             MyDistanceReal = ToDoubleValue(twCourse)
             MyTimeReal = ToDoubleValue(MyDistance)
             ' Target COG and SOG come first, then own course and speed, then the two values
             ' derived from the course-and-distance pair.
-            MyCPA = CType(CalculateCpa(New CpaCalculator(), CommCOGReal, CommSOGReal, MyCourseReal, MySpeedReal, MyDistanceReal, MyTimeReal), CpaCalculator.CPA_Dist_and_Time)
+            MyCPA = CType(CalculateCpa(New CpaCalculator(), OwnSpeedReal, OwnCourseReal, TargetSpeedReal, TargetCourseReal, MyDistanceReal, MyTimeReal), CpaCalculator.CPA_Dist_and_Time)
             RealDistance = MyCPA.Distance
             RealTime = MyCPA.Minutes
             ' These copy the fifth and sixth arguments given to CalculateCpa, so the report
@@ -102,9 +102,9 @@ Partial Public Class AIS_ClassA_Vessel
             AppendText(sb, Localization.ColumnNames.GetString(8240))
             AppendText(sb, Localization.ColumnNames.GetString(8832))
             AppendText(sb, Localization.ColumnNames.GetString(8240))
-            AppendText(sb, ReplaceText(FormatValue(ToNumber(GetTextBoxText(GetCourseBox(Me))), Localization.ColumnNames.GetString(8884)), Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774), 1, -1, CompareMethod.Binary))
+            AppendText(sb, ReplaceText(FormatValue(ToNumber(GetTextBoxText(GetSogBox(Me))), Localization.ColumnNames.GetString(8884)), Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774), 1, -1, CompareMethod.Binary))
             AppendText(sb, Localization.ColumnNames.GetString(8240))
-            AppendText(sb, ReplaceText(FormatValue(ToNumber(GetTextBoxText(GetSpeedBox(Me))), Localization.ColumnNames.GetString(8870)), Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774), 1, -1, CompareMethod.Binary))
+            AppendText(sb, ReplaceText(FormatValue(ToNumber(GetTextBoxText(GetCogBox(Me))), Localization.ColumnNames.GetString(8870)), Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774), 1, -1, CompareMethod.Binary))
             AppendText(sb, Localization.ColumnNames.GetString(8240))
             AppendText(sb, Localization.ColumnNames.GetString(8832))
             AppendText(sb, Localization.ColumnNames.GetString(8240))
@@ -136,11 +136,11 @@ Partial Public Class AIS_ClassA_Vessel
             Dim sb3 As New System.Text.StringBuilder
             AppendText(sb3, Localization.ColumnNames.GetString(8780))
             AppendText(sb3, Localization.ColumnNames.GetString(8930))
-            AppendText(sb3, ReplaceText(FormatValue(ToNumber(GetTextBoxText(GetTargetSpeedBox(Me))), Localization.ColumnNames.GetString(8870)), Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774), 1, -1, CompareMethod.Binary))
+            AppendText(sb3, ReplaceText(FormatValue(ToNumber(GetTextBoxText(GetHeadingBox(Me))), Localization.ColumnNames.GetString(8870)), Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774), 1, -1, CompareMethod.Binary))
             AppendText(sb3, Localization.ColumnNames.GetString(8696))
-            AppendText(sb3, ReplaceText(FormatValue(ToNumber(GetTextBoxText(GetSpeedBox(Me))), Localization.ColumnNames.GetString(8870)), Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774), 1, -1, CompareMethod.Binary))
+            AppendText(sb3, ReplaceText(FormatValue(ToNumber(GetTextBoxText(GetCogBox(Me))), Localization.ColumnNames.GetString(8870)), Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774), 1, -1, CompareMethod.Binary))
             AppendText(sb3, Localization.ColumnNames.GetString(8942))
-            AppendText(sb3, ReplaceText(FormatValue(ToNumber(GetTextBoxText(GetCourseBox(Me))), Localization.ColumnNames.GetString(8884)), Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774), 1, -1, CompareMethod.Binary))
+            AppendText(sb3, ReplaceText(FormatValue(ToNumber(GetTextBoxText(GetSogBox(Me))), Localization.ColumnNames.GetString(8884)), Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774), 1, -1, CompareMethod.Binary))
             AppendText(sb3, Localization.ColumnNames.GetString(8942))
             AppendText(sb3, Localization.ColumnNames.GetString(8952))
             AppendText(sb3, Localization.ColumnNames.GetString(8952))

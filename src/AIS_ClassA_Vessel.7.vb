@@ -179,10 +179,10 @@ Partial Public Class AIS_ClassA_Vessel
     ''' <summary>
     ''' Reads MMSI, IMO, call sign and name from the first document tab whose text matches.
     ''' </summary>
-    Private Function GetDockLayoutInfo(ByVal tabText As String) As Object
+    Private Function GetOwnShipInfo(ByVal tabText As String) As Object
         Dim CurrentVessel As TD.SandDock.DockControl
         Dim Window As TD.SandDock.DockControl
-        Dim info As DockInfo
+        Dim info As OwnShipInfo
 
         Try
             Dim WindowsArray As TD.SandDock.DockControl() = CType(My.Forms.frmMain.SandDockManager1.GetDockControls(), TD.SandDock.DockControl())
@@ -192,10 +192,10 @@ Partial Public Class AIS_ClassA_Vessel
                     If Window.TabText = tabText Then
                         CurrentVessel = Window
                         ' Val yields 0 for text that is not numeric.
-                        info.Mmsi = Val(CurrentVessel.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(9372)).Text)
-                        info.Imo = Val(CurrentVessel.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(9392)).Text)
-                        info.CallSign = CurrentVessel.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(6458)).Text
-                        info.VesselName = CurrentVessel.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(6386)).Text
+                        info.Course = Val(CurrentVessel.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(9372)).Text)
+                        info.Speed = Val(CurrentVessel.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(9392)).Text)
+                        info.Latitude = CurrentVessel.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(6458)).Text
+                        info.Longitude = CurrentVessel.Controls(Localization.ColumnNames.GetString(7752)).Controls(Localization.ColumnNames.GetString(6386)).Text
                         Exit For
                     End If
                 End If

@@ -56,15 +56,15 @@ Partial Class AIS_ClassA_Vessel
 #Region " Controls the code reaches through helpers "
     ' The CPA parameter order and the TTM/OSD field order and formats show which box each of
     ' these stands for: the "course box" is read as the speed and the "speed box" as the course.
-    Private Function GetCourseBox(ByVal doc As AIS_ClassA_Vessel) As TextBox
+    Private Function GetSogBox(ByVal doc As AIS_ClassA_Vessel) As TextBox
         Return doc.tbSOG
     End Function
 
-    Private Function GetSpeedBox(ByVal doc As AIS_ClassA_Vessel) As TextBox
+    Private Function GetCogBox(ByVal doc As AIS_ClassA_Vessel) As TextBox
         Return doc.tbCOG
     End Function
 
-    Private Function GetTargetSpeedBox(ByVal doc As AIS_ClassA_Vessel) As TextBox
+    Private Function GetHeadingBox(ByVal doc As AIS_ClassA_Vessel) As TextBox
         Return doc.tbHDG
     End Function
 
@@ -308,40 +308,14 @@ Partial Class AIS_ClassA_Vessel
 End Class
 
 ''' <summary>
-''' The own ship as GetDockLayoutInfo reads it from the GPS document: its course, speed, latitude
-''' and longitude boxes fill Mmsi, Imo, CallSign and VesselName. SendPositionReport reads them back
-''' as Latitude, Longitude, COG and SOG, and hands COG to the CPA as the own ship's speed and SOG as
-''' its course.
+''' The own ship as GetOwnShipInfo reads it from the GPS document's course, speed, latitude and
+''' longitude boxes.
 ''' </summary>
-Public Structure DockInfo
-    Public Mmsi As Double
-    Public Imo As Double
-    Public CallSign As String
-    Public VesselName As String
-
-    Public ReadOnly Property Latitude As String
-        Get
-            Return CallSign
-        End Get
-    End Property
-
-    Public ReadOnly Property Longitude As String
-        Get
-            Return VesselName
-        End Get
-    End Property
-
-    Public ReadOnly Property COG As Double
-        Get
-            Return Imo
-        End Get
-    End Property
-
-    Public ReadOnly Property SOG As Double
-        Get
-            Return Mmsi
-        End Get
-    End Property
+Public Structure OwnShipInfo
+    Public Course As Double
+    Public Speed As Double
+    Public Latitude As String
+    Public Longitude As String
 End Structure
 
 Public Enum VesselState
