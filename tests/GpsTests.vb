@@ -6,7 +6,7 @@ Imports AisInstrumentData
 
 ' The own-ship GPS document (BaseGPS) as the program opens it from the main window (under xvfb):
 ' sentences over UDP to a listener on 127.0.0.1, the position step, a route's RMB and XTE, the
-' fields the issue's slips were in, and the state saved on closing. Texts come from the string
+' sentence fields, and the state saved on closing. Texts come from the string
 ' table, so expected texts are built with the same calls.
 Public Class GpsTests
     Private Shared Function S(id As Integer) As String
