@@ -74,6 +74,8 @@ Public Class BridgeUtilitiesTests
             Dim rows = CType(BridgeUtilities.TargetsTable, DataTable).Rows
             Assert.Equal(before + 3, rows.Count)
             Assert.Equal("BRAVO", CType(rows(before + 1), dsTargets.dtTargetRow).tbName)
+            ' The Boolean columns the line does not fill start as False.
+            Assert.False(CType(rows(before + 1), dsTargets.dtTargetRow).chkRAIM)
             Assert.True(IO.File.Exists(BridgeUtilities.AppDataDirectory.FullName & StringTable.GetString(27388)))
         Finally
             closer.Dispose()

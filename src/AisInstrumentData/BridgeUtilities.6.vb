@@ -28,9 +28,9 @@ Namespace Global.AisInstrumentData
                 ' before the typed setters run. Columns of any other type keep their defaults
                 ' unless a setter below fills them.
                 For Each myVirtualIsInsert In drtarget.Table.Columns
-                    If myVirtualIsInsert.DataType Is TypeFromHandle(ResolveTypeHandle(16777220)) Then
+                    If myVirtualIsInsert.DataType Is GetType(Boolean) Then
                         drtarget(myVirtualIsInsert.ColumnName) = False
-                    ElseIf myVirtualIsInsert.DataType Is TypeFromHandle(ResolveTypeHandle(16777219)) Then
+                    ElseIf myVirtualIsInsert.DataType Is GetType(Integer) Then
                         drtarget(myVirtualIsInsert.ColumnName) = 0
                     End If
                 Next

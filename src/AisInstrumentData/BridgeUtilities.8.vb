@@ -289,16 +289,6 @@ Namespace Global.AisInstrumentData
         End Function
 
         <MethodImpl(MethodImplOptions.NoInlining)>
-        Friend Function ResolveTypeHandle(token As Integer) As RuntimeTypeHandle
-            Return Metadata.TypeHandleResolver.GetTypeHandle(token)
-        End Function
-
-        <MethodImpl(MethodImplOptions.NoInlining)>
-        Friend Function TypeFromHandle(handle As RuntimeTypeHandle) As Type
-            Return Type.GetTypeFromHandle(handle)
-        End Function
-
-        <MethodImpl(MethodImplOptions.NoInlining)>
         Friend Function GetColumnName(column As Object) As Object
             Return DirectCast(column, DataColumn).ColumnName
         End Function

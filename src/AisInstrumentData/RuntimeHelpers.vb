@@ -1,20 +1,11 @@
 ' Plain run-time helpers that BridgeUtilities calls under the names of the build its files came from
-' (BridgeUtilities.7.vb RunStartup and HashString, BridgeUtilities.8.vb ResolveTypeHandle). Each does the
+' (BridgeUtilities.7.vb RunStartup and HashString). Each does the
 ' plain thing its name says; none holds a table of that build's tokens or strings.
 Namespace Global.AisInstrumentData.Bootstrap
     Public NotInheritable Class Bootstrap
         ''' <summary>Start-up of the run time: with the string-table stand-in there is nothing to set up.</summary>
         Public Shared Sub Initialize()
         End Sub
-    End Class
-End Namespace
-
-Namespace Global.AisInstrumentData.Metadata
-    Public NotInheritable Class TypeHandleResolver
-        ''' <summary>The type a metadata token of this assembly's module names.</summary>
-        Public Shared Function GetTypeHandle(ByVal token As Integer) As RuntimeTypeHandle
-            Return GetType(TypeHandleResolver).Module.ResolveType(token).TypeHandle
-        End Function
     End Class
 End Namespace
 
