@@ -8,9 +8,9 @@ Namespace Global.AisInstrumentData
             Dim drtarget As AISTargetsCreator.dsTargets.dtTargetRow
             Dim MyStreamReader As StreamReader
             Dim ii As Integer
-            Dim teststr() As String
-            Dim myVirtualIsInsert As DataColumn
-            Dim FileName As String
+            Dim fields() As String
+            Dim column As DataColumn
+            Dim shipTypeCode As String
 
             MyStreamReader = New StreamReader(StringTable.GetString(28792))
             Try
@@ -21,34 +21,34 @@ Namespace Global.AisInstrumentData
                 ' Each line must split into at least four fields, or the reads of indexes 1 to 3
                 ' throw. An empty line yields a single field and throws at index 1. Only the case
                 ' at the end of the Select reads a fifth field.
-                teststr = MyStreamReader.ReadLine.Split(";"c)
+                fields = MyStreamReader.ReadLine.Split(";"c)
                 drtarget = CType(TargetsTable.NewRow, AISTargetsCreator.dsTargets.dtTargetRow)
 
                 ' Columns of the two matched data types get False or 0, so they hold a value
                 ' before the typed setters run. Columns of any other type keep their defaults
                 ' unless a setter below fills them.
-                For Each myVirtualIsInsert In drtarget.Table.Columns
-                    If myVirtualIsInsert.DataType Is GetType(Boolean) Then
-                        drtarget(myVirtualIsInsert.ColumnName) = False
-                    ElseIf myVirtualIsInsert.DataType Is GetType(Integer) Then
-                        drtarget(myVirtualIsInsert.ColumnName) = 0
+                For Each column In drtarget.Table.Columns
+                    If column.DataType Is GetType(Boolean) Then
+                        drtarget(column.ColumnName) = False
+                    ElseIf column.DataType Is GetType(Integer) Then
+                        drtarget(column.ColumnName) = 0
                     End If
                 Next
 
                 ' The first field supplies the ID, the IMO number and the MMSI alike.
-                SetRowId(drtarget, teststr(0))
-                SetRowImoNumber(drtarget, teststr(0))
-                SetRowMmsi(drtarget, teststr(0))
-                SetRowName(drtarget, teststr(1))
-                SetRowCallSign(drtarget, teststr(2))
+                SetRowId(drtarget, fields(0))
+                SetRowImoNumber(drtarget, fields(0))
+                SetRowMmsi(drtarget, fields(0))
+                SetRowName(drtarget, fields(1))
+                SetRowCallSign(drtarget, fields(2))
                 ' Default row type, which two of the ship-type cases below override.
                 SetRowType(drtarget, StringTable.GetString(5092))
 
-                FileName = teststr(3)
+                shipTypeCode = fields(3)
                 ' The first matching case wins, and several codes share one type number and label.
                 ' For example, five codes map to 26 with the same label. An unmatched code falls
                 ' to Case Else with type 0.
-                Select Case FileName
+                Select Case shipTypeCode
                     Case StringTable.GetString(28818)
                         SetRowTypeOfShip(drtarget, 26)
                         SetRowShipType(drtarget, StringTable.GetString(29664))
@@ -154,7 +154,7 @@ Namespace Global.AisInstrumentData
                     Case StringTable.GetString(29792)
                         ' A non-empty fifth field selects type 9. An empty one selects type 10. A
                         ' line with only four fields throws here.
-                        If teststr(4) <> "" Then
+                        If fields(4) <> "" Then
                             SetRowTypeOfShip(drtarget, 9)
                             SetRowShipType(drtarget, StringTable.GetString(30284))
                         Else
@@ -219,7 +219,7 @@ Namespace Global.AisInstrumentData
                 ' A line whose first field equals this value is fully built but never added. The
                 ' row is detached from NewRow, so discarding it leaves nothing in the table. The
                 ' ii counter still counts it.
-                If teststr(0) <> StringTable.GetString(30338) Then
+                If fields(0) <> StringTable.GetString(30338) Then
                     TargetsTable.Rows.Add(drtarget)
                 End If
                 ii += 1
