@@ -104,10 +104,10 @@ Partial Public Class frmMain
         Dim myRichTextBox As New RichTextBox
         myRichTextBox = CType(sandDockManager1.ActiveTabbedDocument.ActiveControl, RichTextBox)
 
-        ' _dataFilePath keeps the full text. _logFilePath holds whatever is still unprinted and
+        ' _printText keeps the full text. _unprintedText holds whatever is still unprinted and
         ' shrinks page by page.
-        _dataFilePath = myRichTextBox.Text
-        _logFilePath = _dataFilePath
+        _printText = myRichTextBox.Text
+        _unprintedText = _printText
         _printPreviewDialog.ClientSize = New System.Drawing.Size(900, 600)
         _printPreviewDialog.Document = printDocument1
         _printPreviewDialog.ShowDialog()
@@ -123,19 +123,19 @@ Partial Public Class frmMain
         Dim myFont As New System.Drawing.Font("Arial", 9, FontStyle.Regular, GraphicsUnit.Point)
 
         ' chars returns how many characters fit inside the margins.
-        e.Graphics.MeasureString(_logFilePath, myFont, e.MarginBounds.Size, StringFormat.GenericTypographic, chars, lines)
-        e.Graphics.DrawString(_logFilePath, myFont, Brushes.Black, e.MarginBounds, StringFormat.GenericTypographic)
+        e.Graphics.MeasureString(_unprintedText, myFont, e.MarginBounds.Size, StringFormat.GenericTypographic, chars, lines)
+        e.Graphics.DrawString(_unprintedText, myFont, Brushes.Black, e.MarginBounds, StringFormat.GenericTypographic)
         myFont.Dispose()
 
         ' Drops the part already drawn. For example, 5000 characters with 3200 fitting leaves
         ' 1800, so another page follows.
-        _logFilePath = _logFilePath.Substring(chars)
-        e.HasMorePages = _logFilePath.Length > 0
+        _unprintedText = _unprintedText.Substring(chars)
+        e.HasMorePages = _unprintedText.Length > 0
 
         ' After the last page, the remainder is refilled from the full text, so printing again
         ' from the preview starts on page one.
         If Not e.HasMorePages Then
-            _logFilePath = _dataFilePath
+            _unprintedText = _printText
         End If
     End Sub
 

@@ -143,8 +143,8 @@ Partial Public Class frmMain
     ''' whichever instance this field currently holds.
     ''' </summary>
     Friend WithEvents printDocument1 As System.Drawing.Printing.PrintDocument
-    Private _dataFilePath As String
-    Private _logFilePath As String
+    Private _printText As String
+    Private _unprintedText As String
 #End Region
 
 End Class
