@@ -103,11 +103,11 @@ Partial Public Class BaseSelectTargets
         My.Forms.frmMain.btnLoadSettings.Enabled = False
     End Sub
 
-    Private Sub OnDataGridChanged(sender As Object, e As EventArgs)
-        ResizeGridColumns()
+    Private Sub OnEditClick(sender As Object, e As EventArgs)
+        EditSelectedTarget()
     End Sub
 
-    Private Sub ResizeGridColumns()
+    Private Sub EditSelectedTarget()
         Dim dgv As DataGridView = dgvTargets
         ' With an empty grid there is nothing to read a vessel from, so the refresh is skipped.
         If dgv.Rows.Count = 0 Then

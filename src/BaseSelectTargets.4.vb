@@ -75,7 +75,7 @@ Partial Public Class BaseSelectTargets
                         MessageBox.Show(My.Resources.GenericError & vbNewLine & ex.Message, My.Resources.GenericErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
 
-                    UpdateTargetsBackup()
+                    WriteTargetsFile()
                     Me.RefreshTargets()
                 End If
             End If
@@ -113,19 +113,19 @@ Partial Public Class BaseSelectTargets
         End Try
     End Sub
 
-    Private Sub OnResetClicked(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnAddClassAClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me._currentTarget = "*"
         Me.SendTargetMessage(Me._currentTarget)
-        UpdateTargetsBackup()
+        WriteTargetsFile()
 
         Me.RefreshTargets()
     End Sub
 
-    Private Sub OnRefreshRequested(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' This handler creates a class B vessel, and the reset handler creates a class A vessel.
+    Private Sub OnAddClassBClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' This handler creates a class B vessel, as OnAddClassAClick creates a class A vessel.
         Me._currentTarget = "#"
         Me.SendTargetMessage(Me._currentTarget)
-        UpdateTargetsBackup()
+        WriteTargetsFile()
 
         Me.RefreshTargets()
     End Sub

@@ -7,7 +7,7 @@ Imports AisInstrumentData
 Partial Public Class BaseSelectTargets
     Inherits TD.SandDock.UserTabbedDocument
 
-    Private Sub OnTargetsRefresh(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnCreateTargetsClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         _changedCount = 0
         _skippedCount = 0
@@ -29,7 +29,7 @@ Partial Public Class BaseSelectTargets
             Next
         Next
 
-        UpdateTargetsBackup()
+        WriteTargetsFile()
 
         My.Forms.frmMain.ssStatus.Text = ResourceStrings.StringTable.GetString(8610) & cmbSelectedPort.Text & ResourceStrings.StringTable.GetString(8640)
         Application.DoEvents()

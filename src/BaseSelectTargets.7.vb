@@ -15,17 +15,17 @@ Partial Public Class BaseSelectTargets
     Public Sub New()
         InitializeControls()
         AddHandler Me.Load, AddressOf LoadSettings
-        AddHandler cmbSelectedPort.SelectionChangeCommitted, AddressOf UpdateStatusDisplay
-        AddHandler btnAddClassA.Click, AddressOf OnResetClicked
-        AddHandler btnAddClassB.Click, AddressOf OnRefreshRequested
-        AddHandler btnEdit.Click, AddressOf OnDataGridChanged
+        AddHandler cmbSelectedPort.SelectionChangeCommitted, AddressOf ShowSelectedPort
+        AddHandler btnAddClassA.Click, AddressOf OnAddClassAClick
+        AddHandler btnAddClassB.Click, AddressOf OnAddClassBClick
+        AddHandler btnEdit.Click, AddressOf OnEditClick
         AddHandler dgvTargets.CellDoubleClick, AddressOf OnTargetsCellClick
         AddHandler ToolStripMenuItem1.Click, AddressOf OnSelectAllClick
         AddHandler btnDelete.Click, AddressOf OnDeleteClicked
         AddHandler ToolStripMenuItem2.Click, AddressOf OnUnselectAllClick
         AddHandler btnSelectAll.Click, AddressOf EnableTargetRows
         AddHandler btnUnselectAll.Click, AddressOf DisableTargetRows
-        AddHandler btnCreateTargets.Click, AddressOf OnTargetsRefresh
+        AddHandler btnCreateTargets.Click, AddressOf OnCreateTargetsClick
         AddHandler dgvTargets.CellClick, AddressOf OnTargetCellClick
     End Sub
 
@@ -33,14 +33,14 @@ Partial Public Class BaseSelectTargets
     ''' Commits the targets table's pending changes (deleted rows leave it) and writes the targets
     ''' file from it, the file BridgeUtilities.LoadTargetRows writes.
     ''' </summary>
-    Private Sub UpdateTargetsBackup()
+    Private Sub WriteTargetsFile()
         BridgeUtilities.TargetsTable.AcceptChanges()
         BridgeUtilities.TargetsDataSet.WriteXml(BridgeUtilities.AppDataDirectory.FullName & ResourceStrings.StringTable.GetString(27388), XmlWriteMode.WriteSchema)
     End Sub
 
     ''' <summary>
     ''' Refreshes the grid; when the targets table is still empty (the manager's first load), it is
-    ''' first read from the targets file UpdateTargetsBackup writes, if there is one.
+    ''' first read from the targets file WriteTargetsFile writes, if there is one.
     ''' </summary>
     Private Sub RefreshTargetsGrid()
         Dim targetsFile As String = BridgeUtilities.AppDataDirectory.FullName & ResourceStrings.StringTable.GetString(27388)
@@ -163,7 +163,7 @@ Partial Public Class BaseSelectTargets
         Return BridgeUtilities.CalculateDestinationPoint(latitude, longitude, range)
     End Function
 
-    Private Sub UpdateStatusDisplay(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ShowSelectedPort(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim settingsIndex As Integer
         Dim udpRow As dsSettings.dtUDPsettingsRow
         Dim udpText As System.Text.StringBuilder

@@ -74,12 +74,12 @@ Partial Public Class BaseSelectTargets
     Private Sub OnTargetsCellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
         ' Clicks in column 0, the checkbox column, do not refresh.
         If e.ColumnIndex <> 0 Then
-            OnDataGridChanged(Nothing, Nothing)
+            OnEditClick(Nothing, Nothing)
         End If
     End Sub
 
     Private Sub OnSelectAllClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        ResizeGridColumns()
+        EditSelectedTarget()
     End Sub
 
     Private Sub OnUnselectAllClick(ByVal sender As Object, ByVal e As System.EventArgs)
