@@ -1,4 +1,0 @@
-Partial Class AIS_ClassB_frmUpdate
-    Inherits TD.SandDock.UserTabbedDocument
-
-End Class

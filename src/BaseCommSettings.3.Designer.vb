@@ -1,4 +1,0 @@
-Partial Class BaseCommSettings
-    Inherits TD.SandDock.UserTabbedDocument
-
-End Class
