@@ -1,4 +1,4 @@
-' frmMain's save-path helpers that SaveDocument and SaveDocumentAs (frmMain.6) call and no piece held:
+' frmMain's save-path helpers that SaveDocument and SaveDocumentAs (frmMain.TextEditor) call and no piece held:
 ' the save dialog's settings, showing it, the file it chose, and writing a RichTextBox's text to a file.
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form

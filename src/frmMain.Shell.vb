@@ -2,7 +2,7 @@ Imports System.IO
 Imports TD.SandDock
 
 ' frmMain's members that the other pieces call and no piece held: the licence step, the exit steps
-' and the small docking/control helpers of frmMain.6.
+' and the small docking/control helpers of frmMain.CloseDocument.
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
