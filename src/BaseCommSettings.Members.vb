@@ -1,5 +1,5 @@
 ' Members of the communication settings document that no piece of the first commit holds, written
-' from their callers in BaseCommSettings.vb and BaseCommSettings.Grids.vb.
+' from their callers in BaseCommSettings.vb and BaseCommSettings.ResetAndGridValidation.vb.
 Imports TD.SandDock
 
 Partial Public Class BaseCommSettings

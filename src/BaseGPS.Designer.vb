@@ -53,7 +53,7 @@ Partial Class BaseGPS
 
     ''' <summary>
     ''' Places a control in its parent. The main window finds some of this document's controls by
-    ''' name (frmMain.SteeringPanel/.SteeringValues): those names come from the string table, the others are the field names.
+    ''' name (frmMain.SteeringPanelAndVelocity/.CourseAltitudeRudder): those names come from the string table, the others are the field names.
     ''' </summary>
     Private Sub Lay(ByVal parent As Control, ByVal c As Control, ByVal name As String, ByVal text As String, ByVal x As Integer, ByVal y As Integer, ByVal w As Integer, ByVal h As Integer)
         c.Name = name

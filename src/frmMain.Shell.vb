@@ -2,7 +2,7 @@ Imports System.IO
 Imports TD.SandDock
 
 ' frmMain's members that the other pieces call and no piece held: the licence step, the exit steps
-' and the small docking/control helpers of frmMain.CloseDocument.
+' and the small docking/control helpers of frmMain.CloseDocumentAndNaming.
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 

@@ -1,5 +1,5 @@
 ' Plain run-time helpers that BridgeUtilities calls under the names of the build its files came from
-' (BridgeUtilities.DataAndTextHelpers.vb RunStartup and HashString). Each does the
+' (BridgeUtilities.LateBoundWrappers.vb RunStartup and HashString). Each does the
 ' plain thing its name says; none holds a table of that build's tokens or strings.
 Namespace Global.AisInstrumentData.Bootstrap
     Public NotInheritable Class Bootstrap

@@ -8,7 +8,7 @@ Partial Public Class AIS_ClassB_Vessel
     Private ClassBVesselGeneralSettingsRow As dsSettings.dtGeneralSettingsRow
 
 #Region " Targets manager join "
-    ' The targets manager reaches a vessel document late bound (BaseSelectTargets.AddAndDelete.vb):
+    ' The targets manager reaches a vessel document late bound (BaseSelectTargets.AddEditDeleteTargets.vb):
     ' LoadFromXML = program folder, LoadVesselFromFile = target key, EditVessel = that key,
     ' then RegisterXmlEvents(). The constructor has already loaded the target's row.
 
