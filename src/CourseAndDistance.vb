@@ -72,11 +72,13 @@ Public Class CourseAndDistance
         RadToDeg = 57.29577951
 
         If PosLat = Lat Then
-            If IEEERemainder(Lon - PosLon, 360.0#) > 0 Then
+            ' The longitude difference the short way, within +/-180 degrees.
+            Dim DiffLonDeg As Double = IEEERemainder(Lon - PosLon, 360.0#)
+            If DiffLonDeg > 0 Then
                 Course = 270.0#
             End If
 
-            If IEEERemainder(Lon - PosLon, 360.0#) <= 0 Then
+            If DiffLonDeg <= 0 Then
                 Course = 90.0#
             End If
 
@@ -86,7 +88,7 @@ Public Class CourseAndDistance
             PosLat /= RadToDeg
             ' Departure along the parallel; e.g. 1 degree of longitude at latitude 60 gives 60 * 1
             ' * 0.5 = 30 NM.
-            dDistance = 60 * (IEEERemainder(Lon - PosLon, 360.0#) * Cos(PosLat))
+            dDistance = 60 * (DiffLonDeg * Cos(PosLat))
 
             If dDistance < 0 Then
                 dDistance *= -1

@@ -122,10 +122,12 @@ Public Class clsCourseAndDistance
 
         Else
 
-            If Math.IEEERemainder(lon2 - lon1, 360.0) > 0.0 Then
+            ' The longitude difference the short way, within +/-180 degrees.
+            Dim dLonDeg As Double = Math.IEEERemainder(lon2 - lon1, 360.0)
+            If dLonDeg > 0.0 Then
                 crs = 270.0
             End If
-            If Math.IEEERemainder(lon2 - lon1, 360.0) <= 0.0 Then
+            If dLonDeg <= 0.0 Then
                 crs = 90.0
             End If
 
@@ -133,7 +135,7 @@ Public Class clsCourseAndDistance
 
             lat1 /= r2d
             ' Departure along the parallel, made positive below.
-            dist = 60.0 * (Math.IEEERemainder(lon2 - lon1, 360.0) * Math.Cos(lat1))
+            dist = 60.0 * (dLonDeg * Math.Cos(lat1))
 
             If dist < 0.0 Then
                 dist *= -1.0
