@@ -23,6 +23,7 @@ Partial Public Class BaseCommSettings
             ClearRows(CommSettingsGrid.Rows)
             LoadGridData(CommSettingsGrid, AisInstrumentData.BridgeUtilities.CommSettingsTable)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
         ' This runs even when one of the reset steps above throws, so the view is always

@@ -108,9 +108,9 @@ Partial Public Class BaseGPS
                 sentence = sentence & Me.cmbStatus.Text
             End If
             sentence = sentence & latField & lonField & Localization.ColumnNames.GetString(8240)
-            number = CDbl(Me.tbVelocity.Text)
+            number = Val(Me.tbVelocity.Text)
             ' Under UseKilometers, tbSpeed is km/h and is converted to knots: 18.52 becomes 10.
-            ' CDbl throws on text that is not a number, unlike Val used for the course.
+            ' Val, as for the course, reads an empty box or text that is not a number as 0.
             If CBool(m_GeneralSettingsRow.rbKilometers) Then
                 number = number / 1.852
                 sentence = sentence & Replace(Format(number, Localization.ColumnNames.GetString(20842)), Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774))
@@ -147,13 +147,13 @@ Partial Public Class BaseGPS
             ' SpeedInKnots decides whether tbSpeed is read as knots or km/h here, separately from
             ' UseKilometers used by RMC. 10 knots gives 18.52 km/h, and 18.52 km/h gives 10 knots.
             If CBool(m_GeneralSettingsRow.rbNauticalMiles) Then
-                sentence = sentence & Replace(Format(CDbl(Me.tbVelocity.Text), Localization.ColumnNames.GetString(20860)), Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774)) & Localization.ColumnNames.GetString(20944)
-                number = CDbl(Me.tbVelocity.Text) * 1.852
+                sentence = sentence & Replace(Format(Val(Me.tbVelocity.Text), Localization.ColumnNames.GetString(20860)), Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774)) & Localization.ColumnNames.GetString(20944)
+                number = Val(Me.tbVelocity.Text) * 1.852
                 sentence = sentence & Replace(Format(number, Localization.ColumnNames.GetString(20842)), Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774)) & Localization.ColumnNames.GetString(20954)
             Else
-                number = CDbl(Me.tbVelocity.Text) / 1.852
+                number = Val(Me.tbVelocity.Text) / 1.852
                 sentence = sentence & Replace(Format(number, Localization.ColumnNames.GetString(20876)), Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774)) & Localization.ColumnNames.GetString(20944)
-                sentence = sentence & Replace(Format(CDbl(Me.tbVelocity.Text), Localization.ColumnNames.GetString(20842)), Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774)) & Localization.ColumnNames.GetString(20954)
+                sentence = sentence & Replace(Format(Val(Me.tbVelocity.Text), Localization.ColumnNames.GetString(20842)), Localization.ColumnNames.GetString(8240), Localization.ColumnNames.GetString(8774)) & Localization.ColumnNames.GetString(20954)
             End If
             If CBool(m_GeneralSettingsRow.rbVersion230) Then
                 sentence = sentence & Localization.ColumnNames.GetString(8240) & Me.cmbVTGmode.Text

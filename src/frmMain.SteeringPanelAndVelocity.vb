@@ -125,7 +125,7 @@ Partial Public Class frmMain
                         If z IsNot Nothing Then
                             ' Enabled decides the direction of the copy. An editable field takes
                             ' the spinner's value, while a disabled field is the source and its
-                            ' text is pushed into udCourseControl. CInt on text rounds, so "12.5" gives
+                            ' text is pushed into udVelocityControl. CInt on text rounds, so "12.5" gives
                             ' 12, and non-numeric text throws into the Catch.
                             If z.Enabled Then
                                 z.Text = CStr(CType(sender, System.Windows.Forms.NumericUpDown).Value)

@@ -10,12 +10,14 @@ Public Class CommSettingsTests
         Return form.SandDockManager1.GetDockControls().OfType(Of BaseCommSettings)().Single()
     End Function
 
-    ''' <summary>Runs the action while each message box is answered with the given button.</summary>
-    Private Shared Sub Answering(ByVal answer As DialogResult, ByVal action As Action)
+    ''' <summary>Runs the action while each message box is answered with the given button; returns the boxes.</summary>
+    Private Shared Function Answering(ByVal answer As DialogResult, ByVal action As Action) As List(Of Form)
+        Dim shown As New List(Of Form)
         Dim timer As New Timer With {.Interval = 200}
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
                                        If f.Modal Then
+                                           shown.Add(f)
                                            f.DialogResult = answer
                                        End If
                                    Next
@@ -26,7 +28,8 @@ Public Class CommSettingsTests
         Finally
             timer.Dispose()
         End Try
-    End Sub
+        Return shown
+    End Function
 
     Private Shared Function SettingsFile() As String
         Return BridgeUtilities.AppDataDirectory.FullName & ResourceStrings.StringTable.GetString(27524)
@@ -95,6 +98,24 @@ Public Class CommSettingsTests
             Assert.Equal(TD.SandDock.DockSituation.Document, doc.DockSituation)
             Assert.Equal(TD.SandDock.DockSituation.None, other.DockSituation)
         Finally
+            form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ResetThatCannotRemoveTheSettingsFileSaysSo()
+        Dim form = MainWindowTests.StartMainWindow()
+        Try
+            Dim doc = OpenDocument(form)
+            ' The targets manager writes the file on closing, so it is closed first.
+            form.SandDockManager1.GetDockControls().OfType(Of BaseSelectTargets)().Single().Close()
+            IO.File.Delete(SettingsFile())
+            IO.Directory.CreateDirectory(SettingsFile())
+            Dim shown = Answering(DialogResult.Yes, Sub() doc.InfoLabel.GetType().GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(doc.InfoLabel, New Object() {EventArgs.Empty}))
+            ' The box's text is held in one of its private fields.
+            Assert.Contains(shown, Function(f) f.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Any(Function(x) TypeOf x.GetValue(f) Is String AndAlso CStr(x.GetValue(f)).Contains(SettingsFile())))
+        Finally
+            IO.Directory.Delete(SettingsFile())
             form.Dispose()
         End Try
     End Sub

@@ -134,6 +134,8 @@ Public Class GpsTests
             Dim gps = OpenGps(listener, form)
             Try
                 gps.tbCourse.Text = "10"
+                ' An empty speed box is read as 0 kn, as the position step reads it.
+                gps.tbVelocity.Text = ""
                 gps.udMagVar.Value = 5
                 gps.lblEastWest.Text = S(18084)
                 gps.udUTCOffset.Value = 5.75D
@@ -149,7 +151,8 @@ Public Class GpsTests
                 Dim got = Receive(listener, 0.5)
                 Dim f As Func(Of Double, String) = Function(n) Replace(Format(n, S(20876)), S(8240), S(8774))
                 ' VTG's magnetic course is the true course less the easterly variation.
-                Assert.StartsWith(S(20906) & f(10) & S(20924) & f(5) & S(20934), Sentence(got, 20906))
+                Assert.Equal(S(20906) & f(10) & S(20924) & f(5) & S(20934) & Replace(Format(0, S(20860)), S(8240), S(8774)) & S(20944) & Replace(Format(0, S(20842)), S(8240), S(8774)) & S(20954), Sentence(got, 20906))
+                Assert.Contains(S(8240) & Replace(Format(0, S(20860)), S(8240), S(8774)) & S(8240) & f(10) & S(8240), Sentence(got, 20824))
                 ' ZDA's zone: 5.75 hours is 5 hours and 45 minutes.
                 Assert.EndsWith("5" & S(8240) & "45", Sentence(got, 20962))
                 ' GSV: azimuth and the last value in the 21086 format.
